@@ -1,0 +1,55 @@
+Partial Class frmAPR
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RVSFPreg As System.Windows.Forms.TextBox
+    Friend WithEvents RVS_FSW As System.Windows.Forms.TextBox
+    Friend WithEvents Suppressed50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents RTVT50Plus_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVT50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents TVTF50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents TVTM50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents RVT50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents RVTF50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents RVTM50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents RTVS50Plus_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVS50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents TVSF50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents TVSM50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents RVS50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents RVSF50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents RVSM50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents Suppressed45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents RTVT45to49_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVT45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents TVTF45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents TVTM45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents RVT45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents RVTF45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents RVTM45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents RTVS45to49_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVS45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents TVSF45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents TVSM45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents RVS45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents RVSF45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents RVSM45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents Suppressed40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents RTVT40to44_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVT40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents TVTF40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents TVTM40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents RVT40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents RVTF40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents RVTM40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents RTVS40to44_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVS40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents TVSF40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents TVSM40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents RVS40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents RVSF40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents RVSM40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents Suppressed35to39 As System.Windows.Forms.TextBox
+    Friend WithEvents RTVT35to39_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVT35to39 As System.Windows.Forms.TextBox
+    Friend WithEvents TVTF35to39 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmAPR
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents Label564 As Label
+    Private WithEvents Label565 As Label
+    Private WithEvents Label566 As Label
+    Private WithEvents Label567 As Label
+    Private WithEvents Label568 As Label
+    Private WithEvents Label569 As Label
+    Private WithEvents Label570 As Label
+    Private WithEvents Label571 As Label
+    Private WithEvents Label572 As Label
+    Private WithEvents Label573 As Label
+    Private WithEvents Label574 As Label
+    Private WithEvents Label575 As Label
+    Private WithEvents Label576 As Label
+    Private WithEvents Label577 As Label
+    Private WithEvents DISP_TLD30_TABS As TextBox
+    Private WithEvents DISP_TLD90_TABS As TextBox
+    Private WithEvents DISP_TLD30_BOTS As TextBox
+    Private WithEvents DISP_TLD90_BOTS As TextBox
+    Private WithEvents Label578 As Label
+    Private WithEvents Label579 As Label
+    Private WithEvents Label580 As Label
+    Private WithEvents Label581 As Label
+    Private WithEvents DISP_TLE600_TABS As TextBox
+    Private WithEvents DISP_TLE600_BOTS As TextBox
+    Private WithEvents Label582 As Label
+    Private WithEvents Label583 As Label
+    Private WithEvents Label584 As Label
+    Private WithEvents Label585 As Label
+    Private WithEvents DISP_LPV4010_PEDS_TABS As TextBox
+    Private WithEvents DISP_LPV4010_PEDS_BOTS As TextBox
+    Private WithEvents Label586 As Label
+    Private WithEvents Label587 As Label
+    Private WithEvents Label588 As Label
+    Private WithEvents Label589 As Label
+    Private WithEvents DISP_NVPBOTS_TABS As TextBox
+    Private WithEvents DISP_NVPBOTS_BOTS As TextBox
+    Private WithEvents DISP_1B_ADLT_TABS As TextBox
+    Private WithEvents DISP_1B_PEDS_TABS As TextBox
+    Private WithEvents DISP_COMB_ADLT_TABS As TextBox
+    Private WithEvents DISP_COMB_PEDS_TABS As TextBox
+    Private WithEvents DISP_ABC6003TC300_ADLT_TABS As TextBox
+    Private WithEvents DISP_ABC1203TC30_PEDS_TABS As TextBox
+    Private WithEvents DISP_ABC1203TC60_PEDS_TABS As TextBox
+    Private WithEvents DISP_LPV20050_ADLT_TABS As TextBox
+    Private WithEvents DISP_LPV10025_PEDS_TABS As TextBox
+    Private WithEvents DISP_LPV8020_SYR_TABS As TextBox
+    Private WithEvents DISP_ATV300100_ADLT_TABS As TextBox
+    Private WithEvents DISP_TRVDA_ADLT_TABS As TextBox
+    Private WithEvents DISP_DTG50_TABS As TextBox
+    Private WithEvents DISP_EFV200_PEDS_TABS As TextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmAPR
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents CURR_EFV600_ADLT_TABS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_TLD30_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_TLD90_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_TLE600_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_LPV4010_PEDS_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_NVPBOTS_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_1B_ADLT_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_1B_PEDS_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_COMB_ADLT_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_COMB_PEDS_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_ABC6003TC300_ADLT_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_ABC1203TC30_PEDS_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_ABC1203TC60_PEDS_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_LPV20050_ADLT_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_LPV10025_PEDS_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_LPV8020_SYR_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_ATV300100_ADLT_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_TRVDA_ADLT_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_DTG50_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_EFV200_PEDS_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents CURR_EFV600_ADLT_BOTS As System.Windows.Forms.TextBox
+    Private WithEvents Label540 As System.Windows.Forms.Label
+    Private WithEvents Label541 As System.Windows.Forms.Label
+    Private WithEvents Label542 As System.Windows.Forms.Label
+    Private WithEvents Label543 As System.Windows.Forms.Label
+    Private WithEvents Label544 As System.Windows.Forms.Label
+    Private WithEvents Label545 As System.Windows.Forms.Label
+    Private WithEvents Label546 As System.Windows.Forms.Label
+    Private WithEvents Label547 As System.Windows.Forms.Label
+    Private WithEvents Label548 As System.Windows.Forms.Label
+    Private WithEvents Label549 As System.Windows.Forms.Label
+    Private WithEvents CURR_TLD30 As System.Windows.Forms.TextBox
+    Private WithEvents CURR_TLD90 As System.Windows.Forms.TextBox
+    Private WithEvents CURR_TLD180 As System.Windows.Forms.TextBox
+    Private WithEvents Label550 As System.Windows.Forms.Label
+    Private WithEvents Label551 As System.Windows.Forms.Label
+    Private WithEvents Label552 As System.Windows.Forms.Label
+    Private WithEvents CURR_TLE30 As System.Windows.Forms.TextBox
+    Private WithEvents Label553 As System.Windows.Forms.Label
+    Private WithEvents CURR_LPVPED As System.Windows.Forms.TextBox
+    Private WithEvents Label554 As System.Windows.Forms.Label
+    Private WithEvents CURR_TLE90 As System.Windows.Forms.TextBox
+    Private WithEvents Label555 As System.Windows.Forms.Label
+    Private WithEvents CURR_TLETEE As System.Windows.Forms.TextBox
+    Private WithEvents Label557 As System.Windows.Forms.Label
+    Private WithEvents Label558 As System.Windows.Forms.Label
+    Private WithEvents CURR_NVPADLT As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmAPR
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TVTM35to39 As TextBox
+    Friend WithEvents RVT35to39 As TextBox
+    Friend WithEvents RVTF35to39 As TextBox
+    Friend WithEvents RVTM35to39 As TextBox
+    Friend WithEvents RTVS35to39_Total As TextBox
+    Friend WithEvents TVS35to39 As TextBox
+    Friend WithEvents TVSF35to39 As TextBox
+    Friend WithEvents TVSM35to39 As TextBox
+    Friend WithEvents RVS35to39 As TextBox
+    Friend WithEvents RVSF35to39 As TextBox
+    Friend WithEvents RVSM35to39 As TextBox
+    Friend WithEvents Suppressed30to34 As TextBox
+    Friend WithEvents RTVT30to34_Total As TextBox
+    Friend WithEvents TVT30to34 As TextBox
+    Friend WithEvents TVTF30to34 As TextBox
+    Friend WithEvents TVTM30to34 As TextBox
+    Friend WithEvents RVT30to34 As TextBox
+    Friend WithEvents RVTF30to34 As TextBox
+    Friend WithEvents RVTM30to34 As TextBox
+    Friend WithEvents RTVS30to34_Total As TextBox
+    Friend WithEvents TVS30to34 As TextBox
+    Friend WithEvents TVSF30to34 As TextBox
+    Friend WithEvents TVSM30to34 As TextBox
+    Friend WithEvents RVS30to34 As TextBox
+    Friend WithEvents RVSF30to34 As TextBox
+    Friend WithEvents RVSM30to34 As TextBox
+    Friend WithEvents Suppressed25to29 As TextBox
+    Friend WithEvents RTVT25to29_Total As TextBox
+    Friend WithEvents TVT25to29 As TextBox
+    Friend WithEvents RVT25to29 As TextBox
+    Friend WithEvents RVTF25to29 As TextBox
+    Friend WithEvents RVTM25to29 As TextBox
+    Friend WithEvents RTVS25to29_Total As TextBox
+    Friend WithEvents TVS25to29 As TextBox
+    Friend WithEvents TVSF25to29 As TextBox
+    Friend WithEvents TVSM25to29 As TextBox
+    Friend WithEvents RVS25to29 As TextBox
+    Friend WithEvents RVSF25to29 As TextBox
+    Friend WithEvents RVSM25to29 As TextBox
+    Friend WithEvents Suppressed20to24 As TextBox
+    Friend WithEvents RTVT20to24_Total As TextBox
+    Friend WithEvents TVT20to24 As TextBox
+    Friend WithEvents RVT20to24 As TextBox
+    Friend WithEvents RVTF20to24 As TextBox
+    Friend WithEvents RVTM20to24 As TextBox
+    Friend WithEvents RTVS20to24_Total As TextBox
+    Friend WithEvents TVS20to24 As TextBox
+    Friend WithEvents TVSF20to24 As TextBox
+    Friend WithEvents TVSM20to24 As TextBox
+    Friend WithEvents RVS20to24 As TextBox
+    Friend WithEvents RVSF20to24 As TextBox
+End Class

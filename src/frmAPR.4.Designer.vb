@@ -1,0 +1,57 @@
+Partial Class frmAPR
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RVSM20to24 As System.Windows.Forms.TextBox
+    Friend WithEvents Suppressed15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents RTVT15to19_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVT15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents RVT15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents RVTF15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents RVTM15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents RTVS15to19_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVS15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents TVSF15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents TVSM15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents RVS15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents RVSF15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents RVSM15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents Suppressed10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents RTVT10to14_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVT10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents RVT10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents RVTF10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents RVTM10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents RTVS10to14_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVS10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents TVSF10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents TVSM10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents RVS10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents RVSF10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents RVSM10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents Suppressed5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents RTVT5to9_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVT5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents TVTF5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents TVTM5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents RVT5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents RVTF5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents RVTM5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents RTVS5to9_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVS5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents TVSF5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents TVSM5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents RVS5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents RVSF5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents RVSM5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents Suppressed1to4 As System.Windows.Forms.TextBox
+    Friend WithEvents RTVT1to4_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVT1to4 As System.Windows.Forms.TextBox
+    Friend WithEvents RVT1to4 As System.Windows.Forms.TextBox
+    Friend WithEvents RVTF1to4 As System.Windows.Forms.TextBox
+    Friend WithEvents RVTM1to4 As System.Windows.Forms.TextBox
+    Friend WithEvents RTVS1to4_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TVS1to4 As System.Windows.Forms.TextBox
+    Friend WithEvents TVSF1to4 As System.Windows.Forms.TextBox
+    Friend WithEvents TVSM1to4 As System.Windows.Forms.TextBox
+    Friend WithEvents RVS1to4 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmAPR
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RVS35to39_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents Num_F35to39 As System.Windows.Forms.TextBox
+    Friend WithEvents Num_M35to39 As System.Windows.Forms.TextBox
+    Friend WithEvents TVT30to34_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents TVTF30to34_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents TVTM30to34_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents RVT30to34_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents Den_F30to34 As System.Windows.Forms.TextBox
+    Friend WithEvents Den_M30to34 As System.Windows.Forms.TextBox
+    Friend WithEvents RVS30to34_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents Num_F30to34 As System.Windows.Forms.TextBox
+    Friend WithEvents Num_M30to34 As System.Windows.Forms.TextBox
+    Friend WithEvents TVT25to29_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents RVT25to29_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents Den_F25to29 As System.Windows.Forms.TextBox
+    Friend WithEvents Den_M25to29 As System.Windows.Forms.TextBox
+    Friend WithEvents RVS25to29_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents Num_F25to29 As System.Windows.Forms.TextBox
+    Friend WithEvents Num_M25to29 As System.Windows.Forms.TextBox
+    Friend WithEvents TVT20to24_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents RVT20to24_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents Den_F20to24 As System.Windows.Forms.TextBox
+    Friend WithEvents Den_M20to24 As System.Windows.Forms.TextBox
+    Friend WithEvents RVS20to24_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents Num_F20to24 As System.Windows.Forms.TextBox
+    Friend WithEvents Num_M20to24 As System.Windows.Forms.TextBox
+    Friend WithEvents TVT15to19_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents RVT15to19_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents Den_F15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents Den_M15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents RVS15to19_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents Num_F15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents Num_M15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents TVT10to14_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents RVT10to14_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents Den_F10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents Den_M10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents RVS10to14_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents Num_F10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents Num_M10to14 As System.Windows.Forms.TextBox
+    Friend WithEvents TVT5to9_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents TVTF5to9_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents TVTM5to9_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents RVT5to9_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents Den_F5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents Den_M5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents RVS5to9_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents Num_F5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents Num_M5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents TVT1to4_Ret As System.Windows.Forms.TextBox
+    Friend WithEvents RVT1to4_Ret As System.Windows.Forms.TextBox
+End Class

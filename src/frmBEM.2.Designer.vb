@@ -1,0 +1,57 @@
+Partial Class frmBEM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BEM01_10 As TextBox
+    Friend WithEvents BEM01_11 As TextBox
+    Friend WithEvents BEMC01_12 As TextBox
+    Friend WithEvents BEM01_13 As TextBox
+    Friend WithEvents BEM01_14 As TextBox
+    Friend WithEvents BEM01_15 As TextBox
+    Friend WithEvents BEM01_16 As TextBox
+    Friend WithEvents BEM01_17 As TextBox
+    Friend WithEvents BEM01_18 As TextBox
+    Friend WithEvents BEM01_19 As TextBox
+    Friend WithEvents Label18 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Label32 As Label
+    Friend WithEvents Label30 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label41 As Label
+    Friend WithEvents Label31 As Label
+    Friend WithEvents Label28 As Label
+    Friend WithEvents Label29 As Label
+    Friend WithEvents Label45 As Label
+    Friend WithEvents Label49 As Label
+    Friend WithEvents Label48 As Label
+    Friend WithEvents Label47 As Label
+    Friend WithEvents Label46 As Label
+    Friend WithEvents Label51 As Label
+    Friend WithEvents BEM02_1 As TextBox
+    Friend WithEvents BEM02_2 As TextBox
+    Friend WithEvents BEM02_3 As TextBox
+    Friend WithEvents BEM02_4 As TextBox
+    Friend WithEvents BEM02_5 As TextBox
+    Friend WithEvents BEM02_6 As TextBox
+    Friend WithEvents BEM02_7 As TextBox
+    Friend WithEvents BEM02_8 As TextBox
+    Friend WithEvents BEM02_9 As TextBox
+    Friend WithEvents BEM02_10 As TextBox
+    Friend WithEvents BEM02_11 As TextBox
+    Friend WithEvents BEM02_12 As TextBox
+    Friend WithEvents BEM02_13 As TextBox
+    Friend WithEvents BEM02_14 As TextBox
+    Friend WithEvents BEM02_15 As TextBox
+    Friend WithEvents BEM02_16 As TextBox
+    Friend WithEvents BEM02_17 As TextBox
+    Friend WithEvents BEM02_18 As TextBox
+    Friend WithEvents Label52 As Label
+    Friend WithEvents Label53 As Label
+    Friend WithEvents Label55 As Label
+    Friend WithEvents Label56 As Label
+    Friend WithEvents Label57 As Label
+    Friend WithEvents Label58 As Label
+    Friend WithEvents Label60 As Label
+    Friend WithEvents Label62 As Label
+    Friend WithEvents Label63 As Label
+End Class

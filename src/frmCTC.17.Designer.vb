@@ -1,0 +1,51 @@
+Partial Class frmCTC
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TotalF_28 As TextBox
+    Friend WithEvents FLT1_28 As TextBox
+    Friend WithEvents F1to4_28 As TextBox
+    Friend WithEvents F5to14_28 As TextBox
+    Friend WithEvents F15Plus_28 As TextBox
+    Friend WithEvents F5to14_17 As TextBox
+    Friend WithEvents F15Plus_17 As TextBox
+    Friend WithEvents M1to4_17 As TextBox
+    Friend WithEvents M5to14_17 As TextBox
+    Friend WithEvents M15Plus_17 As TextBox
+    Friend WithEvents TotalM_16 As TextBox
+    Friend WithEvents MLT1_16 As TextBox
+    Friend WithEvents M1to4_16 As TextBox
+    Friend WithEvents M5to14_16 As TextBox
+    Friend WithEvents M15Plus_16 As TextBox
+    Friend WithEvents F15Plus_24 As TextBox
+    Friend WithEvents F5to14_25 As TextBox
+    Friend WithEvents Total_28 As TextBox
+    Friend WithEvents F1to4_25 As TextBox
+    Friend WithEvents F15Plus_25 As TextBox
+    Friend WithEvents F5to14_24 As TextBox
+    Friend WithEvents F1to4_24 As TextBox
+    Friend WithEvents TotalF_16 As TextBox
+    Friend WithEvents FLT1_16 As TextBox
+    Friend WithEvents FLT1_25 As TextBox
+    Friend WithEvents F1to4_16 As TextBox
+    Friend WithEvents TotalF_25 As TextBox
+    Friend WithEvents Preg_28 As TextBox
+    Friend WithEvents F1to4_23 As TextBox
+    Friend WithEvents Preg_25 As TextBox
+    Friend WithEvents Preg_24 As TextBox
+    Friend WithEvents FLT1_24 As TextBox
+    Friend WithEvents M15Plus_25 As TextBox
+    Friend WithEvents F5to14_16 As TextBox
+    Friend WithEvents M5to14_25 As TextBox
+    Friend WithEvents TotalF_24 As TextBox
+    Friend WithEvents F5to14_21 As TextBox
+    Friend WithEvents M1to4_25 As TextBox
+    Friend WithEvents F15Plus_16 As TextBox
+    Friend WithEvents M15Plus_24 As TextBox
+    Friend WithEvents MLT1_25 As TextBox
+    Friend WithEvents Preg_19 As TextBox
+    Friend WithEvents M5to14_24 As TextBox
+    Friend WithEvents F15Plus_19 As TextBox
+    Friend WithEvents F5to14_19 As TextBox
+    Friend WithEvents Total_25 As TextBox
+    Friend WithEvents F1to4_19 As TextBox
+End Class

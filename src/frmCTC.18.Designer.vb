@@ -1,0 +1,56 @@
+Partial Class frmCTC
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents M1to4_24 As TextBox
+    Friend WithEvents FLT1_19 As TextBox
+    Friend WithEvents MLT1_24 As TextBox
+    Friend WithEvents M15Plus_19 As TextBox
+    Friend WithEvents TotalM_24 As TextBox
+    Friend WithEvents M5to14_19 As TextBox
+    Friend WithEvents TotalM_25 As TextBox
+    Friend WithEvents M1to4_19 As TextBox
+    Friend WithEvents MLT1_19 As TextBox
+    Friend WithEvents TotalM_19 As TextBox
+    Friend WithEvents Total_24 As TextBox
+    Friend WithEvents Total_19 As TextBox
+    Friend WithEvents F15Plus_23 As TextBox
+    Friend WithEvents Preg_18 As TextBox
+    Friend WithEvents F5to14_23 As TextBox
+    Friend WithEvents F15Plus_18 As TextBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents F5to14_18 As TextBox
+    Friend WithEvents F1to4_18 As TextBox
+    Friend WithEvents M5to14_23 As TextBox
+    Friend WithEvents M15Plus_23 As TextBox
+    Friend WithEvents FLT1_18 As TextBox
+    Friend WithEvents MLT1_23 As TextBox
+    Friend WithEvents FLT1_23 As TextBox
+    Friend WithEvents TotalF_23 As TextBox
+    Friend WithEvents TotalF_18 As TextBox
+    Friend WithEvents TotalM_23 As TextBox
+    Friend WithEvents M15Plus_18 As TextBox
+    Friend WithEvents Total_23 As TextBox
+    Friend WithEvents M5to14_18 As TextBox
+    Friend WithEvents Preg_22 As TextBox
+    Friend WithEvents M1to4_18 As TextBox
+    Friend WithEvents F15Plus_22 As TextBox
+    Friend WithEvents Preg_23 As TextBox
+    Friend WithEvents Preg_211 As TextBox
+    Friend WithEvents MLT1_18 As TextBox
+    Friend WithEvents F15Plus_21 As TextBox
+    Friend WithEvents F15Plus_211 As TextBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Preg_210 As TextBox
+    Friend WithEvents F15Plus_210 As TextBox
+    Friend WithEvents M1to4_23 As TextBox
+    Friend WithEvents F5to14_211 As TextBox
+    Friend WithEvents TotalM_18 As TextBox
+    Friend WithEvents Total_18 As TextBox
+    Friend WithEvents F5to14_210 As TextBox
+    Friend WithEvents F1to4_211 As TextBox
+    Friend WithEvents Total_22 As TextBox
+    Friend WithEvents F1to4_21 As TextBox
+    Friend WithEvents FLT1_211 As TextBox
+End Class

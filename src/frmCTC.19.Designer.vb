@@ -1,0 +1,52 @@
+Partial Class frmCTC
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents F1to4_210 As System.Windows.Forms.TextBox
+    Friend WithEvents Preg_15 As System.Windows.Forms.TextBox
+    Friend WithEvents FLT1_21 As System.Windows.Forms.TextBox
+    Friend WithEvents TotalF_211 As System.Windows.Forms.TextBox
+    Friend WithEvents F15Plus_15 As System.Windows.Forms.TextBox
+    Friend WithEvents FLT1_210 As System.Windows.Forms.TextBox
+    Friend WithEvents M15Plus_22 As System.Windows.Forms.TextBox
+    Friend WithEvents M15Plus_211 As System.Windows.Forms.TextBox
+    Friend WithEvents M1to4_22 As System.Windows.Forms.TextBox
+    Friend WithEvents F5to14_22 As System.Windows.Forms.TextBox
+    Friend WithEvents TotalF_210 As System.Windows.Forms.TextBox
+    Friend WithEvents M5to14_211 As System.Windows.Forms.TextBox
+    Friend WithEvents F5to14_15 As System.Windows.Forms.TextBox
+    Friend WithEvents F1to4_14 As System.Windows.Forms.TextBox
+    Friend WithEvents M1to4_211 As System.Windows.Forms.TextBox
+    Friend WithEvents M15Plus_210 As System.Windows.Forms.TextBox
+    Friend WithEvents F1to4_13 As System.Windows.Forms.TextBox
+    Friend WithEvents FLT1_22 As System.Windows.Forms.TextBox
+    Friend WithEvents MLT1_211 As System.Windows.Forms.TextBox
+    Friend WithEvents TotalF_22 As System.Windows.Forms.TextBox
+    Friend WithEvents M5to14_210 As System.Windows.Forms.TextBox
+    Friend WithEvents F5to14_11 As System.Windows.Forms.TextBox
+    Friend WithEvents TotalM_211 As System.Windows.Forms.TextBox
+    Friend WithEvents F1to4_15 As System.Windows.Forms.TextBox
+    Friend WithEvents FLT1_15 As System.Windows.Forms.TextBox
+    Friend WithEvents M1to4_210 As System.Windows.Forms.TextBox
+    Friend WithEvents Total_211 As System.Windows.Forms.TextBox
+    Friend WithEvents TotalF_15 As System.Windows.Forms.TextBox
+    Friend WithEvents M15Plus_21 As System.Windows.Forms.TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents MLT1_210 As System.Windows.Forms.TextBox
+    Friend WithEvents F1to4_22 As System.Windows.Forms.TextBox
+    Friend WithEvents Preg_21 As System.Windows.Forms.TextBox
+    Friend WithEvents M5to14_21 As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents TotalM_210 As System.Windows.Forms.TextBox
+    Friend WithEvents MLT1_21 As System.Windows.Forms.TextBox
+    Friend WithEvents M1to4_21 As System.Windows.Forms.TextBox
+    Friend WithEvents M15Plus_15 As System.Windows.Forms.TextBox
+    Friend WithEvents M5to14_15 As System.Windows.Forms.TextBox
+    Friend WithEvents Total_210 As System.Windows.Forms.TextBox
+    Friend WithEvents M1to4_15 As System.Windows.Forms.TextBox
+    Friend WithEvents TotalF_21 As System.Windows.Forms.TextBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents MLT1_15 As System.Windows.Forms.TextBox
+    Friend WithEvents TotalM_21 As System.Windows.Forms.TextBox
+    Friend WithEvents M5to14_22 As System.Windows.Forms.TextBox
+    Friend WithEvents Total_15 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmCTC
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents F5to14 As TextBox
+    Friend WithEvents FLT5 As TextBox
+    Friend WithEvents M20Plus As TextBox
+    Friend WithEvents M15to19 As TextBox
+    Friend WithEvents M5to14 As TextBox
+    Friend WithEvents MLT5 As TextBox
+    Friend WithEvents Label152 As Label
+    Friend WithEvents Label153 As Label
+    Friend WithEvents Label154 As Label
+    Friend WithEvents Label155 As Label
+    Friend WithEvents Label156 As Label
+    Friend WithEvents Label157 As Label
+    Friend WithEvents Label158 As Label
+    Friend WithEvents Label159 As Label
+    Friend WithEvents Label160 As Label
+    Friend WithEvents Label161 As Label
+    Friend WithEvents Label162 As Label
+    Friend WithEvents Label163 As Label
+    Friend WithEvents Label164 As Label
+    Friend WithEvents Den_MLT5 As TextBox
+    Friend WithEvents Num_MLT5 As TextBox
+    Friend WithEvents Den_M5to14 As TextBox
+    Friend WithEvents Num_M5to14 As TextBox
+    Friend WithEvents Den1_M15to19 As TextBox
+    Friend WithEvents Num1_M15to19 As TextBox
+    Friend WithEvents Den_M20Plus As TextBox
+    Friend WithEvents Num_M20Plus As TextBox
+    Friend WithEvents Den_FLT5 As TextBox
+    Friend WithEvents Num_FLT5 As TextBox
+    Friend WithEvents Den_F5to14 As TextBox
+    Friend WithEvents Num_F5to14 As TextBox
+    Friend WithEvents Den1_F15to19 As TextBox
+    Friend WithEvents Num1_F15to19 As TextBox
+    Friend WithEvents Den_F20Plus As TextBox
+    Friend WithEvents Num_F20Plus As TextBox
+    Friend WithEvents Den_Pregnant As TextBox
+    Friend WithEvents Num_Pregnant As TextBox
+    Friend WithEvents Den_BreastFeed As TextBox
+    Friend WithEvents Num_BreastFeed As TextBox
+    Friend WithEvents Label165 As Label
+    Friend WithEvents Label166 As Label
+    Friend WithEvents TableLayoutPanel14 As TableLayoutPanel
+    Friend WithEvents F1to4_NewCare As TextBox
+    Friend WithEvents F5to9_NewCare As TextBox
+    Friend WithEvents MLT1_NewCare As TextBox
+    Friend WithEvents M1to4_NewCare As TextBox
+    Friend WithEvents Label57 As Label
+    Friend WithEvents Label58 As Label
+    Friend WithEvents Label62 As Label
+    Friend WithEvents Label96 As Label
+    Friend WithEvents M5to9_NewCare As TextBox
+    Friend WithEvents M10to14_NewCare As TextBox
+    Friend WithEvents Label97 As Label
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmCTC
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents M15to19_NewCare As TextBox
+    Friend WithEvents Label98 As Label
+    Friend WithEvents Label101 As Label
+    Friend WithEvents Label111 As Label
+    Friend WithEvents FLT1_NewCare As TextBox
+    Friend WithEvents Label112 As Label
+    Friend WithEvents Label113 As Label
+    Friend WithEvents Label114 As Label
+    Friend WithEvents Label115 As Label
+    Friend WithEvents Label116 As Label
+    Friend WithEvents Label117 As Label
+    Friend WithEvents Label118 As Label
+    Friend WithEvents Label119 As Label
+    Friend WithEvents Label120 As Label
+    Friend WithEvents Label121 As Label
+    Friend WithEvents F15to19_NewCare As TextBox
+    Friend WithEvents F10to14_NewCare As TextBox
+    Friend WithEvents M50Plus_NewCare As TextBox
+    Friend WithEvents M25to49_NewCare As TextBox
+    Friend WithEvents M20to24_NewCare As TextBox
+    Friend WithEvents F20to24_NewCare As TextBox
+    Friend WithEvents F25to49_NewCare As TextBox
+    Friend WithEvents F50Plus_NewCare As TextBox
+    Friend WithEvents Label122 As Label
+    Friend WithEvents Label123 As Label
+    Friend WithEvents Label124 As Label
+    Friend WithEvents Label_14 As Label
+    Friend WithEvents Label125 As Label
+    Friend WithEvents F5to9_IPT As TextBox
+    Friend WithEvents M15to19_IPT As TextBox
+    Friend WithEvents M20to24_IPT As TextBox
+    Friend WithEvents M25to49_IPT As TextBox
+    Friend WithEvents M10to14_IPT As TextBox
+    Friend WithEvents MLT1_IPT As TextBox
+    Friend WithEvents M1to4_IPT As TextBox
+    Friend WithEvents M5to9_IPT As TextBox
+    Friend WithEvents M50Plus_IPT As TextBox
+    Friend WithEvents F15to19_IPT As TextBox
+    Friend WithEvents F20to24_IPT As TextBox
+    Friend WithEvents F25to49_IPT As TextBox
+    Friend WithEvents F10to14_IPT As TextBox
+    Friend WithEvents FLT1_IPT As TextBox
+    Friend WithEvents F1to4_IPT As TextBox
+    Friend WithEvents MLT1_NewART As TextBox
+    Friend WithEvents M1to4_NewART As TextBox
+    Friend WithEvents M5to9_NewART As TextBox
+    Friend WithEvents M20to24_NewART As TextBox
+    Friend WithEvents M25to49_NewART As TextBox
+End Class

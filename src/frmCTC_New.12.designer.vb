@@ -1,0 +1,4 @@
+Partial Class frmCTC_New
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,5 @@
+Partial Class frmCTC_New
+    Inherits System.Windows.Forms.Form
+
+
+End Class

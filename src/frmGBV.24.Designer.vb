@@ -1,0 +1,4 @@
+Partial Class frmGBV
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmHTC
+    Inherits System.Windows.Forms.Form
+
+End Class

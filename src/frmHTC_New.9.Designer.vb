@@ -1,0 +1,4 @@
+Partial Class frmHTC_New
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmKP
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Un_Assisted_M15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents Label283 As System.Windows.Forms.Label
+    Friend WithEvents Label286 As System.Windows.Forms.Label
+    Friend WithEvents Label287 As System.Windows.Forms.Label
+    Friend WithEvents Label290 As System.Windows.Forms.Label
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_F50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_F45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_F40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_F35to39 As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_F30to34 As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_F25to29 As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_F20to24 As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_F15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_M50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_M45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_M40to44 As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_M35to39 As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_M30to34 As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_M25to29 As System.Windows.Forms.TextBox
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_M20to24 As System.Windows.Forms.TextBox
+    Friend WithEvents Label292 As System.Windows.Forms.Label
+    Friend WithEvents Label293 As System.Windows.Forms.Label
+    Friend WithEvents Label294 As System.Windows.Forms.Label
+    Friend WithEvents Label295 As System.Windows.Forms.Label
+    Friend WithEvents Label296 As System.Windows.Forms.Label
+    Friend WithEvents Label297 As System.Windows.Forms.Label
+    Friend WithEvents Label298 As System.Windows.Forms.Label
+    Friend WithEvents Label299 As System.Windows.Forms.Label
+    Friend WithEvents Label300 As System.Windows.Forms.Label
+    Friend WithEvents Label301 As System.Windows.Forms.Label
+    Friend WithEvents Label302 As System.Windows.Forms.Label
+    Friend WithEvents Label303 As System.Windows.Forms.Label
+    Friend WithEvents Label304 As System.Windows.Forms.Label
+    Friend WithEvents Label305 As System.Windows.Forms.Label
+    Friend WithEvents Label306 As System.Windows.Forms.Label
+    Friend WithEvents Label307 As System.Windows.Forms.Label
+    Friend WithEvents Label308 As System.Windows.Forms.Label
+    Friend WithEvents HTS_SELF_Self_KitsDistributed_Assisted_M15to19 As System.Windows.Forms.TextBox
+    Friend WithEvents Label310 As System.Windows.Forms.Label
+    Friend WithEvents Label311 As System.Windows.Forms.Label
+    Private WithEvents Label312 As Label
+    Friend WithEvents HTS_SELF_Self_HIVPositive_Assisted_F45to49 As TextBox
+    Friend WithEvents HTS_SELF_Self_HIVPositive_Assisted_F50Plus As TextBox
+    Friend WithEvents HTS_SELF_SexPartner_LinkedCTC_Assisted_F45to49 As TextBox
+    Friend WithEvents HTS_SELF_SexPartner_LinkedCTC_Assisted_F50Plus As TextBox
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmLab
+    Inherits System.Windows.Forms.Form
+
+End Class

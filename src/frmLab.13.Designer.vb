@@ -1,0 +1,5 @@
+Imports Microsoft.VisualBasic.CompilerServices
+Partial Class frmLab
+    Inherits System.Windows.Forms.Form
+
+End Class

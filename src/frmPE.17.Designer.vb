@@ -1,0 +1,54 @@
+Partial Class frmPE
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PE092 As TextBox
+    Friend WithEvents PE117 As TextBox
+    Friend WithEvents PE142 As TextBox
+    Friend WithEvents PE167 As TextBox
+    Friend WithEvents PE192 As TextBox
+    Friend WithEvents PE217 As TextBox
+    Friend WithEvents PE242 As TextBox
+    Friend WithEvents PE267 As TextBox
+    Friend WithEvents PE266 As TextBox
+    Friend WithEvents PE265 As TextBox
+    Friend WithEvents PE263 As TextBox
+    Friend WithEvents PE262 As TextBox
+    Friend WithEvents PE260 As TextBox
+    Friend WithEvents PE206 As TextBox
+    Friend WithEvents PE231 As TextBox
+    Friend WithEvents PE232 As TextBox
+    Friend WithEvents PE207 As TextBox
+    Friend WithEvents PE208 As TextBox
+    Friend WithEvents PE233 As TextBox
+    Friend WithEvents PE101 As TextBox
+    Friend WithEvents PE102 As TextBox
+    Friend WithEvents PE209 As TextBox
+    Friend WithEvents PE234 As TextBox
+    Friend WithEvents PE126 As TextBox
+    Friend WithEvents PE151 As TextBox
+    Friend WithEvents PE176 As TextBox
+    Friend WithEvents PE201 As TextBox
+    Friend WithEvents PE226 As TextBox
+    Friend WithEvents PE251 As TextBox
+    Friend WithEvents PE252 As TextBox
+    Friend WithEvents PE253 As TextBox
+    Friend WithEvents PE227 As TextBox
+    Friend WithEvents PE228 As TextBox
+    Friend WithEvents PE202 As TextBox
+    Friend WithEvents PE203 As TextBox
+    Friend WithEvents PE177 As TextBox
+    Friend WithEvents PE178 As TextBox
+    Friend WithEvents PE152 As TextBox
+    Friend WithEvents PE153 As TextBox
+    Friend WithEvents PE127 As TextBox
+    Friend WithEvents PE103 As TextBox
+    Friend WithEvents PE128 As TextBox
+    Friend WithEvents PE035 As TextBox
+    Friend WithEvents PE037 As TextBox
+    Friend WithEvents PE038 As TextBox
+    Friend WithEvents PE039 As TextBox
+    Friend WithEvents PE040 As TextBox
+    Friend WithEvents PE041 As TextBox
+    Friend WithEvents PE066 As TextBox
+    Friend WithEvents PE091 As TextBox
+End Class

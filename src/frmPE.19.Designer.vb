@@ -1,0 +1,50 @@
+Partial Class frmPE
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PE163 As System.Windows.Forms.TextBox
+    Friend WithEvents PE139 As System.Windows.Forms.TextBox
+    Friend WithEvents PE164 As System.Windows.Forms.TextBox
+    Friend WithEvents PE025 As System.Windows.Forms.TextBox
+    Friend WithEvents PE050 As System.Windows.Forms.TextBox
+    Friend WithEvents PE075 As System.Windows.Forms.TextBox
+    Friend WithEvents PE100 As System.Windows.Forms.TextBox
+    Friend WithEvents PE125 As System.Windows.Forms.TextBox
+    Friend WithEvents PE150 As System.Windows.Forms.TextBox
+    Friend WithEvents PE175 As System.Windows.Forms.TextBox
+    Friend WithEvents PE200 As System.Windows.Forms.TextBox
+    Friend WithEvents PE225 As System.Windows.Forms.TextBox
+    Friend WithEvents PE250 As System.Windows.Forms.TextBox
+    Friend WithEvents PE275 As System.Windows.Forms.TextBox
+    Friend WithEvents PE268 As System.Windows.Forms.TextBox
+    Friend WithEvents PE269 As System.Windows.Forms.TextBox
+    Friend WithEvents PE270 As System.Windows.Forms.TextBox
+    Friend WithEvents PE271 As System.Windows.Forms.TextBox
+    Friend WithEvents PE272 As System.Windows.Forms.TextBox
+    Friend WithEvents PE273 As System.Windows.Forms.TextBox
+    Friend WithEvents PE274 As System.Windows.Forms.TextBox
+    Friend WithEvents PE018 As System.Windows.Forms.TextBox
+    Friend WithEvents PE019 As System.Windows.Forms.TextBox
+    Friend WithEvents PE020 As System.Windows.Forms.TextBox
+    Friend WithEvents PE021 As System.Windows.Forms.TextBox
+    Friend WithEvents PE022 As System.Windows.Forms.TextBox
+    Friend WithEvents PE024 As System.Windows.Forms.TextBox
+    Friend WithEvents PE049 As System.Windows.Forms.TextBox
+    Friend WithEvents PE074 As System.Windows.Forms.TextBox
+    Friend WithEvents PE099 As System.Windows.Forms.TextBox
+    Friend WithEvents PE124 As System.Windows.Forms.TextBox
+    Friend WithEvents PE149 As System.Windows.Forms.TextBox
+    Friend WithEvents PE174 As System.Windows.Forms.TextBox
+    Friend WithEvents PE199 As System.Windows.Forms.TextBox
+    Friend WithEvents PE224 As System.Windows.Forms.TextBox
+    Friend WithEvents PE249 As System.Windows.Forms.TextBox
+    Friend WithEvents PE043 As System.Windows.Forms.TextBox
+    Friend WithEvents PE045 As System.Windows.Forms.TextBox
+    Friend WithEvents PE044 As System.Windows.Forms.TextBox
+    Friend WithEvents PE023 As System.Windows.Forms.TextBox
+    Friend WithEvents PE046 As System.Windows.Forms.TextBox
+    Friend WithEvents PE047 As System.Windows.Forms.TextBox
+    Friend WithEvents PE048 As System.Windows.Forms.TextBox
+    Friend WithEvents PE073 As System.Windows.Forms.TextBox
+    Friend WithEvents PE098 As System.Windows.Forms.TextBox
+    Friend WithEvents PE123 As System.Windows.Forms.TextBox
+End Class

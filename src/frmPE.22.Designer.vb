@@ -1,0 +1,49 @@
+Partial Class frmPE
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents vPE108 As TextBox
+    Friend WithEvents vPE133 As TextBox
+    Friend WithEvents vPE132 As TextBox
+    Friend WithEvents vPE131 As TextBox
+    Friend WithEvents vPE130 As TextBox
+    Friend WithEvents vPE034 As TextBox
+    Friend WithEvents vPE059 As TextBox
+    Friend WithEvents vPE084 As TextBox
+    Friend WithEvents vPE109 As TextBox
+    Friend WithEvents vPE129 As TextBox
+    Friend WithEvents vPE154 As TextBox
+    Friend WithEvents vPE179 As TextBox
+    Friend WithEvents vPE155 As TextBox
+    Friend WithEvents vPE180 As TextBox
+    Friend WithEvents vPE134 As TextBox
+    Friend WithEvents vPE159 As TextBox
+    Friend WithEvents vPE158 As TextBox
+    Friend WithEvents vPE184 As TextBox
+    Friend WithEvents vPE183 As TextBox
+    Friend WithEvents vPE156 As TextBox
+    Friend WithEvents vPE157 As TextBox
+    Friend WithEvents vPE181 As TextBox
+    Friend WithEvents vPE182 As TextBox
+    Friend WithEvents vPE013 As TextBox
+    Friend WithEvents vPE014 As TextBox
+    Friend WithEvents vPE015 As TextBox
+    Friend WithEvents vPE016 As TextBox
+    Friend WithEvents vPE204 As TextBox
+    Friend WithEvents vPE229 As TextBox
+    Friend WithEvents vPE254 As TextBox
+    Friend WithEvents vPE205 As TextBox
+    Friend WithEvents vPE230 As TextBox
+    Friend WithEvents vPE255 As TextBox
+    Friend WithEvents vPE256 As TextBox
+    Friend WithEvents vPE257 As TextBox
+    Friend WithEvents vPE258 As TextBox
+    Friend WithEvents vPE259 As TextBox
+    Friend WithEvents vPE017 As TextBox
+    Friend WithEvents vPE042 As TextBox
+    Friend WithEvents vPE067 As TextBox
+    Friend WithEvents vPE092 As TextBox
+    Friend WithEvents vPE117 As TextBox
+    Friend WithEvents vPE142 As TextBox
+    Friend WithEvents vPE167 As TextBox
+    Friend WithEvents vPE192 As TextBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmPE
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents vPE217 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE242 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE267 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE266 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE265 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE263 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE262 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE260 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE206 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE231 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE232 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE207 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE208 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE233 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE101 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE102 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE209 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE234 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE126 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE151 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE176 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE201 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE226 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE251 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE252 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE253 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE227 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE228 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE202 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE203 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE177 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE178 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE152 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE153 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE127 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE103 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE128 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE035 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE037 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE038 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE039 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE040 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE041 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE066 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE091 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE116 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE141 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE166 As System.Windows.Forms.TextBox
+    Friend WithEvents vPE191 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmPE
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TBDeath_F50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents Label148 As System.Windows.Forms.Label
+    Friend WithEvents OtherDiseasesDeath_FLT1 As System.Windows.Forms.TextBox
+    Friend WithEvents CancerDeath_M1to4 As System.Windows.Forms.TextBox
+    Friend WithEvents UnknownCauseDeath_M50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents TBDeath_F5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents OtherDiseasesDeath_FTotal As System.Windows.Forms.TextBox
+    Friend WithEvents TBDeath_FLT1 As System.Windows.Forms.TextBox
+    Friend WithEvents TBDeath_F1to4 As System.Windows.Forms.TextBox
+    Friend WithEvents RegularAttend_F50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents RegularAttend_F5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents OtherDiseasesDeath_Total As System.Windows.Forms.TextBox
+    Friend WithEvents RegularAttend_F1to4 As System.Windows.Forms.TextBox
+    Friend WithEvents TBDeath_MTotal As System.Windows.Forms.TextBox
+    Friend WithEvents RegularAttend_FLT1 As System.Windows.Forms.TextBox
+    Friend WithEvents TBDeath_FTotal As System.Windows.Forms.TextBox
+    Friend WithEvents CancerDeath_F5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents RegularAttend_Total As System.Windows.Forms.TextBox
+    Friend WithEvents TBDeath_Total As System.Windows.Forms.TextBox
+    Friend WithEvents PromiseToCome_M50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents PromiseToCome_M5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents PromiseToCome_MLT1 As System.Windows.Forms.TextBox
+    Friend WithEvents CancerDeath_FLT1 As System.Windows.Forms.TextBox
+    Friend WithEvents PromiseToCome_MTotal As System.Windows.Forms.TextBox
+    Friend WithEvents PromiseToCome_F5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents PromiseToCome_FLT1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents UnknownCauseDeath_M45to49 As System.Windows.Forms.TextBox
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents CancerDeath_FTotal As System.Windows.Forms.TextBox
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents Label174 As System.Windows.Forms.Label
+    Friend WithEvents Label175 As System.Windows.Forms.Label
+    Friend WithEvents Label176 As System.Windows.Forms.Label
+    Friend WithEvents Label177 As System.Windows.Forms.Label
+    Friend WithEvents Label178 As System.Windows.Forms.Label
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents PromiseToCome_Total As System.Windows.Forms.TextBox
+    Friend WithEvents SelfTO_M50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents SelfTO_M5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents SelfTO_F5to9 As System.Windows.Forms.TextBox
+    Friend WithEvents NotConfirmTO_Total As System.Windows.Forms.TextBox
+    Friend WithEvents SelfTO_FTotal As System.Windows.Forms.TextBox
+    Friend WithEvents SelfTO_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ConfirmTO_M50Plus As System.Windows.Forms.TextBox
+    Friend WithEvents ConfirmTO_Total As System.Windows.Forms.TextBox
+End Class

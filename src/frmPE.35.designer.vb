@@ -1,0 +1,56 @@
+Partial Class frmPE
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label213 As Label
+    Friend WithEvents OptOut_Total As TextBox
+    Friend WithEvents OptOut_FTotal As TextBox
+    Friend WithEvents OptOut_FLT1 As TextBox
+    Friend WithEvents OptOut_F1to4 As TextBox
+    Friend WithEvents OptOut_F5to9 As TextBox
+    Friend WithEvents OptOut_F50Plus As TextBox
+    Friend WithEvents OptOut_MTotal As TextBox
+    Friend WithEvents OptOut_MLT1 As TextBox
+    Friend WithEvents OptOut_M1to4 As TextBox
+    Friend WithEvents OptOut_M5to9 As TextBox
+    Friend WithEvents OptOut_M50Plus As TextBox
+    Friend WithEvents Label215 As Label
+    Friend WithEvents Label216 As Label
+    Friend WithEvents Label219 As Label
+    Friend WithEvents Label220 As Label
+    Friend WithEvents Label221 As Label
+    Friend WithEvents Label222 As Label
+    Friend WithEvents Label223 As Label
+    Friend WithEvents Label224 As Label
+    Friend WithEvents Label225 As Label
+    Friend WithEvents Label226 As Label
+    Friend WithEvents OtherInfectiousDeath_F1to4 As TextBox
+    Friend WithEvents UnknownCauseDeath_FTotal As TextBox
+    Friend WithEvents NonNaturalDeath_FTotal As TextBox
+    Friend WithEvents CancerDeath_F10to14 As TextBox
+    Friend WithEvents CancerDeath_F15to19 As TextBox
+    Friend WithEvents CancerDeath_F20to24 As TextBox
+    Friend WithEvents CancerDeath_F25to29 As TextBox
+    Friend WithEvents CancerDeath_M10to14 As TextBox
+    Friend WithEvents CancerDeath_M15to19 As TextBox
+    Friend WithEvents CancerDeath_M20to24 As TextBox
+    Friend WithEvents CancerDeath_M25to29 As TextBox
+    Friend WithEvents TBDeath_M25to29 As TextBox
+    Friend WithEvents TBDeath_M20to24 As TextBox
+    Friend WithEvents TBDeath_M15to19 As TextBox
+    Friend WithEvents TBDeath_M10to14 As TextBox
+    Friend WithEvents TBDeath_F25to29 As TextBox
+    Friend WithEvents TBDeath_F20to24 As TextBox
+    Friend WithEvents TBDeath_F15to19 As TextBox
+    Friend WithEvents TBDeath_F10to14 As TextBox
+    Friend WithEvents Label45 As Label
+    Friend WithEvents Label48 As Label
+    Friend WithEvents Label47 As Label
+    Friend WithEvents Label46 As Label
+    Friend WithEvents Label53 As Label
+    Friend WithEvents Label54 As Label
+    Friend WithEvents Label55 As Label
+    Friend WithEvents Label56 As Label
+    Friend WithEvents Label52 As Label
+    Friend WithEvents Label51 As Label
+    Friend WithEvents Label50 As Label
+End Class

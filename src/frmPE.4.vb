@@ -1,0 +1,5 @@
+Partial Public Class frmPE
+
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmPEP
+    Inherits System.Windows.Forms.Form
+
+End Class

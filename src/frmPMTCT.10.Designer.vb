@@ -1,0 +1,56 @@
+Partial Class frmPMTCT
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtDistrictID As System.Windows.Forms.TextBox
+    Friend WithEvents txtRegionID As System.Windows.Forms.TextBox
+    Friend WithEvents ComboDistrict As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboRegion As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ComboFacility As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboQuater As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboYear As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtFacilityID As System.Windows.Forms.TextBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents ANC As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ANC10_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC10_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC10_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC9_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC9_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC9_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC8_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC8_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC8_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC7_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC7_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC7_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6e_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6e_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6e_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6d_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6d_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6d_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6c_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6c_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6c_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6b_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6b_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6b_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6a_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6a_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC6a_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5o_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5o_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5o_U20 As System.Windows.Forms.TextBox
+End Class

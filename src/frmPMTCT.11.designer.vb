@@ -1,0 +1,50 @@
+Partial Class frmPMTCT
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ANC5m_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5m_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5m_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5l_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5l_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5l_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5k_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5k_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5k_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5j_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5j_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5j_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5i_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5i_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5i_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5h_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5h_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5h_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5g_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5g_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5g_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5f_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5f_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5f_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5d_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5d_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5d_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5c_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5c_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5c_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5b_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5b_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5b_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5a_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5a_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC5a_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC4r_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC4r_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC4r_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC4q_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC4q_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC4q_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC4p_Total As System.Windows.Forms.TextBox
+    Friend WithEvents ANC4p_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC4p_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents ANC4o_Total As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmPMTCT
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ANC4o_G20 As TextBox
+    Friend WithEvents ANC4o_U20 As TextBox
+    Friend WithEvents ANC4n_Total As TextBox
+    Friend WithEvents ANC4n_G20 As TextBox
+    Friend WithEvents ANC4n_U20 As TextBox
+    Friend WithEvents ANC4m_Total As TextBox
+    Friend WithEvents ANC4m_G20 As TextBox
+    Friend WithEvents ANC4m_U20 As TextBox
+    Friend WithEvents ANC4l_Total As TextBox
+    Friend WithEvents ANC4l_G20 As TextBox
+    Friend WithEvents ANC4l_U20 As TextBox
+    Friend WithEvents ANC4k_Total As TextBox
+    Friend WithEvents ANC4k_G20 As TextBox
+    Friend WithEvents ANC4k_U20 As TextBox
+    Friend WithEvents ANC4j_Total As TextBox
+    Friend WithEvents ANC4j_G20 As TextBox
+    Friend WithEvents ANC4j_U20 As TextBox
+    Friend WithEvents ANC4i_Total As TextBox
+    Friend WithEvents ANC4i_G20 As TextBox
+    Friend WithEvents ANC4i_U20 As TextBox
+    Friend WithEvents ANC4h_Total As TextBox
+    Friend WithEvents ANC4h_G20 As TextBox
+    Friend WithEvents ANC4h_U20 As TextBox
+    Friend WithEvents ANC4g_Total As TextBox
+    Friend WithEvents ANC4g_G20 As TextBox
+    Friend WithEvents ANC4g_U20 As TextBox
+    Friend WithEvents ANC4f_Total As TextBox
+    Friend WithEvents ANC4f_G20 As TextBox
+    Friend WithEvents ANC4f_U20 As TextBox
+    Friend WithEvents ANC4e_Total As TextBox
+    Friend WithEvents ANC4e_G20 As TextBox
+    Friend WithEvents ANC4e_U20 As TextBox
+    Friend WithEvents ANC4d_Total As TextBox
+    Friend WithEvents ANC4d_G20 As TextBox
+    Friend WithEvents ANC4d_U20 As TextBox
+    Friend WithEvents ANC4c_Total As TextBox
+    Friend WithEvents ANC4c_G20 As TextBox
+    Friend WithEvents ANC4b_Total As TextBox
+    Friend WithEvents ANC4b_U20 As TextBox
+    Friend WithEvents ANC4a_Total As TextBox
+    Friend WithEvents ANC4a_G20 As TextBox
+    Friend WithEvents ANC3_Total As TextBox
+    Friend WithEvents ANC3_G20 As TextBox
+    Friend WithEvents ANC3_U20 As TextBox
+    Friend WithEvents ANC2e_Total As TextBox
+    Friend WithEvents ANC2e_G20 As TextBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmPMTCT
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LD12a_G20 As TextBox
+    Friend WithEvents LD12a_U20 As TextBox
+    Friend WithEvents LD11c_Total As TextBox
+    Friend WithEvents LD11c_G20 As TextBox
+    Friend WithEvents LD11c_U20 As TextBox
+    Friend WithEvents LD11b_Total As TextBox
+    Friend WithEvents LD11b_G20 As TextBox
+    Friend WithEvents LD11b_U20 As TextBox
+    Friend WithEvents LD11a_Total As TextBox
+    Friend WithEvents LD11a_G20 As TextBox
+    Friend WithEvents LD11a_U20 As TextBox
+    Friend WithEvents LD10h_Total As TextBox
+    Friend WithEvents LD10h_G20 As TextBox
+    Friend WithEvents LD10h_U20 As TextBox
+    Friend WithEvents LD10Total_Total As TextBox
+    Friend WithEvents LD10Total_G20 As TextBox
+    Friend WithEvents LD10Total_U20 As TextBox
+    Friend WithEvents LD10g_Total As TextBox
+    Friend WithEvents LD10g_G20 As TextBox
+    Friend WithEvents LD10g_U20 As TextBox
+    Friend WithEvents LD10f_Total As TextBox
+    Friend WithEvents LD10f_G20 As TextBox
+    Friend WithEvents LD10f_U20 As TextBox
+    Friend WithEvents LD10e_Total As TextBox
+    Friend WithEvents LD10e_G20 As TextBox
+    Friend WithEvents LD10e_U20 As TextBox
+    Friend WithEvents LD10d_Total As TextBox
+    Friend WithEvents LD10d_G20 As TextBox
+    Friend WithEvents LD10d_U20 As TextBox
+    Friend WithEvents LD10c_Total As TextBox
+    Friend WithEvents LD10c_G20 As TextBox
+    Friend WithEvents LD10c_U20 As TextBox
+    Friend WithEvents LD10b_Total As TextBox
+    Friend WithEvents LD10b_G20 As TextBox
+    Friend WithEvents LD10b_U20 As TextBox
+    Friend WithEvents LD10a_Total As TextBox
+    Friend WithEvents LD10a_G20 As TextBox
+    Friend WithEvents LD10a_U20 As TextBox
+    Friend WithEvents LD9h_Total As TextBox
+    Friend WithEvents LD9h_G20 As TextBox
+    Friend WithEvents LD9h_U20 As TextBox
+    Friend WithEvents LD9Total_Total As TextBox
+    Friend WithEvents LD9Total_G20 As TextBox
+    Friend WithEvents LD9Total_U20 As TextBox
+    Friend WithEvents LD9g_Total As TextBox
+    Friend WithEvents LD9g_G20 As TextBox
+    Friend WithEvents LD9g_U20 As TextBox
+    Friend WithEvents LD9f_Total As TextBox
+    Friend WithEvents LD9f_G20 As TextBox
+End Class

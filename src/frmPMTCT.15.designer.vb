@@ -1,0 +1,57 @@
+Partial Class frmPMTCT
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LD5c_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD5c_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD5b_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD5b_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD5b_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD5a_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD5a_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD5a_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD4Total1_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD4Total1_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD4Total1_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD4d_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD4d_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD4d_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD4c_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD4c_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD4c_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD4b_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD4b_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD4b_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD4a_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD4a_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD4a_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2Total2_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD2Total2_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2Total2_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2e_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD2e_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2e_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2Total1_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD2Total1_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2Total1_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2d_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD2d_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2d_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2c_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD2c_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2c_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2b_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD2b_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2b_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2a_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD2a_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD2a_U20 As System.Windows.Forms.TextBox
+    Friend WithEvents LD1_Total As System.Windows.Forms.TextBox
+    Friend WithEvents LD1_G20 As System.Windows.Forms.TextBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class frmPMTCT
+    Inherits System.Windows.Forms.Form
+End Class
