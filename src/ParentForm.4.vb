@@ -148,7 +148,18 @@ Partial Public Class ParentForm
         End If
         ControlResize()
     End Sub
-    Private Sub ParentForm_Shown(sender As Object, e As EventArgs)
+    Private Sub ParentForm_Load(sender As Object, e As EventArgs) Handles Me.Load
+        currentlocation2 = cmdDataUse.Location.Y
+        currentlocation3 = cmdAnalysis.Location.Y
+        currentlocation4 = cmdReports.Location.Y
+        frmSQLSever.ShowDialog()
+        If AllowUserAccess = False Then
+            Me.Close()
+            Exit Sub
+        End If
+        WorkOnline.Checked = True
+    End Sub
+    Private Sub ParentForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         labelConnectedTo.Text = ModAllPrograms.ConnectedTo
         LabelUserName.Text = ModUser.CurrentUser.FullName
         labelConnectedTo.Refresh()

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class ParentForm
     Inherits System.Windows.Forms.Form
 

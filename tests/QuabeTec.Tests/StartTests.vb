@@ -1,0 +1,17 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class StartTests
+    <Fact>
+    Public Sub StartShowsLoginOverParentForm()
+        Dim login As Form = Nothing
+        Ui.Answer = Function(f)
+                        If TypeOf f Is QuabeTec.frmSQLSever Then login = f : f.Close()
+                        Return True
+                    End Function
+        Dim main As Form = Nothing
+        Ui.Run(Sub() main = Ui.StartProgram())
+        Assert.IsType(Of QuabeTec.ParentForm)(main)
+        Assert.NotNull(login)
+        Assert.False(main.Visible)
+    End Sub
+End Class
