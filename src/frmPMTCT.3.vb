@@ -23,6 +23,7 @@ Partial Public Class frmPMTCT
             ViewData(TableLayoutPanel1, POS_LD, txtFacilityID, ComboQuater, ComboYear)
             ViewData(TableLayoutPanel2, POS_ANC, txtFacilityID, ComboQuater, ComboYear)
             ViewData(TableLayoutPanel4, POS_MC, txtFacilityID, ComboQuater, ComboYear)
+            ViewData(TableLayoutPanel3, POS_MC, txtFacilityID, ComboQuater, ComboYear)
         End If
     End Sub
     Private Sub ComboDistrict_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboDistrict.SelectedIndexChanged
@@ -38,6 +39,7 @@ Partial Public Class frmPMTCT
             ViewData(TableLayoutPanel1, POS_LD, txtFacilityID, ComboQuater, ComboYear)
             ViewData(TableLayoutPanel2, POS_ANC, txtFacilityID, ComboQuater, ComboYear)
             ViewData(TableLayoutPanel4, POS_MC, txtFacilityID, ComboQuater, ComboYear)
+            ViewData(TableLayoutPanel3, POS_MC, txtFacilityID, ComboQuater, ComboYear)
         End If
     End Sub
     Private Sub ComboFacility_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboFacility.SelectedIndexChanged
@@ -48,6 +50,7 @@ Partial Public Class frmPMTCT
             ViewData(TableLayoutPanel1, POS_LD, txtFacilityID, ComboQuater, ComboYear)
             ViewData(TableLayoutPanel2, POS_ANC, txtFacilityID, ComboQuater, ComboYear)
             ViewData(TableLayoutPanel4, POS_MC, txtFacilityID, ComboQuater, ComboYear)
+            ViewData(TableLayoutPanel3, POS_MC, txtFacilityID, ComboQuater, ComboYear)
         End If
     End Sub
     Private Sub ComboYear_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboYear.SelectedIndexChanged
@@ -55,6 +58,7 @@ Partial Public Class frmPMTCT
         ViewData(TableLayoutPanel1, POS_LD, txtFacilityID, ComboQuater, ComboYear)
         ViewData(TableLayoutPanel2, POS_ANC, txtFacilityID, ComboQuater, ComboYear)
         ViewData(TableLayoutPanel4, POS_MC, txtFacilityID, ComboQuater, ComboYear)
+        ViewData(TableLayoutPanel3, POS_MC, txtFacilityID, ComboQuater, ComboYear)
     End Sub
     Private Sub ComboQuater_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboQuater.SelectedIndexChanged
         ' The same control holds months or quarters, depending on the tab. All three panels reload
@@ -62,6 +66,7 @@ Partial Public Class frmPMTCT
         ViewData(TableLayoutPanel1, POS_LD, txtFacilityID, ComboQuater, ComboYear)
         ViewData(TableLayoutPanel2, POS_ANC, txtFacilityID, ComboQuater, ComboYear)
         ViewData(TableLayoutPanel4, POS_MC, txtFacilityID, ComboQuater, ComboYear)
+        ViewData(TableLayoutPanel3, POS_MC, txtFacilityID, ComboQuater, ComboYear)
     End Sub
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
     End Sub

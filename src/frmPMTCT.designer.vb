@@ -1052,6 +1052,7 @@ Partial Class frmPMTCT
         InitializeComponentPart7()
         InitializeComponentPart8()
         InitializeComponentPart9()
+        InitializeComponentPart10()
     End Sub
 
 End Class

@@ -1,0 +1,37 @@
+Public Class frmCovid19
+    Private Sub ComboRegion_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboRegion.SelectedIndexChanged
+        txtDistrictID.Text = ""
+        txtFacilityID.Text = ""
+        ComboFacility.Text = ""
+        ComboDistrict.Text = ""
+        txtRegionID.Text = Nothing
+        If frmLoaded = True Then
+            txtRegionID.Text = ComboRegion.SelectedValue.ToString
+            FillComboboxDistrict(ComboDistrict, txtRegionID.Text)
+            ViewData(TableLayoutPanel1, Val(ComboPOS.SelectedValue), txtFacilityID, ComboQuater, ComboYear)
+        End If
+    End Sub
+
+    Private Sub ComboDistrict_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboDistrict.SelectedIndexChanged
+        txtFacilityID.Text = ""
+        ComboFacility.Text = ""
+        txtDistrictID.Text = Nothing
+        If ComboDistrict.Text <> Nothing Then
+            txtDistrictID.Text = ComboDistrict.SelectedValue.ToString
+            FillComboboxFacility(ComboFacility, txtDistrictID.Text, POS_Admission)
+            ViewData(TableLayoutPanel1, Val(ComboPOS.SelectedValue), txtFacilityID, ComboQuater, ComboYear)
+        End If
+    End Sub
+
+    Private Sub ComboFacility_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboFacility.SelectedIndexChanged
+        txtFacilityID.Text = Nothing
+        If ComboFacility.Text <> Nothing Then
+            txtFacilityID.Text = ComboFacility.SelectedValue.ToString
+            ViewData(TableLayoutPanel1, Val(ComboPOS.SelectedValue), txtFacilityID, ComboQuater, ComboYear)
+        End If
+    End Sub
+
+    Private Sub ComboYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboYear.SelectedIndexChanged, ComboQuater.SelectedIndexChanged, ComboPOS.SelectedIndexChanged
+        ViewData(TableLayoutPanel1, Val(ComboPOS.SelectedValue), txtFacilityID, ComboQuater, ComboYear)
+    End Sub
+End Class

@@ -1,0 +1,2 @@
+Public Class frmPresentation
+End Class

@@ -1,0 +1,2 @@
+Public Class frmProgressbar
+End Class

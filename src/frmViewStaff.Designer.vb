@@ -1,0 +1,93 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmViewStaff
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ListStaff = New System.Windows.Forms.ListView()
+        Me.CheckAllStaff = New System.Windows.Forms.CheckBox()
+        Me.cmdOk = New System.Windows.Forms.Button()
+        Me.cmdCancel = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'ListStaff
+        '
+        Me.ListStaff.CheckBoxes = True
+        Me.ListStaff.FullRowSelect = True
+        Me.ListStaff.GridLines = True
+        Me.ListStaff.Location = New System.Drawing.Point(7, 7)
+        Me.ListStaff.Name = "ListStaff"
+        Me.ListStaff.Size = New System.Drawing.Size(320, 240)
+        Me.ListStaff.TabIndex = 0
+        Me.ListStaff.UseCompatibleStateImageBehavior = False
+        Me.ListStaff.View = System.Windows.Forms.View.Details
+        '
+        'CheckAllStaff
+        '
+        Me.CheckAllStaff.AutoSize = True
+        Me.CheckAllStaff.Location = New System.Drawing.Point(10, 261)
+        Me.CheckAllStaff.Name = "CheckAllStaff"
+        Me.CheckAllStaff.TabIndex = 1
+        Me.CheckAllStaff.Text = "All staff"
+        Me.CheckAllStaff.UseVisualStyleBackColor = True
+        '
+        'cmdOk
+        '
+        Me.cmdOk.Location = New System.Drawing.Point(252, 255)
+        Me.cmdOk.Name = "cmdOk"
+        Me.cmdOk.Size = New System.Drawing.Size(75, 28)
+        Me.cmdOk.TabIndex = 2
+        Me.cmdOk.Text = "Ok"
+        Me.cmdOk.UseVisualStyleBackColor = True
+        '
+        'cmdCancel
+        '
+        Me.cmdCancel.Location = New System.Drawing.Point(171, 255)
+        Me.cmdCancel.Name = "cmdCancel"
+        Me.cmdCancel.Size = New System.Drawing.Size(75, 28)
+        Me.cmdCancel.TabIndex = 3
+        Me.cmdCancel.Text = "Cancel"
+        Me.cmdCancel.UseVisualStyleBackColor = True
+        '
+        'frmViewStaff
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(334, 292)
+        Me.Controls.Add(Me.ListStaff)
+        Me.Controls.Add(Me.CheckAllStaff)
+        Me.Controls.Add(Me.cmdOk)
+        Me.Controls.Add(Me.cmdCancel)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Name = "frmViewStaff"
+        Me.Text = "Staff"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ListStaff As System.Windows.Forms.ListView
+    Friend WithEvents CheckAllStaff As System.Windows.Forms.CheckBox
+    Friend WithEvents cmdOk As System.Windows.Forms.Button
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
+End Class
