@@ -222,7 +222,7 @@ Partial Class frmCovid19
         'Label6
         '
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(930, 41)
+        Me.Label6.Location = New System.Drawing.Point(925, 20)
         Me.Label6.Name = "Label6"
         Me.Label6.TabIndex = 19
         Me.Label6.Text = "IPD/OPD"
@@ -231,9 +231,9 @@ Partial Class frmCovid19
         '
         Me.ComboPOS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboPOS.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ComboPOS.Location = New System.Drawing.Point(990, 36)
+        Me.ComboPOS.Location = New System.Drawing.Point(925, 45)
         Me.ComboPOS.Name = "ComboPOS"
-        Me.ComboPOS.Size = New System.Drawing.Size(100, 26)
+        Me.ComboPOS.Size = New System.Drawing.Size(90, 26)
         Me.ComboPOS.TabIndex = 6
         '
         'TableLayoutPanel1

@@ -277,8 +277,8 @@ Partial Class frmMonthly
         Me.TableLayoutPanel2.Controls.Add(Me.Monthly_VL_Tested, 1, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.Label17, 0, 1)
         Me.TableLayoutPanel2.Controls.Add(Me.Monthly_VL_Suppressed, 1, 1)
-        Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 360.0!))
-        Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 90.0!))
+        Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 352.0!))
+        Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 84.0!))
         Me.TableLayoutPanel2.AutoSize = True
         Me.TableLayoutPanel2.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.Inset
         Me.TableLayoutPanel2.ColumnCount = 2
