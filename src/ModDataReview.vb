@@ -15,7 +15,7 @@ Module ModDataReview
     Dim FacNum, PerNum, NumberOfColumns, NumberOfRows, slidenumber As Integer
     Dim QuarterRow() As DataRow
     Dim Num As Integer, Den As Integer
-    Dim loopCounter As Integer
+    Public loopCounter As Integer
     Dim GreenColour, YellowColour As Integer
     Dim dtrow4 As DataRow
     Dim R As Integer, G As Integer, B As Integer
