@@ -1,0 +1,154 @@
+-- DatastoreV1 (also catalog Datastore): the tables, views and columns the program reads and writes, with the rows a first login needs.
+-- Login: admin / admin123 (tblUser.Password holds the encoding frmSQLSever computes).
+
+CREATE TABLE IF NOT EXISTS AllDataValue (URSID INT NOT NULL, ReportPeriod INT NOT NULL, POS INT NOT NULL, IndicatorID INT NOT NULL, Value DOUBLE,
+  PRIMARY KEY (URSID, ReportPeriod, POS, IndicatorID));
+CREATE TABLE IF NOT EXISTS tblLogRecordUser (ID INT AUTO_INCREMENT PRIMARY KEY, UserName VARCHAR(50), URSID INT, Period INT, POS INT, Operation VARCHAR(20), Uploaded TINYINT);
+
+CREATE TABLE IF NOT EXISTS tblRegion (RegionCode VARCHAR(10) PRIMARY KEY, RegName VARCHAR(100));
+CREATE TABLE IF NOT EXISTS tblDistrict (DistrictCode VARCHAR(10) PRIMARY KEY, RegionCode VARCHAR(10), DisName VARCHAR(100));
+CREATE TABLE IF NOT EXISTS tblFacilities (URSID INT PRIMARY KEY, Region VARCHAR(100), District VARCHAR(100), Facility VARCHAR(150),
+  RegionCode VARCHAR(10), DistrictCode VARCHAR(10), WardName VARCHAR(100), orgUnit VARCHAR(50), WardOrgUnit VARCHAR(50), CTCcode VARCHAR(50),
+  Region_CDC VARCHAR(100), District_CDC VARCHAR(100), Facility_CDC VARCHAR(150), MC_Static_Campaign VARCHAR(50), Organ VARCHAR(100), OrganID INT,
+  HFType VARCHAR(50), HFLevel VARCHAR(50), Priority INT, EditPeriod TEXT,
+  CareANDTreatment TINYINT, OptionB TINYINT, PMTCT TINYINT, EID TINYINT, HTC TINYINT, Lab TINYINT, PSG TINYINT, MC TINYINT, CCS TINYINT,
+  PHDP TINYINT, PEP TINYINT, KP TINYINT, PalliativeCare TINYINT, Bemonc TINYINT, PeerEducators TINYINT,
+  AccreditedLab VARCHAR(5), ReportUsingCTC2DB VARCHAR(5), FacID INT, FacName VARCHAR(150));
+CREATE TABLE IF NOT EXISTS tblFacilities_Wards (OrgUnit VARCHAR(50) PRIMARY KEY, WardName VARCHAR(100));
+
+-- ReportPeriod = CONCAT(YearID, PeriodID): YearID = the last two digits of YearName; PeriodID 11-22 months,
+-- 31-34 quarters, 41-42 semi-annual, 51 annual. The last 3 letters of PeriodName are the period's last month.
+CREATE TABLE IF NOT EXISTS tblPeriods (PeriodID INT PRIMARY KEY, PeriodName VARCHAR(20), Quarter VARCHAR(10), SemiAnnual VARCHAR(10), Frequency VARCHAR(20));
+CREATE TABLE IF NOT EXISTS tblPeriodYear (YearID INT PRIMARY KEY, YearName INT);
+CREATE TABLE IF NOT EXISTS tblPeriodCohort (FollowupID INT PRIMARY KEY, FollowupMonth VARCHAR(50));
+
+CREATE TABLE IF NOT EXISTS tblPOS_Definition (POSID INT PRIMARY KEY, Program VARCHAR(50), Report VARCHAR(100), ReportFrequency INT,
+  SubPOS VARCHAR(255), ListProgram VARCHAR(50), ProgramId INT, ProgramName VARCHAR(100));
+-- One row per facility and service point (POS1) of a programme (POS2, a POSID with ProgramId=1); EditPeriod lists the open ReportPeriods.
+CREATE TABLE IF NOT EXISTS tblHTC_POS (URS_ID INT NOT NULL, POS1 INT NOT NULL, POS2 INT, EditPeriod TEXT, PRIMARY KEY (URS_ID, POS1));
+CREATE TABLE IF NOT EXISTS tblHTCSetup_POS (ID INT PRIMARY KEY, POS_Name VARCHAR(100), FilterID INT, Report VARCHAR(100));
+
+CREATE TABLE IF NOT EXISTS tblIndicatorDefinition (IndicatorName VARCHAR(100) PRIMARY KEY, IndicatorID INT, IndicatorDesc VARCHAR(255), POS INT,
+  Program VARCHAR(50), ExportCell VARCHAR(50), IndGroup VARCHAR(100), Sex VARCHAR(10), Age VARCHAR(20), KEY (IndicatorID));
+CREATE TABLE IF NOT EXISTS tblCDCIndicators (IndicatorID INT PRIMARY KEY, IndicatorName VARCHAR(100), Quarterly TINYINT);
+CREATE TABLE IF NOT EXISTS tblCDCIndicatorMapping (SNo INT PRIMARY KEY, IndicatorID INT, Status INT, POS VARCHAR(255), POS_Com VARCHAR(255), Tier VARCHAR(50),
+  Positive_variables TEXT, Negative_variables TEXT, ExelSheetColumnName VARCHAR(50), DataElement VARCHAR(50), CategoryOptionCombo VARCHAR(50),
+  IndicatorDescription VARCHAR(255), IndicatorName VARCHAR(100), AgeGroup VARCHAR(20), Sex VARCHAR(10), HIVStatus VARCHAR(20), POSName VARCHAR(100),
+  Target_Result VARCHAR(20), Program VARCHAR(50));
+CREATE TABLE IF NOT EXISTS ExcelIndicatorMapping (ID INT PRIMARY KEY);
+CREATE TABLE IF NOT EXISTS tblCohortExcellMapping (POS INT NOT NULL, MapID VARCHAR(50) NOT NULL, ExcellColumnName VARCHAR(50), PRIMARY KEY (POS, MapID));
+CREATE TABLE IF NOT EXISTS tblChecks (CheckNo INT PRIMARY KEY, Program VARCHAR(50), Field1 VARCHAR(100), Field2 VARCHAR(100), Comparison VARCHAR(10),
+  ErrorMessage VARCHAR(255), Author VARCHAR(50), status VARCHAR(10));
+CREATE TABLE IF NOT EXISTS tblDataReviewIndicators (IndicatorID INT PRIMARY KEY, Program VARCHAR(50), Description VARCHAR(255), POS VARCHAR(255),
+  Positive_variables_Num TEXT, Negative_variables_Num TEXT, Positive_variables_Den TEXT, Negative_variables_Den TEXT,
+  GreenColor DOUBLE, YellowColor DOUBLE, RedColor DOUBLE, SortingOrder INT, Status INT);
+CREATE TABLE IF NOT EXISTS tblChart (ChartID INT PRIMARY KEY, ChartName VARCHAR(150), ChartType VARCHAR(50), ColorType VARCHAR(50), Program VARCHAR(50), Active INT);
+CREATE TABLE IF NOT EXISTS tblChartDef (ChartID INT NOT NULL, SNo INT NOT NULL, ChartSeries VARCHAR(100), ChartType VARCHAR(50), POS VARCHAR(255),
+  Positive_variables_Num TEXT, Negative_variables_Num TEXT, Positive_variables_Den TEXT, Negative_variables_Den TEXT, PRIMARY KEY (ChartID, SNo));
+CREATE TABLE IF NOT EXISTS tblComments (URSID INT NOT NULL, ReportPeriod INT NOT NULL, IndicatorID INT NOT NULL, Comments LONGTEXT, Comments1 LONGTEXT, Data LONGTEXT,
+  PRIMARY KEY (URSID, ReportPeriod, IndicatorID));
+CREATE TABLE IF NOT EXISTS tblPEPFARTarget (URSID INT NOT NULL, FYear INT NOT NULL, IndicatorID INT NOT NULL, IndicatorValue DOUBLE, PRIMARY KEY (URSID, FYear, IndicatorID));
+CREATE TABLE IF NOT EXISTS tblPEPFARTargetIndicator (IndicatorID INT PRIMARY KEY, Program VARCHAR(50), IndicatorName VARCHAR(100),
+  IndicatorIDescription VARCHAR(255), IndicatorNameCaption VARCHAR(150));
+
+-- Users and rights: UserAllowedTo(AccessName) is true for UserType 'administrator' or when tblUserAccess grants the AccessID.
+-- RegName 'Central' (or an administrator) sees every region, else the regions of that RegName.
+CREATE TABLE IF NOT EXISTS tblUser (UserName VARCHAR(50) PRIMARY KEY, Password VARCHAR(2000), Status VARCHAR(20), StaffID INT, FullName VARCHAR(100),
+  UserType VARCHAR(50), RegName VARCHAR(100));
+CREATE TABLE IF NOT EXISTS tblAccessType (AccessID INT PRIMARY KEY, AccessName VARCHAR(100));
+CREATE TABLE IF NOT EXISTS tblUserAccess (UserName VARCHAR(50) NOT NULL, AccessID INT NOT NULL, PRIMARY KEY (UserName, AccessID));
+-- Data entry is frozen once the latest EndDate has passed; StatusQuarter is the DATIM period (e.g. 2025Q4).
+CREATE TABLE IF NOT EXISTS tblDataEntryStatus (StatusQuarter VARCHAR(10) PRIMARY KEY, EndDate DATETIME);
+
+-- Query library: QueryText may name another stored query as {QueryID} (see ModVariables.QueryIndicator_Parameter).
+CREATE TABLE IF NOT EXISTS tblQueryRef (QueryID VARCHAR(100) PRIMARY KEY, Category VARCHAR(50), ID INT, Description VARCHAR(255), QueryText LONGTEXT);
+
+CREATE TABLE IF NOT EXISTS tblTAF (TAFID VARCHAR(20) PRIMARY KEY, StaffID INT, SignOfTraveller VARCHAR(100), SignOfTravellerDate DATETIME,
+  TravellPurpose TEXT, DepatureCity VARCHAR(100), DestinationCity VARCHAR(100), DepatureDate DATETIME, ReturnDate DATETIME,
+  OnTravellExplain VARCHAR(255), OnTravellAmount DOUBLE, TaxExplain VARCHAR(255), TaxAmount DOUBLE, AccommodationExplain VARCHAR(255), AccommodationAmount DOUBLE,
+  PerDiemExplain VARCHAR(255), PerDiemAmount DOUBLE, OtherExplain VARCHAR(255), OtherAmount DOUBLE, Other2 VARCHAR(255), Other2Amount VARCHAR(50),
+  ISName INT, DPName INT, EDName INT, ISSign VARCHAR(100), DPSign VARCHAR(100), EDSign VARCHAR(100), ISDate DATETIME, DPDate DATETIME, EDDate DATETIME,
+  SitesToVisit TEXT);
+CREATE TABLE IF NOT EXISTS tblTAFReport (URSID INT NOT NULL, TAFID VARCHAR(20) NOT NULL, StaffID INT, StartDate DATETIME, EndDate DATETIME, Program VARCHAR(50),
+  Activity VARCHAR(255), AccompaniedBy VARCHAR(255), OtherExplain TEXT, PRIMARY KEY (URSID, TAFID));
+CREATE TABLE IF NOT EXISTS tblActivity (ID INT PRIMARY KEY, Activity VARCHAR(150));
+CREATE TABLE IF NOT EXISTS tblStaffContact (StaffID INT PRIMARY KEY, FullName VARCHAR(100), PrimaryPhone VARCHAR(20));
+-- FineAgeID 99 holds in CreateScript the Access DDL that modCreateTable runs; CreateScript stays the last column.
+CREATE TABLE IF NOT EXISTS tblSetupAgeGroup (FineAgeID INT PRIMARY KEY, AgeGroup VARCHAR(50), CreateScript TEXT);
+CREATE TABLE IF NOT EXISTS tblDefaultingReason (ID INT PRIMARY KEY, ReasonDefaulting VARCHAR(100));
+CREATE TABLE IF NOT EXISTS DATIM_Export (dataelementuid VARCHAR(50) NOT NULL, Period VARCHAR(10) NOT NULL, orgunituid VARCHAR(50) NOT NULL,
+  categoryoptioncombouid VARCHAR(50) NOT NULL, AttributeOptionCombo VARCHAR(50) NOT NULL, Value DOUBLE,
+  PRIMARY KEY (dataelementuid, Period, orgunituid, categoryoptioncombouid, AttributeOptionCombo));
+
+-- dbo.FinalImport(@Period, @ProjectName) (frmDATIMImportFile) returns dataelementuid, Period, orgunituid, categoryoptioncombouid,
+-- AttributeOptionCombo, value: AllDataValue summed per tblCDCIndicatorMapping row (DataElement, CategoryOptionCombo) and facility
+-- (tblFacilities.orgUnit) for the quarter @Period (e.g. 2025Q1) of the facilities whose Organ is @ProjectName.
+
+CREATE OR REPLACE VIEW TotalSum AS
+SELECT CONCAT(y.YearName, p.PeriodID) AS OrderByQuarter, a.URSID, f.Region, f.District, f.Facility, d.Report, y.YearName AS ReportYear,
+  SUM(a.Value) AS Value, CONCAT(p.PeriodName, ' ', y.YearName) AS Period, p.Frequency, i.IndGroup, i.Age, i.Sex
+FROM AllDataValue a
+  INNER JOIN tblFacilities f ON f.URSID = a.URSID
+  INNER JOIN tblPOS_Definition d ON d.POSID = a.POS
+  INNER JOIN tblPeriodYear y ON y.YearID = a.ReportPeriod DIV 100
+  INNER JOIN tblPeriods p ON p.PeriodID = a.ReportPeriod MOD 100
+  INNER JOIN tblIndicatorDefinition i ON i.IndicatorID = a.IndicatorID
+GROUP BY y.YearName, p.PeriodID, a.URSID, f.Region, f.District, f.Facility, d.Report, p.PeriodName, p.Frequency, i.IndGroup, i.Age, i.Sex;
+
+-- Rows a first login and the forms' reference lists need.
+INSERT IGNORE INTO tblUser VALUES ('admin', '01110000101110010001110110101110100101110111001110000101110010001110110101110100101110111001110001011100100111001101',
+  'Enabled', 1, 'Administrator', 'administrator', 'Central');
+INSERT IGNORE INTO tblDataEntryStatus VALUES ('2025Q4', '2030-12-31 23:59:59');
+INSERT IGNORE INTO tblAccessType VALUES (1, 'Can Add CTC Report'), (2, 'Can Add PMTCT Report'), (3, 'Can Add HTC Report'), (4, 'Can Add PE Report'),
+  (5, 'Can Add PSG Report'), (6, 'Can Add PEP Report'), (7, 'Can Add LAB Report'), (8, 'Can Add PT Report'), (9, 'Can Add VL Report'),
+  (10, 'Can Add TB Report'), (11, 'Can Add BEMONC Report'), (12, 'Can Add CCS Report'), (13, 'Can Add MC Report'), (14, 'Can Add Comments'),
+  (15, 'Can Add Target'), (16, 'Can Add KVP Report'), (17, 'Can Add PrEP Report'), (18, 'Can Add HTS_SELF Report'), (19, 'Can Add Covid19');
+
+INSERT IGNORE INTO tblRegion VALUES ('01', 'Region One'), ('02', 'Region Two');
+INSERT IGNORE INTO tblDistrict VALUES ('0101', '01', 'District One A'), ('0102', '01', 'District One B'), ('0201', '02', 'District Two A');
+INSERT IGNORE INTO tblFacilities (URSID, Region, District, Facility, RegionCode, DistrictCode, WardName, orgUnit, CTCcode, Organ, OrganID,
+  CareANDTreatment, PMTCT, EID, HTC, Lab, PSG, MC, CCS, PHDP, PEP, KP, PalliativeCare, Bemonc, PeerEducators, FacID, FacName) VALUES
+  (1001, 'Region One', 'District One A', 'Facility One', '01', '0101', 'Ward One', 'OU1001', '01010001', 'Organisation', 1, 1,1,1,1,1,1,1,1,1,1,1,1,1,1, 1001, 'Facility One'),
+  (1002, 'Region One', 'District One B', 'Facility Two', '01', '0102', 'Ward Two', 'OU1002', '01020002', 'Organisation', 1, 1,1,1,1,1,1,1,1,1,1,1,1,1,1, 1002, 'Facility Two'),
+  (2001, 'Region Two', 'District Two A', 'Facility Three', '02', '0201', 'Ward Three', 'OU2001', '02010001', 'Organisation', 1, 1,1,1,1,1,1,1,1,1,1,1,1,1,1, 2001, 'Facility Three');
+
+INSERT IGNORE INTO tblPeriodYear VALUES (24, 2024), (25, 2025), (26, 2026);
+INSERT IGNORE INTO tblPeriods VALUES (11, 'Jan', 'Jan-Mar', 'SAPR', 'Monthly'), (12, 'Feb', 'Jan-Mar', 'SAPR', 'Monthly'), (13, 'Mar', 'Jan-Mar', 'SAPR', 'Monthly'),
+  (14, 'Apr', 'Apr-Jun', 'APR', 'Monthly'), (15, 'May', 'Apr-Jun', 'APR', 'Monthly'), (16, 'Jun', 'Apr-Jun', 'APR', 'Monthly'),
+  (17, 'Jul', 'Jul-Sep', 'APR', 'Monthly'), (18, 'Aug', 'Jul-Sep', 'APR', 'Monthly'), (19, 'Sep', 'Jul-Sep', 'APR', 'Monthly'),
+  (20, 'Oct', 'Oct-Dec', 'SAPR', 'Monthly'), (21, 'Nov', 'Oct-Dec', 'SAPR', 'Monthly'), (22, 'Dec', 'Oct-Dec', 'SAPR', 'Monthly'),
+  (31, 'Jan-Mar', 'Jan-Mar', 'SAPR', 'Quarterly'), (32, 'Apr-Jun', 'Apr-Jun', 'APR', 'Quarterly'), (33, 'Jul-Sep', 'Jul-Sep', 'APR', 'Quarterly'),
+  (34, 'Oct-Dec', 'Oct-Dec', 'SAPR', 'Quarterly'), (41, 'Oct-Mar', 'Jan-Mar', 'SAPR', 'SemiAnnual'), (42, 'Apr-Sep', 'Jul-Sep', 'APR', 'SemiAnnual'),
+  (51, 'Oct-Sep', 'Jul-Sep', 'APR', 'Annually');
+INSERT IGNORE INTO tblPeriodCohort VALUES (6, '6 Months'), (12, '12 Months'), (24, '24 Months'), (103, '3 Months on ART'), (106, '6 Months on ART'), (112, '12 Months on ART');
+
+INSERT IGNORE INTO tblPOS_Definition VALUES
+  (25, 'HTS', 'HTS', 1, '20,175,176,177,178', NULL, 1, 'HTS'), (28, 'HTS_SELF', 'HTS self testing', 2, '222', NULL, 1, 'HTS_SELF'),
+  (29, 'PrEP', 'PrEP', 2, '221', NULL, 1, 'PrEP'), (31, 'CTC', 'CTC quarterly', 2, '31', 'ExcelExport', 1, 'CTC'),
+  (41, 'PMTCT', 'ANC', 2, '41,42,43', 'ExcelExport', 1, 'PMTCT'), (57, 'PE', 'PE', 2, '57', NULL, 1, 'PE'), (67, 'PSG', 'PSG', 2, '67', NULL, 1, 'PSG'),
+  (51, 'CCS', 'CCS', 2, '51', NULL, 1, 'CCS'), (211, 'KVP', 'KVP', 2, '211', NULL, 1, 'KVP'),
+  (20, 'HTS', 'HTS index testing', 1, NULL, NULL, 0, NULL), (175, 'HTS', 'HTS index testing (OPD)', 1, NULL, NULL, 0, NULL),
+  (176, 'HTS', 'HTS index testing (IPD)', 1, NULL, NULL, 0, NULL), (177, 'HTS', 'HTS index testing (PMTCT)', 1, NULL, NULL, 0, NULL),
+  (178, 'HTS', 'HTS index testing (Community)', 1, NULL, NULL, 0, NULL),
+  (221, 'PrEP', 'PrEP general population', 2, NULL, NULL, 0, NULL), (222, 'HTS_SELF', 'HTS_SELF general population', 2, NULL, NULL, 0, NULL),
+  (6, 'Cohort', 'Cohort 6 months', 2, NULL, NULL, 0, NULL), (12, 'Cohort', 'Cohort 12 months', 2, NULL, NULL, 0, NULL),
+  (24, 'Cohort', 'Cohort 24 months', 2, NULL, NULL, 0, NULL), (103, 'Retention', 'Retention 3 months', 2, NULL, NULL, 0, NULL),
+  (106, 'Retention', 'Retention 6 months', 2, NULL, NULL, 0, NULL), (112, 'Retention', 'Retention 12 months', 2, NULL, NULL, 0, NULL),
+  (27, 'CTC', 'TPT analysis', 2, NULL, NULL, 0, NULL), (30, 'CTC', 'TX_HTN', 2, NULL, NULL, 0, NULL), (39, 'Retention', 'Retention', 2, NULL, NULL, 0, NULL),
+  (40, 'Care', 'SAPR/APR care', 2, NULL, NULL, 0, NULL), (42, 'PMTCT', 'Labour and delivery', 2, NULL, NULL, 0, NULL),
+  (43, 'PMTCT', 'Mother-child follow-up', 2, NULL, NULL, 0, NULL), (44, 'GBV', 'GBV', 2, NULL, NULL, 0, NULL), (54, 'LAB', 'Laboratory', 2, NULL, NULL, 0, NULL),
+  (55, 'LAB', 'Proficiency testing', 2, NULL, NULL, 0, NULL), (56, 'LAB', 'Viral load', 2, NULL, NULL, 0, NULL), (60, 'BEMONC', 'BEmONC', 2, NULL, NULL, 0, NULL),
+  (63, 'KP', 'KP', 2, NULL, NULL, 0, NULL), (70, 'PEP', 'PEP', 2, NULL, NULL, 0, NULL), (73, 'MC', 'Male circumcision', 2, NULL, NULL, 0, NULL),
+  (74, 'Target', 'PEPFAR target', 2, NULL, NULL, 0, NULL), (75, 'Covid19', 'Covid-19 IPD', 1, NULL, 'MonthlyExport', 0, NULL),
+  (76, 'Covid19', 'Covid-19 OPD', 1, NULL, 'MonthlyExport', 0, NULL), (91, 'TX_TB', 'TX_TB', 2, NULL, NULL, 0, NULL),
+  (92, 'TB_PREV', 'TB_PREV', 2, NULL, NULL, 0, NULL), (93, 'CTC', 'SC_ARVDISP', 2, NULL, NULL, 0, NULL), (94, 'CTC', 'SC_CURR', 2, NULL, NULL, 0, NULL),
+  (108, 'Monthly', 'Monthly report', 1, NULL, 'MonthlyExport', 0, NULL), (109, 'EAC', 'EAC', 1, NULL, NULL, 0, NULL),
+  (212, 'TB', 'UHURU TB', 2, NULL, NULL, 0, NULL);
+
+INSERT IGNORE INTO tblHTC_POS (URS_ID, POS1, POS2) SELECT f.URSID, h.POS1, h.POS2 FROM tblFacilities f,
+  (SELECT 31 AS POS1, 31 AS POS2 UNION SELECT 41, 41 UNION SELECT 20, 25 UNION SELECT 57, 57 UNION SELECT 67, 67 UNION SELECT 51, 51
+   UNION SELECT 211, 211 UNION SELECT 221, 29 UNION SELECT 222, 28) h;
+-- Open every seeded period for data entry and upload.
+UPDATE tblHTC_POS SET EditPeriod = (SELECT GROUP_CONCAT(CONCAT(YearID, PeriodID)) FROM tblPeriods, tblPeriodYear) WHERE EditPeriod IS NULL;
+UPDATE tblFacilities SET EditPeriod = (SELECT GROUP_CONCAT(CONCAT(YearID, PeriodID)) FROM tblPeriods, tblPeriodYear) WHERE EditPeriod IS NULL;
+INSERT IGNORE INTO tblDefaultingReason VALUES (1, 'Moved away'), (2, 'Felt better');
