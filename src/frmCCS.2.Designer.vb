@@ -151,7 +151,7 @@ Partial Class frmCCS
         Me.PostTreatThermo_55to59.Margin = New System.Windows.Forms.Padding(8)
         Me.PostTreatThermo_55to59.Name = "PostTreatThermo_55to59"
         Me.PostTreatThermo_55to59.Size = New System.Drawing.Size(146, 38)
-        Me.PostTreatThermo_55to59.TabIndex = 2
+        Me.PostTreatThermo_55to59.TabIndex = 214
         Me.PostTreatThermo_55to59.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'PostTreatThermo_50to54

@@ -18,6 +18,7 @@ Partial Class frmHTC_New
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.txtDistrictID = New System.Windows.Forms.TextBox()
         Me.txtRegionID = New System.Windows.Forms.TextBox()
+        Me.POSID = New System.Windows.Forms.TextBox()
         Me.ComboDistrict = New System.Windows.Forms.ComboBox()
         Me.ComboRegion = New System.Windows.Forms.ComboBox()
         Me.Label1 = New System.Windows.Forms.Label()
