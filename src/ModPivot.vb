@@ -4,7 +4,7 @@ Imports Excel = Microsoft.Office.Interop.Excel
 
 Module ModPivot
     Public LevelSelection As String = "Facility"
-    Private Sub ImportDataTable()
+    Public Sub ImportDataTable()
 
     End Sub
     Public Sub CreatPivot(LevelSelection1 As String)
@@ -340,7 +340,7 @@ Module ModPivot
             ReportingPeriod = ""
             If period1.Checked = True Then
                 ReportingPeriod = period1.Text
-                For Each fac In frmImportExport.ListFacility.Items
+                For Each fac As ListViewItem In frmImportExport.ListFacility.Items
                     Facilities = ""
                     If fac.Checked = True Then
                         Facilities = fac.Text
@@ -456,7 +456,7 @@ Module ModPivot
             ReportingPeriod = ""
             If period1.Checked = True Then
                 ReportingPeriod = Right(period1.Text, 6)
-                For Each fac In frmImportExport.ListFacility.Items
+                For Each fac As ListViewItem In frmImportExport.ListFacility.Items
                     Facilities = ""
                     If fac.Checked = True Then
                         Facilities = fac.Text
