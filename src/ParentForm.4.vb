@@ -154,7 +154,7 @@ Partial Public Class ParentForm
         currentlocation4 = cmdReports.Location.Y
         frmSQLSever.ShowDialog()
         If AllowUserAccess = False Then
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
             Exit Sub
         End If
         WorkOnline.Checked = True

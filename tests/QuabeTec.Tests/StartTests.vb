@@ -12,6 +12,7 @@ Public Class StartTests
         Ui.Run(Sub() main = Ui.StartProgram())
         Assert.IsType(Of QuabeTec.ParentForm)(main)
         Assert.NotNull(login)
-        Assert.False(main.Visible)
+        Ui.Run(Sub() Application.DoEvents())
+        Assert.True(main.IsDisposed)
     End Sub
 End Class
