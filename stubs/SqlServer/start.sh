@@ -1,0 +1,29 @@
+#!/bin/bash
+# SQL Server stand-in: starts MariaDB, loads src/Database/<db>.sql into absent databases, starts the TDS endpoint (127.0.0.1:51922, :51933).
+here=$(cd "$(dirname "$0")" && pwd); root=$(cd "$here/../.." && pwd)
+# T-SQL names are case-insensitive (the program writes tblfacilities, alias A as a.): MariaDB must run with lower_case_table_names=1
+cnf=/etc/mysql/mariadb.conf.d/90-sqlserver-standin.cnf
+[ -f $cnf ] || printf '[mysqld]\nlower_case_table_names=1\n' > $cnf
+mysqladmin ping >/dev/null 2>&1 && [ "$(mysql -Nse 'SELECT @@lower_case_table_names')" != 1 ] && { service mariadb stop >/dev/null 2>&1 || mysqladmin shutdown; }
+if ! mysqladmin ping >/dev/null 2>&1; then
+  service mariadb start >/dev/null 2>&1 || (mysqld_safe >/dev/null 2>&1 &)
+  for i in $(seq 60); do mysqladmin ping >/dev/null 2>&1 && break; sleep 1; done
+fi
+for h in localhost 127.0.0.1; do
+  mysql -e "CREATE USER IF NOT EXISTS 'tds'@'$h' IDENTIFIED BY 'tds'; GRANT ALL ON *.* TO 'tds'@'$h';"
+done
+load() { # database, file
+  mysql -e "USE \`$1\`" 2>/dev/null && return 0
+  mysql -e "CREATE DATABASE \`$1\`" && mysql "$1" < "$2" || { echo "loading $2 into $1 failed" >&2; mysql -e "DROP DATABASE \`$1\`"; }
+}
+for f in "$root"/src/Database/*.sql; do
+  [ -e "$f" ] || continue
+  n=$(basename "$f" .sql); load "$n" "$f"
+  [ "$n" = DatastoreV1 ] && load Local_DatastoreV1 "$f"
+done
+up() { (exec 3<>/dev/tcp/127.0.0.1/51922) 2>/dev/null; }
+if ! up; then
+  nohup mono "$here/bin/Debug/SqlServer.exe" >"${TMPDIR:-/tmp}/sqlserver-standin.log" 2>&1 &
+  for i in $(seq 60); do up && break; sleep 1; done
+fi
+up
