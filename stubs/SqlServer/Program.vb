@@ -15,7 +15,7 @@ Imports MySqlConnector
 
 Module Program
     Public Cert As X509Certificate2
-    Public MyConn As String = If(Environment.GetEnvironmentVariable("TDS_MYSQL"), "Server=127.0.0.1;Port=3306;User ID=tds;Password=tds;CharacterSet=utf8mb4;ConvertZeroDateTime=True;GuidFormat=None;SslMode=None;Pooling=False")
+    Public MyConn As String = "Server=127.0.0.1;Port=3306;User ID=tds;Password=tds;CharacterSet=utf8mb4;ConvertZeroDateTime=True;GuidFormat=None;SslMode=None;Pooling=False"
     Public LogSql As Boolean = Environment.GetEnvironmentVariable("TDS_LOG") = "1"
 
     Sub Main()
@@ -24,7 +24,7 @@ Module Program
             Dim t = Path.GetTempPath()
             Process.Start("openssl", "req -quiet -x509 -newkey rsa:2048 -nodes -keyout " & t & "tdsk.pem -out " & t & "tdsc.pem -days 3650 -subj /CN=localhost").WaitForExit()
             Process.Start("openssl", "pkcs12 -export -in " & t & "tdsc.pem -inkey " & t & "tdsk.pem -out " & pfx & " -passout pass:tds -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1").WaitForExit()
-            File.Delete(t & "tdsk.pem")
+            File.Delete(t & "tdsk.pem") : File.Delete(t & "tdsc.pem")
         End If
         Cert = New X509Certificate2(pfx, "tds")
         Dim ports = {51922, 51933}
@@ -260,9 +260,6 @@ Class Session
             If found Is Nothing Then Throw New Exception("Cannot open database """ & want & """ requested by the login. The login failed.")
             db.ChangeDatabase(found)
             Call New MySqlCommand("SET SESSION sql_mode='ANSI_QUOTES,NO_ENGINE_SUBSTITUTION'", db).ExecuteNonQuery()
-            Using r = New MySqlCommand("SELECT TABLE_NAME FROM information_schema.TABLES WHERE TABLE_SCHEMA=DATABASE()", db).ExecuteReader()
-                While r.Read() : ts.Tables(r.GetString(0)) = r.GetString(0) : End While
-            End Using
             Using r = New MySqlCommand("SELECT TABLE_NAME, COLUMN_NAME FROM information_schema.KEY_COLUMN_USAGE WHERE TABLE_SCHEMA=DATABASE() AND CONSTRAINT_NAME='PRIMARY'", db).ExecuteReader()
                 While r.Read()
                     If Not pks.ContainsKey(r.GetString(0)) Then pks(r.GetString(0)) = New List(Of String)
@@ -629,10 +626,9 @@ Class Session
                 End If
             End While
             Dim colList = String.Join(",", names.Select(Function(x) "`" & x & "`"))
-            Dim tbl = If(ts.Tables.ContainsKey(bulkTable), ts.Tables(bulkTable), bulkTable)
             For start = 0 To rows.Count - 1 Step 200
                 Using cmd As New MySqlCommand("", db)
-                    Dim sb As New StringBuilder("INSERT INTO `" & tbl & "` (" & colList & ") VALUES ")
+                    Dim sb As New StringBuilder("INSERT INTO `" & bulkTable & "` (" & colList & ") VALUES ")
                     For i = start To Math.Min(rows.Count, start + 200) - 1
                         sb.Append(If(i > start, ",(", "("))
                         For k = 0 To names.Count - 1

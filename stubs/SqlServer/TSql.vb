@@ -31,7 +31,6 @@ Public Class Stmt
 End Class
 
 Public Class TSql
-    Public Tables As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
     Public TextCols As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
     Shared ReadOnly SetOpts As New HashSet(Of String)(Split("FMTONLY NO_BROWSETABLE NOCOUNT XACT_ABORT ANSI_NULLS QUOTED_IDENTIFIER ARITHABORT TEXTSIZE LOCK_TIMEOUT TRANSACTION DATEFORMAT CONCAT_NULL_YIELDS_NULL ANSI_WARNINGS ANSI_PADDING ANSI_NULL_DFLT_ON IMPLICIT_TRANSACTIONS ROWCOUNT DEADLOCK_PRIORITY LANGUAGE DATEFIRST NUMERIC_ROUNDABORT CURSOR_CLOSE_ON_COMMIT"), StringComparer.OrdinalIgnoreCase)
     Shared ReadOnly Stops As New HashSet(Of String)(Split("SELECT FROM WHERE AND OR NOT AS ON WHEN THEN ELSE END CASE IN IS LIKE BETWEEN GROUP ORDER BY HAVING UNION ALL JOIN DISTINCT SET VALUES INTO LIMIT ASC DESC OVER PARTITION"), StringComparer.OrdinalIgnoreCase)
@@ -191,7 +190,6 @@ Public Class TSql
                 If DateTime.TryParseExact(x.T, "d/MMM/yyyy", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) Then x.T = d.ToString("yyyy-MM-dd")
             End If
             If x.K = "p"c AndAlso x.T.Equals("@@TRANCOUNT", StringComparison.OrdinalIgnoreCase) Then x.K = "n"c : x.T = "0"
-            If x.IsName AndAlso Tables.ContainsKey(x.T) Then x.T = Tables(x.T)
             If x.W("IIF") AndAlso g Then x.T = "IF"
             If x.W("ISNULL") AndAlso g Then x.T = "IFNULL"
             If x.W("GETDATE") Then x.T = "NOW"
