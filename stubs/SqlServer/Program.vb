@@ -22,7 +22,7 @@ Module Program
         Dim pfx = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tds.pfx")
         If Not File.Exists(pfx) Then
             Dim t = Path.GetTempPath()
-            Process.Start("openssl", "req -quiet -x509 -newkey rsa:2048 -nodes -keyout " & t & "tdsk.pem -out " & t & "tdsc.pem -days 3650 -subj /CN=localhost").WaitForExit()
+            Process.Start("openssl", "req -x509 -newkey rsa:2048 -nodes -keyout " & t & "tdsk.pem -out " & t & "tdsc.pem -days 3650 -subj /CN=localhost").WaitForExit()
             Process.Start("openssl", "pkcs12 -export -in " & t & "tdsc.pem -inkey " & t & "tdsk.pem -out " & pfx & " -passout pass:tds -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1").WaitForExit()
             File.Delete(t & "tdsk.pem") : File.Delete(t & "tdsc.pem")
         End If

@@ -16,6 +16,9 @@ load() { # database, file
   mysql -e "USE \`$1\`" 2>/dev/null && return 0
   mysql -e "CREATE DATABASE \`$1\`" && mysql "$1" < "$2" || { echo "loading $2 into $1 failed" >&2; mysql -e "DROP DATABASE \`$1\`"; }
 }
+[ -n "${RESET_DB:-}" ] && for f in "$root"/src/Database/*.sql; do # fresh databases (CI)
+  n=$(basename "$f" .sql); mysql -e "DROP DATABASE IF EXISTS \`$n\`; DROP DATABASE IF EXISTS \`Local_$n\`"
+done
 for f in "$root"/src/Database/*.sql; do
   [ -e "$f" ] || continue
   n=$(basename "$f" .sql); load "$n" "$f"

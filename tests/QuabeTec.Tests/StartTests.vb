@@ -9,7 +9,11 @@ Public Class StartTests
                         Return True
                     End Function
         Dim main As Form = Nothing
-        Ui.Run(Sub() main = Ui.StartProgram())
+        Ui.Run(Sub()
+                   If Session.Main IsNot Nothing Then Session.Main.Dispose()
+                   QuabeTec.ModUser.AllowUserAccess = False ' as at a fresh start
+                   main = Ui.StartProgram()
+               End Sub)
         Assert.IsType(Of QuabeTec.ParentForm)(main)
         Assert.NotNull(login)
         Ui.Run(Sub() Application.DoEvents())

@@ -28,6 +28,7 @@ Public Module Ui
     End Sub
 
     Private Sub Watch(sender As Object, e As EventArgs)
+        seen.RemoveWhere(Function(x) x.IsDisposed OrElse Not x.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If seen.Contains(f) OrElse Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
