@@ -691,9 +691,8 @@ Partial Public Class ParentForm
                     Exit Sub
 
                 Case "Covid19"
-                    ' Only the rights check runs for this tab; no save call follows.
                     If UserAllowedTo("Can Add Covid19") = True Then
-
+                        SaveData(frmCovid19.TableLayoutPanel1, Val(frmCovid19.ComboIPDOPD.SelectedValue), frmCovid19.txtFacilityID, frmCovid19.ComboQuater, frmCovid19.ComboYear, "Covid19")
                     Else
                         MsgBox("You are not allowed to Add/Edit Admission data for this facility, Contact your regional M&E officer for approval", vbCritical, "ACCESS DENIED")
                         Exit Sub

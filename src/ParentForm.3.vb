@@ -539,6 +539,8 @@ Partial Public Class ParentForm
 
                     If UserAllowedTo("Can Add Covid19") = False Then
                         MsgBox("You are not allowed to Delete Covid19 data for this facility, Contact your regional M&E officer for approval", vbCritical, "ACCESS DENIED")
+                    Else
+                        DeleteData(frmCovid19.TableLayoutPanel1, Val(frmCovid19.ComboIPDOPD.SelectedValue), frmCovid19.txtFacilityID, frmCovid19.ComboQuater, frmCovid19.ComboYear, "Covid19")
                     End If
 
                 Case "Target"

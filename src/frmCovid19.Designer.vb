@@ -39,7 +39,7 @@ Partial Class frmCovid19
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.ComboPOS = New System.Windows.Forms.ComboBox()
+        Me.ComboIPDOPD = New System.Windows.Forms.ComboBox()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.Label11 = New System.Windows.Forms.Label()
@@ -69,7 +69,7 @@ Partial Class frmCovid19
         Me.Panel3.Controls.Add(Me.txtFacilityID)
         Me.Panel3.Controls.Add(Me.GroupBox2)
         Me.Panel3.Controls.Add(Me.Label6)
-        Me.Panel3.Controls.Add(Me.ComboPOS)
+        Me.Panel3.Controls.Add(Me.ComboIPDOPD)
         Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel3.Location = New System.Drawing.Point(3, 4)
         Me.Panel3.Name = "Panel3"
@@ -227,14 +227,14 @@ Partial Class frmCovid19
         Me.Label6.TabIndex = 19
         Me.Label6.Text = "IPD/OPD"
         '
-        'ComboPOS
+        'ComboIPDOPD
         '
-        Me.ComboPOS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboPOS.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ComboPOS.Location = New System.Drawing.Point(925, 45)
-        Me.ComboPOS.Name = "ComboPOS"
-        Me.ComboPOS.Size = New System.Drawing.Size(90, 26)
-        Me.ComboPOS.TabIndex = 6
+        Me.ComboIPDOPD.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboIPDOPD.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboIPDOPD.Location = New System.Drawing.Point(925, 45)
+        Me.ComboIPDOPD.Name = "ComboIPDOPD"
+        Me.ComboIPDOPD.Size = New System.Drawing.Size(90, 26)
+        Me.ComboIPDOPD.TabIndex = 6
         '
         'TableLayoutPanel1
         '
@@ -346,7 +346,7 @@ Partial Class frmCovid19
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents ComboPOS As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboIPDOPD As System.Windows.Forms.ComboBox
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label

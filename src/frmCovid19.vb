@@ -8,7 +8,7 @@ Public Class frmCovid19
         If frmLoaded = True Then
             txtRegionID.Text = ComboRegion.SelectedValue.ToString
             FillComboboxDistrict(ComboDistrict, txtRegionID.Text)
-            ViewData(TableLayoutPanel1, Val(ComboPOS.SelectedValue), txtFacilityID, ComboQuater, ComboYear)
+            ViewData(TableLayoutPanel1, Val(ComboIPDOPD.SelectedValue), txtFacilityID, ComboQuater, ComboYear)
         End If
     End Sub
 
@@ -19,7 +19,7 @@ Public Class frmCovid19
         If ComboDistrict.Text <> Nothing Then
             txtDistrictID.Text = ComboDistrict.SelectedValue.ToString
             FillComboboxFacility(ComboFacility, txtDistrictID.Text, POS_Admission)
-            ViewData(TableLayoutPanel1, Val(ComboPOS.SelectedValue), txtFacilityID, ComboQuater, ComboYear)
+            ViewData(TableLayoutPanel1, Val(ComboIPDOPD.SelectedValue), txtFacilityID, ComboQuater, ComboYear)
         End If
     End Sub
 
@@ -27,11 +27,11 @@ Public Class frmCovid19
         txtFacilityID.Text = Nothing
         If ComboFacility.Text <> Nothing Then
             txtFacilityID.Text = ComboFacility.SelectedValue.ToString
-            ViewData(TableLayoutPanel1, Val(ComboPOS.SelectedValue), txtFacilityID, ComboQuater, ComboYear)
+            ViewData(TableLayoutPanel1, Val(ComboIPDOPD.SelectedValue), txtFacilityID, ComboQuater, ComboYear)
         End If
     End Sub
 
-    Private Sub ComboYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboYear.SelectedIndexChanged, ComboQuater.SelectedIndexChanged, ComboPOS.SelectedIndexChanged
-        ViewData(TableLayoutPanel1, Val(ComboPOS.SelectedValue), txtFacilityID, ComboQuater, ComboYear)
+    Private Sub ComboYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboYear.SelectedIndexChanged, ComboQuater.SelectedIndexChanged, ComboIPDOPD.SelectedIndexChanged
+        ViewData(TableLayoutPanel1, Val(ComboIPDOPD.SelectedValue), txtFacilityID, ComboQuater, ComboYear)
     End Sub
 End Class
