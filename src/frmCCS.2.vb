@@ -78,6 +78,14 @@ Partial Public Class frmCCS
     ''' Setting Handled to True drops the keystroke, so TrapKey's result decides which keys reach
     ''' the box.
     ''' </summary>
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        SumCCS()
+    End Sub
+
+    Private Sub cmdPrint_Click(sender As Object, e As EventArgs) Handles cmdPrint.Click
+        cmdPrintPage(Panel1, -10, -10, Panel1.Width, Panel1.Height)
+    End Sub
+
     Private Sub CCS01_1A_KeyPress(sender As Object, e As KeyPressEventArgs)
         e.Handled = TrapKey(Asc(e.KeyChar))
     End Sub
