@@ -1,0 +1,171 @@
+Imports System.Data.SqlClient
+Imports QuabeTec
+
+' Jobs 20, 21, 25, 27-35: programme reports opened from ParentForm.ListView4, saved and deleted
+' through ParentForm's Save and Delete buttons, checked in AllDataValue through the stand-in.
+Public Class ProgrammeTests
+    Private Shared ReadOnly Property Main As ParentForm
+        Get
+            Return CType(Session.Main, ParentForm)
+        End Get
+    End Property
+
+    ' Double-clicks the ListView4 item of that key; returns the form in its tab.
+    Private Shared Function Open(key As String) As Form
+        Dim f As Form = Nothing
+        Ui.Run(Sub()
+                   Dim lv = Main.ListView4
+                   lv.SelectedItems.Clear()
+                   lv.Items(key).Selected = True
+                   GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lv, {EventArgs.Empty})
+                   f = CType(Main.TabControl1.SelectedTab.Controls(0), Form)
+               End Sub)
+        Return f
+    End Function
+
+    Private Shared Sub Pick(f As Form, combo As String, text As String)
+        Dim cb = CType(f.Controls.Find(combo, True)(0), ComboBox)
+        cb.SelectedIndex = cb.FindStringExact(text)
+    End Sub
+
+    ' Region One / District One A / Facility One, then year and period.
+    Private Shared Sub Choose(f As Form, year As String, period As String)
+        Pick(f, "ComboRegion", "Region One")
+        Pick(f, "ComboDistrict", "District One A")
+        Pick(f, "ComboFacility", "Facility One")
+        Pick(f, "ComboYear", year)
+        Pick(f, "ComboQuater", period)
+    End Sub
+
+    Private Shared Sub Type(f As Form, values As Dictionary(Of String, String))
+        For Each kv In values
+            f.Controls.Find(kv.Key, True)(0).Text = kv.Value
+        Next
+    End Sub
+
+    Private Shared Sub Tab(f As Form, control As String, page As String)
+        Dim tc = CType(f.Controls.Find(control, True)(0), TabControl)
+        tc.SelectedTab = tc.TabPages(page)
+    End Sub
+
+    ' Lets the UI thread run (timers tick) until the condition holds, at most 5 s.
+    Private Shared Function Wait(condition As Func(Of Boolean)) As Boolean
+        Dim until = Now.AddSeconds(5)
+        While Not condition() AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Return condition()
+    End Function
+
+    Private Shared Function Rows(sql As String) As Dictionary(Of Integer, Double)
+        Dim d As New Dictionary(Of Integer, Double)
+        Using cn As New SqlConnection(ModConnection.HSESDB.ConnectionString)
+            cn.Open()
+            Using r = New SqlCommand(sql, cn).ExecuteReader()
+                While r.Read()
+                    d(CInt(r(0))) = CDbl(r(1))
+                End While
+            End Using
+        End Using
+        Return d
+    End Function
+
+    Private Shared Function Stored(pos As Integer, period As Integer) As Dictionary(Of Integer, Double)
+        Return Rows("SELECT IndicatorID, Value FROM AllDataValue WHERE URSID = 1001 AND POS = " & pos & " AND ReportPeriod = " & period)
+    End Function
+
+    ' Opens the report, chooses Facility One and the period, types the values, saves, reads them
+    ' back by choosing the period again, deletes, and checks AllDataValue at each step.
+    Private Shared Sub SaveReadDelete(key As String, pos As Integer, year As String, period As String, reportPeriod As Integer,
+                                      values As Dictionary(Of String, String), Optional prepare As Action(Of Form) = Nothing, Optional total As Tuple(Of String, String) = Nothing)
+        If Environment.GetEnvironmentVariable("J9PORT") <> "" Then Session.Server = "127.0.0.1," & Environment.GetEnvironmentVariable("J9PORT")
+        Session.LogIn()
+        Ui.Messages.Clear()
+        Dim f = Open(key)
+        Dim ids As New Dictionary(Of String, Integer)
+        Ui.Run(Sub()
+                   prepare?.Invoke(f)
+                   Choose(f, year, period)
+                   For Each kv In values
+                       Dim box = f.Controls.Find(kv.Key, True)(0)
+                       box.Text = kv.Value
+                       ids(kv.Key) = box.TabIndex
+                   Next
+               End Sub)
+        ' the forms' and ParentForm's timers fill the totals from the typed values
+        If total IsNot Nothing Then Ui.Run(Sub() Assert.True(Wait(Function() f.Controls.Find(total.Item1, True)(0).Text = total.Item2), total.Item1))
+        Ui.Run(Sub() Main.cmdSave.PerformClick())
+        Dim saved = Stored(pos, reportPeriod)
+        Assert.True(Ui.Messages.Any(Function(m) m.EndsWith("record added successfully")), String.Join("|", Ui.Messages))
+        For Each kv In values
+            Assert.Equal(Val(kv.Value), saved(ids(kv.Key)))
+        Next
+        Ui.Run(Sub()
+                   For Each kv In values
+                       f.Controls.Find(kv.Key, True)(0).Text = ""
+                   Next
+                   CType(f.Controls.Find("ComboQuater", True)(0), ComboBox).SelectedIndex = -1
+                   Pick(f, "ComboQuater", period)
+               End Sub)
+        For Each kv In values
+            Assert.Equal(kv.Value, f.Controls.Find(kv.Key, True)(0).Text)
+        Next
+        Ui.Run(Sub() Main.cmdDelete.PerformClick())
+        Assert.Empty(Stored(pos, reportPeriod))
+    End Sub
+
+    <Fact>
+    Public Sub UhuruTbReport()
+        SaveReadDelete("UHURU TB", 212, "2024", "Jan-Mar", 2431, New Dictionary(Of String, String) From {{"UHURU_TB_Screened", "40"}, {"UHURU_TB_Diagnosed", "3"}})
+    End Sub
+
+    <Fact>
+    Public Sub MonthlyReport()
+        SaveReadDelete("Monthly", 108, "2024", "Feb", 2412, New Dictionary(Of String, String) From {{"Monthly_TX_NEW", "12"}, {"Monthly_TX_CURR", "340"}})
+    End Sub
+
+    <Fact>
+    Public Sub EacReport()
+        SaveReadDelete("EAC", 109, "2024", "Apr-Jun", 2432, New Dictionary(Of String, String) From {{"EAC_HVL", "9"}, {"EAC_Suppressed", "4"}})
+    End Sub
+
+    <Fact>
+    Public Sub MaleCircumcisionReport()
+        SaveReadDelete("MC", 73, "2024", "Jul-Sep", 2433, New Dictionary(Of String, String) From {{"VMMC_Surgical_15to19", "7"}, {"VMMC_Surgical_20to24", "5"}},
+                       total:=Tuple.Create("VMMC_Surgical_Total", "12"))
+    End Sub
+
+    <Fact>
+    Public Sub Covid19Admissions()
+        SaveReadDelete("Covid19", 76, "2024", "Oct-Dec", 2434, New Dictionary(Of String, String) From {{"Covid19_NewAdmissions", "6"}, {"Covid19_Deaths", "1"}},
+                       Sub(f) Pick(f, "ComboIPDOPD", "OPD"))
+    End Sub
+
+    <Fact>
+    Public Sub BemoncReport()
+        SaveReadDelete("BEM", 60, "2024", "Jan-Mar", 2431, New Dictionary(Of String, String) From {{"BEM01_1", "14"}, {"BEM05_COL1_1", "2"}})
+    End Sub
+
+    <Fact>
+    Public Sub AprTxTbTab()
+        SaveReadDelete("SAPR_APR", 91, "2024", "Apr-Sep", 2442, New Dictionary(Of String, String) From {{"Den_ScreenNeg_NewART_MLT1", "8"}, {"Den_ScreenNeg_NewART_FLT1", "9"}},
+                       Sub(f) Tab(f, "tabcontrol_SAPR_APR", "TX_TB"))
+    End Sub
+
+    <Fact>
+    Public Sub KpKvpTab()
+        SaveReadDelete("KP", 211, "2024", "Mar", 2413, New Dictionary(Of String, String) From {{"KVP_TestPositive_PP_F25to29", "3"}, {"KVP_TestPositive_PP_F20to24", "2"}},
+                       Sub(f) Tab(f, "TabControl1", "KVP"))
+    End Sub
+
+    <Fact>
+    Public Sub CervicalCancerScreeningReportAndPrint()
+        SaveReadDelete("CCS", 51, "2024", "Jan-Mar", 2431, New Dictionary(Of String, String) From {{"FirstScreenNeg_15to19", "5"}, {"FirstScreenNeg_20to24", "6"}},
+                       total:=Tuple.Create("FirstScreenNeg_Total", "11"))
+        Dim pdf = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before = If(IO.Directory.Exists(pdf), IO.Directory.GetFiles(pdf).Length, 0)
+        Ui.Run(Sub() QuabeTec.My.MyProject.Forms.frmCCS.cmdPrint.PerformClick())
+        Ui.Run(Sub() Assert.True(Wait(Function() IO.Directory.Exists(pdf) AndAlso IO.Directory.GetFiles(pdf).Length > before), "no page printed to " & pdf))
+    End Sub
+End Class
