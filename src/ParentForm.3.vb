@@ -543,6 +543,12 @@ Partial Public Class ParentForm
                         DeleteData(frmCovid19.TableLayoutPanel1, Val(frmCovid19.ComboIPDOPD.SelectedValue), frmCovid19.txtFacilityID, frmCovid19.ComboQuater, frmCovid19.ComboYear, "Covid19")
                     End If
 
+                Case "DATIM Narrative"
+                    If UserAllowedTo(CanAddComments) = True Then
+                        DeletetblComments()
+                    Else
+                        MsgBox("You are not allowed to Delete Stock language for this Project", vbCritical, "ACCESS DENIED")
+                    End If
                 Case "Target"
                     If UserAllowedTo(CanAddTarget) Then
                         ' DeleteTarget is given the disaggregate combo, so a blank selection stops

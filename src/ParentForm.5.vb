@@ -82,7 +82,13 @@ Partial Public Class ParentForm
             End Select
         Next
         If key = "Target" Then FillComboboxProgram(frmTarget.ComboProgram)
-        If key = "DATIM Narrative" Then FillComboboxDataReviewProgram(frmComments.ComboProgram)
+        If key = "DATIM Narrative" Then
+            FillComboboxDataReviewProgram(frmComments.ComboProgram)
+            ' the projects (tblFacilities.Organ) whose narratives are kept under their OrganID
+            frmComments.ComboProject.DataSource = Dataset_Facilities.Tables("tblFacilities").DefaultView.ToTable(True, "OrganID", "Organ")
+            frmComments.ComboProject.ValueMember = "OrganID"
+            frmComments.ComboProject.DisplayMember = "Organ"
+        End If
         frmLoaded = True
     End Sub
 End Class

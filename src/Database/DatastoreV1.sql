@@ -154,3 +154,6 @@ INSERT IGNORE INTO tblHTC_POS (URS_ID, POS1, POS2) SELECT f.URSID, h.POS1, h.POS
 UPDATE tblHTC_POS SET EditPeriod = (SELECT GROUP_CONCAT(CONCAT(YearID, PeriodID)) FROM tblPeriods, tblPeriodYear) WHERE EditPeriod IS NULL;
 UPDATE tblFacilities SET EditPeriod = (SELECT GROUP_CONCAT(CONCAT(YearID, PeriodID)) FROM tblPeriods, tblPeriodYear) WHERE EditPeriod IS NULL;
 INSERT IGNORE INTO tblDefaultingReason VALUES (1, 'Moved away'), (2, 'Felt better');
+-- PEPFAR target indicators and their disaggregates (frmTarget; no form maintains them).
+INSERT IGNORE INTO tblPEPFARTargetIndicator VALUES (7401, 'CTC', 'TX_CURR', 'TX_CURR <15', 'TX_CURR'), (7402, 'CTC', 'TX_CURR', 'TX_CURR 15+', 'TX_CURR'),
+  (7411, 'HTS', 'HTS_TST', 'HTS_TST positive', 'HTS_TST');
