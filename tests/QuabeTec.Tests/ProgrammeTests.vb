@@ -86,7 +86,6 @@ Public Class ProgrammeTests
     ' back by choosing the period again, deletes, and checks AllDataValue at each step.
     Private Shared Sub SaveReadDelete(key As String, pos As Integer, year As String, period As String, reportPeriod As Integer,
                                       values As Dictionary(Of String, String), Optional prepare As Action(Of Form) = Nothing, Optional total As Tuple(Of String, String) = Nothing)
-        If Environment.GetEnvironmentVariable("J9PORT") <> "" Then Session.Server = "127.0.0.1," & Environment.GetEnvironmentVariable("J9PORT")
         Session.LogIn()
         Ui.Messages.Clear()
         Dim f = Open(key)
