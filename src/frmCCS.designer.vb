@@ -471,7 +471,7 @@ Partial Class frmCCS
         Me.txtDistrictID.Margin = New System.Windows.Forms.Padding(8)
         Me.txtDistrictID.Name = "txtDistrictID"
         Me.txtDistrictID.Size = New System.Drawing.Size(78, 31)
-        Me.txtDistrictID.TabIndex = 17
+        Me.txtDistrictID.TabIndex = 4618
         '
         'txtRegionID
         '
@@ -482,7 +482,7 @@ Partial Class frmCCS
         Me.txtRegionID.Margin = New System.Windows.Forms.Padding(8)
         Me.txtRegionID.Name = "txtRegionID"
         Me.txtRegionID.Size = New System.Drawing.Size(78, 31)
-        Me.txtRegionID.TabIndex = 16
+        Me.txtRegionID.TabIndex = 4617
         '
         'ComboDistrict
         '
@@ -548,7 +548,7 @@ Partial Class frmCCS
         Me.txtFacilityID.Margin = New System.Windows.Forms.Padding(8)
         Me.txtFacilityID.Name = "txtFacilityID"
         Me.txtFacilityID.Size = New System.Drawing.Size(128, 31)
-        Me.txtFacilityID.TabIndex = 18
+        Me.txtFacilityID.TabIndex = 4619
         '
         'ComboFacility
         '
