@@ -20,6 +20,11 @@ Module ModPrint
         ' Height keeps the cut area's proportions at full printable width, so w must not be zero.
         ' For example, a 200 by 100 area on an 800-wide printable area prints 400 high.
         printHeight = pd.DefaultPageSettings.PrintableArea.Width * pageRectangle.Height / pageRectangle.Width
+        If PrintWidth = 0 Then
+            ' Mono leaves PrintableArea empty (0 x 0); the page's margin bounds stand in for it there.
+            leftMargin = e.MarginBounds.Left : topMargin = e.MarginBounds.Top : PrintWidth = e.MarginBounds.Width
+            printHeight = PrintWidth * pageRectangle.Height / pageRectangle.Width
+        End If
         ' The source rectangle is in pixels of the captured panel image, so x, y, w and h are
         ' panel coordinates.
         e.Graphics.DrawImage(img, New RectangleF(leftMargin, topMargin, PrintWidth, printHeight), pageRectangle, GraphicsUnit.Pixel)

@@ -327,6 +327,7 @@ Partial Public Class ParentForm
                                 Exit Sub
                             End If
                             If Checks("ViralLoad", frmLab.TableLayoutPanel2) = True Then Exit Sub
+                            SaveData(frmLab.TableLayoutPanel2, POS_VL, frmLab.txtFacilityID, frmLab.ComboQuater, frmLab.ComboYear, "Viral Load")
 
 
                         Else

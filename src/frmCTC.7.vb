@@ -77,6 +77,11 @@ Partial Public Class frmCTC
 
     End Sub
 
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        ' The totals follow the entry boxes on every tick, as on frmLab.
+        SumCTC()
+    End Sub
+
     Private Sub cmdPrint_Click(sender As Object, e As EventArgs) Handles cmdPrint.Click
         cmdPrintPage(Panel1, -10, -10, Panel1.Width, Panel1.Height)
     End Sub
