@@ -381,21 +381,28 @@ Class Session
     Sub Rpc(m() As Byte)
         Dim r As New BinaryReader(New MemoryStream(m))
         r.BaseStream.Position = Hdrs(m)
-        Dim nl = r.ReadUInt16(), proc As String
-        If nl = &HFFFF Then proc = "#" & r.ReadUInt16() Else proc = Encoding.Unicode.GetString(r.ReadBytes(nl * 2))
-        r.ReadUInt16()
-        Dim vals As New List(Of KeyValuePair(Of String, Object))
-        While r.BaseStream.Position < m.Length
-            Dim name = Encoding.Unicode.GetString(r.ReadBytes(r.ReadByte() * 2))
-            r.ReadByte()
-            Dim t = ReadTI(r)
-            vals.Add(New KeyValuePair(Of String, Object)(name, ReadVal(r, t)))
-        End While
-        If proc <> "#10" AndAlso Not proc.EndsWith("sp_executesql", StringComparison.OrdinalIgnoreCase) Then
-            Err("Only sp_executesql is served: " & proc, 2812) : Done(&HFE, 2, 0, 0) : Return
-        End If
-        Batch(CStr(vals(0).Value), vals.Skip(2).ToList(), True)
+        ' several RPCs in one message (SqlDataAdapter.UpdateBatchSize) are separated by &HFF (&H80 before TDS 7.2)
+        Do
+            Dim nl = r.ReadUInt16(), proc As String
+            If nl = &HFFFF Then proc = "#" & r.ReadUInt16() Else proc = Encoding.Unicode.GetString(r.ReadBytes(nl * 2))
+            r.ReadUInt16()
+            Dim vals As New List(Of KeyValuePair(Of String, Object))
+            While r.BaseStream.Position < m.Length AndAlso m(CInt(r.BaseStream.Position)) <> &HFF AndAlso m(CInt(r.BaseStream.Position)) <> &H80
+                Dim name = Encoding.Unicode.GetString(r.ReadBytes(r.ReadByte() * 2))
+                r.ReadByte()
+                Dim t = ReadTI(r)
+                vals.Add(New KeyValuePair(Of String, Object)(name, ReadVal(r, t)))
+            End While
+            rpcMore = r.BaseStream.Position < m.Length
+            If rpcMore Then r.ReadByte()
+            If proc <> "#10" AndAlso Not proc.EndsWith("sp_executesql", StringComparison.OrdinalIgnoreCase) Then
+                Err("Only sp_executesql is served: " & proc, 2812) : Done(&HFE, If(rpcMore, 3, 2), 0, 0)
+            Else
+                Batch(CStr(vals(0).Value), vals.Skip(2).ToList(), True)
+            End If
+        Loop While rpcMore
     End Sub
+    Dim rpcMore As Boolean
 
     Sub Batch(sql As String, prms As List(Of KeyValuePair(Of String, Object)), rpc As Boolean)
         Dim dn As Byte = If(rpc, &HFF, &HFD), fmt0 = fmtOnly, browse0 = browse
@@ -419,14 +426,14 @@ Class Session
                 End If
             Next
             If rpc Then
-                U8(&H79) : Bytes(BitConverter.GetBytes(0)) : Done(&HFE, 0, 0, 0)
+                U8(&H79) : Bytes(BitConverter.GetBytes(0)) : Done(&HFE, If(rpcMore, 1, 0), 0, 0)
             Else
                 Done(&HFD, 0, 0, 0)
             End If
         Catch ex As Exception
             If Program.LogSql Then Console.WriteLine("  error: " & ex.Message)
             Err(ex.Message, 50000)
-            Done(If(rpc, &HFE, &HFD), 2, 0, 0)
+            Done(If(rpc, &HFE, &HFD), If(rpc AndAlso rpcMore, 3, 2), 0, 0)
         End Try
         ' SET options inside sp_executesql end with it
         If rpc AndAlso fmtOnly <> fmt0 Then Call New MySqlCommand("SET sql_select_limit=" & If(fmt0, "0", "DEFAULT"), db).ExecuteNonQuery()
