@@ -111,6 +111,10 @@ INSERT IGNORE INTO tblFacilities (URSID, Region, District, Facility, RegionCode,
   (1001, 'Region One', 'District One A', 'Facility One', '01', '0101', 'Ward One', 'OU1001', '01010001', 'Organisation', 1, 1,1,1,1,1,1,1,1,1,1,1,1,1,1, 1001, 'Facility One'),
   (1002, 'Region One', 'District One B', 'Facility Two', '01', '0102', 'Ward Two', 'OU1002', '01020002', 'Organisation', 1, 1,1,1,1,1,1,1,1,1,1,1,1,1,1, 1002, 'Facility Two'),
   (2001, 'Region Two', 'District Two A', 'Facility Three', '02', '0201', 'Ward Three', 'OU2001', '02010001', 'Organisation', 1, 1,1,1,1,1,1,1,1,1,1,1,1,1,1, 2001, 'Facility Three');
+-- The facility of the CTC2 database tests (tblconfig.HFRCode = CTCcode).
+INSERT IGNORE INTO tblFacilities (URSID, Region, District, Facility, RegionCode, DistrictCode, WardName, orgUnit, CTCcode, Organ, OrganID,
+  CareANDTreatment, PMTCT, EID, HTC, Lab, PSG, MC, CCS, PHDP, PEP, KP, PalliativeCare, Bemonc, PeerEducators, FacID, FacName) VALUES
+  (1401, 'Region Two', 'District Two A', 'CTC2 Test Facility', '02', '0201', 'Ward Three', 'OU1401', '02011401', 'Organisation', 1, 1,1,1,1,1,1,1,1,1,1,1,1,1,1, 1401, 'CTC2 Test Facility');
 
 INSERT IGNORE INTO tblPeriodYear VALUES (24, 2024), (25, 2025), (26, 2026);
 INSERT IGNORE INTO tblPeriods VALUES (11, 'Jan', 'Jan-Mar', 'SAPR', 'Monthly'), (12, 'Feb', 'Jan-Mar', 'SAPR', 'Monthly'), (13, 'Mar', 'Jan-Mar', 'SAPR', 'Monthly'),
@@ -121,6 +125,10 @@ INSERT IGNORE INTO tblPeriods VALUES (11, 'Jan', 'Jan-Mar', 'SAPR', 'Monthly'), 
   (34, 'Oct-Dec', 'Oct-Dec', 'SAPR', 'Quarterly'), (41, 'Oct-Mar', 'Jan-Mar', 'SAPR', 'SemiAnnual'), (42, 'Apr-Sep', 'Jul-Sep', 'APR', 'SemiAnnual'),
   (51, 'Oct-Sep', 'Jul-Sep', 'APR', 'Annually');
 INSERT IGNORE INTO tblPeriodCohort VALUES (6, '6 Months'), (12, '12 Months'), (24, '24 Months'), (103, '3 Months on ART'), (106, '6 Months on ART'), (112, '12 Months on ART');
+-- The cohort follow-ups cmdCTC2 of frmCTC steps through: 32-38 aged 15 and over, 81-87 under 15.
+INSERT IGNORE INTO tblPeriodCohort VALUES (32, '6 Months 15+'), (33, '12 Months 15+'), (34, '24 Months 15+'), (35, '36 Months 15+'), (36, '48 Months 15+'),
+  (37, '60 Months 15+'), (38, '72 Months 15+'), (81, '6 Months <15'), (82, '12 Months <15'), (83, '24 Months <15'), (84, '36 Months <15'),
+  (85, '48 Months <15'), (86, '60 Months <15'), (87, '72 Months <15');
 
 INSERT IGNORE INTO tblPOS_Definition VALUES
   (25, 'HTS', 'HTS', 1, '20,175,176,177,178', NULL, 1, 'HTS'), (28, 'HTS_SELF', 'HTS self testing', 2, '222', NULL, 1, 'HTS_SELF'),

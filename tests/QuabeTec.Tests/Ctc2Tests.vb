@@ -1,0 +1,149 @@
+Imports QuabeTec
+Imports MySql.Data.MySqlClient
+
+' Jobs that read CTC2 databases (SQLite files standing in for the Jet files) and the TAS views.
+' Facility 1401 (CTCcode 02011401) is seeded for these tests; period Jan-Mar 2025 (ReportPeriod 2531).
+Public Class Ctc2Tests
+    Const Hfr = "02011401", Facility = 1401
+    Shared ReadOnly Db As String = "Data Source=" & Session.Server & ";Initial Catalog=DatastoreV1;User ID=sa;Password=x;Encrypt=yes;TrustServerCertificate=true"
+
+    ' A CTC2 file with the tables and columns the program's queries read. Patients (first visit = ART start):
+    ' P1 Male 1990-06-01, enrolled 2024-05-10, visit 2025-02-10 on ART, CTX
+    ' P2 Female 2016-05-01, enrolled 2025-01-20 on ART, TB screened
+    ' P3 Female 1995-01-01, enrolled 2025-02-01 pregnant, not on ART (ARVStatusCode 1)
+    ' P4 Male 1980-01-01, enrolled 2023-01-05 on ART, died 2024-12-01
+    Shared Function MakeCtc2(hfr As String) As String
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "ctc2_" & Guid.NewGuid().ToString("N") & ".mdb")
+        IO.File.WriteAllBytes(path, {})
+        Dim cn As New ADODB.Connection
+        cn.Open("Data Source=" & path)
+        For Each s In {
+            "CREATE TABLE tblconfig (HFRCode TEXT, HFRFacilityCode TEXT, RegionCode INT, DistrictCode INT, FacilityCode INT, HealthCentreCode INT)",
+            "CREATE TABLE tblPatients (PatientID TEXT PRIMARY KEY, DateOfBirth DATETIME, Sex TEXT, DateOfDeath DATETIME, TransferInID TEXT, MaritalStatus TEXT, ReferredFromID TEXT)",
+            "CREATE TABLE tblVisits (PatientID TEXT, VisitDate DATETIME, ARVStatusCode INT, ARVCode TEXT, NumDaysDispensed INT, NowPregnant TEXT, TBScreeningID TEXT, TBScreeningIDSameDayScreening TEXT, TBRXIPTID TEXT, TBRXID TEXT, WhoStage INT, FunctionalStatusCode TEXT, ARVAdherenceCode TEXT, NutritionalStatusID TEXT, NutritionalSupplementID TEXT)",
+            "CREATE TABLE tblStatus (PatientID TEXT, StatusDate DATETIME, Status TEXT)",
+            "CREATE TABLE tblTests (PatientID TEXT, TestTypeID TEXT, TestDate DATETIME, ResultDate DATETIME, ResultNumeric REAL)",
+            "CREATE TABLE tblStartARTanotherClinic (PatientID TEXT, DateStartARTAtAnotherClinic DATETIME, CD4 REAL)",
+            "CREATE TABLE tblAppointments (PatientID TEXT, DateOfAppointment DATETIME, DateAppointmentGiven DATETIME, Cancelled INT)",
+            "CREATE TABLE tblARVReasons (PatientID TEXT, VisitDate DATETIME, ARVReasonCode INT)",
+            "CREATE TABLE tblOtherMedication (PatientID TEXT, VisitDate DATETIME, Medication TEXT)",
+            "CREATE TABLE tblSetupARVFixedDoseCombinations (ARVcode TEXT, RegimenType TEXT)",
+            "CREATE TABLE tblCT (PatientID TEXT, TestDate DATETIME, Sex TEXT, Age INT, POS TEXT, Result TEXT)",
+            "INSERT INTO tblconfig VALUES ('" & hfr & "', '" & hfr & "', 2, 1, 14, 1)",
+            "INSERT INTO tblSetupARVFixedDoseCombinations VALUES ('TDF3TC-DTG', 'First line')",
+            "INSERT INTO tblPatients (PatientID, DateOfBirth, Sex) VALUES ('P1', '1990-06-01 00:00:00', 'Male'), ('P2', '2016-05-01 00:00:00', 'Female'), ('P3', '1995-01-01 00:00:00', 'Female'), ('P4', '1980-01-01 00:00:00', 'Male')",
+            "INSERT INTO tblVisits (PatientID, VisitDate, ARVStatusCode, ARVCode, NowPregnant, TBScreeningID) VALUES " &
+                "('P1', '2024-05-10 00:00:00', 2, 'TDF3TC-DTG', 'No', NULL), ('P1', '2025-02-10 00:00:00', 2, 'TDF3TC-DTG', 'No', NULL), " &
+                "('P2', '2025-01-20 00:00:00', 2, 'TDF3TC-DTG', 'No', 'NS'), ('P3', '2025-02-01 00:00:00', 1, NULL, 'Yes', NULL), " &
+                "('P4', '2023-01-05 00:00:00', 2, 'TDF3TC-DTG', 'No', NULL)",
+            "INSERT INTO tblStatus VALUES ('P4', '2024-12-01 00:00:00', 'Died')",
+            "INSERT INTO tblOtherMedication VALUES ('P1', '2025-02-10 00:00:00', 'Cotrimoxazole')"}
+            cn.Execute(s)
+        Next
+        cn.Close()
+        Return path
+    End Function
+
+    ' Answers Mono's open-file dialog with path (typed into its file name box, then Open).
+    Shared Function PickFile(path As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   Dim all = AllControls(f)
+                   Dim box = all.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                   Dim open = all.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open")
+                   If box Is Nothing OrElse open Is Nothing Then Return False
+                   box.Text = path
+                   open.PerformClick()
+                   Return True
+               End Function
+    End Function
+
+    Shared Function AllControls(c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each x As Control In c.Controls
+            l.Add(x)
+            l.AddRange(AllControls(x))
+        Next
+        Return l
+    End Function
+
+    ' Opens a report form from ParentForm's list, as a double-click does.
+    Shared Sub OpenItem(key As String)
+        Dim main = CType(Session.Main, ParentForm)
+        For Each lv In {main.ListView1, main.ListView2, main.ListView3, main.ListView4}
+            If Not lv.Items.ContainsKey(key) Then Continue For
+            lv.SelectedItems.Clear()
+            lv.Items(key).Selected = True
+            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lv, {EventArgs.Empty})
+            Return
+        Next
+    End Sub
+
+    ' Region 02, District 0201, the test facility, 2025 and the given period.
+    Shared Sub ChooseFacility(f As Control, period As Integer)
+        CType(f.Controls.Find("ComboRegion", True)(0), ComboBox).SelectedValue = "02"
+        CType(f.Controls.Find("ComboDistrict", True)(0), ComboBox).SelectedValue = "0201"
+        CType(f.Controls.Find("ComboFacility", True)(0), ComboBox).SelectedValue = Facility
+        CType(f.Controls.Find("ComboYear", True)(0), ComboBox).SelectedValue = 25
+        CType(f.Controls.Find("ComboQuater", True)(0), ComboBox).SelectedValue = period
+    End Sub
+
+    ' The values saved for the test facility in 2025 Jan-Mar (ReportPeriod 2531) at pos, by IndicatorID.
+    Shared Function Saved(pos As Integer) As Dictionary(Of Integer, Double)
+        Dim d As New Dictionary(Of Integer, Double)
+        Using cn As New SqlClient.SqlConnection(Db), cmd As New SqlClient.SqlCommand("SELECT IndicatorID, Value FROM AllDataValue WHERE URSID = @u AND ReportPeriod = 2531 AND POS = @p", cn)
+            cmd.Parameters.AddWithValue("@u", Facility)
+            cmd.Parameters.AddWithValue("@p", pos)
+            cn.Open()
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    d(CInt(r(0))) = CDbl(r(1))
+                End While
+            End Using
+        End Using
+        Return d
+    End Function
+
+    Shared Function TabIds(f As Control, ParamArray names() As String) As Integer()
+        Return names.Select(Function(n) f.Controls.Find(n, True)(0).TabIndex).ToArray()
+    End Function
+
+    Shared Sub Wipe()
+        Using cn As New SqlClient.SqlConnection(Db), cmd As New SqlClient.SqlCommand("DELETE FROM AllDataValue WHERE URSID = @u", cn)
+            cmd.Parameters.AddWithValue("@u", Facility)
+            cn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CtcReportFromCtc2Database()
+        Session.LogIn()
+        Dim path = MakeCtc2(Hfr)
+        Dim f As frmCTC = Nothing
+        Ui.Messages.Clear()
+        Ui.Run(Sub()
+                   OpenItem("CTC")
+                   f = QuabeTec.My.MyProject.Forms.frmCTC
+                   ChooseFacility(f, 31)
+               End Sub)
+        Ui.Answer = PickFile(path)
+        Ui.Run(Sub() f.cmdCTC2.PerformClick())
+        Ui.Answer = Nothing
+        Dim vals As New Dictionary(Of String, String)
+        Ui.Run(Sub()
+                   For Each c In {"M25to49N_11", "F5to9N_12", "F25to49N_12", "PregN_12", "M25to49N_14", "F5to9N_14", "F25to49N_14", "PregN_14", "M25to49N_15"}
+                       vals(c) = f.Controls.Find(c, True)(0).Text
+                   Next
+               End Sub)
+        Assert.Equal("", String.Join("|", Ui.Messages))
+        Assert.Equal("2|1|1|1|1|1|1|1|1", String.Join("|", vals.Values))
+        ' Saved: the cross-section (POS 31) and P4 in the 24-month cohort of those aged 15+ (POS 34), base and died.
+        Dim ids As Integer() = Nothing
+        Ui.Run(Sub() ids = TabIds(f, "M25to49N_11", "OriginCohortBase", "DiedFollowup"))
+        Dim cross = Saved(31), cohort = Saved(34)
+        Assert.Equal(2, cross(ids(0)))
+        Assert.Equal(1, cohort(ids(1)))
+        Assert.Equal(1, cohort(ids(2)))
+        Wipe()
+    End Sub
+End Class
