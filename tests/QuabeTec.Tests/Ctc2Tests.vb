@@ -12,6 +12,7 @@ Public Class Ctc2Tests
     ' P2 Female 2016-05-01, enrolled 2025-01-20 on ART, TB screened
     ' P3 Female 1995-01-01, enrolled 2025-02-01 pregnant, not on ART (ARVStatusCode 1)
     ' P4 Male 1980-01-01, enrolled 2023-01-05 on ART, died 2024-12-01
+    ' HTS tests (tblCT): H1 Male 22 positive and H2 Female 27 at POS 20 in Jan 2025, H3 in Feb, H4 at POS 175.
     Shared Function MakeCtc2(hfr As String) As String
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "ctc2_" & Guid.NewGuid().ToString("N") & ".mdb")
         IO.File.WriteAllBytes(path, {})
@@ -37,7 +38,9 @@ Public Class Ctc2Tests
                 "('P2', '2025-01-20 00:00:00', 2, 'TDF3TC-DTG', 'No', 'NS'), ('P3', '2025-02-01 00:00:00', 1, NULL, 'Yes', NULL), " &
                 "('P4', '2023-01-05 00:00:00', 2, 'TDF3TC-DTG', 'No', NULL)",
             "INSERT INTO tblStatus VALUES ('P4', '2024-12-01 00:00:00', 'Died')",
-            "INSERT INTO tblOtherMedication VALUES ('P1', '2025-02-10 00:00:00', 'Cotrimoxazole')"}
+            "INSERT INTO tblOtherMedication VALUES ('P1', '2025-02-10 00:00:00', 'Cotrimoxazole')",
+            "INSERT INTO tblCT VALUES ('H1', '2025-01-10 00:00:00', 'Male', 22, '20', 'Positive'), ('H2', '2025-01-15 00:00:00', 'Female', 27, '20', 'Negative'), " &
+                "('H3', '2025-02-03 00:00:00', 'Female', 26, '20', 'Negative'), ('H4', '2025-01-12 00:00:00', 'Male', 23, '175', 'Negative')"}
             cn.Execute(s)
         Next
         cn.Close()
@@ -88,10 +91,11 @@ Public Class Ctc2Tests
     End Sub
 
     ' The values saved for the test facility in 2025 Jan-Mar (ReportPeriod 2531) at pos, by IndicatorID.
-    Shared Function Saved(pos As Integer) As Dictionary(Of Integer, Double)
+    Shared Function Saved(pos As Integer, Optional period As Integer = 2531) As Dictionary(Of Integer, Double)
         Dim d As New Dictionary(Of Integer, Double)
-        Using cn As New SqlClient.SqlConnection(Db), cmd As New SqlClient.SqlCommand("SELECT IndicatorID, Value FROM AllDataValue WHERE URSID = @u AND ReportPeriod = 2531 AND POS = @p", cn)
+        Using cn As New SqlClient.SqlConnection(Db), cmd As New SqlClient.SqlCommand("SELECT IndicatorID, Value FROM AllDataValue WHERE URSID = @u AND ReportPeriod = @r AND POS = @p", cn)
             cmd.Parameters.AddWithValue("@u", Facility)
+            cmd.Parameters.AddWithValue("@r", period)
             cmd.Parameters.AddWithValue("@p", pos)
             cn.Open()
             Using r = cmd.ExecuteReader()
@@ -108,12 +112,35 @@ Public Class Ctc2Tests
     End Function
 
     Shared Sub Wipe()
-        Using cn As New SqlClient.SqlConnection(Db), cmd As New SqlClient.SqlCommand("DELETE FROM AllDataValue WHERE URSID = @u", cn)
-            cmd.Parameters.AddWithValue("@u", Facility)
+        Exec("DELETE FROM AllDataValue WHERE URSID = @u", Facility)
+    End Sub
+
+    Shared Sub Exec(sql As String, ParamArray values() As Object)
+        Using cn As New SqlClient.SqlConnection(Db), cmd As New SqlClient.SqlCommand(sql, cn)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue(If(i = 0, "@u", "@p" & i), values(i))
+            Next
             cn.Open()
             cmd.ExecuteNonQuery()
         End Using
     End Sub
+
+    ' Stores a query in the program's query library (tblQueryRef) and reloads the library.
+    Shared Sub StoreQuery(id As String, text As String)
+        Exec("DELETE FROM tblQueryRef WHERE QueryID = @u", id)
+        Exec("INSERT INTO tblQueryRef (QueryID, Category, ID, Description, QueryText) VALUES (@u, 'CTC2', 1, @p1, @p2)", id, id, text)
+        Ui.Run(Sub() ModVariables.LoadQuery())
+    End Sub
+
+    Shared Sub DropQuery(id As String)
+        Exec("DELETE FROM tblQueryRef WHERE QueryID = @u", id)
+        Ui.Run(Sub() ModVariables.LoadQuery())
+    End Sub
+
+    ' Plain stored queries in the form the program expects (placeholders " & EndDate & " etc.).
+    Const HtsQuery = "SELECT AgeGroup, Count(PatientID) AS Total FROM (SELECT PatientID, IIf(Result='Positive','POS2_','TST2_') & IIf(Sex='Male','M','F') & " &
+        "IIf(Age<20,'15TO19',IIf(Age<25,'20TO24','25TO29')) AS AgeGroup FROM tblExportHTC WHERE TestDate>=#"" & StartDate & ""# AND TestDate<=#"" & EndDate & ""# " &
+        "AND POS='"" & POS & ""') AS A GROUP BY AgeGroup"
 
     <Fact>
     Public Sub CtcReportFromCtc2Database()
@@ -144,6 +171,31 @@ Public Class Ctc2Tests
         Assert.Equal(2, cross(ids(0)))
         Assert.Equal(1, cohort(ids(1)))
         Assert.Equal(1, cohort(ids(2)))
+        Wipe()
+    End Sub
+
+    <Fact>
+    Public Sub HtsReportFromCtc2Database()
+        Session.LogIn()
+        StoreQuery("HTS_Testing_Report", HtsQuery)
+        Dim path = MakeCtc2(Hfr)
+        Dim f As frmHTC = Nothing
+        Ui.Messages.Clear()
+        Ui.Run(Sub()
+                   OpenItem("HTC")
+                   f = QuabeTec.My.MyProject.Forms.frmHTC
+                   ChooseFacility(f, 11)
+               End Sub)
+        Ui.Answer = PickFile(path)
+        Ui.Run(Sub() f.CTC2DB.PerformClick())
+        Ui.Answer = Nothing
+        DropQuery("HTS_Testing_Report")
+        ' H1 and H2 at POS 20 in Jan; H3 (Feb) and H4 (POS 175) left out. The save goes through SaveData
+        ' (batched update); the values are read from the form's panel it saved.
+        Dim vals As New List(Of String)
+        Ui.Run(Sub() vals = AllControls(f.TableLayoutPanel25).OfType(Of TextBox)().Where(Function(t) Val(t.Text) <> 0).Select(Function(t) t.Name & "=" & t.Text).ToList())
+        Assert.Equal("POS2_M20TO24=1|TST2_F25TO29=1", String.Join("|", vals.Where(Function(v) Not v.Contains("TOTAL")).OrderBy(Function(v) v)))
+        Assert.Contains("HTS index testing record added successfully", Ui.Messages)
         Wipe()
     End Sub
 End Class
