@@ -12,7 +12,8 @@ Public Class Ctc2Tests
     ' P2 Female 2016-05-01, enrolled 2025-01-20 on ART, TB screened
     ' P3 Female 1995-01-01, enrolled 2025-02-01 pregnant, not on ART (ARVStatusCode 1)
     ' P4 Male 1980-01-01, enrolled 2023-01-05 on ART, died 2024-12-01
-    ' HTS tests (tblCT): H1 Male 22 positive and H2 Female 27 at POS 20 in Jan 2025, H3 in Feb, H4 at POS 175.
+    ' HTS tests (tblCT): H1 Male 22 positive and H2 Female 27 at POS 20 in Jan 2025, H3 in Feb, H4 at POS 175;
+    ' S1 Male 21 self-test at POS 222 (HTS_SELF) in Jan.
     Shared Function MakeCtc2(hfr As String) As String
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "ctc2_" & Guid.NewGuid().ToString("N") & ".mdb")
         IO.File.WriteAllBytes(path, {})
@@ -40,7 +41,8 @@ Public Class Ctc2Tests
             "INSERT INTO tblStatus VALUES ('P4', '2024-12-01 00:00:00', 'Died')",
             "INSERT INTO tblOtherMedication VALUES ('P1', '2025-02-10 00:00:00', 'Cotrimoxazole')",
             "INSERT INTO tblCT VALUES ('H1', '2025-01-10 00:00:00', 'Male', 22, '20', 'Positive'), ('H2', '2025-01-15 00:00:00', 'Female', 27, '20', 'Negative'), " &
-                "('H3', '2025-02-03 00:00:00', 'Female', 26, '20', 'Negative'), ('H4', '2025-01-12 00:00:00', 'Male', 23, '175', 'Negative')"}
+                "('H3', '2025-02-03 00:00:00', 'Female', 26, '20', 'Negative'), ('H4', '2025-01-12 00:00:00', 'Male', 23, '175', 'Negative'), " &
+                "('S1', '2025-01-11 00:00:00', 'Male', 21, '222', 'Negative')"}
             cn.Execute(s)
         Next
         cn.Close()
@@ -141,6 +143,9 @@ Public Class Ctc2Tests
     Const HtsQuery = "SELECT AgeGroup, Count(PatientID) AS Total FROM (SELECT PatientID, IIf(Result='Positive','POS2_','TST2_') & IIf(Sex='Male','M','F') & " &
         "IIf(Age<20,'15TO19',IIf(Age<25,'20TO24','25TO29')) AS AgeGroup FROM tblExportHTC WHERE TestDate>=#"" & StartDate & ""# AND TestDate<=#"" & EndDate & ""# " &
         "AND POS='"" & POS & ""') AS A GROUP BY AgeGroup"
+    ' frmKP looks for the placeholders with a backslash before each quote.
+    Const SelfQuery = "SELECT AgeGroup, Count(PatientID) AS Total FROM (SELECT PatientID, 'HTS_SELF_Self_ResultReturned_Un_Assisted_' & IIf(Sex='Male','M','F') & " &
+        "IIf(Age<25,'20to24','25to29') AS AgeGroup FROM tblExportHTC WHERE TestDate>=#\"" & StartDate & \""# AND TestDate<=#\"" & EndDate & \""# AND POS='\"" & POS & \""') AS A GROUP BY AgeGroup"
 
     <Fact>
     Public Sub CtcReportFromCtc2Database()
@@ -196,6 +201,31 @@ Public Class Ctc2Tests
         Ui.Run(Sub() vals = AllControls(f.TableLayoutPanel25).OfType(Of TextBox)().Where(Function(t) Val(t.Text) <> 0).Select(Function(t) t.Name & "=" & t.Text).ToList())
         Assert.Equal("POS2_M20TO24=1|TST2_F25TO29=1", String.Join("|", vals.Where(Function(v) Not v.Contains("TOTAL")).OrderBy(Function(v) v)))
         Assert.Contains("HTS index testing record added successfully", Ui.Messages)
+        Wipe()
+    End Sub
+
+    <Fact>
+    Public Sub HtsSelfFromCtc2Database()
+        Session.LogIn()
+        StoreQuery("HTS_SELF_Test_Report", SelfQuery)
+        Dim path = MakeCtc2(Hfr)
+        Dim f As frmKP = Nothing
+        Ui.Messages.Clear()
+        Ui.Run(Sub()
+                   OpenItem("KP")
+                   f = QuabeTec.My.MyProject.Forms.frmKP
+                   ChooseFacility(f, 11)
+                   f.TabControl1.SelectedTab = f.HTS_SELF
+                   GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TabControl1, {EventArgs.Empty})
+                   ChooseFacility(f, 11)
+               End Sub)
+        Ui.Answer = PickFile(path)
+        Ui.Run(Sub() f.cmdCTC2.PerformClick())
+        Ui.Answer = Nothing
+        DropQuery("HTS_SELF_Test_Report")
+        Dim vals As New List(Of String)
+        Ui.Run(Sub() vals = AllControls(f.TableLayoutPanel_HTS_SELF).OfType(Of TextBox)().Where(Function(t) Val(t.Text) <> 0 AndAlso Not t.Name.Contains("Total")).Select(Function(t) t.Name & "=" & t.Text).ToList())
+        Assert.Equal("HTS_SELF_Self_ResultReturned_Un_Assisted_M20to24=1", String.Join("|", vals))
         Wipe()
     End Sub
 End Class
