@@ -228,4 +228,49 @@ Public Class Ctc2Tests
         Assert.Equal("HTS_SELF_Self_ResultReturned_Un_Assisted_M20to24=1", String.Join("|", vals))
         Wipe()
     End Sub
+
+    ' Runs act on frmCTC2DB, opened from ParentForm's list as a modal dialog, then closes it. The form
+    ' adds ",51922" to the login's server name, so the session's server is given as a bare host here.
+    Shared Sub OnCtc2Db(act As Action(Of frmCTC2DB))
+        Dim server As String = Nothing
+        Ui.Answer = Function(d)
+                        Dim f = TryCast(d, frmCTC2DB)
+                        If f Is Nothing Then Return False
+                        Try
+                            act(f)
+                        Finally
+                            f.Close()
+                        End Try
+                        Return True
+                    End Function
+        Ui.Run(Sub()
+                   server = ModConnection.Server
+                   ModConnection.Server = "127.0.0.1"
+                   OpenItem("frmCTC2DB")
+                   ModConnection.Server = server
+               End Sub)
+        Ui.Answer = Nothing
+    End Sub
+
+    Shared Function Count(table As String) As Integer
+        Using cn As New SqlClient.SqlConnection(Db.Replace("DatastoreV1", "CTC2DataAnalysis")), cmd As New SqlClient.SqlCommand("SELECT COUNT(*) FROM " & table, cn)
+            cn.Open()
+            Return CInt(cmd.ExecuteScalar())
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub WipeCtc2DataAnalysis()
+        Session.LogIn()
+        Using cn As New SqlClient.SqlConnection(Db.Replace("DatastoreV1", "CTC2DataAnalysis")), cmd As New SqlClient.SqlCommand(
+            "INSERT INTO tblPatients (HFRCode, PatientID) VALUES (@h, 'W1'); INSERT INTO tblVisits (HFRCode, PatientID) VALUES (@h, 'W1')", cn)
+            cmd.Parameters.AddWithValue("@h", Hfr)
+            cn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+        Ui.Messages.Clear()
+        OnCtc2Db(Sub(f) f.cmdDelete.PerformClick())
+        Assert.Contains("Data deleted", Ui.Messages)
+        Assert.Equal(0, Count("tblPatients") + Count("tblVisits"))
+    End Sub
 End Class
