@@ -120,6 +120,14 @@ Partial Public Class frmCTC2DB
         ListFiles.CheckBoxes = True
     End Sub
 
+    Private Sub ComboboxCategory_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboboxCategory.SelectedIndexChanged
+        FillComboboxIndicator1(ComboboxCategory, ComboIndicator)
+    End Sub
+
+    Private Sub cmdZip_Click(sender As Object, e As EventArgs) Handles cmdZip.Click
+        Manage_ZipFile()
+    End Sub
+
     Private Sub cmdOK_Click(sender As Object, e As EventArgs) Handles cmdOK.Click
         RunTblStartARTAnother()
     End Sub

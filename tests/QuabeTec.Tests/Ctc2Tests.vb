@@ -273,4 +273,31 @@ Public Class Ctc2Tests
         Assert.Contains("Data deleted", Ui.Messages)
         Assert.Equal(0, Count("tblPatients") + Count("tblVisits"))
     End Sub
+
+    ' Custom SQL over two checked CTC2 files: one result row per file, named by its facility; each
+    ' file gets tblSetupAgeGroup from the server's age groups first.
+    <Fact>
+    Public Sub AnalysisOverCtc2Databases()
+        Session.LogIn()
+        Dim paths = {MakeCtc2(Hfr), MakeCtc2("02010001")}
+        Dim rows As New List(Of String)
+        Ui.Messages.Clear()
+        OnCtc2Db(Sub(f)
+                     For Each p In paths
+                         Dim item = f.ListFiles.Items.Add("")
+                         item.SubItems.Add(p)
+                         item.Checked = True
+                     Next
+                     f.ComboIndicator.Text = "CustomQuery"
+                     f.CustomQuery.Text = "SELECT Count(*) AS Patients FROM tblPatients WHERE Sex='Female'"
+                     f.cmdRun.PerformClick()
+                     rows = f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & " " & i.SubItems(3).Text & " " & i.SubItems(i.SubItems.Count - 1).Text).ToList()
+                 End Sub)
+        Assert.Equal("02011401 CTC2 Test Facility 2|02010001 Facility Three 2", String.Join("|", rows))
+        Dim cn As New ADODB.Connection, rs As New ADODB.Recordset
+        cn.Open("Data Source=" & paths(0))
+        rs.Open("SELECT AgeGroup FROM tblSetupAgeGroup WHERE FineAgeID = 12", cn)
+        Assert.Equal("50+", CStr(rs.Fields("AgeGroup").Value))
+        cn.Close()
+    End Sub
 End Class
