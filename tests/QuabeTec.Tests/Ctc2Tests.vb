@@ -300,4 +300,47 @@ Public Class Ctc2Tests
         Assert.Equal("50+", CStr(rs.Fields("AgeGroup").Value))
         cn.Close()
     End Sub
+
+    ' Import (job 64), first step: the folder search lists each file under its HFR code and flags a
+    ' second file of the same facility. cmdOK's copy reads the files through OleDb, which Mono does
+    ' not implement (its finalizer throws too and ends the process), so it is not started here (README).
+    <Fact>
+    Public Sub ImportListsCtc2FilesAndFlagsDuplicates()
+        Session.LogIn()
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "ctc2_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        For Each h In {Hfr, "02010001", Hfr}
+            IO.File.Move(MakeCtc2(h), IO.Path.Combine(folder, Guid.NewGuid().ToString("N") & ".mdb"))
+        Next
+        Dim listed As New List(Of String)
+        OnCtc2Db(Sub(f)
+                     ' The search starts its seen-list with the CTCID the form kept from an earlier run; a
+                     ' freshly opened form has none.
+                     f.CTCID = Nothing
+                     f.cmdClear.PerformClick()
+                     f.txtFolderPath.Text = folder
+                     f.Button1.PerformClick()
+                     listed = f.ListFiles.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & If(i.SubItems.Count > 2, " " & i.SubItems(2).Text, "")).OrderBy(Function(x) x).ToList()
+                 End Sub)
+        Assert.Equal("02010001|02011401|02011401 Duplicates", String.Join("|", listed))
+    End Sub
+
+    ' Rule: a CTC2 file whose HFR code is not the chosen facility's CTC code is refused, nothing saved.
+    <Fact>
+    Public Sub Ctc2FileOfAnotherFacilityIsRefused()
+        Session.LogIn()
+        Dim path = MakeCtc2("02010001")
+        Dim f As frmHTC = Nothing
+        Ui.Messages.Clear()
+        Ui.Run(Sub()
+                   OpenItem("HTC")
+                   f = QuabeTec.My.MyProject.Forms.frmHTC
+                   ChooseFacility(f, 11)
+               End Sub)
+        Ui.Answer = PickFile(path)
+        Ui.Run(Sub() f.CTC2DB.PerformClick())
+        Ui.Answer = Nothing
+        Assert.Contains(Ui.Messages, Function(m) m.StartsWith("The CTC2 database you are using is not for the selected facility"))
+        Assert.Empty(Saved(20, 2511))
+    End Sub
 End Class
