@@ -4,9 +4,7 @@ Partial Public Class frmCTC2DB
     Inherits System.Windows.Forms.Form
 
     Private Function GetConnectionString() As String
-        ' The server name comes from ModConnection.Server, but the port is fixed at 51922 in this
-        ' string.
-        Return "Data Source=" & ModConnection.Server & ",51922;" &
+        Return "Data Source=" & ModConnection.Server & ";" &
                "Initial Catalog=CTC2DataAnalysis; Integrated Security=False; " &
                "Encrypt=yes;TrustServerCertificate=True; uid ='sa';password = '<password>';Connection Timeout=300"
 

@@ -232,7 +232,6 @@ Public Class Ctc2Tests
     ' Runs act on frmCTC2DB, opened from ParentForm's list as a modal dialog, then closes it. The form
     ' adds ",51922" to the login's server name, so the session's server is given as a bare host here.
     Shared Sub OnCtc2Db(act As Action(Of frmCTC2DB))
-        Dim server As String = Nothing
         Ui.Answer = Function(d)
                         Dim f = TryCast(d, frmCTC2DB)
                         If f Is Nothing Then Return False
@@ -243,12 +242,7 @@ Public Class Ctc2Tests
                         End Try
                         Return True
                     End Function
-        Ui.Run(Sub()
-                   server = ModConnection.Server
-                   ModConnection.Server = "127.0.0.1"
-                   OpenItem("frmCTC2DB")
-                   ModConnection.Server = server
-               End Sub)
+        Ui.Run(Sub() OpenItem("frmCTC2DB"))
         Ui.Answer = Nothing
     End Sub
 
