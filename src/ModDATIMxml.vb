@@ -285,11 +285,11 @@ Module ModDATIMxml
 
     End Sub
     Public Function postXMLData() As String
-        Dim Getfile As String = "https://www.datim.org/api/dataValueSets"
+        Dim Getfile As String = My.Settings.DatimUrl
 
         Dim xmlfile As String = System.IO.File.ReadAllText(My.Application.Info.DirectoryPath & "\" & "DATIM_Upload.xml")
 
-        Dim accountcredentails As String = Convert.ToBase64String(System.Text.Encoding.GetEncoding("ISO-8859-1").GetBytes("datimuser1" & ":" & "YOUR_PASSWORD")) 'username and password
+        Dim accountcredentails As String = Convert.ToBase64String(System.Text.Encoding.GetEncoding("ISO-8859-1").GetBytes(My.Settings.DatimUser & ":" & My.Settings.DatimPassword)) 'username and password
         Dim request As System.Net.HttpWebRequest = System.Net.WebRequest.Create(Getfile)
         request.Headers.Add("Authorization", "Basic " & accountcredentails)
         Dim bytedata As Byte() = System.Text.Encoding.ASCII.GetBytes(xmlfile)
@@ -312,7 +312,7 @@ Module ModDATIMxml
         Return Nothing
     End Function
     Public Function postXMLDataWellalor() As String
-        Dim Getfile As String = "https://www.datim.org/api/dataValueSets"
+        Dim Getfile As String = My.Settings.DatimUrl
 
         Dim xmlfile As String = System.IO.File.ReadAllText(My.Application.Info.DirectoryPath & "\" & "DATIM_Upload.xml")
         Dim accountcredentails As String = Convert.ToBase64String(System.Text.Encoding.GetEncoding("ISO-8859-1").GetBytes("datimuser2" & ":" & "YOUR_PASSWORD")) 'username and password

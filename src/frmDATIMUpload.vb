@@ -67,15 +67,15 @@ Public Class frmDATIMUpload
         'Attach Subelement ,under root element 
         NodeDatasetRoot.AppendChild(NodeDataVR)
 
-        ' Save overwrites any existing file at this path.
-        DataVR.Save("C:\Users\jdoe\Desktop\sasa.xml")
+        ' Save overwrites any existing file at this path (the program's folder, as DATIM_Upload.xml).
+        DataVR.Save(My.Application.Info.DirectoryPath & "\sasa.xml")
         MsgBox(1)
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' The third argument becomes the request body as literal text and is never read from disk;
         ' GET ignores it.
-        Invoke1("GET", "https://www.datim.org/api/dataValueSets", "C:\Users\jdoe\Desktop\Data\Datim\DATIM_Upload.xml")
+        Invoke1("GET", My.Settings.DatimUrl, "C:\Users\jdoe\Desktop\Data\Datim\DATIM_Upload.xml")
     End Sub
     ''' <summary>
     ''' Blocks the calling thread on each .Result until the reply arrives. Returns the body text and
@@ -93,8 +93,8 @@ Public Class frmDATIMUpload
         Dim [ctype] As String
 
         [ctype] = "application/xml"
-        Dim username As String = "apiuser"
-        Dim password As String = "<password>"
+        Dim username As String = My.Settings.DatimUser
+        Dim password As String = My.Settings.DatimPassword
         ' Basic authentication sends base64 of "user:password"; ASCII encoding turns non-ASCII
         ' characters into "?".
         Dim authenticationBytes = System.Convert.ToBase64String(System.Text.Encoding.ASCII.GetBytes(username & ":" & password))

@@ -35,6 +35,33 @@ Namespace My
                 Return CType(Me("UpdateUrl"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.datim.org/api/dataValueSets")>  _
+        Public ReadOnly Property DatimUrl() As String
+            Get
+                Return CType(Me("DatimUrl"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("datimuser1")>  _
+        Public ReadOnly Property DatimUser() As String
+            Get
+                Return CType(Me("DatimUser"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YOUR_PASSWORD")>  _
+        Public ReadOnly Property DatimPassword() As String
+            Get
+                Return CType(Me("DatimPassword"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
