@@ -38,6 +38,7 @@ Public Module Ui
                 f.Close()
             ElseIf f.Modal AndAlso Answer IsNot Nothing Then
                 seen.Add(f)
+                AddHandler f.VisibleChanged, AddressOf Forget
                 Dim dialog = f
                 f.BeginInvoke(Sub() If Not Answer(dialog) Then seen.Remove(dialog))
             End If
@@ -54,6 +55,13 @@ Public Module Ui
         main.Show()
         Return main
     End Function
+
+    Private Sub Forget(sender As Object, e As EventArgs)
+        Dim f = CType(sender, Form)
+        If f.Visible Then Exit Sub
+        seen.Remove(f)
+        RemoveHandler f.VisibleChanged, AddressOf Forget
+    End Sub
 
     ' Runs the action on the UI thread and rethrows what it threw.
     Public Sub Run(action As Action)
