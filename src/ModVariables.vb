@@ -98,7 +98,7 @@ Module ModVariables
         LoadTable(tblChart, "tblChart", "SELECT * FROM tblChart WHERE Active = 1 ORDER BY ChartID")
         LoadTable(Dataset_Target, "tblPEPFARTarget", "SELECT * FROM tblPEPFARTarget", "URSID,FYear,IndicatorID")
         LoadTable(Dataset_CP, "tblStaffContact", "SELECT * FROM tblStaffContact")
-        LoadTable(Dataset_PatientLevel, "tblPatients", "SELECT HFRCode AS FacilityID, PatientID FROM tblPatients", , HSESDB_PatientLevel)
+        LoadTable(Dataset_PatientLevel, "tblPatients", "SELECT FormNumber AS FacilityID, PatientID FROM tblPatients", , HSESDB_PatientLevel)
         LoadTable(Dataset_PatientLevel, "tblTracingOutcome", "SELECT ID, TracingOutcome FROM tblTracingOutcome", , HSESDB_PatientLevel)
         ' AllDataValue (keyed URSID, ReportPeriod, POS, IndicatorID) and tblLogRecordUser start empty, with the adapters SaveData uses.
         Try

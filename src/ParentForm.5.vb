@@ -69,7 +69,7 @@ Partial Public Class ParentForm
                 Case "ComboYear" : FillComboboxPeriodYear(cb)
                 Case "ComboQuater"
                     Select Case key
-                        Case "HTC", "PE", "Monthly" : FillComboboxPeriodMonthly(cb)
+                        Case "HTC", "PE", "Monthly", "Tracking" : FillComboboxPeriodMonthly(cb)
                         Case "LAB", "KP" : FillComboboxPeriodMonthlySAPR(cb)
                         Case "SAPR_APR" : FillComboboxPeriod_SAPR_APR(cb)
                         Case Else : FillComboboxPeriodQuarterly(cb)
