@@ -198,14 +198,14 @@ Module ModTAF
             If DRTAF IsNot Nothing Then
                 frmTAF.SignOfTraveller.Text = DRTAF.Item("SignOfTraveller")
                 If Not IsDBNull(DRTAF.Item("SignOfTravellerDate")) Then
-                    frmTAF.SignOfTravellerDate.Text = DRTAF.Item("SignOfTravellerDate")
+                    frmTAF.SignOfTravellerDate.Value = DRTAF.Item("SignOfTravellerDate")
                 End If
                 frmTAF.TravellPurpose.Text = DRTAF.Item("TravellPurpose")
                 If Not IsDBNull(DRTAF.Item("DepatureDate")) Then
-                    frmTAF.DepatureDate.Text = DRTAF.Item("DepatureDate")
+                    frmTAF.DepatureDate.Value = DRTAF.Item("DepatureDate")
                 End If
                 If Not IsDBNull(DRTAF.Item("ReturnDate")) Then
-                    frmTAF.ReturnDate.Text = DRTAF.Item("ReturnDate")
+                    frmTAF.ReturnDate.Value = DRTAF.Item("ReturnDate")
                 End If
 
                 frmTAF.DepatureCity.Text = DRTAF.Item("DepatureCity")
@@ -225,17 +225,17 @@ Module ModTAF
                 frmTAF.ISName.SelectedValue = DRTAF.Item("ISName")
                 frmTAF.ISSign.Text = DRTAF.Item("ISSign")
                 If Not IsDBNull(DRTAF.Item("ISDate")) Then
-                    frmTAF.ISDate.Text = DRTAF.Item("ISDate")
+                    frmTAF.ISDate.Value = DRTAF.Item("ISDate")
                 End If
                 frmTAF.DPName.SelectedValue = DRTAF.Item("DPName")
                 frmTAF.DPSign.Text = DRTAF.Item("DPSign")
                 If Not IsDBNull(DRTAF.Item("DPDate")) Then
-                    frmTAF.DPDate.Text = DRTAF.Item("DPDate")
+                    frmTAF.DPDate.Value = DRTAF.Item("DPDate")
                 End If
                 frmTAF.EDName.SelectedValue = DRTAF.Item("EDName")
                 frmTAF.EDSign.Text = DRTAF.Item("EDSign")
                 If Not IsDBNull(DRTAF.Item("EDDate")) Then
-                    frmTAF.EDDate.Text = DRTAF.Item("EDDate")
+                    frmTAF.EDDate.Value = DRTAF.Item("EDDate")
                 End If
                 If Not IsDBNull(DRTAF.Item("SitesToVisit")) Then
                     Dim DrFacility As DataRow() = Dataset_Facilities.Tables("tblFacilities").Select("URSID IN(" & DRTAF.Item("SitesToVisit") & ")")
@@ -386,10 +386,10 @@ Module ModTAF
                     frmTAF.txtActivity.Text = ActivityName
                 End If
                 If Not IsDBNull(DRTAFReport.Item("StartDate")) Then
-                    frmTAF.StartDate.Text = DRTAFReport.Item("StartDate")
+                    frmTAF.StartDate.Value = DRTAFReport.Item("StartDate")
                 End If
                 If Not IsDBNull(DRTAFReport.Item("EndDate")) Then
-                    frmTAF.EndDate.Text = DRTAFReport.Item("EndDate")
+                    frmTAF.EndDate.Value = DRTAFReport.Item("EndDate")
                 End If
                 frmTAF.ComboStaffName.SelectedValue = DRTAFReport.Item("StaffID")
                 frmTAF.OtherExplainn.Text = DRTAFReport.Item("OtherExplain")

@@ -152,3 +152,6 @@ INSERT IGNORE INTO tblHTC_POS (URS_ID, POS1, POS2) SELECT f.URSID, h.POS1, h.POS
 UPDATE tblHTC_POS SET EditPeriod = (SELECT GROUP_CONCAT(CONCAT(YearID, PeriodID)) FROM tblPeriods, tblPeriodYear) WHERE EditPeriod IS NULL;
 UPDATE tblFacilities SET EditPeriod = (SELECT GROUP_CONCAT(CONCAT(YearID, PeriodID)) FROM tblPeriods, tblPeriodYear) WHERE EditPeriod IS NULL;
 INSERT IGNORE INTO tblDefaultingReason VALUES (1, 'Moved away'), (2, 'Felt better');
+-- Trip report activities and the staff an SMS to the group goes to (no form maintains either).
+INSERT IGNORE INTO tblActivity VALUES (1, 'Supportive supervision'), (2, 'Data quality assessment'), (3, 'Mentorship');
+INSERT IGNORE INTO tblStaffContact VALUES (1, 'Administrator', '+255700000001'), (2, 'Programme Officer', '+255700000002');

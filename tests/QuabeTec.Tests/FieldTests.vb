@@ -72,4 +72,71 @@ Public Class FieldTests
             Sql("CTC2DataAnalysis", "DELETE FROM tblAppointments WHERE PatientID = @p0", Patient)
         End Try
     End Sub
+
+    Private Const Purpose As String = "Field test trip"
+    Private Const Director As String = "Field Test Director"
+
+    ' Fills a new TAF for the logged-in traveller (sites picked in frmSelect) and saves it; returns its TAFID.
+    Private Shared Function NewTaf() As String
+        Dim id As String = Nothing
+        Ui.Run(Sub()
+                   Open("TAF")
+                   Dataset_Facilities.Tables("tblUserSupervisor").Rows.Add(9102, Director, "Central")
+                   Dim f = QuabeTec.My.MyProject.Forms.frmTAF
+                   f.TabControl1.SelectedTab = f.TabControl1.TabPages("TAF")
+                   Choose(f.NameofTraveller, "Administrator")
+                   Choose(f.TAFID, "New-TAF")
+                   f.TravellPurpose.Text = Purpose
+                   f.DepatureCity.Text = "Dar es Salaam"
+                   f.DestinationCity.Text = "Dodoma"
+                   f.DepatureDate.Checked = True
+                   f.DepatureDate.Value = #3/10/2025#
+                   f.ReturnDate.Checked = True
+                   f.ReturnDate.Value = #3/14/2025#
+                   f.PerDiemAmount.Text = "120000"
+                   Choose(f.ISName, "Administrator")
+                   Choose(f.DPName, Director)
+                   Choose(f.EDName, "Administrator")
+                   Ui.Answer = Function(d)
+                                   Dim s = TryCast(d, frmSelect)
+                                   If s Is Nothing Then Return False
+                                   s.ListRegion.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "02").Checked = True
+                                   s.cmdNext.PerformClick()
+                                   s.ListDistricts.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "0201").Checked = True
+                                   s.cmdNext.PerformClick()
+                                   s.ListFacilities.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "2001").Checked = True
+                                   s.cmdOk.PerformClick()
+                                   Return True
+                               End Function
+                   GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.SitesToVisit, {EventArgs.Empty})
+                   Ui.Answer = Nothing
+                   Ui.Messages.Clear()
+                   CType(Session.Main, ParentForm).cmdSave.PerformClick()
+                   Assert.Contains("TAF record added successfully", Ui.Messages)
+                   id = f.TAFID.Text
+               End Sub)
+        Return id
+    End Function
+
+    Private Shared Sub RemoveTaf(id As String)
+        Sql("DatastoreV1", "DELETE FROM tblTAFReport WHERE TAFID = @p0", id)
+        Sql("DatastoreV1", "DELETE FROM tblTAF WHERE TAFID = @p0", id)
+        Ui.Run(Sub()
+                   For Each r In Dataset_Facilities.Tables("tblTAFID").Select("TAFID = '" & id & "'").Concat(Dataset_Facilities.Tables("tblUserSupervisor").Select("StaffID = 9102"))
+                       r.Table.Rows.Remove(r)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TafIsSavedWithTravellerAmountsAndSites()
+        Session.LogIn()
+        Dim id = NewTaf()
+        Try
+            Assert.StartsWith("TAF-", id)
+            Assert.Equal("1|Dodoma|120000|2001|9102", Sql("DatastoreV1", "SELECT CONCAT(StaffID, '|', DestinationCity, '|', PerDiemAmount, '|', SitesToVisit, '|', DPName) FROM tblTAF WHERE TAFID = @p0 AND TravellPurpose = @p1", id, Purpose))
+        Finally
+            RemoveTaf(id)
+        End Try
+    End Sub
 End Class
