@@ -139,4 +139,111 @@ Public Class FieldTests
             RemoveTaf(id)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub OnlyTheNamedApproverCanApproveTheTaf()
+        Session.LogIn()
+        Dim id = NewTaf()
+        Try
+            Threading.Thread.Sleep(500)
+            Ui.Run(Sub()
+                       Dim f = QuabeTec.My.MyProject.Forms.frmTAF
+                       Assert.True(f.ISApprove.Enabled)
+                       Assert.False(f.DPApprove.Enabled)
+                       Ui.Messages.Clear()
+                       f.DPApprove.PerformClick()
+                       Assert.Empty(Ui.Messages)
+                       f.ISDate.Checked = True
+                       f.ISDate.Value = #3/5/2025#
+                       f.ISApprove.PerformClick()
+                       Assert.Contains("TAF successfully approved", Ui.Messages)
+                   End Sub)
+            Assert.Equal(#3/5/2025#, CDate(Sql("DatastoreV1", "SELECT ISDate FROM tblTAF WHERE TAFID = @p0", id)))
+        Finally
+            RemoveTaf(id)
+        End Try
+    End Sub
+
+    ' The rows the Crystal viewer shows (its stand-in puts the report's table in a grid).
+    Private Shared Function Printed() As DataTable
+        Dim viewer = QuabeTec.My.MyProject.Forms.frmReportViewer
+        Dim t = CType(CType(CType(viewer.CrystalReportViewer1.Controls(0), TabControl).TabPages(0).Controls(0), DataGridView).DataSource, DataTable)
+        viewer.Close()
+        Return t
+    End Function
+
+    <Fact>
+    Public Sub TafIsPrintedAloneAndByStaffAndDates()
+        Session.LogIn()
+        Dim id = NewTaf()
+        Try
+            Ui.Run(Sub()
+                       Dim f = QuabeTec.My.MyProject.Forms.frmTAF
+                       f.cmdPrint.PerformClick()
+                       Dim one = Printed()
+                       Assert.Equal(1, one.Rows.Count)
+                       Assert.Equal("Administrator", one.Rows(0)("TravellerName"))
+                       f.cmdPrintC.PerformClick()
+                       Dim c = QuabeTec.My.MyProject.Forms.frmTAFcriteria
+                       c.Date1.Value = #3/1/2025#
+                       c.Date2.Value = #3/31/2025#
+                       Ui.Answer = AddressOf PickStaff
+                       c.cmdStaff.PerformClick()
+                       Ui.Answer = Nothing
+                       c.cmdPrint.PerformClick()
+                       Assert.Contains(id, Printed().Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TAFID"))))
+                   End Sub)
+        Finally
+            RemoveTaf(id)
+        End Try
+    End Sub
+
+    ' frmViewStaff: all staff listed, the administrator (StaffID 1) checked.
+    Private Shared Function PickStaff(d As Form) As Boolean
+        Dim v = TryCast(d, frmViewStaff)
+        If v Is Nothing Then Return False
+        v.CheckAllStaff.Checked = True
+        v.ListStaff.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "1").Checked = True
+        v.cmdOk.PerformClick()
+        Return True
+    End Function
+
+    <Fact>
+    Public Sub TripReportIsSavedWithActivitiesAndCompanions()
+        Session.LogIn()
+        Dim id = NewTaf()
+        Try
+            Ui.Run(Sub()
+                       Dim f = QuabeTec.My.MyProject.Forms.frmTAF
+                       f.TabControl1.SelectedTab = f.TabControl1.TabPages("TripReport")
+                       Choose(f.ComboRegion, "Region Two")
+                       Choose(f.ComboDistrict, "District Two A")
+                       Choose(f.ComboFacility, "Facility Three")
+                       Choose(f.ComboStaffName, "Administrator")
+                       Choose(f.ComboTAFID, id)
+                       Choose(f.ComboProgram, "CTC")
+                       f.StartDate.Checked = True
+                       f.StartDate.Value = #3/11/2025#
+                       f.OtherExplainn.Text = "Mentored two nurses"
+                       Ui.Answer = Function(d)
+                                       Dim a = TryCast(d, frmActivity)
+                                       If a Is Nothing Then Return PickStaff(d)
+                                       For Each i As ListViewItem In a.ListActivities.Items
+                                           i.Checked = i.Text <> "2"
+                                       Next
+                                       a.cmdOk.PerformClick()
+                                       Return True
+                                   End Function
+                       f.cmdActivity.PerformClick()
+                       f.cmdStaff.PerformClick()
+                       Ui.Answer = Nothing
+                       Ui.Messages.Clear()
+                       CType(Session.Main, ParentForm).cmdSave.PerformClick()
+                       Assert.Contains("Trip report added successfully", Ui.Messages)
+                   End Sub)
+            Assert.Equal("CTC|1,3|'1'|Mentored two nurses", Sql("DatastoreV1", "SELECT CONCAT(Program, '|', Activity, '|', AccompaniedBy, '|', OtherExplain) FROM tblTAFReport WHERE URSID = 2001 AND TAFID = @p0", id))
+        Finally
+            RemoveTaf(id)
+        End Try
+    End Sub
 End Class
