@@ -246,4 +246,42 @@ Public Class FieldTests
             RemoveTaf(id)
         End Try
     End Sub
+
+    ' Sends one SMS and one to the staff group through frmSendSMS over the stand-in modem
+    ' (stubs/Modem/start.sh; the runner needs MONO_CONFIG=/tmp/quabetec-modem/mono.config), then reads the modem's messages.
+    <Fact>
+    Public Sub SmsReachesTheNumberAndEveryStaffAndIsListedBack()
+        Session.LogIn()
+        Dim dir = "/tmp/quabetec-modem"
+        Process.Start("bash", IO.Path.GetFullPath(IO.Path.GetDirectoryName(GetType(FieldTests).Assembly.Location) & "/../../../../stubs/Modem/start.sh")).WaitForExit()
+        IO.File.Delete(dir & "/messages.txt")
+        Dim status As New List(Of String), listed As New List(Of String)
+        Ui.Answer = Function(d)
+                        Dim f = TryCast(d, frmSendSMS)
+                        If f Is Nothing Then Return False
+                        f.cmbport.Text = dir & "/ttyGSM0"
+                        f.cmdConnect.PerformClick()
+                        status.Add(f.LabelStatus.Text)
+                        f.txtMobNo.Text = "+255700000009"
+                        f.txtMessagebody.Text = "Field test single"
+                        f.cmdSendSMS.PerformClick()
+                        status.Add(f.LabelStatus.Text)
+                        f.txtBody2.Text = "Field test group"
+                        f.Button1.PerformClick()
+                        status.Add(f.Label6.Text)
+                        ' The program reads the modem's yy/MM/dd stamps as day-first dates (its users' culture).
+                        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+                        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                        f.cmdLoad.PerformClick()
+                        Threading.Thread.CurrentThread.CurrentCulture = culture
+                        listed.AddRange(f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(3).Text & " " & i.SubItems(4).Text))
+                        f.cmdDisconnect.PerformClick()
+                        f.Close()
+                        Return True
+                    End Function
+        Ui.Run(Sub() Open("frmSendSMS"))
+        Ui.Answer = Nothing
+        Assert.Equal({"Modem is connected at PORT " & dir & "/ttyGSM0.", "Message Sent", "Total send =  2"}, status)
+        Assert.Equal({"+255700000009 Field test single", "+255700000001 Field test group", "+255700000002 Field test group"}, listed)
+    End Sub
 End Class
