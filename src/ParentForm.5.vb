@@ -69,7 +69,11 @@ Partial Public Class ParentForm
                 Case "ComboYear" : FillComboboxPeriodYear(cb)
                 Case "ComboQuater"
                     Select Case key
+<<<<<<< HEAD
                         Case "HTC", "Monthly", "PMTCT_NEW" : FillComboboxPeriodMonthly(cb)
+=======
+                        Case "HTC", "PE", "Monthly", "Tracking" : FillComboboxPeriodMonthly(cb)
+>>>>>>> j10
                         Case "LAB", "KP" : FillComboboxPeriodMonthlySAPR(cb)
                         Case "SAPR_APR" : FillComboboxPeriod_SAPR_APR(cb)
                         Case Else : FillComboboxPeriodQuarterly(cb)

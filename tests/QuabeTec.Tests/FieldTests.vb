@@ -1,0 +1,287 @@
+Imports System.Data.SqlClient
+Imports QuabeTec
+
+' Site tracking (ListView3): patient tracing, travel authorisations, trip reports and SMS, driven
+' through the program's own forms against the SQL Server stand-in (and the stand-in modem).
+Public Class FieldTests
+    Private Const Patient As String = "02-01-0001-990001"
+
+    Private Shared Function Sql(catalog As String, query As String, ParamArray values() As Object) As Object
+        Using cn As New SqlConnection("Data Source=127.0.0.1,51922;Initial Catalog=" & catalog & ";User ID=t;Password=t;Encrypt=yes;TrustServerCertificate=true")
+            cn.Open()
+            Dim cmd As New SqlCommand(query, cn)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ' Double-clicks the Site Track entry, as ParentForm's list view does.
+    Private Shared Sub Open(key As String)
+        Dim lv = CType(Session.Main, ParentForm).ListView3
+        lv.SelectedItems.Clear()
+        lv.Items(key).Selected = True
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lv, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Choose(cb As ComboBox, text As String)
+        cb.SelectedIndex = cb.FindStringExact(text)
+    End Sub
+
+    <Fact>
+    Public Sub TracingListsTheDefaulterAndSavesAndDeletesTheOutcome()
+        Session.LogIn()
+        Sql("CTC2DataAnalysis", "DELETE FROM tblTracing WHERE PatientID = @p0", Patient)
+        Sql("CTC2DataAnalysis", "DELETE FROM tblPatients WHERE PatientID = @p0", Patient)
+        Sql("CTC2DataAnalysis", "DELETE FROM tblAppointments WHERE PatientID = @p0", Patient)
+        Sql("CTC2DataAnalysis", "INSERT INTO tblPatients (FormNumber, PatientID, Sex, DateOfBirth) VALUES ('02010001', @p0, 'Female', '1990-05-01')", Patient)
+        Sql("CTC2DataAnalysis", "INSERT INTO tblAppointments (FormNumber, PatientID, DateOfAppointment) VALUES ('02010001', @p0, '2025-03-10')", Patient)
+        Try
+            Ui.Run(Sub()
+                       Open("Tracking")
+                       Dim f = QuabeTec.My.MyProject.Forms.frmTracking
+                       Choose(f.ComboRegion, "Region Two")
+                       Choose(f.ComboDistrict, "District Two A")
+                       Choose(f.ComboFacility, "Facility Three")
+                       Choose(f.ComboYear, "2025")
+                       Choose(f.ComboQuater, "Mar")
+                       Assert.Equal(1, f.ListView1.Items.Count)
+                       f.ListView1.Items(0).Selected = True
+                       Click(f.ListView1)
+                       Assert.Equal(Patient, f.PatientID.Text)
+                       Ui.Messages.Clear()
+                       CType(Session.Main, ParentForm).cmdSave.PerformClick()
+                       Assert.Contains("Fill in the date of tracing and the tracing outcome", Ui.Messages)
+                       f.TracingDate.Checked = True
+                       f.TracingDate.Value = #3/20/2025#
+                       Choose(f.TracingOutcome, "Death")
+                       Assert.True(f.CausesOfdeath.Enabled)
+                       Choose(f.CausesOfdeath, "Non-natural causes")
+                       CType(Session.Main, ParentForm).cmdSave.PerformClick()
+                   End Sub)
+            Assert.Equal("3|Non-natural causes", Sql("CTC2DataAnalysis", "SELECT CONCAT(TracingOutcomeID, '|', CauseOfDeath) FROM tblTracing WHERE PatientID = @p0 AND ReportYear = '2025' AND ReportMonth = 'Mar'", Patient))
+            Ui.Run(Sub() CType(Session.Main, ParentForm).cmdDelete.PerformClick())
+            Assert.Equal(0L, CLng(Sql("CTC2DataAnalysis", "SELECT COUNT(*) FROM tblTracing WHERE PatientID = @p0", Patient)))
+        Finally
+            Sql("CTC2DataAnalysis", "DELETE FROM tblPatients WHERE PatientID = @p0", Patient)
+            Sql("CTC2DataAnalysis", "DELETE FROM tblAppointments WHERE PatientID = @p0", Patient)
+        End Try
+    End Sub
+
+    Private Const Purpose As String = "Field test trip"
+    Private Const Director As String = "Field Test Director"
+
+    ' Fills a new TAF for the logged-in traveller (sites picked in frmSelect) and saves it; returns its TAFID.
+    Private Shared Function NewTaf() As String
+        Dim id As String = Nothing
+        Ui.Run(Sub()
+                   Open("TAF")
+                   Dataset_Facilities.Tables("tblUserSupervisor").Rows.Add(9102, Director, "Central")
+                   Dim f = QuabeTec.My.MyProject.Forms.frmTAF
+                   f.TabControl1.SelectedTab = f.TabControl1.TabPages("TAF")
+                   Choose(f.NameofTraveller, "Administrator")
+                   Choose(f.TAFID, "New-TAF")
+                   f.TravellPurpose.Text = Purpose
+                   f.DepatureCity.Text = "Dar es Salaam"
+                   f.DestinationCity.Text = "Dodoma"
+                   f.DepatureDate.Checked = True
+                   f.DepatureDate.Value = #3/10/2025#
+                   f.ReturnDate.Checked = True
+                   f.ReturnDate.Value = #3/14/2025#
+                   f.PerDiemAmount.Text = "120000"
+                   Choose(f.ISName, "Administrator")
+                   Choose(f.DPName, Director)
+                   Choose(f.EDName, "Administrator")
+                   Ui.Answer = Function(d)
+                                   Dim s = TryCast(d, frmSelect)
+                                   If s Is Nothing Then Return False
+                                   s.ListRegion.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "02").Checked = True
+                                   s.cmdNext.PerformClick()
+                                   s.ListDistricts.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "0201").Checked = True
+                                   s.cmdNext.PerformClick()
+                                   s.ListFacilities.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "2001").Checked = True
+                                   s.cmdOk.PerformClick()
+                                   Return True
+                               End Function
+                   GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.SitesToVisit, {EventArgs.Empty})
+                   Ui.Answer = Nothing
+                   Ui.Messages.Clear()
+                   CType(Session.Main, ParentForm).cmdSave.PerformClick()
+                   Assert.Contains("TAF record added successfully", Ui.Messages)
+                   id = f.TAFID.Text
+               End Sub)
+        Return id
+    End Function
+
+    Private Shared Sub RemoveTaf(id As String)
+        Sql("DatastoreV1", "DELETE FROM tblTAFReport WHERE TAFID = @p0", id)
+        Sql("DatastoreV1", "DELETE FROM tblTAF WHERE TAFID = @p0", id)
+        Ui.Run(Sub()
+                   For Each r In Dataset_Facilities.Tables("tblTAFID").Select("TAFID = '" & id & "'").Concat(Dataset_Facilities.Tables("tblUserSupervisor").Select("StaffID = 9102"))
+                       r.Table.Rows.Remove(r)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TafIsSavedWithTravellerAmountsAndSites()
+        Session.LogIn()
+        Dim id = NewTaf()
+        Try
+            Assert.StartsWith("TAF-", id)
+            Assert.Equal("1|Dodoma|120000|2001|9102", Sql("DatastoreV1", "SELECT CONCAT(StaffID, '|', DestinationCity, '|', PerDiemAmount, '|', SitesToVisit, '|', DPName) FROM tblTAF WHERE TAFID = @p0 AND TravellPurpose = @p1", id, Purpose))
+        Finally
+            RemoveTaf(id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OnlyTheNamedApproverCanApproveTheTaf()
+        Session.LogIn()
+        Dim id = NewTaf()
+        Try
+            Threading.Thread.Sleep(500)
+            Ui.Run(Sub()
+                       Dim f = QuabeTec.My.MyProject.Forms.frmTAF
+                       Assert.True(f.ISApprove.Enabled)
+                       Assert.False(f.DPApprove.Enabled)
+                       Ui.Messages.Clear()
+                       f.DPApprove.PerformClick()
+                       Assert.Empty(Ui.Messages)
+                       f.ISDate.Checked = True
+                       f.ISDate.Value = #3/5/2025#
+                       f.ISApprove.PerformClick()
+                       Assert.Contains("TAF successfully approved", Ui.Messages)
+                   End Sub)
+            Assert.Equal(#3/5/2025#, CDate(Sql("DatastoreV1", "SELECT ISDate FROM tblTAF WHERE TAFID = @p0", id)))
+        Finally
+            RemoveTaf(id)
+        End Try
+    End Sub
+
+    ' The rows the Crystal viewer shows (its stand-in puts the report's table in a grid).
+    Private Shared Function Printed() As DataTable
+        Dim viewer = QuabeTec.My.MyProject.Forms.frmReportViewer
+        Dim t = CType(CType(CType(viewer.CrystalReportViewer1.Controls(0), TabControl).TabPages(0).Controls(0), DataGridView).DataSource, DataTable)
+        viewer.Close()
+        Return t
+    End Function
+
+    <Fact>
+    Public Sub TafIsPrintedAloneAndByStaffAndDates()
+        Session.LogIn()
+        Dim id = NewTaf()
+        Try
+            Ui.Run(Sub()
+                       Dim f = QuabeTec.My.MyProject.Forms.frmTAF
+                       f.cmdPrint.PerformClick()
+                       Dim one = Printed()
+                       Assert.Equal(1, one.Rows.Count)
+                       Assert.Equal("Administrator", one.Rows(0)("TravellerName"))
+                       f.cmdPrintC.PerformClick()
+                       Dim c = QuabeTec.My.MyProject.Forms.frmTAFcriteria
+                       c.Date1.Value = #3/1/2025#
+                       c.Date2.Value = #3/31/2025#
+                       Ui.Answer = AddressOf PickStaff
+                       c.cmdStaff.PerformClick()
+                       Ui.Answer = Nothing
+                       c.cmdPrint.PerformClick()
+                       Assert.Contains(id, Printed().Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TAFID"))))
+                   End Sub)
+        Finally
+            RemoveTaf(id)
+        End Try
+    End Sub
+
+    ' frmViewStaff: all staff listed, the administrator (StaffID 1) checked.
+    Private Shared Function PickStaff(d As Form) As Boolean
+        Dim v = TryCast(d, frmViewStaff)
+        If v Is Nothing Then Return False
+        v.CheckAllStaff.Checked = True
+        v.ListStaff.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "1").Checked = True
+        v.cmdOk.PerformClick()
+        Return True
+    End Function
+
+    <Fact>
+    Public Sub TripReportIsSavedWithActivitiesAndCompanions()
+        Session.LogIn()
+        Dim id = NewTaf()
+        Try
+            Ui.Run(Sub()
+                       Dim f = QuabeTec.My.MyProject.Forms.frmTAF
+                       f.TabControl1.SelectedTab = f.TabControl1.TabPages("TripReport")
+                       Choose(f.ComboRegion, "Region Two")
+                       Choose(f.ComboDistrict, "District Two A")
+                       Choose(f.ComboFacility, "Facility Three")
+                       Choose(f.ComboStaffName, "Administrator")
+                       Choose(f.ComboTAFID, id)
+                       Choose(f.ComboProgram, "CTC")
+                       f.StartDate.Checked = True
+                       f.StartDate.Value = #3/11/2025#
+                       f.OtherExplainn.Text = "Mentored two nurses"
+                       Ui.Answer = Function(d)
+                                       Dim a = TryCast(d, frmActivity)
+                                       If a Is Nothing Then Return PickStaff(d)
+                                       For Each i As ListViewItem In a.ListActivities.Items
+                                           i.Checked = i.Text <> "2"
+                                       Next
+                                       a.cmdOk.PerformClick()
+                                       Return True
+                                   End Function
+                       f.cmdActivity.PerformClick()
+                       f.cmdStaff.PerformClick()
+                       Ui.Answer = Nothing
+                       Ui.Messages.Clear()
+                       CType(Session.Main, ParentForm).cmdSave.PerformClick()
+                       Assert.Contains("Trip report added successfully", Ui.Messages)
+                   End Sub)
+            Assert.Equal("CTC|1,3|'1'|Mentored two nurses", Sql("DatastoreV1", "SELECT CONCAT(Program, '|', Activity, '|', AccompaniedBy, '|', OtherExplain) FROM tblTAFReport WHERE URSID = 2001 AND TAFID = @p0", id))
+        Finally
+            RemoveTaf(id)
+        End Try
+    End Sub
+
+    ' Sends one SMS and one to the staff group through frmSendSMS over the stand-in modem
+    ' (stubs/Modem/start.sh; the runner needs MONO_CONFIG=/tmp/quabetec-modem/mono.config), then reads the modem's messages.
+    <Fact>
+    Public Sub SmsReachesTheNumberAndEveryStaffAndIsListedBack()
+        Session.LogIn()
+        Dim dir = "/tmp/quabetec-modem"
+        Process.Start("bash", IO.Path.GetFullPath(IO.Path.GetDirectoryName(GetType(FieldTests).Assembly.Location) & "/../../../../stubs/Modem/start.sh")).WaitForExit()
+        IO.File.Delete(dir & "/messages.txt")
+        Dim status As New List(Of String), listed As New List(Of String)
+        Ui.Answer = Function(d)
+                        Dim f = TryCast(d, frmSendSMS)
+                        If f Is Nothing Then Return False
+                        f.cmbport.Text = dir & "/ttyGSM0"
+                        f.cmdConnect.PerformClick()
+                        status.Add(f.LabelStatus.Text)
+                        f.txtMobNo.Text = "+255700000009"
+                        f.txtMessagebody.Text = "Field test single"
+                        f.cmdSendSMS.PerformClick()
+                        status.Add(f.LabelStatus.Text)
+                        f.txtBody2.Text = "Field test group"
+                        f.Button1.PerformClick()
+                        status.Add(f.Label6.Text)
+                        ' The program reads the modem's yy/MM/dd stamps as day-first dates (its users' culture).
+                        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+                        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                        f.cmdLoad.PerformClick()
+                        Threading.Thread.CurrentThread.CurrentCulture = culture
+                        listed.AddRange(f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(3).Text & " " & i.SubItems(4).Text))
+                        f.cmdDisconnect.PerformClick()
+                        f.Close()
+                        Return True
+                    End Function
+        Ui.Run(Sub() Open("frmSendSMS"))
+        Ui.Answer = Nothing
+        Assert.Equal({"Modem is connected at PORT " & dir & "/ttyGSM0.", "Message Sent", "Total send =  2"}, status)
+        Assert.Equal({"+255700000009 Field test single", "+255700000001 Field test group", "+255700000002 Field test group"}, listed)
+    End Sub
+End Class
