@@ -69,11 +69,7 @@ Partial Public Class ParentForm
                 Case "ComboYear" : FillComboboxPeriodYear(cb)
                 Case "ComboQuater"
                     Select Case key
-<<<<<<< HEAD
-                        Case "HTC", "Monthly", "PMTCT_NEW" : FillComboboxPeriodMonthly(cb)
-=======
-                        Case "HTC", "PE", "Monthly", "Tracking" : FillComboboxPeriodMonthly(cb)
->>>>>>> j10
+                        Case "HTC", "Monthly", "PMTCT_NEW", "Tracking" : FillComboboxPeriodMonthly(cb)
                         Case "LAB", "KP" : FillComboboxPeriodMonthlySAPR(cb)
                         Case "SAPR_APR" : FillComboboxPeriod_SAPR_APR(cb)
                         Case Else : FillComboboxPeriodQuarterly(cb)
