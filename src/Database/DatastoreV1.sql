@@ -160,13 +160,10 @@ INSERT IGNORE INTO tblHTC_POS (URS_ID, POS1, POS2) SELECT f.URSID, h.POS1, h.POS
 UPDATE tblHTC_POS SET EditPeriod = (SELECT GROUP_CONCAT(CONCAT(YearID, PeriodID)) FROM tblPeriods, tblPeriodYear) WHERE EditPeriod IS NULL;
 UPDATE tblFacilities SET EditPeriod = (SELECT GROUP_CONCAT(CONCAT(YearID, PeriodID)) FROM tblPeriods, tblPeriodYear) WHERE EditPeriod IS NULL;
 INSERT IGNORE INTO tblDefaultingReason VALUES (1, 'Moved away'), (2, 'Felt better');
-<<<<<<< HEAD
 -- Age groups copied into each CTC2 file by modCreateTable (all columns but CreateScript); row 99 holds the Access DDL it runs first.
 INSERT IGNORE INTO tblSetupAgeGroup VALUES (1, '<1', NULL), (2, '1-4', NULL), (3, '5-9', NULL), (4, '10-14', NULL), (5, '15-19', NULL), (6, '20-24', NULL),
   (7, '25-29', NULL), (8, '30-34', NULL), (9, '35-39', NULL), (10, '40-44', NULL), (11, '45-49', NULL), (12, '50+', NULL),
   (99, 'Script', 'CREATE TABLE tblSetupAgeGroup (FineAgeID INTEGER, AgeGroup TEXT(50))');
-=======
 -- Trip report activities and the staff an SMS to the group goes to (no form maintains either).
 INSERT IGNORE INTO tblActivity VALUES (1, 'Supportive supervision'), (2, 'Data quality assessment'), (3, 'Mentorship');
 INSERT IGNORE INTO tblStaffContact VALUES (1, 'Administrator', '+255700000001'), (2, 'Programme Officer', '+255700000002');
->>>>>>> j10
