@@ -111,7 +111,7 @@ Module ModPivot
             strLastCellLetter = oWB.ActiveSheet.Cells.SpecialCells(Excel.XlCellType.xlCellTypeLastCell).Address
             oXL.CommandBars("PivotTable").Visible = True
 
-            oWB.Sheets(1).Delete()
+            oWB.Sheets(2).Delete()
             MsgBox("Pivot table created successfully", MsgBoxStyle.Information, "Pivot table")
             oXL.Visible = True
         End If
@@ -211,7 +211,7 @@ Module ModPivot
             strLastCellLetter = oWB.ActiveSheet.Cells.SpecialCells(Excel.XlCellType.xlCellTypeLastCell).Address
             oXL.CommandBars("PivotTable").Visible = True
 
-            oWB.Sheets(1).Delete()
+            oWB.Sheets(2).Delete()
             MsgBox("Pivot table created successfully", MsgBoxStyle.Information, "Pivot table")
             oXL.Visible = True
         End If
@@ -288,7 +288,7 @@ Module ModPivot
             xlPivotTable.AddDataField(xlPivotTable.PivotFields("Value"), , Excel.XlConsolidationFunction.xlSum)
             strLastCellLetter = oWB.ActiveSheet.Cells.SpecialCells(Excel.XlCellType.xlCellTypeLastCell).Address
 
-            oWB.Sheets(1).Delete()
+            oWB.Sheets(2).Delete()
             MsgBox("Pivot table created successfully", MsgBoxStyle.Information, "Indicator Pivot table")
             oXL.Visible = True
         End If

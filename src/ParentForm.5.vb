@@ -17,7 +17,7 @@ Partial Public Class ParentForm
         {"frmSiteSencus", Function() frmSiteSencus}, {"frmCTC2DB", Function() frmCTC2DB}, {"frmCustomGraph", Function() frmCustomGraph},
         {"frmDATIMUpload", Function() frmDATIMUpload}, {"frmDATIMImportFile", Function() frmDATIMImportFile}, {"frmSendSMS", Function() frmSendSMS}}
 
-    Private ReadOnly Wizards() As String = {"DataTable", "PivotTable", "NewPivotTable", "Graph", "ExcellReport", "MonthlyReport", "Covid19Report", "DATIMReport", "EditPeriod"}
+    Private ReadOnly Wizards() As String = {"DataTable", "PivotTable", "NewPivotTable", "Graph", "ExcellReport", "MonthlyReport", "Covid19Report", "DATIMReport", "EditPeriod", "CDCReport"}
 
     Private Sub ListView_DoubleClick(sender As Object, e As EventArgs) Handles ListView1.DoubleClick, ListView2.DoubleClick, ListView3.DoubleClick, ListView4.DoubleClick
         Dim lv As ListView = CType(sender, ListView)
@@ -44,6 +44,7 @@ Partial Public Class ParentForm
             frmImportExport.checkBulkDownload.Visible = False
             frmImportExport.comboGtrend.Visible = key.EndsWith("PivotTable")
             frmImportExport.LabelGTrend.Visible = key.EndsWith("PivotTable")
+            frmImportExport.cmdRunDATIM.Visible = (key = "ExcellReport")
             frmImportExport.ShowDialog()
         ElseIf key = "ImportUserSettings" Then
             ImportUserSettingsToLocalFile()

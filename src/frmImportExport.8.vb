@@ -142,6 +142,8 @@ Partial Public Class frmImportExport
             Case "ExcellReport"
 
                 Call CreatTemplates(MelnemexReport)
+            Case "CDCReport"
+                CDCReport(FolderBrowserDialog1)
             Case "EditPeriod"
                 Dataset_Facilities.Tables("tblFacilities").Clear()
 
@@ -214,6 +216,8 @@ Partial Public Class frmImportExport
         Label4.Refresh()
     End Sub
     Private Sub cmdRunDATIM_Click(sender As Object, e As EventArgs) Handles cmdRunDATIM.Click
+        criteria()
+        RunDATIM()
     End Sub
 
     Private Sub comboGtrend_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboGtrend.SelectedIndexChanged

@@ -152,3 +152,50 @@ INSERT IGNORE INTO tblHTC_POS (URS_ID, POS1, POS2) SELECT f.URSID, h.POS1, h.POS
 UPDATE tblHTC_POS SET EditPeriod = (SELECT GROUP_CONCAT(CONCAT(YearID, PeriodID)) FROM tblPeriods, tblPeriodYear) WHERE EditPeriod IS NULL;
 UPDATE tblFacilities SET EditPeriod = (SELECT GROUP_CONCAT(CONCAT(YearID, PeriodID)) FROM tblPeriods, tblPeriodYear) WHERE EditPeriod IS NULL;
 INSERT IGNORE INTO tblDefaultingReason VALUES (1, 'Moved away'), (2, 'Felt better');
+
+-- Stored queries of the pivot jobs (ModPivot): the wizard's lists replace " & ReportingPeriod & ", " & POSID & ", " & Facilities & ",
+-- (" & Variables & ") and " & IndicatorGroup & ". MainPivotData / NewPivotData: one row per AllDataValue row with the names the pivots use.
+INSERT IGNORE INTO tblQueryRef (QueryID, Category, ID, Description, QueryText) VALUES
+('MainPivotData', 'Pivot', 1, 'Indicator values with facility, report and period names',
+ 'SELECT p.Frequency, p.SemiAnnual, p.PeriodName, CONCAT(p.PeriodName, '' '', p.YearName) AS Period, p.Quarter, p.YearName, d.Report, d.Program, f.Organ, f.Region, f.District, f.Facility, i.IndGroup, a.Value FROM AllDataValue a INNER JOIN tblFacilities f ON f.URSID = a.URSID INNER JOIN tblPOS_Definition d ON d.POSID = a.POS INNER JOIN tblIndicatorDefinition i ON i.IndicatorID = a.IndicatorID INNER JOIN (SELECT CONCAT(YearID, PeriodID) AS ReportPeriodID, YearName, PeriodName, Quarter, SemiAnnual, Frequency FROM tblPeriods, tblPeriodYear) AS p ON p.ReportPeriodID = a.ReportPeriod WHERE a.ReportPeriod IN (" & ReportingPeriod & ") AND a.POS IN (" & POSID & ") AND a.URSID IN (" & Facilities & ")'),
+('Facility_MainPivotQuery', 'Pivot', 2, 'Indicator pivot by facility',
+ 'SELECT Frequency, SemiAnnual, PeriodName, Period, Quarter, YearName, Report, Program, Facility, District, Region, IndGroup, SUM(Value) AS Value FROM ({MainPivotData}) AS A GROUP BY Frequency, SemiAnnual, PeriodName, Period, Quarter, YearName, Report, Program, Facility, District, Region, IndGroup'),
+('District_MainPivotQuery', 'Pivot', 3, 'Indicator pivot by district',
+ 'SELECT Frequency, SemiAnnual, PeriodName, Period, Quarter, YearName, Report, Program, District AS Facility, District, Region, IndGroup, SUM(Value) AS Value FROM ({MainPivotData}) AS A GROUP BY Frequency, SemiAnnual, PeriodName, Period, Quarter, YearName, Report, Program, District, Region, IndGroup'),
+('Region_MainPivotQuery', 'Pivot', 4, 'Indicator pivot by region',
+ 'SELECT Frequency, SemiAnnual, PeriodName, Period, Quarter, YearName, Report, Program, Region AS Facility, Region AS District, Region, IndGroup, SUM(Value) AS Value FROM ({MainPivotData}) AS A GROUP BY Frequency, SemiAnnual, PeriodName, Period, Quarter, YearName, Report, Program, Region, IndGroup'),
+('VELTETEC_MainPivotQuery', 'Pivot', 5, 'Indicator pivot by organisation',
+ 'SELECT Frequency, SemiAnnual, PeriodName, Period, Quarter, YearName, Report, Program, Organ AS Facility, Organ AS District, Organ AS Region, IndGroup, SUM(Value) AS Value FROM ({MainPivotData}) AS A GROUP BY Frequency, SemiAnnual, PeriodName, Period, Quarter, YearName, Report, Program, Organ, IndGroup'),
+('NewPivotData', 'Pivot', 6, 'Variable values of the chosen indicator groups by fiscal-year period',
+ 'SELECT f.Organ AS ProjectName, f.URSID, f.RegionCode, f.DistrictCode, i.IndGroup, CONCAT(''FY'', IIF(p.Quarter = ''Oct-Dec'', p.YearName + 1, p.YearName), '' '', p.PeriodName) AS FYQuarter, a.Value FROM AllDataValue a INNER JOIN tblFacilities f ON f.URSID = a.URSID INNER JOIN tblIndicatorDefinition i ON i.IndicatorID = a.IndicatorID INNER JOIN (SELECT CONCAT(YearID, PeriodID) AS ReportPeriodID, YearName, PeriodName, Quarter FROM tblPeriods, tblPeriodYear) AS p ON p.ReportPeriodID = a.ReportPeriod WHERE a.ReportPeriod IN (" & ReportingPeriod & ") AND a.IndicatorID IN (" & Variables & ") AND i.IndGroup IN (SELECT IndicatorName FROM tblCDCIndicators WHERE IndicatorID IN (" & IndicatorGroup & "))'),
+('Facility_MainNewPivotQuery', 'Pivot', 7, 'New pivot of the chosen facilities',
+ 'SELECT ProjectName, IndGroup, FYQuarter, SUM(Value) AS Value FROM ({NewPivotData}) AS A WHERE URSID IN (" & Facilities & ") GROUP BY ProjectName, IndGroup, FYQuarter'),
+('District_MainNewPivotQuery', 'Pivot', 8, 'New pivot of the chosen districts',
+ 'SELECT ProjectName, IndGroup, FYQuarter, SUM(Value) AS Value FROM ({NewPivotData}) AS A WHERE DistrictCode IN (" & Facilities & ") GROUP BY ProjectName, IndGroup, FYQuarter'),
+('Region_MainNewPivotQuery', 'Pivot', 9, 'New pivot of the chosen regions',
+ 'SELECT ProjectName, IndGroup, FYQuarter, SUM(Value) AS Value FROM ({NewPivotData}) AS A WHERE RegionCode IN (" & Facilities & ") GROUP BY ProjectName, IndGroup, FYQuarter'),
+('VELTETEC_MainNewPivotQuery', 'Pivot', 10, 'New pivot of the organisation', '{Facility_MainNewPivotQuery}'),
+('IndicatorPivot', 'Pivot', 11, 'New pivot of live data', '{Facility_MainNewPivotQuery}');
+
+-- dbo.FinalImport as the SQL Server stand-in calls it (CALL FinalImport(@Period, @ProjectName), then reads the temporary table FinalImport).
+-- @Period '2025Q1' is quarter PeriodID 31 of YearName 2025; a mapping row adds the values of its Positive_variables and subtracts those
+-- of its Negative_variables (quoted names) at its POS list; the attribute option combo is DATIM's default.
+DROP PROCEDURE IF EXISTS FinalImport;
+DELIMITER //
+CREATE PROCEDURE FinalImport(IN pPeriod VARCHAR(10), IN pProjectName VARCHAR(100))
+BEGIN
+  DROP TEMPORARY TABLE IF EXISTS FinalImport;
+  CREATE TEMPORARY TABLE FinalImport AS
+  SELECT m.DataElement AS dataelementuid, pPeriod AS Period, f.orgUnit AS orgunituid, m.CategoryOptionCombo AS categoryoptioncombouid,
+    'HllvX50cXC0' AS AttributeOptionCombo,
+    SUM(IF(LOCATE(CONCAT('''', i.IndicatorName, ''''), m.Positive_variables) > 0, a.Value, -a.Value)) AS value
+  FROM AllDataValue a
+    INNER JOIN tblFacilities f ON f.URSID = a.URSID
+    INNER JOIN tblIndicatorDefinition i ON i.IndicatorID = a.IndicatorID
+    INNER JOIN tblPeriodYear y ON a.ReportPeriod = y.YearID * 100 + 30 + RIGHT(pPeriod, 1)
+    INNER JOIN tblCDCIndicatorMapping m ON FIND_IN_SET(a.POS, REPLACE(m.POS, ' ', '')) > 0
+      AND (LOCATE(CONCAT('''', i.IndicatorName, ''''), m.Positive_variables) > 0 OR LOCATE(CONCAT('''', i.IndicatorName, ''''), m.Negative_variables) > 0)
+  WHERE f.Organ = pProjectName AND y.YearName = LEFT(pPeriod, 4) AND m.DataElement IS NOT NULL
+  GROUP BY m.DataElement, f.orgUnit, m.CategoryOptionCombo;
+END //
+DELIMITER ;
