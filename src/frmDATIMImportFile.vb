@@ -130,6 +130,7 @@ WHEN NOT MATCHED BY Source THEN
         cmd0.Parameters.AddWithValue("@Period", If(Period, ""))
         cmd0.Parameters.AddWithValue("@ProjectName", If(ProjectName, ""))
         cmd0.CommandTimeout = 0
+        If HSESDB.State = ConnectionState.Closed Then HSESDB.Open()
         cmd0.ExecuteNonQuery()
         MsgBox("Done")
 

@@ -41,6 +41,8 @@ Partial Public Class frmImportExport
                 Dim Separator As String = If(Per = 0, "", " , ")
                 ReportingPeriod = ReportingPeriod & Separator & Strings.Right(Trim(item.Text), 6)
                 ReportingPeriod1 = ReportingPeriod1 & Separator & Strings.Right(Trim(item.Text), 8)
+                ' The list runs latest first: the first checked period is the last quarter the data review comments on.
+                If Per = 0 Then ReportingPeriodQuarterLast = Strings.Right(Trim(item.Text), 6)
                 Per = Per + 1
             End If
         Next
