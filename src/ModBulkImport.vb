@@ -45,7 +45,7 @@ Module ModBulkImport
     Private Function GetConnectionString() As String
 
         If CurrentUser.UserName = "admin122" Or CurrentUser.UserName = "admin" Then
-            Return "Data Source=" & "Localhost\SQLEXPRESS,51922;Initial Catalog=DatastoreV1; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='sa';password = 'YOUR_PASSWORD'"
+            Return "Data Source=" & "Localhost\SQLEXPRESS,51933;Initial Catalog=DatastoreV1; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='sa';password = 'YOUR_PASSWORD'"
 
         Else
             Return "Data Source=.\SQLEXPRESS;AttachDbFilename= " & My.Application.Info.DirectoryPath & "\DataStore.mdf;Integrated Security=True;User Instance=True"
@@ -55,7 +55,7 @@ Module ModBulkImport
 
     Private Function GetSorceConnectionString() As String
 
-        Return "Data Source=" & Server & ",51922;Initial Catalog=DataStoreV1; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='DataEntry';password = 'YOUR_PASSWORD'"
+        Return "Data Source=" & Server & ";Initial Catalog=DataStoreV1; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='DataEntry';password = 'YOUR_PASSWORD'"
 
     End Function
 

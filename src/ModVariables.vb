@@ -89,6 +89,7 @@ Module ModVariables
         Next
         LoadTable(DataSetTables, "tblHTC_POS", "SELECT tblHTC_POS.URS_ID, tblHTC_POS.POS1, tblHTC_POS.POS2, tblPOS_Definition.Program, tblPOS_Definition.Report FROM tblHTC_POS INNER JOIN tblPOS_Definition ON tblHTC_POS.POS1 = tblPOS_Definition.POSID")
         LoadTable(DataSetTables, "tblIndicatorDefinition", "SELECT * FROM tblIndicatorDefinition")
+        LoadTable(DataSetTables, "tblHTCFac_POS", "SELECT * FROM tblHTC_POS")
         LoadTable(DataSet_DataReview, "tblDataReviewIndicators", "SELECT * FROM tblDataReviewIndicators WHERE Status = 1 ORDER BY SortingOrder")
         LoadTable(DataSet_DataReview, "tblDataReviewProgram", "SELECT DISTINCT Program FROM tblDataReviewIndicators WHERE Status = 1")
         LoadTable(DataSet_DataReview, "tblTarget", "SELECT * FROM tblPEPFARTargetIndicator")

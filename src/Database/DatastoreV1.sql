@@ -111,6 +111,11 @@ INSERT IGNORE INTO tblFacilities (URSID, Region, District, Facility, RegionCode,
   (1001, 'Region One', 'District One A', 'Facility One', '01', '0101', 'Ward One', 'OU1001', '01010001', 'Organisation', 1, 1,1,1,1,1,1,1,1,1,1,1,1,1,1, 1001, 'Facility One'),
   (1002, 'Region One', 'District One B', 'Facility Two', '01', '0102', 'Ward Two', 'OU1002', '01020002', 'Organisation', 1, 1,1,1,1,1,1,1,1,1,1,1,1,1,1, 1002, 'Facility Two'),
   (2001, 'Region Two', 'District Two A', 'Facility Three', '02', '0201', 'Ward Three', 'OU2001', '02010001', 'Organisation', 1, 1,1,1,1,1,1,1,1,1,1,1,1,1,1, 2001, 'Facility Three');
+-- A facility for the offline/upload/completeness tests: only the 2025 quarters are open for upload.
+INSERT IGNORE INTO tblFacilities (URSID, Region, District, Facility, RegionCode, DistrictCode, WardName, orgUnit, CTCcode, Organ, OrganID, EditPeriod,
+  CareANDTreatment, PMTCT, EID, HTC, Lab, PSG, MC, CCS, PHDP, PEP, KP, PalliativeCare, Bemonc, PeerEducators, FacID, FacName) VALUES
+  (1911, 'Region Two', 'District Two A', 'Offline Facility', '02', '0201', 'Ward Four', 'OU1911', '02010002', 'Organisation', 1, '2531,2532,2533,2534',
+   1,1,1,1,1,1,1,1,1,1,1,1,1,1, 1911, 'Offline Facility');
 
 INSERT IGNORE INTO tblPeriodYear VALUES (24, 2024), (25, 2025), (26, 2026);
 INSERT IGNORE INTO tblPeriods VALUES (11, 'Jan', 'Jan-Mar', 'SAPR', 'Monthly'), (12, 'Feb', 'Jan-Mar', 'SAPR', 'Monthly'), (13, 'Mar', 'Jan-Mar', 'SAPR', 'Monthly'),
