@@ -1,4 +1,5 @@
 Imports QuabeTec
+Imports MySql.Data.MySqlClient
 
 ' SAPR/APR from a CTC2 database (job 26), KVP/PrEP from TAS (jobs 22, 24): part of Ctc2Tests, reusing its helpers.
 Partial Public Class Ctc2Tests
@@ -100,5 +101,94 @@ Partial Public Class Ctc2Tests
         Assert.Equal(13, CInt(rs.Fields("N").Value))
         cn.Close()
         Wipe()
+    End Sub
+    ' TAS rows for the test facility (usrid 1401), Jan-Mar 2025. KVP: J1 FSW first seen 2025-02-05; J2 seen 2025-01-10 but also
+    ' 2024-11-01 (look-back from 2024-10-01), so not counted; J3 MSM tested positive 2025-03-01; J4 in April. PrEP (category
+    ' "PrEP general population"): J5 new 2025-02-10 (its continuation row is dropped as new); J6 continuing, pills to
+    ' 2025-04-30, oral PrEP seen 2025-02-20.
+    Const TasDb = "Server=127.0.0.1;Port=3306;Database=tas;Uid=tds;Pwd=tds;SslMode=None"
+
+    Shared Sub TasRows(add As Boolean)
+        Using cn As New MySqlConnection(TasDb), cmd As New MySqlCommand("DELETE FROM tas_attendance WHERE tas_patient_id LIKE 'J_'", cn)
+            If add Then cmd.CommandText &= "; INSERT INTO tas_attendance (Source, tas_patient_id, usrid, sex, date_attend, kvp_category, IndicatorName, end_pills_date) VALUES " &
+                "('kp_prev', 'J1', 1401, 'F', '2025-02-05', NULL, 'KP_PREV_Known_FSW_F25to29', NULL), ('kp_prev', 'J2', 1401, 'F', '2025-01-10', NULL, 'KP_PREV_Known_FSW_F25to29', NULL), " &
+                "('kp_prev', 'J2', 1401, 'F', '2024-11-01', NULL, 'KP_PREV_Known_FSW_F25to29', NULL), ('kvp_prev', 'J3', 1401, 'M', '2025-03-01', NULL, 'KVP_TestPositive_MSM_M30to34', NULL), " &
+                "('pp_prev', 'J4', 1401, 'F', '2025-04-02', NULL, 'PP_PREV_Military_F30to34', NULL), " &
+                "('prep_new_and_other', 'J5', 1401, 'F', '2025-02-10', 'PrEP general population', 'PrEP_NEW_F20to24', NULL), " &
+                "('prep_ct_with_prep_new', 'J5', 1401, 'F', '2025-02-10', 'PrEP general population', 'PrEP_CT_F20to24', '2025-03-10'), " &
+                "('prep_ct_with_prep_new', 'J6', 1401, 'M', '2024-12-01', 'PrEP general population', 'PrEP_CT_M30to34', '2025-04-30'), " &
+                "('prep_other', 'J6', 1401, 'M', '2025-02-20', 'PrEP general population', 'PrEP_CT_Oral_M30to34', NULL)"
+            cn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ' Opens frmKP on the given tab for the test facility and Jan-Mar 2025. The login form sets the TAS connection only
+    ' for its two central-server choices; the test gives it as those do, pointed at this machine.
+    Shared Function OpenKpTab(tab As String) As frmKP
+        ModConnection.connString_mysql = "Server=127.0.0.1;Port=3306;Database=tas;Uid=scm;Pwd=<MYSQL_PASSWORD>;SslMode=Preferred"
+        Dim f As frmKP = Nothing
+        Ui.Run(Sub()
+                   OpenItem("KP")
+                   f = QuabeTec.My.MyProject.Forms.frmKP
+                   f.TabControl1.SelectedTab = f.TabControl1.TabPages(tab)
+                   GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TabControl1, {EventArgs.Empty})
+                   ChooseFacility(f, 31)
+               End Sub)
+        Return f
+    End Function
+
+    ' The non-zero boxes of one sex and age band (the form's timer fills the totals).
+    Shared Function Filled(panel As Control) As String
+        Dim vals As New List(Of String)
+        Ui.Run(Sub() vals = AllControls(panel).OfType(Of TextBox)().Where(Function(t) Val(t.Text) <> 0 AndAlso Text.RegularExpressions.Regex.IsMatch(t.Name, "_[MF]\d")).Select(Function(t) t.Name & "=" & t.Text).OrderBy(Function(v) v).ToList())
+        Return String.Join("|", vals)
+    End Function
+
+    ' Job 22: "TAS DB" on the KVP and PrEP tabs counts first-time clients per indicator and saves them (POS 211, 221).
+    <Fact>
+    Public Sub KvpAndPrEPFromTas()
+        Session.LogIn()
+        TasRows(True)
+        Ui.Messages.Clear()
+        Dim f = OpenKpTab("KVP")
+        Ui.Run(Sub() f.cmdCTC2.PerformClick())
+        Assert.Equal("KP_PREV_Known_FSW_F25to29=1|KVP_TestPositive_MSM_M30to34=1", Filled(f.TableLayoutPanel_KVP))
+        f = OpenKpTab("PrEP")
+        Ui.Run(Sub() f.cmdCTC2.PerformClick())
+        TasRows(False)
+        Assert.Equal("PrEP_CT_M30to34=1|PrEP_CT_Oral_M30to34=1|PrEP_NEW_F20to24=1", Filled(f.TableLayoutPanel_PrEP))
+        Assert.Equal({"KVP record added successfully", "PrEP general population record added successfully"}, Ui.Messages)
+        Dim ids As Integer() = Nothing
+        Ui.Run(Sub() ids = TabIds(f, "KVP_TestPositive_MSM_M30to34", "PrEP_NEW_F20to24"))
+        Assert.Equal(1, Saved(211)(ids(0)))
+        Assert.Equal(1, Saved(221)(ids(1)))
+        Wipe()
+    End Sub
+
+    ' Job 24: "Export KVP" shows the period's KVP line list in a new Excel workbook (the stand-in saves it as BookN.xlsx).
+    <Fact>
+    Public Sub KvpLineListToExcel()
+        Session.LogIn()
+        TasRows(True)
+        Dim start = Now.AddSeconds(-1)
+        Ui.Messages.Clear()
+        Dim f = OpenKpTab("KVP")
+        Ui.Run(Sub() f.cmdExport.PerformClick())
+        TasRows(False)
+        Assert.Equal({"3"}, Ui.Messages)
+        Dim rows As New List(Of String)
+        For Each file In IO.Directory.GetFiles(IO.Path.GetTempPath(), "Book*.xlsx").Where(Function(x) IO.File.GetLastWriteTime(x) >= start)
+            Using s = IO.File.OpenRead(file)
+                Dim sheet = New NPOI.XSSF.UserModel.XSSFWorkbook(s).GetSheetAt(0)
+                If sheet.GetRow(1)?.GetCell(0)?.ToString() Like "J?" Then
+                    For i = 0 To sheet.LastRowNum
+                        rows.Add(String.Join(" ", sheet.GetRow(i).Cells.Select(Function(c) c.ToString())))
+                    Next
+                End If
+            End Using
+        Next
+        Assert.Equal("tas_patient_id date_attend usrid IndicatorName IndGroup PreviousDate_Visit|J1 05-Feb-2025 1401 KP_PREV_Known_FSW_F25to29 KP_PREV|" &
+            "J2 10-Jan-2025 1401 KP_PREV_Known_FSW_F25to29 KP_PREV 01-Nov-2024|J3 01-Mar-2025 1401 KVP_TestPositive_MSM_M30to34 KVP_PREV", String.Join("|", rows))
     End Sub
 End Class
