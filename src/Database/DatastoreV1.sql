@@ -156,6 +156,8 @@ INSERT IGNORE INTO tblPOS_Definition VALUES
 INSERT IGNORE INTO tblHTC_POS (URS_ID, POS1, POS2) SELECT f.URSID, h.POS1, h.POS2 FROM tblFacilities f,
   (SELECT 31 AS POS1, 31 AS POS2 UNION SELECT 41, 41 UNION SELECT 20, 25 UNION SELECT 57, 57 UNION SELECT 67, 67 UNION SELECT 51, 51
    UNION SELECT 211, 211 UNION SELECT 221, 29 UNION SELECT 222, 28) h;
+INSERT IGNORE INTO tblHTC_POS (URS_ID, POS1, POS2) SELECT f.URSID, h.POS1, h.POS1 FROM tblFacilities f,
+  (SELECT 73 AS POS1 UNION SELECT 75 UNION SELECT 108 UNION SELECT 109 UNION SELECT 212) h;
 -- Open every seeded period for data entry and upload.
 UPDATE tblHTC_POS SET EditPeriod = (SELECT GROUP_CONCAT(CONCAT(YearID, PeriodID)) FROM tblPeriods, tblPeriodYear) WHERE EditPeriod IS NULL;
 UPDATE tblFacilities SET EditPeriod = (SELECT GROUP_CONCAT(CONCAT(YearID, PeriodID)) FROM tblPeriods, tblPeriodYear) WHERE EditPeriod IS NULL;
@@ -167,3 +169,6 @@ INSERT IGNORE INTO tblSetupAgeGroup VALUES (1, '<1', NULL), (2, '1-4', NULL), (3
 -- Trip report activities and the staff an SMS to the group goes to (no form maintains either).
 INSERT IGNORE INTO tblActivity VALUES (1, 'Supportive supervision'), (2, 'Data quality assessment'), (3, 'Mentorship');
 INSERT IGNORE INTO tblStaffContact VALUES (1, 'Administrator', '+255700000001'), (2, 'Programme Officer', '+255700000002');
+-- PEPFAR target indicators and their disaggregates (frmTarget; no form maintains them).
+INSERT IGNORE INTO tblPEPFARTargetIndicator VALUES (7401, 'CTC', 'TX_CURR', 'TX_CURR <15', 'TX_CURR'), (7402, 'CTC', 'TX_CURR', 'TX_CURR 15+', 'TX_CURR'),
+  (7411, 'HTS', 'HTS_TST', 'HTS_TST positive', 'HTS_TST');
