@@ -45,10 +45,8 @@ Partial Public Class Ctc2Tests
     Public Sub AprFromCtc2Database()
         Session.LogIn()
         For Each q In AprQueries
-            Exec("DELETE FROM tblQueryRef WHERE QueryID = @u", q.Key)
-            Exec("INSERT INTO tblQueryRef (QueryID, Category, ID, Description, QueryText) VALUES (@u, 'CTC2', 1, @p1, @p2)", q.Key, q.Key, q.Value)
+            StoreQuery(q.Key, q.Value)
         Next
-        Ui.Run(Sub() ModVariables.LoadQuery())
         Dim path = MakeCtc2(Hfr)
         Dim cn As New ADODB.Connection
         cn.Open("Data Source=" & path)
@@ -74,9 +72,8 @@ Partial Public Class Ctc2Tests
         Ui.Run(Sub() f.cmdCTC2.PerformClick())
         Ui.Answer = Nothing
         For Each q In AprQueries.Keys
-            Exec("DELETE FROM tblQueryRef WHERE QueryID = @u", q)
+            DropQuery(q)
         Next
-        Ui.Run(Sub() ModVariables.LoadQuery())
         Dim vals As New List(Of String), ids As New Dictionary(Of String, Integer)
         Ui.Run(Sub()
                    For Each t In AllControls(f.tabcontrol_SAPR_APR).OfType(Of TextBox)().Where(Function(x) Val(x.Text) <> 0 AndAlso Not x.Name.Contains("Total"))
