@@ -3,9 +3,25 @@ Imports System.Reflection
 Partial Module ModCalculation
 
     ''' <summary>
-    ''' frmPMTCT_new has no total boxes known by name, so there is nothing to add up.
+    ''' frmPMTCT_new (frmPMTCT): first the sum rows as their labels give them, per age column, then
+    ''' each row's _Total = _U20 + _G20 (of the two, the boxes the row has). The percentage row
+    ''' LD2Total2 and the unlabelled LD8/9/10 sum rows are left as entered.
     ''' </summary>
     Public Sub SumPMTCT()
+        Static Sums As New Dictionary(Of String, String()) From {
+            {"ANC2Total1", {"ANC2a", "ANC2b"}}, {"ANC2Total2", {"ANC2a", "ANC2b", "ANC2c"}}, {"LD2Total1", {"LD2a", "LD2b", "LD2c", "LD2d"}},
+            {"LD4Total1", {"LD4a", "LD4b", "LD4c", "LD4d"}}, {"LD5Total", Names("LD5", {"a", "b", "c", "d", "e", "f", "g", "h"})},
+            {"LD6Total", Names("LD6", {"a", "b", "c", "d", "e", "f", "g", "h"})}}
+        For Each Sum In Sums
+            For Each Age In {"_U20", "_G20"}
+                SumBoxes(frmPMTCT_new, Sum.Key & Age, Names("", Sum.Value, Age))
+            Next
+        Next
+        Static Boxes As New HashSet(Of String)(GetType(frmPMTCT).GetProperties(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Select(Function(b) b.Name))
+        Static Rows As List(Of String) = (From Box In Boxes Where Box.EndsWith("_Total") Select Row = Box.Replace("_Total", "") Where Not Row.Contains("Total") Or Sums.ContainsKey(Row)).ToList
+        For Each Row In Rows
+            SumBoxes(frmPMTCT_new, Row & "_Total", {Row & "_U20", Row & "_G20"}.Where(Function(b) Boxes.Contains(b)).ToArray)
+        Next
     End Sub
 
     ''' <summary>

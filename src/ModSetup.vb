@@ -1332,7 +1332,7 @@ Module ModSetup
 
         With rsBindingSource
 
-            .DataSource = (From dRow In dt.Rows Select dRow("Category")).Distinct()
+            .DataSource = (From dRow In dt.Rows Select dRow("Category")).Distinct().ToList()
 
         End With
 

@@ -5,12 +5,12 @@ Imports CrystalDecisions.Shared
 Public Class frmSQLSever
     Private Sub cmdConnect_Click(sender As Object, e As EventArgs) Handles cmdConnect.Click
         UpdateChecker.CheckForUpdates_Clean()
-        ModConnection.PublicServerIP = "203.0.113.10,51922"
+        ModConnection.PublicServerIP = My.Settings.PublicServerIP
 
-        ModConnection.LocalServerIP = "192.168.2.7,51922"
+        ModConnection.LocalServerIP = My.Settings.LocalServerIP
 
-        ModConnection.PublicServerIP_mysql = "203.0.113.10;Port=3306"
-        ModConnection.LocalServerIP_mysql = "192.168.2.30;Port=3306"
+        ModConnection.PublicServerIP_mysql = My.Settings.PublicServerIP_mysql
+        ModConnection.LocalServerIP_mysql = My.Settings.LocalServerIP_mysql
 
         If txtServer.Text = Nothing Then
             MsgBox("Please specify Name of the server/IP adrress",
@@ -58,7 +58,7 @@ Public Class frmSQLSever
 
 
             ElseIf txtServer.Text = "Data Analysis" Then
-                Server = "192.168.2.30"
+                Server = My.Settings.DataAnalysisServer
                 ConnectedTo = "Data Analysis Bagamoyo"
             ElseIf txtServer.Text = "My PC" Then
                 Server = "Localhost\SQLEXPRESS,51922"

@@ -6,11 +6,11 @@ Public Class frmServer2
             Exit Sub
         End If
         If txtServer.Text = "Remote Central Server" Then
-            sname = "203.0.113.10"
+            sname = My.Settings.ReconnectRemoteServer
         ElseIf txtServer.Text = "Local Central Server" Then
-            sname = "192.168.2.30"
+            sname = My.Settings.ReconnectLocalServer
             If My.Computer.Network.IsAvailable Then
-                If My.Computer.Network.Ping("192.168.2.30") = False Then
+                If My.Computer.Network.Ping(sname) = False Then
                     MsgBox("The server cannot be contacted, Check if you are connected to local area network in Dar office", MsgBoxStyle.Information, "Server not found")
                     Exit Sub
                 End If

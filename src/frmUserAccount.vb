@@ -95,6 +95,10 @@ L0:
     End Sub
 
 
+    Private Sub cmdReload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReload.Click
+        Call Form_FillList()
+    End Sub
+
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
 
     End Sub

@@ -35,6 +35,69 @@ Namespace My
                 Return CType(Me("UpdateUrl"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("203.0.113.10,51922")>  _
+        Public ReadOnly Property PublicServerIP() As String
+            Get
+                Return CType(Me("PublicServerIP"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("192.168.2.7,51922")>  _
+        Public ReadOnly Property LocalServerIP() As String
+            Get
+                Return CType(Me("LocalServerIP"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("203.0.113.10;Port=3306")>  _
+        Public ReadOnly Property PublicServerIP_mysql() As String
+            Get
+                Return CType(Me("PublicServerIP_mysql"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("192.168.2.30;Port=3306")>  _
+        Public ReadOnly Property LocalServerIP_mysql() As String
+            Get
+                Return CType(Me("LocalServerIP_mysql"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("192.168.2.30")>  _
+        Public ReadOnly Property DataAnalysisServer() As String
+            Get
+                Return CType(Me("DataAnalysisServer"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("203.0.113.10")>  _
+        Public ReadOnly Property ReconnectRemoteServer() As String
+            Get
+                Return CType(Me("ReconnectRemoteServer"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("192.168.2.30")>  _
+        Public ReadOnly Property ReconnectLocalServer() As String
+            Get
+                Return CType(Me("ReconnectLocalServer"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
