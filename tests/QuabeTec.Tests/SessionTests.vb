@@ -226,7 +226,7 @@ Public Class SessionTests
                     If key = "ImportUserSettings" Or key = "frmCustomGraph" Then Continue For
                     Dim before = shown.Count
                     OpenFromList(lv, key)
-                    Ui.Run(Sub() Application.DoEvents())
+                    Threading.Thread.Sleep(300) ' lets Ui's watcher see the dialog closed: the wizards share one form
                     If MainForm.TabControl1.TabPages.ContainsKey(key) Then
                         Assert.Equal(key, MainForm.TabControl1.SelectedTab.Name)
                         Assert.IsAssignableFrom(Of Form)(MainForm.TabControl1.SelectedTab.Controls(0))
