@@ -15,14 +15,6 @@ Public Class AdminTests
         Return o.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(o, Nothing)
     End Function
 
-    ' Lets Ui's watcher see a dialog closed before the same dialog is shown again.
-    Private Shared Sub Pause()
-        For i = 1 To 6
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Next
-    End Sub
-
     ' Checks the list's item with this text only.
     Private Shared Sub Check(lv As ListView, text As String)
         For Each item As ListViewItem In lv.Items
@@ -41,7 +33,6 @@ Public Class AdminTests
                             u.cmdReload.PerformClick()
                             listed = u.listRecord.Items.ContainsKey("userj7new")
                             u.listRecord.FocusedItem = u.listRecord.Items("userj7new")
-                            Pause()
                             u.cmdEdit.PerformClick()
                             u.Close()
                         ElseIf TypeOf f Is frmAddUser Then

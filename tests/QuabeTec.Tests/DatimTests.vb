@@ -5,9 +5,8 @@ Imports QuabeTec
 ' Jobs 5, 61, 63 against stubs/Datim (DATIM API and update server on 127.0.0.1:8085, started by .ci/run).
 Public Class DatimTests
     Private Shared ReadOnly StandIn As String = "http://127.0.0.1:8085/"
-    ' Where the program writes DATIM_Upload.xml and sasa.xml (under a test runner: the runner's folder).
-    Private Shared ReadOnly ProgramDir As String = QuabeTec.My.MyProject.Application.Info.DirectoryPath
-    Private Shared ReadOnly ExeDir As String = Path.GetDirectoryName(GetType(ParentForm).Assembly.Location)
+    ' Where the program writes DATIM_Upload.xml and sasa.xml: its own folder (Ui points My.Application.Info there).
+    Private Shared ReadOnly ProgramDir As String = Path.GetDirectoryName(GetType(ParentForm).Assembly.Location)
 
     Private Shared Sub Sql(text As String)
         Using c As New SqlClient.SqlConnection(ModConnection.HSESDB.ConnectionString)
@@ -128,9 +127,9 @@ Public Class DatimTests
     <Fact>
     Public Sub UpdateNewerThanTheBuildIsDownloaded()
         Session.LogIn()
-        Dim served = Path.GetFullPath(Path.Combine(ExeDir, "..", "..", "..", "..", "stubs", "Datim", "update", "test13"))
+        Dim served = Path.GetFullPath(Path.Combine(ProgramDir, "..", "..", "..", "..", "stubs", "Datim", "update", "test13"))
         Dim target = Path.Combine(Path.GetTempPath(), "quabetec-update-" & Guid.NewGuid().ToString("N"))
-        Dim build = QuabeTec.My.MyProject.Application.Info.Version
+        Dim build = GetType(ParentForm).Assembly.GetName().Version
         Directory.CreateDirectory(served)
         Directory.CreateDirectory(target)
         Try
@@ -144,7 +143,7 @@ Public Class DatimTests
             File.WriteAllText(Path.Combine(served, "Update.txt"), "new build")
             File.WriteAllText(Path.Combine(served, "Notes.txt"), "notes")
             File.WriteAllText(Path.Combine(target, "Update.txt"), "old build")
-            File.Copy(Path.Combine(ExeDir, "QuabeTec.exe"), Path.Combine(target, "QuabeTec.exe"))
+            File.Copy(Path.Combine(ProgramDir, "QuabeTec.exe"), Path.Combine(target, "QuabeTec.exe"))
             Dim updater = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(target, "QuabeTec.exe") & """ ""/bin/true|" & StandIn & "update/test13/|Update.txt?Notes.txt||""") With {.UseShellExecute = False, .WorkingDirectory = target})
             If Not updater.WaitForExit(60000) Then updater.Kill()
             Assert.Equal("new build", File.ReadAllText(Path.Combine(target, "Update.txt")))

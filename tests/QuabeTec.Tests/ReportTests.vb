@@ -78,11 +78,6 @@ Public Class ReportTests
 
     Public Sub New(data As ReportData)
         Directory.CreateDirectory(Dir)
-        ' Templates are looked up beside the program: the runner is the entry assembly here, so My.Application.Info is pointed at QuabeTec.exe.
-        Ui.Run(Sub()
-                   Dim f = GetType(Microsoft.VisualBasic.ApplicationServices.ApplicationBase).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(x) x.FieldType Is GetType(Microsoft.VisualBasic.ApplicationServices.AssemblyInfo))
-                   f.SetValue(QuabeTec.My.MyProject.Application, New Microsoft.VisualBasic.ApplicationServices.AssemblyInfo(GetType(ParentForm).Assembly))
-               End Sub)
     End Sub
 
     ' Double-clicks the ListView2 entry and drives the wizard (or dialog) it opens; folder dialogs answer Dir.

@@ -13,11 +13,17 @@ Public Module Ui
     Private Sub Start()
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
+                                ' The program's folder and version (templates, DATIM files, updates) are those of QuabeTec.exe, not of
+                                ' the runner that is the entry assembly here; My.Application is one per thread, this is the program's.
+                                GetType(Microsoft.VisualBasic.ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(
+                                    QuabeTec.My.MyProject.Application, New Microsoft.VisualBasic.ApplicationServices.AssemblyInfo(GetType(QuabeTec.ParentForm).Assembly))
                                 host = New Form With {.ShowInTaskbar = False, .Opacity = 0}
                                 Dim h = host.Handle
                                 Dim watcher As New Windows.Forms.Timer With {.Interval = 100}
                                 AddHandler watcher.Tick, AddressOf Watch
                                 watcher.Start()
+                                ' An error the program does not catch is printed (Mono's error dialog would wait for a click).
+                                AddHandler Application.ThreadException, Sub(s, e) If TypeOf e.Exception Is ThreadAbortException Then Application.ExitThread() Else Console.WriteLine(e.Exception)
                                 ready.Set()
                                 Application.Run()
                             End Sub)
