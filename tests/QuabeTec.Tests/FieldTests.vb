@@ -6,7 +6,8 @@ Imports QuabeTec
 Public Class FieldTests
     Private Const Patient As String = "02-01-0001-990001"
 
-    Private Shared Function Sql(catalog As String, query As String, ParamArray values() As Object) As Object
+    ' Runs one statement against the SQL Server stand-in with @p0, @p1 ... and returns the first value.
+    Friend Shared Function Sql(catalog As String, query As String, ParamArray values() As Object) As Object
         Using cn As New SqlConnection("Data Source=127.0.0.1,51922;Initial Catalog=" & catalog & ";User ID=t;Password=t;Encrypt=yes;TrustServerCertificate=true")
             cn.Open()
             Dim cmd As New SqlCommand(query, cn)

@@ -1,5 +1,4 @@
 Imports QuabeTec
-Imports System.Data.SqlClient
 
 ' Jobs 1-4, 6, 7 (log in to each server choice, log out / switch user, change password, re-connect,
 ' open and close the list views' forms) and the login rules: wrong password, disabled account, a
@@ -49,14 +48,7 @@ Public Class SessionTests
 
     ' Runs one statement against the SQL Server stand-in with @p0, @p1 ... and returns the first value.
     Friend Shared Function Sql(text As String, ParamArray values() As Object) As Object
-        Using c As New SqlConnection("Data Source=127.0.0.1,51922;Initial Catalog=DatastoreV1;uid=sa;password=x;Encrypt=yes;TrustServerCertificate=true")
-            c.Open()
-            Dim cmd As New SqlCommand(text, c)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
+        Return FieldTests.Sql("DatastoreV1", text, values)
     End Function
 
     ' A user of type User in Region Two with the given rights (tblAccessType.AccessID).
