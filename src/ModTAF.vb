@@ -198,13 +198,16 @@ Module ModTAF
             If DRTAF IsNot Nothing Then
                 frmTAF.SignOfTraveller.Text = DRTAF.Item("SignOfTraveller")
                 If Not IsDBNull(DRTAF.Item("SignOfTravellerDate")) Then
+                    frmTAF.SignOfTravellerDate.Checked = True
                     frmTAF.SignOfTravellerDate.Value = DRTAF.Item("SignOfTravellerDate")
                 End If
                 frmTAF.TravellPurpose.Text = DRTAF.Item("TravellPurpose")
                 If Not IsDBNull(DRTAF.Item("DepatureDate")) Then
+                    frmTAF.DepatureDate.Checked = True
                     frmTAF.DepatureDate.Value = DRTAF.Item("DepatureDate")
                 End If
                 If Not IsDBNull(DRTAF.Item("ReturnDate")) Then
+                    frmTAF.ReturnDate.Checked = True
                     frmTAF.ReturnDate.Value = DRTAF.Item("ReturnDate")
                 End If
 
@@ -225,16 +228,19 @@ Module ModTAF
                 frmTAF.ISName.SelectedValue = DRTAF.Item("ISName")
                 frmTAF.ISSign.Text = DRTAF.Item("ISSign")
                 If Not IsDBNull(DRTAF.Item("ISDate")) Then
+                    frmTAF.ISDate.Checked = True
                     frmTAF.ISDate.Value = DRTAF.Item("ISDate")
                 End If
                 frmTAF.DPName.SelectedValue = DRTAF.Item("DPName")
                 frmTAF.DPSign.Text = DRTAF.Item("DPSign")
                 If Not IsDBNull(DRTAF.Item("DPDate")) Then
+                    frmTAF.DPDate.Checked = True
                     frmTAF.DPDate.Value = DRTAF.Item("DPDate")
                 End If
                 frmTAF.EDName.SelectedValue = DRTAF.Item("EDName")
                 frmTAF.EDSign.Text = DRTAF.Item("EDSign")
                 If Not IsDBNull(DRTAF.Item("EDDate")) Then
+                    frmTAF.EDDate.Checked = True
                     frmTAF.EDDate.Value = DRTAF.Item("EDDate")
                 End If
                 If Not IsDBNull(DRTAF.Item("SitesToVisit")) Then

@@ -53,6 +53,11 @@ Module ModTracking
             ShowDate(.LastVisitDate, TracingCommand("SELECT MAX(VisitDate) FROM tblVisits WHERE PatientID = @PatientID", PatientID, ReportYear, ReportMonth).ExecuteScalar())
             .LastStatus.Text = Convert.ToString(TracingCommand("SELECT Status FROM tblStatus WHERE PatientID = @PatientID ORDER BY StatusDate DESC", PatientID, ReportYear, ReportMonth).ExecuteScalar())
             ShowDate(.TracingDate, DBNull.Value)
+            ' A bound list clears only on the second -1 (the first moves it to its first row).
+            .TracingOutcome.SelectedIndex = -1
+            .TracingOutcome.SelectedIndex = -1
+            .ReasonDefault.SelectedIndex = -1
+            .ReasonDefault.SelectedIndex = -1
             Dim da As New SqlDataAdapter(TracingCommand("SELECT * FROM tblTracing WHERE PatientID = @PatientID AND ReportYear = @ReportYear AND ReportMonth = @ReportMonth", PatientID, ReportYear, ReportMonth))
             Dim dt As New DataTable
             da.Fill(dt)

@@ -74,11 +74,48 @@ Public Class FieldTests
         End Try
     End Sub
 
+    ' Two defaulters of Apr 2025: the first traced (Death), the second not; each shows only its own record.
+    <Fact>
+    Public Sub TracingShowsEachPatientsOwnOutcome()
+        Session.LogIn()
+        Dim traced = "02-01-0001-990011", other = "02-01-0001-990012"
+        For Each p In {traced, other}
+            Sql("CTC2DataAnalysis", "INSERT INTO tblPatients (FormNumber, PatientID, Sex) VALUES ('02010001', @p0, 'Male')", p)
+            Sql("CTC2DataAnalysis", "INSERT INTO tblAppointments (FormNumber, PatientID, DateOfAppointment) VALUES ('02010001', @p0, @p1)", p, If(p = traced, #4/7/2025#, #4/15/2025#))
+        Next
+        Sql("CTC2DataAnalysis", "INSERT INTO tblTracing (FacilityID, ReportYear, ReportMonth, PatientID, TracingDate, TracingOutcomeID, CauseOfDeath, ReasonDefaultingID) VALUES ('02010001', '2025', 'Apr', @p0, '2025-04-20', 3, 'Unknown Cause', 2)", traced)
+        Try
+            Ui.Run(Sub()
+                       Open("Tracking")
+                       Dim f = QuabeTec.My.MyProject.Forms.frmTracking
+                       Choose(f.ComboRegion, "Region Two")
+                       Choose(f.ComboDistrict, "District Two A")
+                       Choose(f.ComboFacility, "Facility Three")
+                       Choose(f.ComboYear, "2025")
+                       Choose(f.ComboQuater, "Apr")
+                       Dim shown = Function(i As Integer)
+                                       f.ListView1.Items(i).Selected = True
+                                       Click(f.ListView1)
+                                       Return f.TracingOutcome.Text & "|" & f.CausesOfdeath.Text & "|" & f.ReasonDefault.Text
+                                   End Function
+                       Assert.Equal("Death|Unknown Cause|Felt better", shown(0))
+                       Assert.Equal("||", shown(1))
+                       Assert.Equal("Death|Unknown Cause|Felt better", shown(0))
+                       CType(Session.Main, ParentForm).cmdDelete.PerformClick()
+                       Assert.Equal("||", f.TracingOutcome.Text & "|" & f.CausesOfdeath.Text & "|" & f.ReasonDefault.Text)
+                   End Sub)
+        Finally
+            For Each t In {"tblTracing", "tblPatients", "tblAppointments"}
+                Sql("CTC2DataAnalysis", "DELETE FROM " & t & " WHERE PatientID IN (@p0, @p1)", traced, other)
+            Next
+        End Try
+    End Sub
+
     Private Const Purpose As String = "Field test trip"
     Private Const Director As String = "Field Test Director"
 
     ' Fills a new TAF for the logged-in traveller (sites picked in frmSelect) and saves it; returns its TAFID.
-    Private Shared Function NewTaf() As String
+    Private Shared Function NewTaf(Optional supervisor As String = "Administrator", Optional programmes As String = Director) As String
         Dim id As String = Nothing
         Ui.Run(Sub()
                    Open("TAF")
@@ -95,8 +132,8 @@ Public Class FieldTests
                    f.ReturnDate.Checked = True
                    f.ReturnDate.Value = #3/14/2025#
                    f.PerDiemAmount.Text = "120000"
-                   Choose(f.ISName, "Administrator")
-                   Choose(f.DPName, Director)
+                   Choose(f.ISName, supervisor)
+                   Choose(f.DPName, programmes)
                    Choose(f.EDName, "Administrator")
                    Ui.Answer = Function(d)
                                    Dim s = TryCast(d, frmSelect)
@@ -163,6 +200,64 @@ Public Class FieldTests
         Finally
             RemoveTaf(id)
         End Try
+    End Sub
+
+    ' A TAF saved by the administrator, approved by its supervisor and then by its director (users of
+    ' their own, each opening the form afresh), keeps its travel dates and both approval dates.
+    <Fact>
+    Public Sub TafKeepsTheSupervisorsDateAfterTheDirectorsApproval()
+        Session.LogIn()
+        For Each u In {"i24sup|9241|Field Test Supervisor", "i24dir|9242|Field Test Programmes"}
+            Dim p = u.Split("|"c)
+            SessionTests.DropUser(p(0))
+            Sql("DatastoreV1", "INSERT INTO tblUser (UserName, [Password], Status, StaffID, FullName, UserType, RegName) VALUES (@p0, @p1, 'Enabled', @p2, @p3, 'User', 'Central')", p(0), frmChangePassword.EncodePassword(p(0), "tafpass1"), CInt(p(1)), p(2))
+        Next
+        Dim id As String = Nothing
+        Try
+            SessionTests.LogInAsAdmin() ' reads the approvers into the staff lists
+            CloseTaf()
+            id = NewTaf("Field Test Supervisor", "Field Test Programmes")
+            CloseTaf()
+            Approve("i24sup", id, "IS", #3/5/2025#)
+            Approve("i24dir", id, "DP", #3/6/2025#)
+            Assert.Equal("2025-03-10|2025-03-14|2025-03-05|2025-03-06", Sql("DatastoreV1", "SELECT CONCAT_WS('|', DATE(DepatureDate), DATE(ReturnDate), DATE(ISDate), DATE(DPDate)) FROM tblTAF WHERE TAFID = @p0", id))
+        Finally
+            If id IsNot Nothing Then RemoveTaf(id)
+            SessionTests.DropUser("i24sup")
+            SessionTests.DropUser("i24dir")
+            SessionTests.LogInAsAdmin()
+            CloseTaf()
+        End Try
+    End Sub
+
+    ' Logs in as the approver, opens the administrator's TAF, approves it at its level (IS, DP) on that day and closes it.
+    Private Shared Sub Approve(user As String, id As String, level As String, day As Date)
+        SessionTests.LogInAs(Session.Server, user, "tafpass1")
+        Ui.Run(Sub()
+                   Open("TAF")
+                   Dim f = QuabeTec.My.MyProject.Forms.frmTAF
+                   Choose(f.NameofTraveller, "Administrator")
+                   Choose(f.TAFID, id)
+               End Sub)
+        Threading.Thread.Sleep(500) ' frmTAF's timer enables the approver's row
+        Ui.Run(Sub()
+                   Dim f = QuabeTec.My.MyProject.Forms.frmTAF
+                   Dim picker = CType(f.Controls.Find(level & "Date", True)(0), DateTimePicker)
+                   picker.Checked = True
+                   picker.Value = day
+                   Ui.Messages.Clear()
+                   CType(f.Controls.Find(level & "Approve", True)(0), Button).PerformClick()
+                   Assert.Contains("TAF successfully approved", Ui.Messages)
+               End Sub)
+        CloseTaf()
+    End Sub
+
+    ' Closes the TAF tab and drops the form, so the next user opens it afresh as on another computer.
+    Private Shared Sub CloseTaf()
+        Ui.Run(Sub()
+                   Click(CType(Session.Main, ParentForm).cmdClose)
+                   QuabeTec.My.MyProject.Forms.frmTAF.Dispose()
+               End Sub)
     End Sub
 
     ' The rows the Crystal viewer shows (its stand-in puts the report's table in a grid).
