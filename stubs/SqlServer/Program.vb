@@ -1,4 +1,7 @@
 ' SQL Server stand-in: a TDS endpoint on 127.0.0.1:51922 (and :51933 for Local_ databases) that hands every statement to MariaDB.
+' Express's SQLEXPRESS instance: the SQL Browser (UDP 127.0.0.1:1434) names tcp 51922; a login that asks for a user instance
+' is told the named pipe <temp>/sqlserver-standin-<pid>/tsql/query, served too. AttachDbFilename's file X.mdf is MariaDB mdf_X
+' (DataStore.mdf: mdf_DatastoreV1, CTC2DataAnalysis.mdf: mdf_CTC2DataAnalysis; start.sh loads them from src/Database).
 Imports System.Collections.Generic
 Imports System.Data
 Imports System.Diagnostics
@@ -17,6 +20,8 @@ Module Program
     Public Cert As X509Certificate2
     Public MyConn As String = "Server=127.0.0.1;Port=3306;User ID=tds;Password=tds;CharacterSet=utf8mb4;ConvertZeroDateTime=True;GuidFormat=None;SslMode=None;Pooling=False"
     Public LogSql As Boolean = Environment.GetEnvironmentVariable("TDS_LOG") = "1"
+    ' Mono's client takes \\.\pipe\\tmp\x\tsql\query, lowercased, as the pipe /tmp/x/tsql/query (a Unix socket)
+    Public PipeName As String = Path.Combine(Path.GetTempPath(), "sqlserver-standin-" & Process.GetCurrentProcess().Id, "tsql", "query").ToLowerInvariant()
 
     Sub Main()
         Dim pfx = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tds.pfx")
@@ -34,13 +39,36 @@ Module Program
             Dim th As New Thread(Sub()
                                      Do
                                          Dim c = l.AcceptTcpClient()
-                                         Dim s As New Session(c, prefix)
+                                         Dim s As New Session(c.GetStream(), prefix)
                                          Dim w As New Thread(AddressOf s.Run) With {.IsBackground = True} : w.Start()
                                      Loop
                                  End Sub)
             th.Start()
         Next
-        Console.WriteLine("TDS stand-in listening on 127.0.0.1:51922 and :51933")
+        Directory.CreateDirectory(Path.GetDirectoryName(PipeName))
+        Dim np As New Thread(Sub()
+                                 Do
+                                     Dim ps As New IO.Pipes.NamedPipeServerStream(PipeName, IO.Pipes.PipeDirection.InOut, IO.Pipes.NamedPipeServerStream.MaxAllowedServerInstances)
+                                     ps.WaitForConnection()
+                                     Dim s As New Session(ps, "")
+                                     Dim w As New Thread(AddressOf s.Run) With {.IsBackground = True} : w.Start()
+                                 Loop
+                             End Sub)
+        np.Start()
+        Dim browser As New Thread(AddressOf Ssrp) : browser.Start()
+        Console.WriteLine("TDS stand-in listening on 127.0.0.1:51922 and :51933, SQL Browser on UDP 1434, pipe " & PipeName)
+    End Sub
+
+    ' SQL Browser: CLNT_UCAST_INST (0x04, instance name) for SQLEXPRESS is answered with SVR_RESP naming tcp 51922.
+    Sub Ssrp()
+        Dim u As New UdpClient(New IPEndPoint(IPAddress.Loopback, 1434)), from As IPEndPoint = Nothing
+        Do
+            Dim q = u.Receive(from)
+            If q.Length < 2 OrElse q(0) <> 4 OrElse Not Encoding.ASCII.GetString(q, 1, q.Length - 1).TrimEnd(ChrW(0)).Equals("SQLEXPRESS", StringComparison.OrdinalIgnoreCase) Then Continue Do
+            Dim a = Encoding.ASCII.GetBytes("ServerName;" & Dns.GetHostName() & ";InstanceName;SQLEXPRESS;IsClustered;No;Version;11.0.2100.60;tcp;51922;;")
+            Dim r = New Byte() {5, CByte(a.Length And 255), CByte(a.Length >> 8)}.Concat(a).ToArray()
+            u.Send(r, r.Length, from)
+        Loop
     End Sub
 End Module
 
@@ -101,13 +129,13 @@ End Class
 
 Class Session
     Shared ReadOnly Coll() As Byte = {&H9, &H4, &HD0, &H0, &H34}
-    Dim client As TcpClient, io As Stream, prefix As String
+    Dim client As Stream, io As Stream, prefix As String
     Dim db As MySqlConnection, ts As New TSql
     Dim o As New MemoryStream, pktSize As Integer = 4096, pktId As Byte
     Dim fmtOnly, browse As Boolean, bulkTable As String
     Dim pks As New Dictionary(Of String, List(Of String))(StringComparer.OrdinalIgnoreCase)
 
-    Sub New(c As TcpClient, p As String)
+    Sub New(c As Stream, p As String)
         client = c : prefix = p
     End Sub
 
@@ -185,7 +213,7 @@ Class Session
 
     Sub Run()
         Try
-            io = client.GetStream()
+            io = client
             Dim typ As Byte, m = ReadMsg(typ)
             Dim enc = PreloginOption(m, 1)
             Dim ans = If(enc = 1 OrElse enc = 3, 1, 2)
@@ -248,8 +276,10 @@ Class Session
         Dim dbOff = BitConverter.ToUInt16(m, 68), dbLen = BitConverter.ToUInt16(m, 70)
         Dim cat = Encoding.Unicode.GetString(m, dbOff, dbLen * 2)
         If cat = "" Then cat = "DatastoreV1"
+        Dim mdf = Encoding.Unicode.GetString(m, BitConverter.ToUInt16(m, 82), BitConverter.ToUInt16(m, 84) * 2).Trim()
+        If mdf <> "" Then cat = Path.GetFileNameWithoutExtension(mdf.Replace("\"c, "/"c))
         If cat.Equals("Datastore", StringComparison.OrdinalIgnoreCase) Then cat = "DatastoreV1"
-        Dim want = prefix & cat, found As String = Nothing
+        Dim want = If(mdf <> "", "mdf_", prefix) & cat, found As String = Nothing
         Try
             db = New MySqlConnection(Program.MyConn) : db.Open()
             Using r = New MySqlCommand("SHOW DATABASES", db).ExecuteReader()
@@ -274,6 +304,7 @@ Class Session
             Throw New EndOfStreamException()
         End Try
         Env(1, cat, "master")
+        If (m(27) And 4) = 4 Then Env(19, "\\.\pipe\" & Program.PipeName.Replace("/"c, "\"c), "") ' fUserInstance: the user instance's pipe, before LOGINACK
         Tok(&HE3, Sub()
                       U8(7) : U8(5) : Bytes(Coll) : U8(0)
                   End Sub)
