@@ -185,6 +185,46 @@ Public Class OfflineTests
         Assert.Contains("User Settings successfully imported to the local datafile", Ui.Messages)
     End Sub
 
+    ' A user other than admin: the local datafile is the SQL Express user instance's DataStore.mdf.
+    Private Shared Function Mdf(sql As String) As Object
+        Using c As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=DataStore.mdf;Integrated Security=True;User Instance=True")
+            c.Open()
+            Return New SqlCommand(sql, c).ExecuteScalar()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub Job1_LocalDbLoginAfterTheUserCopiedSettingsToTheLocalDatafile()
+        SessionTests.MakeUser("j20local", "j20pass1", "Enabled", 1)
+        Try
+            SessionTests.LogInAs(Session.Server, "j20local", "j20pass1")
+            Open(Main.cmdSettings, Main.ListView1, "ImportUserSettings")
+            SessionTests.LogInAs("Local DB", "j20local", "j20pass1")
+            Assert.Equal("j20local", ModUser.CurrentUser.UserName)
+            Assert.Equal("Local Database", ModAllPrograms.ConnectedTo)
+        Finally
+            SessionTests.LogInAsAdmin()
+            SessionTests.DropUser("j20local")
+            Mdf("DELETE FROM tblUser WHERE UserName = 'j20local'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job44_UserUploadsTheUserInstanceDatafileToTheServer()
+        SessionTests.MakeUser("j20up", "j20pass1", "Enabled", 1)
+        Mdf($"INSERT INTO AllDataValue (URSID, ReportPeriod, POS, IndicatorID, Value) VALUES ({Fac}, 2531, 31, 6252, 6)")
+        Try
+            SessionTests.LogInAs(Session.Server, "j20up", "j20pass1")
+            Click(Main.cmdUpload, "2531")
+            Assert.Equal(6.0, CDbl(Value(False, 2531, 6252)))
+            Assert.Contains("Data successfully uploaded to Central Server", Ui.Messages)
+        Finally
+            SessionTests.LogInAsAdmin()
+            SessionTests.DropUser("j20up")
+            Mdf($"DELETE FROM AllDataValue WHERE URSID = {Fac}")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub LabDatasetButtonsWriteAllDataValueXmlAndWorkbook()
         Put(False, 2534, 6252, 8)

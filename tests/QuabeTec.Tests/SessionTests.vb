@@ -74,11 +74,6 @@ Public Class SessionTests
         QuabeTec.My.MySettings.Default("PublicServerIP_mysql") = "127.0.0.1;Port=3306"
         QuabeTec.My.MySettings.Default("LocalServerIP_mysql") = "127.0.0.1;Port=3306"
         Try
-            ' Local DB needs Windows authentication and a SQL Server Express user instance.
-            Ui.Messages.Clear()
-            LogInAs("Local DB", "admin", "admin123")
-            Assert.Contains("The database server in not found make sure you have selected the correct server name", Ui.Messages)
-
             For Each choice In {"My PC|My PC", "Remote Central Server|Central Database Server", "Local Central Server|Local Central Database Server",
                                 "Data Analysis|Data Analysis Bagamoyo", "127.0.0.1,51922|Central Database Server"}
                 Dim p = choice.Split("|"c)
