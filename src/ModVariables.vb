@@ -64,7 +64,8 @@ Module ModVariables
     ''' The reference tables the forms, wizards and checks read from memory.
     ''' </summary>
     Public Sub LoadCriteriadataset()
-        Dim sUser As String = "SELECT StaffID, FullName, RegName FROM tblUser WHERE Status = 'Enabled'"
+        ' tblUser.RegName holds the region's name ("Central" for several); the staff list filters on region codes.
+        Dim sUser As String = "SELECT tblUser.StaffID, tblUser.FullName, tblRegion.RegionCode AS RegName FROM tblUser LEFT JOIN tblRegion ON tblUser.RegName = tblRegion.RegName WHERE tblUser.Status = 'Enabled'"
         Dim sPeriods As String = "SELECT CONCAT(YearID, PeriodID) AS ReportPeriodID, CONCAT(PeriodName, ' ', YearName) AS ReportPeriodName FROM tblPeriods, tblPeriodYear WHERE CONCAT(YearID, PeriodID) IN (" & FilterReportPeriod & ")"
         For Each t In {"tblRegion|SELECT * FROM tblRegion|RegionCode", "tblDistrict|SELECT * FROM tblDistrict|DistrictCode",
                        "tblFacilities|SELECT * FROM tblFacilities|URSID", "tblPeriods|SELECT * FROM tblPeriods|PeriodID",

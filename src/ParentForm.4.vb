@@ -399,6 +399,9 @@ Partial Public Class ParentForm
             Exit Sub
         End If
 
+        ' Under Mono, removing the page that holds the focused box makes the tab control take the
+        ' focus while its selected index still names the removed page: focus leaves the tabs first.
+        cmdLogout.Select()
         TabControl1.TabPages.Clear()
         cmdClose.Hide()
         TabControl1.Visible = False

@@ -46,6 +46,7 @@ Partial Class frmAddUser
         '
         'txtUserName
         '
+        Me.txtUserName.CharacterCasing = System.Windows.Forms.CharacterCasing.Lower
         Me.txtUserName.Location = New System.Drawing.Point(110, 12)
         Me.txtUserName.Name = "txtUserName"
         Me.txtUserName.Size = New System.Drawing.Size(200, 20)

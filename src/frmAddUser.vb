@@ -2,7 +2,9 @@ Imports System.Data.SqlClient
 Public Class frmAddUser
 
     Private Sub cmdRegion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRegion.Click
-        frmRegion.ShowDialog()
+        ClickOption = "User"
+        frmImportExport.cmdOk.Text = "OK"
+        frmImportExport.ShowDialog()
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click

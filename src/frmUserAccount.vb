@@ -36,6 +36,7 @@ Public Class frmUserAccount
 
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         ModUser.SaveEditUser = "Save"
+        frmAddUser.Dispose() ' a new user starts from empty boxes, not the last user edited
         frmAddUser.txtUserName.Enabled = True
         frmAddUser.txtFullName.Enabled = True
         frmAddUser.cmbType.Enabled = True

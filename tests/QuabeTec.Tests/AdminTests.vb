@@ -22,6 +22,16 @@ Public Class AdminTests
         Next
     End Sub
 
+    ' Types the text into the box key by key (WM_CHAR), as the keyboard does, and returns what the box then holds.
+    Private Shared Function Typed(box As TextBox, text As String) As String
+        box.Text = ""
+        Dim wndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        For Each c In text
+            wndProc.Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+        Return box.Text
+    End Function
+
     <Fact>
     Public Sub Job66_AddAndEditAUserAccount()
         DropUser("j7new")
@@ -57,33 +67,56 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job67_RegionAndDistrictPickersFillTheUserForm()
-        Dim region As String = Nothing
+    Public Sub Job67_AUserAddedInCapitalsLogsInToTheRegionChosen()
+        DropUser("fielduser")
+        Dim users, staff As String()
         Ui.Answer = Function(f)
                         If TypeOf f Is frmUserAccount Then
                             CType(f, frmUserAccount).cmdAdd.PerformClick()
                             f.Close()
                         ElseIf TypeOf f Is frmAddUser Then
                             Dim a = CType(f, frmAddUser)
+                            Typed(a.txtUserName, "FieldUser") : a.txtFullName.Text = "Field User" : a.txtPassword.Text = "field123" : a.cmbType.Text = "User"
                             a.cmdRegion.PerformClick()
-                            region = a.txtRegion.Text
-                            Forms.frmDistrict.ShowDialog() ' nothing in the program opens it (see the report)
-                            a.cmdCancel.PerformClick()
-                        ElseIf TypeOf f Is frmRegion Then
-                            Check(CType(f, frmRegion).listAccess, "02")
-                            CType(f, frmRegion).cmdOk.PerformClick()
-                        ElseIf TypeOf f Is frmDistrict Then
-                            Check(CType(f, frmDistrict).listAccess, "0201")
-                            CType(f, frmDistrict).cmdOk.PerformClick()
+                            a.cmdSave.PerformClick()
+                        ElseIf TypeOf f Is frmImportExport Then
+                            Dim w = CType(f, frmImportExport)
+                            Check(w.ListRegion, "02") : w.cmdNext.PerformClick()
+                            Check(w.ListDistricts, "0201") : w.cmdNext.PerformClick()
+                            Check(w.ListFacility, "2001") : w.cmdNext.PerformClick()
+                            Check(w.ListProgram, "25") : w.cmdNext.PerformClick()
+                            Check(w.ListPOS, "175") : w.cmdNext.PerformClick()
+                            Check(w.ListPeriod, "2531") : w.cmdOk.PerformClick()
                         End If
                         Return True
                     End Function
         Try
             OpenFromList(MainForm.ListView1, "frmUserAccount")
-            Assert.Equal("'02'", region)
-            Assert.Equal("'0201'", ModConnection.Districts)
+            Assert.Equal("Region Two", Sql("SELECT RegName FROM tblUser WHERE UserName = 'fielduser'"))
+            Dim name As String = Nothing
+            Ui.Run(Sub() name = Typed(Forms.frmSQLSever.txtUserName, "FieldUser"))
+            LogInAs(Session.Server, name, "field123")
+            Assert.Equal("fielduser", ModUser.CurrentUser.UserName)
+            Assert.Equal("'0201'", ModVariables.FilterDistricts)
+            Ui.Answer = Function(f)
+                            CType(f, frmUserAccount).cmdReload.PerformClick()
+                            users = CType(f, frmUserAccount).listRecord.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray
+                            f.Close()
+                            Return True
+                        End Function
+            OpenFromList(MainForm.ListView1, "frmUserAccount")
+            Assert.Contains("fielduser", users) : Assert.DoesNotContain("admin", users)
+            Ui.Run(Sub()
+                       Dim lv As New ListView
+                       ModConnection.Regions = "'02'"
+                       ModListView.FillListStaff(lv)
+                       staff = lv.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).ToArray
+                   End Sub)
+            Assert.Contains("Field User", staff) : Assert.DoesNotContain("Administrator", staff)
         Finally
             Ui.Answer = Nothing
+            DropUser("fielduser")
+            LogInAsAdmin()
         End Try
     End Sub
 
