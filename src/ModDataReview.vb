@@ -70,7 +70,7 @@ Module ModDataReview
                             " GROUP BY " & level & ", " & ID & ", OrderID, ReportPeriodName" &
                             " ORDER BY OrderID, " & level & ""
 
-                        sSQLc = "SELECT tblComments.* FROM tblComments where tblComments.IndicatorID IN (" & row("IndicatorID") & ") and tblComments.URSID IN (" & Facilities & ") and tblComments.ReportPeriod IN (" & ReportingPeriodQuarterLast & ")"
+                        sSQLc = "SELECT tblComments.* FROM tblComments where tblComments.IndicatorID IN (" & row("IndicatorID") & ") and tblComments.URSID IN (SELECT " & ID & " FROM tblFacilities WHERE URSID IN (" & Facilities & ")) and tblComments.ReportPeriod IN (" & ReportingPeriodQuarterLast & ")"
                         Dim da As New SqlDataAdapter(SSQL, HSESDB)
                         da.SelectCommand.CommandTimeout = 90
                         Dim da2 As New SqlDataAdapter(sSQLc, HSESDB)
@@ -122,7 +122,7 @@ Module ModDataReview
                             For Each dtrow3 As DataRow In comments_result.Rows
                                 QuarterRow = dtPivot.Select("URSID = " & dtrow3("URSID") & "")
                                 If QuarterRow.Count > 0 Then
-                                    QuarterRow(0)("Reasons for proportion attained On the last quarter") = dtrow3("Comments")
+                                    QuarterRow(0)("Reasons for proportion attained On the last quarter") = dtrow3("Comments1")
                                 End If
                             Next
                             dtPivotRange = dtPivot.Clone()

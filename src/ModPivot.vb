@@ -4,7 +4,7 @@ Imports Excel = Microsoft.Office.Interop.Excel
 
 Module ModPivot
     Public LevelSelection As String = "Facility"
-    Public Sub ImportDataTable()
+    Private Sub ImportDataTable()
 
     End Sub
     Public Sub CreatPivot(LevelSelection1 As String)
@@ -462,7 +462,7 @@ Module ModPivot
                         Facilities = fac.Text
                         ctr2 = ctr2 + 1
                         Query = "Select region,district,facility,URSID, right(ReportPeriod,2) + '/' +  substring(cast(ReportPeriod as varchar),3,2) + '/20' + left(ReportPeriod,2) as ReportDate , f.POS,f.IndicatorID, I.ExportCell,i.IndicatorDesc, Value1 from (
-SELECT f.region,f.district,f.facility,a.URSID, ReportPeriod, POS, IndicatorID, iif([Value]=1,'Y','Y') as [Value1]
+SELECT f.region,f.district,f.facility,a.URSID, ReportPeriod, POS, IndicatorID, iif([Value]=1,'Y','N') as [Value1]
 FROM AllDataValue A inner join tblFacilities F on a.ursid=f.ursid where IndicatorID IN (21901,21902)
 UNION
 SELECT f.region,f.district,f.facility,a.URSID, ReportPeriod, POS, IndicatorID, Cast([Value] as varchar) as Value1
@@ -471,7 +471,7 @@ union
 select region,district,facility,URSID, ReportPeriod, POS,IndicatorID, cast([CummulativeValue] as varchar) as Value1 from (
 SELECT f.region,f.district,f.facility,a.URSID, ReportPeriod, POS, iif(IndicatorID=21903,21907,iif(IndicatorID=21905,21908,NULL)) as IndicatorID, 
 SUM ([Value]) OVER (PARTITION BY a.URSID, POS, IndicatorID ORDER BY  ReportPeriod) AS CummulativeValue
-FROM AllDataValue A inner join tblFacilities F on a.ursid=f.ursid where IndicatorID IN (21903,21905)) as w) as F inner join tblIndicatorDefinition As I on I.IndicatorID=F.IndicatorID
+FROM AllDataValue A inner join tblFacilities F on a.ursid=f.ursid where IndicatorID IN (21903,21905)) as w) as F inner join tblIndicatorDefinition As I on I.IndicatorID=F.IndicatorID and I.POS=F.POS
 where ReportPeriod IN (" + ReportingPeriod + ") and URSID IN (" + Facilities + ")
 "
 

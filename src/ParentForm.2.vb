@@ -693,6 +693,10 @@ Partial Public Class ParentForm
 
                 Case "Covid19"
                     If UserAllowedTo("Can Add Covid19") = True Then
+                        If frmCovid19.ComboIPDOPD.Text = "" Then
+                            MsgBox("Select IPD/OPD", vbCritical, "Error")
+                            Exit Sub
+                        End If
                         SaveData(frmCovid19.TableLayoutPanel1, Val(frmCovid19.ComboIPDOPD.SelectedValue), frmCovid19.txtFacilityID, frmCovid19.ComboQuater, frmCovid19.ComboYear, "Covid19")
                     Else
                         MsgBox("You are not allowed to Add/Edit Admission data for this facility, Contact your regional M&E officer for approval", vbCritical, "ACCESS DENIED")

@@ -73,6 +73,7 @@ Partial Public Class ParentForm
                         Case "HTC", "Monthly", "PMTCT_NEW", "Tracking" : FillComboboxPeriodMonthly(cb)
                         Case "LAB", "KP" : FillComboboxPeriodMonthlySAPR(cb)
                         Case "SAPR_APR" : FillComboboxPeriod_SAPR_APR(cb)
+                        Case "Covid19" : FillComboCovidPeriod(cb, Format(ReportDate, "MMdd")) ' the day, saved as YYMMDD with the year
                         Case Else : FillComboboxPeriodQuarterly(cb)
                     End Select
                 Case "ComboFollowupMonth" : FillComboboxFollowupMonth(cb)
@@ -86,9 +87,9 @@ Partial Public Class ParentForm
         If key = "DATIM Narrative" Then
             FillComboboxDataReviewProgram(frmComments.ComboProgram)
             ' the projects (tblFacilities.Organ) whose narratives are kept under their OrganID
-            frmComments.ComboProject.DataSource = Dataset_Facilities.Tables("tblFacilities").DefaultView.ToTable(True, "OrganID", "Organ")
             frmComments.ComboProject.ValueMember = "OrganID"
             frmComments.ComboProject.DisplayMember = "Organ"
+            frmComments.ComboProject.DataSource = Dataset_Facilities.Tables("tblFacilities").DefaultView.ToTable(True, "OrganID", "Organ")
         End If
         frmLoaded = True
     End Sub

@@ -278,7 +278,7 @@ Partial Public Class frmCTC2DB
     End Sub
 
     Private Sub cmdExcelExport_Click(sender As Object, e As EventArgs) Handles cmdExcelExport.Click
-        ImportDataTable()
+        ExportToExcel(ListView1)
         Exit Sub
 
     End Sub
@@ -355,8 +355,8 @@ Partial Public Class frmCTC2DB
         'ask if we want to export all the fields
         intAnswer = MsgBox("Do you want to export only the selected rows to Excel? ", MsgBoxStyle.AbortRetryIgnore Or _
         MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, "Select Rows For Export")
-        ' Only Cancel ends the export. Abort exports every row, and the other answers export only
-        ' the selected rows.
+        ' AbortRetryIgnore Or OkCancel gives Yes, No and Cancel: Cancel ends the export, No exports
+        ' every row and Yes only the selected rows.
         If intAnswer = vbCancel Then
             Exit Function
         End If
@@ -381,14 +381,14 @@ Partial Public Class frmCTC2DB
         objRange.Font.Size = 10
         objRange.Font.Bold = True
         For intColumns = 1 To lvw.Columns.Count
-            If lvw.Columns(intColumns).Width <> 0 Then
+            If lvw.Columns(intColumns - 1).Width <> 0 Then
                 intColumnCount = intColumnCount + 1
-                ReDim Preserve ColumnNumbers(intColumnCount - 1)
+                ReDim Preserve ColumnNumbers(intColumnCount)
                 ColumnNumbers(intColumnCount) = intColumns
-                objRange.Cells.Item(1, intColumnCount) = lvw.Columns.Item(intColumns).Text
+                objRange.Cells.Item(1, intColumnCount) = lvw.Columns.Item(intColumns - 1).Text
                 'Formating the columns
                 With objSheet.Columns.Item(intColumnCount)
-                    Select Case LCase(lvw.Columns(intColumns).Tag)
+                    Select Case LCase(CStr(lvw.Columns(intColumns - 1).Tag))
                         Case "string", ""
                             .NumberFormat = "@"
                         Case "number"
@@ -404,9 +404,8 @@ Partial Public Class frmCTC2DB
         lcount = 0
         MsgBox(1)
         For Each objitem In lvw.Items
-            ' Abort means all rows are exported, and any other answer limits the export to the
-            ' selected rows.
-            If intAnswer = vbAbort Or objitem.Selected Then
+            ' No means all rows are exported, and Yes limits the export to the selected rows.
+            If intAnswer = vbNo Or objitem.Selected Then
                 'add the text from the subitems
                 lcount = lcount + 1
                 For intColumns = 1 To intColumnCount
@@ -414,12 +413,12 @@ Partial Public Class frmCTC2DB
                         Tmp(lcount, 0) = objitem.Text
 
                     Else
-                        Tmp(lcount, intColumns) = objitem.SubItems(ColumnNumbers(intColumns) - 1)
+                        Tmp(lcount - 1, intColumns - 1) = objitem.SubItems(ColumnNumbers(intColumns) - 1).Text
                     End If
                 Next intColumns
             End If
         Next objitem
-        objSheet.Cells.Item(lcount, intColumnCount) = Tmp
+        objSheet.Range("A2").Resize(lcount, intColumnCount).Value = Tmp
         objSheet.Columns.AutoFit()
 
 

@@ -34,4 +34,13 @@ Public Class frmCovid19
     Private Sub ComboYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboYear.SelectedIndexChanged, ComboQuater.SelectedIndexChanged, ComboIPDOPD.SelectedIndexChanged
         ViewData(TableLayoutPanel1, Val(ComboIPDOPD.SelectedValue), txtFacilityID, ComboQuater, ComboYear)
     End Sub
+
+    Private Sub Covid19_NewAdmissions_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Covid19_NewAdmissions.KeyPress,
+        Covid19_CurrentAdmitted.KeyPress, Covid19_Deaths.KeyPress, Covid19_Discharged.KeyPress
+        e.Handled = TrapKey(CStr(Asc(e.KeyChar)))
+    End Sub
+
+    Private Sub Covid19_Oxygen_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Covid19_Oxygen.KeyPress, Covid19_Isolation.KeyPress
+        e.Handled = TrapKey0And1(CStr(Asc(e.KeyChar)))
+    End Sub
 End Class

@@ -34,4 +34,9 @@ Public Class frmEAC
     Private Sub ComboYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboYear.SelectedIndexChanged, ComboQuater.SelectedIndexChanged
         ViewData(TableLayoutPanel1, POS_EAC, txtFacilityID, ComboQuater, ComboYear)
     End Sub
+
+    Private Sub EAC_HVL_KeyPress(sender As Object, e As KeyPressEventArgs) Handles EAC_HVL.KeyPress, EAC_Enrolled.KeyPress, EAC_Completed.KeyPress,
+        EAC_RepeatVL.KeyPress, EAC_Suppressed.KeyPress
+        e.Handled = TrapKey(CStr(Asc(e.KeyChar)))
+    End Sub
 End Class

@@ -9,7 +9,8 @@ Partial Public Class frmImportExport
         Dim I As Integer, mRowPeriod(), mRowProgram(), mRowPOS(), mRowExcel(), mRowMonthly() As DataRow
         If ClickOption = "DataTable" Then
             ' DataTable, Graph and CDCReport share tblReportingPeriods1, NewPivotTable uses
-            ' tblReportingPeriods2, and every other mode uses tblReportingPeriods.
+            ' tblReportingPeriods2, Covid19Report the saved Covid-19 days, and every other mode uses
+            ' tblReportingPeriods.
             mRowPeriod = Dataset_Facilities.Tables("tblReportingPeriods1").Select()
         ElseIf ClickOption = "Graph" Then
             mRowPeriod = Dataset_Facilities.Tables("tblReportingPeriods1").Select()
@@ -17,6 +18,10 @@ Partial Public Class frmImportExport
             mRowPeriod = Dataset_Facilities.Tables("tblReportingPeriods1").Select()
         ElseIf ClickOption = "NewPivotTable" Then
             mRowPeriod = Dataset_Facilities.Tables("tblReportingPeriods2").Select()
+        ElseIf ClickOption = "Covid19Report" Then
+            ' the days the Covid-19 form saved (ReportPeriod YYMMDD, the period CovidReport reads)
+            LoadTable(Dataset_Facilities, "tblCovidPeriods", "SELECT DISTINCT ReportPeriod AS ReportPeriodID, CONCAT(RIGHT(ReportPeriod, 2), '/', SUBSTRING(CAST(ReportPeriod AS varchar), 3, 2), '/20', LEFT(ReportPeriod, 2)) AS ReportPeriodName FROM AllDataValue WHERE POS IN (75, 76) ORDER BY ReportPeriod DESC")
+            mRowPeriod = Dataset_Facilities.Tables("tblCovidPeriods").Select()
         Else
             mRowPeriod = Dataset_Facilities.Tables("tblReportingPeriods").Select()
         End If

@@ -34,4 +34,9 @@ Public Class frmMonthly
     Private Sub ComboYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboYear.SelectedIndexChanged, ComboQuater.SelectedIndexChanged
         ViewData(TableLayoutPanel1, POS_Monthly, txtFacilityID, ComboQuater, ComboYear)
     End Sub
+
+    Private Sub Monthly_TX_NEW_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Monthly_TX_NEW.KeyPress, Monthly_TX_CURR.KeyPress,
+        Monthly_TX_ML.KeyPress, Monthly_TX_RTT.KeyPress, Monthly_VL_Tested.KeyPress, Monthly_VL_Suppressed.KeyPress
+        e.Handled = TrapKey(CStr(Asc(e.KeyChar)))
+    End Sub
 End Class

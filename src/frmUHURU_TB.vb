@@ -34,4 +34,9 @@ Public Class frmUHURU_TB
     Private Sub ComboYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboYear.SelectedIndexChanged, ComboQuater.SelectedIndexChanged
         ViewData(tableLayoutPanel1, 212, txtFacilityID, ComboQuater, ComboYear)
     End Sub
+
+    Private Sub UHURU_TB_Screened_KeyPress(sender As Object, e As KeyPressEventArgs) Handles UHURU_TB_Screened.KeyPress, UHURU_TB_Presumptive.KeyPress,
+        UHURU_TB_Tested.KeyPress, UHURU_TB_Diagnosed.KeyPress, UHURU_TB_Treatment.KeyPress
+        e.Handled = TrapKey(CStr(Asc(e.KeyChar)))
+    End Sub
 End Class

@@ -33,7 +33,17 @@ Namespace Microsoft.Office.Interop.Excel
         Private Shown As Boolean
         Public ReadOnly Property Workbooks As New Workbooks(Me)
         Public ReadOnly Property CommandBars As New Microsoft.Office.Core.CommandBars
-        Public Property Interactive As Boolean = True
+        Private Inter As Boolean = True
+        ' Interactive again after a fill hands the shown Excel back to the user: its new workbooks are saved as on showing
+        Public Property Interactive As Boolean
+            Get
+                Return Inter
+            End Get
+            Set(value As Boolean)
+                Inter = value
+                If value AndAlso Shown Then Visible = True
+            End Set
+        End Property
         Public Property DisplayAlerts As Boolean = True
         ' There is no screen: showing Excel saves each workbook never saved to the temp folder (Book1.xlsx, ...) for the user
         Public Property Visible As Boolean
@@ -144,7 +154,7 @@ Namespace Microsoft.Office.Interop.Excel
             Application.Books.Remove(Me)
             If Application.ActiveWorkbook Is Me Then Application.ActiveWorkbook = Application.Books.LastOrDefault()
         End Sub
-        ' Gives cell c a copy of its style with one thing changed: bold, size, fill (Excel ColorIndex) or date
+        ' Gives cell c a copy of its style with one thing changed: bold, size, fill (Excel ColorIndex), date or number format
         Friend Sub Restyle(c As ICell, what As String, v As Object)
             Dim key = c.CellStyle.Index & "|" & what & "|" & CStr(v)
             Dim s As ICellStyle = Nothing
@@ -163,6 +173,8 @@ Namespace Microsoft.Office.Interop.Excel
                         s.FillPattern = FillPattern.SolidForeground
                     Case "date"
                         s.DataFormat = 14
+                    Case "format"
+                        s.DataFormat = Book.CreateDataFormat().GetFormat(CStr(v))
                 End Select
                 Styles(key) = s
             End If
@@ -324,7 +336,11 @@ Namespace Microsoft.Office.Interop.Excel
                 row = Sheet.CreateRow(r - 1)
             End If
             Dim cell = row.GetCell(c - 1)
-            If cell Is Nothing AndAlso create Then cell = row.CreateCell(c - 1)
+            If cell Is Nothing AndAlso create Then
+                cell = row.CreateCell(c - 1)
+                Dim colStyle = Sheet.GetColumnStyle(c - 1)
+                If colStyle IsNot Nothing Then cell.CellStyle = colStyle
+            End If
             Return cell
         End Function
         ' Last used row and column (1-based; 1 and 1 on an empty sheet)
@@ -350,7 +366,7 @@ Namespace Microsoft.Office.Interop.Excel
             End Select
             Return Nothing
         End Function
-        ' As typed into Excel: numbers and dates stay so, text that reads as a number becomes one, empty clears the cell
+        ' As typed into Excel: numbers and dates stay so, text that reads as a number becomes one (not in a text-formatted cell), empty clears the cell
         Friend Sub SetValue(r As Integer, c As Integer, v As Object)
             If v Is Nothing OrElse IsDBNull(v) OrElse (TypeOf v Is String AndAlso CStr(v) = "") Then
                 Dim old = GetCell(r, c, False)
@@ -363,7 +379,7 @@ Namespace Microsoft.Office.Interop.Excel
                 WB.Restyle(cell, "date", Nothing)
             ElseIf TypeOf v Is Boolean Then
                 cell.SetCellValue(CBool(v))
-            ElseIf TypeOf v Is String AndAlso Double.TryParse(CStr(v), Globalization.NumberStyles.Float, Globalization.CultureInfo.CurrentCulture, d) AndAlso Not Double.IsNaN(d) AndAlso Not Double.IsInfinity(d) Then
+            ElseIf TypeOf v Is String AndAlso cell.CellStyle.GetDataFormatString() <> "@" AndAlso Double.TryParse(CStr(v), Globalization.NumberStyles.Float, Globalization.CultureInfo.CurrentCulture, d) AndAlso Not Double.IsNaN(d) AndAlso Not Double.IsInfinity(d) Then
                 cell.SetCellValue(d)
             ElseIf TypeOf v IsNot String AndAlso IsNumeric(v) Then
                 cell.SetCellValue(CDbl(v))
@@ -537,6 +553,18 @@ Namespace Microsoft.Office.Interop.Excel
             End Set
         End Property
         Public ReadOnly Property Font As New Font(Me)
+        ' The number format of the range's cells within the used area; whole columns keep it for the cells written later
+        Public WriteOnly Property NumberFormat As Object
+            Set(v As Object)
+                Restyle("format", v)
+                If R1 <> 1 OrElse R2 <> Worksheet.MaxRow OrElse C2 - C1 > 255 Then Return
+                Dim s = WS.WB.Book.CreateCellStyle()
+                s.DataFormat = WS.WB.Book.CreateDataFormat().GetFormat(CStr(v))
+                For c = C1 To C2
+                    WS.Sheet.SetDefaultColumnStyle(c - 1, s)
+                Next
+            End Set
+        End Property
         Public ReadOnly Property Interior As New Interior(Me)
         Friend Sub Restyle(what As String, v As Object)
             ForEachCell(Sub(cell) WS.WB.Restyle(cell, what, v))

@@ -172,8 +172,26 @@ Public Class ProgrammeTests
 
     <Fact>
     Public Sub Covid19Admissions()
-        SaveReadDelete("Covid19", 76, "2024", "Oct-Dec", 2434, New Dictionary(Of String, String) From {{"Covid19_NewAdmissions", "6"}, {"Covid19_Deaths", "1"}},
+        ' the period list holds the day (month and day) of the program's date, saved after the year
+        Dim day = Format(ModVariables.ReportDate, "MMdd")
+        SaveReadDelete("Covid19", 76, "2024", day, CInt("24" & day), New Dictionary(Of String, String) From {{"Covid19_NewAdmissions", "6"}, {"Covid19_Deaths", "1"}},
                        Sub(f) Pick(f, "ComboIPDOPD", "OPD"))
+    End Sub
+
+    ' A letter typed into a box of the male circumcision form is refused, a digit taken.
+    <Fact>
+    Public Sub LetterRefusedInMaleCircumcisionForm()
+        Session.LogIn()
+        Dim box = Open("MC").Controls.Find("VMMC_Surgical_20to24", True)(0)
+        ' each key reaches the box as the character message the keyboard sends
+        Dim wndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Ui.Run(Sub()
+                   box.Text = ""
+                   For Each c In "x7"
+                       wndProc.Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+                   Next
+               End Sub)
+        Assert.Equal("7", box.Text)
     End Sub
 
     <Fact>

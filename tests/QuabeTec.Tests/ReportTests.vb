@@ -15,10 +15,13 @@ Public Class ReportData
         "(9013, 'Region Twelve', 'District Twelve', 'Facility Thirteen', '12', '1201', 'Ward Twelve', 'OU9013', 'R12 CDC', 'D12 CDC', 'F13 CDC', 'USAID PnP', 99, 1, 1, 1, 1)",
         "INSERT INTO tblFacilities_Wards VALUES ('OU9012', 'Ward Twelve')",
         "INSERT INTO tblIndicatorDefinition (IndicatorName, IndicatorID, IndicatorDesc, POS, Program, ExportCell, IndGroup) VALUES ('J12_CTC_A', 91201, 'J12 tested', 31, 'CTC', 'C5', 'J12_TX'), " &
-        "('J12_CTC_B', 91202, 'J12 eligible', 31, 'CTC', 'C6', 'J12_TX'), ('J12_MON', 91211, 'J12 monthly', 108, 'Monthly', 'J', 'J12_MON'), ('J12_COV', 91221, 'J12 covid', 78, 'Covid19', 'H', 'J12_COV')",
+        "('J12_CTC_B', 91202, 'J12 eligible', 31, 'CTC', 'C6', 'J12_TX'), ('J12_MON', 91211, 'J12 monthly', 108, 'Monthly', 'J', 'J12_MON'), " &
+        "('J12_COV_OXYGEN_IPD', 21901, 'IPD oxygen', 75, 'Covid19', 'G', NULL), ('J12_COV_ISOLATION_IPD', 21902, 'IPD isolation', 75, 'Covid19', 'H', NULL), ('J12_COV_ADMITTED_IPD', 21907, 'IPD admissions to date', 75, 'Covid19', 'I', NULL), " &
+        "('J12_COV_OXYGEN_OPD', 21901, 'OPD oxygen', 76, 'Covid19', 'J', NULL), ('J12_COV_ISOLATION_OPD', 21902, 'OPD isolation', 76, 'Covid19', 'K', NULL), ('J12_COV_ADMITTED_OPD', 21907, 'OPD admissions to date', 76, 'Covid19', 'L', NULL)",
+        "INSERT INTO tblHTC_POS (URS_ID, POS1, POS2) VALUES (9012, 75, 75)",
         "INSERT INTO AllDataValue VALUES (9012, 2431, 31, 91201, 30), (9012, 2431, 31, 91202, 40), (9012, 2432, 31, 91201, 5), (9012, 2432, 31, 91202, 7), " &
-        "(9013, 2431, 31, 91201, 100), (9013, 2432, 31, 91201, 1), (9012, 2411, 108, 91211, 12), (9012, 2411, 78, 91221, 3)",
-        "INSERT INTO tblComments (URSID, ReportPeriod, IndicatorID, Comments) VALUES (9012, 2432, 91290, 'J12 stock-out')",
+        "(9013, 2431, 31, 91201, 100), (9013, 2432, 31, 91201, 1), (9012, 2411, 108, 91211, 12)",
+        "INSERT INTO tblComments (URSID, ReportPeriod, IndicatorID, Comments1) VALUES (9012, 2432, 91290, 'J12 stock-out')",
         "INSERT INTO tblDataReviewIndicators VALUES (91290, 'J12 Review', 'J12 suppression', '31', '''J12_CTC_A''', '''''', '''J12_CTC_B''', '''''', 90, 70, 0, 99, 1)",
         "INSERT INTO tblCDCIndicators VALUES (9130, 'J12_TX', 1)",
         "INSERT INTO tblCDCIndicatorMapping (SNo, IndicatorID, Status, POS, POS_Com, Tier, Positive_variables, Negative_variables, ExelSheetColumnName, DataElement, CategoryOptionCombo, IndicatorDescription, IndicatorName, AgeGroup, Sex, HIVStatus, POSName, Target_Result, Program) VALUES " &
@@ -48,8 +51,8 @@ Public Class ReportData
     Private Shared Sub Clean()
         For Each s In {"DELETE FROM AllDataValue WHERE URSID IN (9012, 9013)", "DELETE FROM tblFacilities WHERE URSID IN (9012, 9013)",
                        "DELETE FROM tblDistrict WHERE DistrictCode = '1201'", "DELETE FROM tblRegion WHERE RegionCode = '12'",
-                       "DELETE FROM tblFacilities_Wards WHERE OrgUnit = 'OU9012'", "DELETE FROM tblIndicatorDefinition WHERE IndicatorName LIKE 'J12%'",
-                       "DELETE FROM tblComments WHERE URSID = 9012", "DELETE FROM tblDataReviewIndicators WHERE IndicatorID = 91290",
+                       "DELETE FROM tblFacilities_Wards WHERE OrgUnit = 'OU9012'", "DELETE FROM tblHTC_POS WHERE URS_ID = 9012", "DELETE FROM tblIndicatorDefinition WHERE IndicatorName LIKE 'J12%'",
+                       "DELETE FROM tblComments WHERE URSID = 9012 OR IndicatorID = 91290", "DELETE FROM tblDataReviewIndicators WHERE IndicatorID = 91290",
                        "DELETE FROM tblCDCIndicators WHERE IndicatorID = 9130",
                        "DELETE FROM tblCDCIndicatorMapping WHERE SNo IN (9130, 9131)", "DELETE FROM DATIM_Export WHERE orgunituid IN ('OU9012', 'OU9013')"}
             Exec(s)
@@ -249,20 +252,128 @@ Public Class ReportTests
         Assert.Equal("Jan-2024", Cell(s, "BA5"))
     End Sub
 
+    ' Opens the report of ParentForm's lists with that key, as a double-click does; returns the form of its tab.
+    Private Shared Function OpenReport(key As String) As Form
+        Dim f As Form = Nothing
+        Ui.Run(Sub()
+                   Ctc2Tests.OpenItem(key)
+                   f = CType(CType(Session.Main, ParentForm).TabControl1.TabPages(key).Controls(0), Form)
+               End Sub)
+        Return f
+    End Function
+
+    Private Shared Sub Choose(f As Form, ParamArray comboAndText As String())
+        For i = 0 To comboAndText.Length - 1 Step 2
+            Dim cb = CType(f.Controls.Find(comboAndText(i), True)(0), ComboBox)
+            cb.SelectedIndex = cb.FindStringExact(comboAndText(i + 1))
+        Next
+    End Sub
+
+    ' Covid-19 for Facility Twelve on 5 and 6 March 2024 (the program's day), IPD and OPD: oxygen, isolation, new admissions.
+    ' A save without IPD/OPD is refused; the wizard lists the saved days and the report shows each day's row.
     <Fact>
-    Public Sub CovidReportWritesAFacilityRow()
+    Public Sub CovidReportShowsTheSavedDaysOfIpdAndOpd()
+        Dim main = CType(Session.Main, ParentForm), today = ModVariables.ReportDate
+        Dim saves = {"5|IPD|1|0|4", "5|OPD|0|1|2", "6|IPD|1|1|3", "6|OPD|1|0|5"}
+        Ui.Messages.Clear()
+        Try
+            For Each save In saves
+                Dim v = save.Split("|"c), f As frmCovid19 = Nothing
+                If v(1) = "IPD" Then
+                    ' the day's list is made when the tab opens, as on starting the program that day
+                    Ui.Run(Sub()
+                               ModVariables.ReportDate = New Date(2024, 3, CInt(v(0)))
+                               main.TabControl1.TabPages.RemoveByKey("Covid19")
+                           End Sub)
+                End If
+                f = CType(OpenReport("Covid19"), frmCovid19)
+                Ui.Run(Sub()
+                           Choose(f, "ComboRegion", "Region Twelve", "ComboDistrict", "District Twelve", "ComboFacility", "Facility Twelve", "ComboYear", "2024", "ComboQuater", "030" & v(0))
+                           If v(0) = "5" AndAlso v(1) = "IPD" Then
+                               f.Covid19_NewAdmissions.Text = "4"
+                               main.cmdSave.PerformClick()
+                           End If
+                           Choose(f, "ComboIPDOPD", v(1))
+                           f.Covid19_Oxygen.Text = v(2)
+                           f.Covid19_Isolation.Text = v(3)
+                           f.Covid19_NewAdmissions.Text = v(4)
+                           main.cmdSave.PerformClick()
+                       End Sub)
+            Next
+        Finally
+            Ui.Run(Sub() ModVariables.ReportDate = today)
+        End Try
+        Assert.Equal({"Select IPD/OPD"}, Ui.Messages.Where(Function(m) Not m.EndsWith("record added successfully")).ToArray())
+        Assert.Equal(0, CInt(ReportData.Query("SELECT COUNT(*) FROM AllDataValue WHERE URSID = 9012 AND POS = 0").Rows(0)(0)))
         Dim t0 = Now
         Start("Covid19Report", Sub(f)
                                    Dim w = CType(f, frmImportExport)
                                    Place(w, "9012")
-                                   Pick(w, w.ListProgram, "75")
-                                   Pick(w, w.ListPeriod, "2411")
+                                   Pick(w, w.ListProgram, "75", "76")
+                                   Dim days = w.ListPeriod.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & " " & i.SubItems(1).Text).ToList()
+                                   Assert.Contains("240306 06/03/2024", days)
+                                   Assert.Contains("240305 05/03/2024", days)
+                                   Pick(w, w.ListPeriod, "240305", "240306")
                                    w.cmdOk.PerformClick()
                                End Sub)
+        ' D-F facility and day, G-I IPD oxygen, isolation and admissions to date, J-L the same for OPD
         Dim s = Shown("Report*.xls", t0).GetSheet("Covid_ARPA")
-        Assert.Equal("Facility Twelve", Cell(s, "D4"))
-        Assert.Equal("9012", Cell(s, "E4"))
-        Assert.Equal("3", Cell(s, "H4"))
+        Dim row = Function(r As Integer) String.Join("|", "DFGHIJKL".Select(Function(c) Cell(s, c & r)))
+        Assert.Equal("Facility Twelve|06/03/2024|Y|Y|7|Y|N|7", row(4))
+        Assert.Equal("Facility Twelve|05/03/2024|Y|N|4|N|Y|2", row(5))
+    End Sub
+
+    ' The narrative's project list shows the project names as soon as the tab opens; a narrative saved for a project and
+    ' quarter is the reason shown on the project's row of that quarter's data review slide.
+    <Fact>
+    Public Sub ProjectNarrativeInTheDataReviewSlide()
+        Dim f = CType(OpenReport("DATIM Narrative"), frmComments)
+        Assert.Equal("Organisation|1", f.ComboProject.Text & "|" & f.txtFacilityID.Text)
+        Ui.Run(Sub()
+                   Choose(f, "ComboProject", "USAID PnP", "ComboYear", "2024", "ComboQuater", "Apr-Jun", "ComboProgram", "J12 Review", "ComboIndicator", "J12 suppression")
+                   f.txtComments.Text = "J12 project narrative"
+                   CType(Session.Main, ParentForm).cmdSave.PerformClick()
+               End Sub)
+        Start("DataTable", Sub(w0)
+                               Dim w = CType(w0, frmImportExport)
+                               Place(w, "9012", "9013")
+                               Pick(w, w.ListProgram, "Organ")
+                               Pick(w, w.ListPOS, "91290")
+                               Pick(w, w.ListPeriod, "2431", "2432")
+                               w.cmdOk.PerformClick()
+                           End Sub)
+        Assert.Matches("\| USAID PnP \| 130/40 +325 ?% \| 6/7 +86 ?% \| J12 project narrative", File.ReadAllText(Path.Combine(Dir, "Data Review.txt")))
+    End Sub
+
+    ' The CTC2 analysis of two CTC2 files, exported with "No" to exporting only the selected rows: a workbook with the
+    ' list's columns and both rows.
+    <Fact>
+    Public Sub Ctc2AnalysisExportedToExcel()
+        Dim paths = {Ctc2Tests.MakeCtc2("02011401"), Ctc2Tests.MakeCtc2("02010001")}
+        Dim rows As New List(Of String), t0 = Now
+        Try
+            Ctc2Tests.OnCtc2Db(Sub(f)
+                                   For Each p In paths
+                                       Dim item = f.ListFiles.Items.Add("")
+                                       item.SubItems.Add(p)
+                                       item.Checked = True
+                                   Next
+                                   f.ComboIndicator.Text = "CustomQuery"
+                                   f.CustomQuery.Text = "SELECT Count(*) AS Patients FROM tblPatients WHERE Sex='Female'"
+                                   f.cmdRun.PerformClick()
+                                   For Each i As ListViewItem In f.ListView1.Items
+                                       rows.Add(String.Join("|", From c As ColumnHeader In f.ListView1.Columns Where c.Width <> 0 Select i.SubItems(c.Index).Text))
+                                   Next
+                                   Ui.MsgAnswer = DialogResult.No
+                                   f.cmdExcelExport.PerformClick()
+                               End Sub)
+        Finally
+            Ui.MsgAnswer = DialogResult.Yes
+        End Try
+        Dim s = Shown("Book*.xlsx", t0).GetSheetAt(0)
+        Dim n = rows(0).Split("|"c).Length
+        Assert.Equal(2, rows.Count)
+        Assert.Equal(rows, Enumerable.Range(2, 2).Select(Function(r) String.Join("|", Enumerable.Range(0, n).Select(Function(c) Cell(s, New NPOI.SS.Util.CellReference(r - 1, c).FormatAsString())))))
     End Sub
 
     <Fact>
