@@ -278,7 +278,7 @@ Public Class ReportTests
         Ui.Messages.Clear()
         Try
             For Each save In saves
-                Dim v = save.Split("|"c), f As frmCovid19 = Nothing
+                Dim v = save.Split("|"c)
                 If v(1) = "IPD" Then
                     ' the day's list is made when the tab opens, as on starting the program that day
                     Ui.Run(Sub()
@@ -286,7 +286,7 @@ Public Class ReportTests
                                main.TabControl1.TabPages.RemoveByKey("Covid19")
                            End Sub)
                 End If
-                f = CType(OpenReport("Covid19"), frmCovid19)
+                Dim f = CType(OpenReport("Covid19"), frmCovid19)
                 Ui.Run(Sub()
                            Choose(f, "ComboRegion", "Region Twelve", "ComboDistrict", "District Twelve", "ComboFacility", "Facility Twelve", "ComboYear", "2024", "ComboQuater", "030" & v(0))
                            If v(0) = "5" AndAlso v(1) = "IPD" Then
