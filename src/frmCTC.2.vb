@@ -161,10 +161,8 @@ Partial Public Class frmCTC
 
         ' The date string built at 217 is in day, abbreviated month, year order, and this short
         ' date format is written to the current user's profile to match it; the setting stays
-        ' after the form closes. The running culture takes it too (Mono reads no such profile), so
-        ' the dates passed to Extract_Cohort read day first.
+        ' after the form closes.
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MMM/yyyy")
-        Dim culture = CType(Globalization.CultureInfo.CurrentCulture.Clone(), Globalization.CultureInfo) : culture.DateTimeFormat.ShortDatePattern = "dd/MMM/yyyy" : Threading.Thread.CurrentThread.CurrentCulture = culture
         Dim valueDebutT, valueFinT, valueFollowup As Integer
 
         ' Facility, quarter and year must all be non-empty. The quarter and year build the
