@@ -29,6 +29,9 @@ Partial Public Class ParentForm
                 Dim tp As New TabPage(lv.SelectedItems(0).Text) With {.Name = key}
                 f.TopLevel = False
                 f.FormBorderStyle = FormBorderStyle.None
+                ' A form that sizes itself to its content (frmCTC) fights the Fill dock in Mono's layout
+                ' without end and never paints; docked, it scrolls its content instead.
+                f.AutoSize = False
                 f.Dock = DockStyle.Fill
                 tp.Controls.Add(f)
                 TabControl1.TabPages.Add(tp)
