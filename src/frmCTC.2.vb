@@ -231,7 +231,7 @@ Partial Public Class frmCTC
                     Dim dateFinEligible As Date = dateDebutEligible.AddMonths(3)
                     Dim dateStartEligible As String = Format(dateDebutEligible, "dd/MMM/yyyy")
                     Dim dateLastEligible As String = Format(dateFinEligible, "dd/MMM/yyyy")
-                    Extract_Cohort(dateDebutEligible, dateFinEligible, valueDebutT, valueFinT, agenotification)
+                    Extract_Cohort(dateStartEligible, dateLastEligible, valueDebutT, valueFinT, agenotification)
 
                 Next
 
@@ -276,7 +276,7 @@ Partial Public Class frmCTC
                     Dim dateFinEligible As Date = dateDebutEligible.AddMonths(3)
                     Dim dateStartEligible As String = Format(dateDebutEligible, "dd/MMM/yyyy")
                     Dim dateLastEligible As String = Format(dateFinEligible, "dd/MMM/yyyy")
-                    Extract_Cohort(dateDebutEligible, dateFinEligible, valueDebutT, valueFinT, agenotification)
+                    Extract_Cohort(dateStartEligible, dateLastEligible, valueDebutT, valueFinT, agenotification)
 
                 Next
             End If

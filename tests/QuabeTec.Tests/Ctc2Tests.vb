@@ -147,10 +147,26 @@ Public Class Ctc2Tests
     Const SelfQuery = "SELECT AgeGroup, Count(PatientID) AS Total FROM (SELECT PatientID, 'HTS_SELF_Self_ResultReturned_Un_Assisted_' & IIf(Sex='Male','M','F') & " &
         "IIf(Age<25,'20to24','25to29') AS AgeGroup FROM tblExportHTC WHERE TestDate>=#\"" & StartDate & \""# AND TestDate<=#\"" & EndDate & \""# AND POS='\"" & POS & \""') AS A GROUP BY AgeGroup"
 
+    ' Job 11 on MakeCtc2's file plus patients on ART, 50 and over: P5, P6, P7 and P8 since March 2024, who in
+    ' Jan-Mar 2025 stop ART, are transferred out, die, or are not seen; P9 and P10 since 2016, not seen at the
+    ' end of 2017, back in care in Feb 2025. Section 3 at 31/Mar/2025: stopped P5, transferred P6, died P4 and
+    ' P7, lost P8.
     <Fact>
     Public Sub CtcReportFromCtc2Database()
         Session.LogIn()
         Dim path = MakeCtc2(Hfr)
+        Dim cn As New ADODB.Connection
+        cn.Open("Data Source=" & path)
+        For Each s In {
+            "INSERT INTO tblPatients (PatientID, DateOfBirth, Sex) VALUES ('P5', '1950-03-01 00:00:00', 'Male'), ('P6', '1960-04-01 00:00:00', 'Female'), " &
+                "('P7', '1955-05-01 00:00:00', 'Male'), ('P8', '1958-06-01 00:00:00', 'Female'), ('P9', '1948-01-01 00:00:00', 'Male'), ('P10', '1949-01-01 00:00:00', 'Female')",
+            "INSERT INTO tblVisits (PatientID, VisitDate, ARVStatusCode, ARVCode) VALUES ('P5', '2024-03-01 00:00:00', 2, 'TDF3TC-DTG'), ('P5', '2025-01-15 00:00:00', 5, NULL), " &
+                "('P6', '2024-03-05 00:00:00', 2, 'TDF3TC-DTG'), ('P7', '2024-03-10 00:00:00', 2, 'TDF3TC-DTG'), ('P8', '2024-03-12 00:00:00', 2, 'TDF3TC-DTG'), " &
+                "('P9', '2016-05-01 00:00:00', 2, 'TDF3TC-DTG'), ('P9', '2025-02-05 00:00:00', 2, 'TDF3TC-DTG'), ('P10', '2016-06-01 00:00:00', 2, 'TDF3TC-DTG'), ('P10', '2025-02-06 00:00:00', 2, 'TDF3TC-DTG')",
+            "INSERT INTO tblStatus VALUES ('P5', '2024-03-01 00:00:00', 'Attending this clinic'), ('P6', '2025-02-20 00:00:00', 'Transferred to another clinic'), ('P7', '2025-03-01 00:00:00', 'Died')"}
+            cn.Execute(s)
+        Next
+        cn.Close()
         Dim f As frmCTC = Nothing
         Ui.Messages.Clear()
         Ui.Run(Sub()
@@ -163,12 +179,12 @@ Public Class Ctc2Tests
         Ui.Answer = Nothing
         Dim vals As New Dictionary(Of String, String)
         Ui.Run(Sub()
-                   For Each c In {"M25to49N_11", "F5to9N_12", "F25to49N_12", "PregN_12", "M25to49N_14", "F5to9N_14", "F25to49N_14", "PregN_14", "M25to49N_15"}
+                   For Each c In {"M25to49N_11", "F5to9N_12", "F25to49N_12", "PregN_12", "M25to49N_14", "F5to9N_14", "F25to49N_14", "PregN_14", "M25to49N_15", "StopN_31", "TON_32", "DeathN_33", "LTFN_34"}
                        vals(c) = f.Controls.Find(c, True)(0).Text
                    Next
                End Sub)
         Assert.Equal("", String.Join("|", Ui.Messages))
-        Assert.Equal("2|1|1|1|1|1|1|1|1", String.Join("|", vals.Values))
+        Assert.Equal("2|1|1|1|1|1|1|1|1|1|1|2|1", String.Join("|", vals.Values))
         ' Saved: the cross-section (POS 31) and P4 in the 24-month cohort of those aged 15+ (POS 34), base and died.
         Dim ids As Integer() = Nothing
         Ui.Run(Sub() ids = TabIds(f, "M25to49N_11", "OriginCohortBase", "DiedFollowup"))

@@ -116,6 +116,27 @@ Public Class DataEntryTests
         Report(f, 31, 2431, {"MLT1N_11=4", "FLT1N_11=5", "FLT1N_12=2"}, {"TotalN_11=9", "FLT1N_13=7", "TotalFN_13=7"})
     End Sub
 
+    ' Job 6: a report form paints in its tab within seconds of opening, and again when its tab is chosen
+    ' among CTC, HTS, KP and SAPR/APR: a control on it raises Paint (the form's own background is not enough).
+    <Fact>
+    Public Sub ReportTabsPaintWhenChosen()
+        Session.LogIn()
+        Ui.Run(Sub() Main().TabControl1.TabPages.Clear())
+        For Each key In {"CTC", "HTC", "KP", "SAPR_APR", "CTC", "HTC"}
+            Dim painted As New Threading.ManualResetEventSlim()
+            Dim mark As PaintEventHandler = Sub(s, e) painted.Set()
+            Dim shown As List(Of Control) = Nothing
+            Ui.Run(Sub()
+                       Dim f = Open(key, "")
+                       shown = Ctc2Tests.AllControls(f)
+                       shown.ForEach(Sub(c) AddHandler c.Paint, mark)
+                   End Sub)
+            Dim ok = painted.Wait(5000)
+            Ui.Run(Sub() shown.ForEach(Sub(c) RemoveHandler c.Paint, mark))
+            Assert.True(ok, key & " not painted within 5 s")
+        Next
+    End Sub
+
     <Fact>
     Public Sub PMTCTAntenatalReport()
         Dim f = Opened("PMTCT_NEW", "ANC", "Jan")
