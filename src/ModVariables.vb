@@ -126,6 +126,7 @@ Module ModVariables
             For Each s In {"1|frmUserAccount|User accounts|User-Accounts.ico", "1|frmChangePassword|Change password|people.png",
                            "1|frmServer2|Connect to another server|cloud-computing.png", "1|frmSiteSencus|Site census (service points)|FingSt04.png",
                            "1|EditPeriod|Open/lock reporting periods|Completeness.jpg", "1|ImportUserSettings|Copy settings to local datafile|download.png",
+                           "1|IndicatorDefinitions|Register indicator definitions|Completeness.jpg",
                            "2|DataTable|Data review slides|Waterfall.jpg", "2|PivotTable|Indicator pivot table|Waterfall.jpg",
                            "2|NewPivotTable|New pivot table|Waterfall.jpg", "2|Graph|Indicator graphs|Waterfall.jpg",
                            "2|ExcellReport|Excel report|Waterfall.jpg", "2|MonthlyReport|Monthly report|Waterfall.jpg",
@@ -146,5 +147,28 @@ Module ModVariables
                 Lists(CInt(p(0)) - 1).Items.Add(p(1), p(2), p(3))
             Next
         End With
+    End Sub
+
+    ''' <summary>
+    ''' Settings entry "Register indicator definitions" (job 70): ModVariable_Definition's routines write each
+    ''' form's boxes to tblIndicatorDefinition (the CTC cross-sectional grid to tblIndicatorDefinition1).
+    ''' </summary>
+    Public Sub RegisterIndicatorDefinitions()
+        CTCVariables()
+        CTCCohortVariables()
+        CareVariables()
+        RetentionVariables()
+        MTUHA_ANCVariables()
+        MTUHA_LDVariables()
+        MTUHA_MCVariables()
+        HTCVariables()
+        PSGVariables()
+        CCSVariables()
+        KPVariables()
+        LABVariables()
+        PEPVariables()
+        PEVariables()
+        MCVariables()
+        BEMVariables()
     End Sub
 End Module

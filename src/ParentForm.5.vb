@@ -48,6 +48,8 @@ Partial Public Class ParentForm
             frmImportExport.ShowDialog()
         ElseIf key = "ImportUserSettings" Then
             ImportUserSettingsToLocalFile()
+        ElseIf key = "IndicatorDefinitions" Then
+            RegisterIndicatorDefinitions()
         ElseIf Dialogs.ContainsKey(key) Then
             Dim f As Form = Dialogs(key)()
             FillFormCombos(f, key)

@@ -30,6 +30,9 @@ CREATE TABLE IF NOT EXISTS tblHTCSetup_POS (ID INT PRIMARY KEY, POS_Name VARCHAR
 
 CREATE TABLE IF NOT EXISTS tblIndicatorDefinition (IndicatorName VARCHAR(100) PRIMARY KEY, IndicatorID INT, IndicatorDesc VARCHAR(255), POS INT,
   Program VARCHAR(50), ExportCell VARCHAR(50), IndGroup VARCHAR(100), Sex VARCHAR(10), Age VARCHAR(20), KEY (IndicatorID));
+-- Written by ModVariable_Definition.CTCVariables (the CTC cross-sectional grid); read by CTCVariables and HTCVariables.
+CREATE TABLE IF NOT EXISTS tblIndicatorDefinition1 (IndicatorName VARCHAR(100) PRIMARY KEY, IndicatorID INT, IndicatorDesc VARCHAR(255), POS INT,
+  Program VARCHAR(50), Sex VARCHAR(10), Age VARCHAR(20));
 CREATE TABLE IF NOT EXISTS tblCDCIndicators (IndicatorID INT PRIMARY KEY, IndicatorName VARCHAR(100), Quarterly TINYINT);
 CREATE TABLE IF NOT EXISTS tblCDCIndicatorMapping (SNo INT PRIMARY KEY, IndicatorID INT, Status INT, POS VARCHAR(255), POS_Com VARCHAR(255), Tier VARCHAR(50),
   Positive_variables TEXT, Negative_variables TEXT, ExelSheetColumnName VARCHAR(50), DataElement VARCHAR(50), CategoryOptionCombo VARCHAR(50),
