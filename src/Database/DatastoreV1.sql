@@ -181,6 +181,28 @@ INSERT IGNORE INTO tblStaffContact VALUES (1, 'Administrator', '+255700000001'),
 INSERT IGNORE INTO tblPEPFARTargetIndicator VALUES (7401, 'CTC', 'TX_CURR', 'TX_CURR <15', 'TX_CURR'), (7402, 'CTC', 'TX_CURR', 'TX_CURR 15+', 'TX_CURR'),
   (7411, 'HTS', 'HTS_TST', 'HTS_TST positive', 'HTS_TST');
 
+-- Reference rows of the analysis jobs (no form maintains them). They name indicators of the shipped forms by the box names that
+-- "Register indicator definitions" (Settings, job 70) writes to tblIndicatorDefinition; register them before running the jobs.
+-- CTC form, SAPR/APR Care tab (POS 40, quarters): data review slides, CDC site report (Status 1), DATIM import file (FinalImport).
+INSERT IGNORE INTO tblDataReviewIndicators VALUES (401, 'Care and Treatment', 'Newly enrolled in care started on ART (25-49)', '40',
+  '''M25to49_NewART'',''F25to49_NewART''', '''''', '''M25to49_NewCare'',''F25to49_NewCare''', '''''', 90, 70, 0, 1, 1);
+INSERT IGNORE INTO tblCDCIndicators VALUES (1, 'TX_NEW', 1);
+-- PMTCT form, ANC tab (POS 41, months): DATIM extract (Status = the POS chosen), DATIM XML (IndicatorID 100), and the Excel
+-- report's cells on the ANC sheet (ExportCell of the two boxes' definitions; the registration fills in the rest and keeps it).
+INSERT IGNORE INTO tblCDCIndicatorMapping (SNo, IndicatorID, Status, POS, POS_Com, Tier, Positive_variables, Negative_variables, ExelSheetColumnName,
+  DataElement, CategoryOptionCombo, IndicatorDescription, IndicatorName, AgeGroup, Sex, HIVStatus, POSName, Target_Result, Program) VALUES
+  (1, 1, 1, '40', '40', '1', '''M25to49_NewART'',''F25to49_NewART''', '''''', 'F', 'TXNEW2549de', 'TXNEW2549co', 'TX_NEW 25-49', 'TX_NEW', '25-49', NULL,
+   'Positive', 'CTC', 'Result', 'CTC'),
+  (2, 100, 41, '41', '41', '1', '''ANC2a_U20'',''ANC2a_G20''', '''''', 'G', 'ANC12WKde', 'ANC12WKco', 'ANC before 12 weeks', 'PMTCT_ANC', NULL, 'F',
+   NULL, 'ANC', 'Result', 'PMTCT');
+INSERT IGNORE INTO tblIndicatorDefinition (IndicatorName, IndicatorID, POS, Program, ExportCell) VALUES ('ANC2a_U20', 1004, 41, 'PMTCT', 'C5'),
+  ('ANC2a_G20', 1005, 41, 'PMTCT', 'C6');
+-- The sites' names in the CDC template, and the projects frmDATIMImportFile offers (the CTC2, offline and narrative tests keep Organisation).
+UPDATE tblFacilities SET Region_CDC = Region, District_CDC = District, Facility_CDC = CONCAT(Facility, ' (CDC)'), Organ = 'USAID PnP', OrganID = 2
+  WHERE URSID IN (1001, 1002);
+UPDATE tblFacilities SET Region_CDC = Region, District_CDC = District, Facility_CDC = CONCAT(Facility, ' (CDC)'), Organ = 'CDC AFYA HATUA', OrganID = 3
+  WHERE URSID = 2001;
+
 -- Stored queries of the pivot jobs (ModPivot): the wizard's lists replace " & ReportingPeriod & ", " & POSID & ", " & Facilities & ",
 -- (" & Variables & ") and " & IndicatorGroup & ". MainPivotData / NewPivotData: one row per AllDataValue row with the names the pivots use.
 INSERT IGNORE INTO tblQueryRef (QueryID, Category, ID, Description, QueryText) VALUES

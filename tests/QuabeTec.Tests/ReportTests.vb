@@ -318,6 +318,45 @@ Public Class ReportTests
                      export.Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & r(1) & "|" & CDbl(r(2))))
     End Sub
 
+    ' Job 70 from the Settings list, then the DATIM import file of the seeded mapping for the CTC Care tab (TX_NEW 25-49) of
+    ' Facility One and Two (USAID PnP), 2024 Jul-Sep, values stored under the IDs the registration gave the boxes.
+    <Fact>
+    Public Sub RegisteredDefinitionsFeedTheDatimImportFile()
+        Dim before = String.Join(",", ReportData.Query("SELECT IndicatorName FROM tblIndicatorDefinition").Rows.Cast(Of DataRow).Select(Function(r) "'" & CStr(r(0)) & "'").Concat({"''"}))
+        Try
+            Ui.Messages.Clear()
+            Ui.Run(Sub()
+                       Dim lv = CType(Session.Main, ParentForm).ListView1
+                       lv.SelectedItems.Clear()
+                       lv.Items("IndicatorDefinitions").Selected = True
+                       GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lv, {EventArgs.Empty})
+                   End Sub)
+            Assert.Equal(14, Ui.Messages.Where(Function(m) m = "Variable Definition successfully generated").Count())
+            For Each v In {"1001, 'M25to49_NewART', 4", "1001, 'F25to49_NewART', 6", "1001, 'M25to49_NewCare', 20", "1002, 'M25to49_NewART', 3"}
+                Dim p = v.Split(","c)
+                ReportData.Exec("INSERT INTO AllDataValue SELECT " & p(0) & ", 2433, 40, IndicatorID, " & p(2) & " FROM tblIndicatorDefinition WHERE IndicatorName = " & p(1))
+            Next
+            Dim t0 = Now
+            Start("frmDATIMImportFile", Sub(f)
+                                            Dim d = CType(f, frmDATIMImportFile)
+                                            d.ComboProjectName.Text = "USAID PnP"
+                                            d.ComboUse.Text = "DATIM Import"
+                                            d.comboYear.Text = "2024"
+                                            d.ComboQuarter.Text = "Jul-Sep"
+                                            d.cmdOk.PerformClick()
+                                        End Sub)
+            Dim s = Shown("Book*.xlsx", t0).GetSheetAt(0)
+            Dim rows = Enumerable.Range(2, s.LastRowNum).Select(Function(r) String.Join("|", {"A", "B", "C", "D", "F"}.Select(Function(c) Cell(s, c & r)))).ToList()
+            Assert.Contains("TXNEW2549de|2024Q3|OU1001|TXNEW2549co|10", rows)
+            Assert.Contains("TXNEW2549de|2024Q3|OU1002|TXNEW2549co|3", rows)
+        Finally
+            For Each q In {"DELETE FROM AllDataValue WHERE URSID IN (1001, 1002) AND ReportPeriod = 2433", "DELETE FROM DATIM_Export WHERE Period = '2024Q3'",
+                           "DELETE FROM tblIndicatorDefinition WHERE IndicatorName NOT IN (" & before & ")", "DELETE FROM tblIndicatorDefinition1"}
+                ReportData.Exec(q)
+            Next
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ReportTemplateHasASheetForEveryReportTheWizardsOffer()
         Dim wb = Open(Path.Combine(Path.GetDirectoryName(GetType(ParentForm).Assembly.Location), "Report.xls"))
