@@ -215,9 +215,10 @@ Public Class SessionTests
         Try
             For Each lv In {MainForm.ListView1, MainForm.ListView2, MainForm.ListView3, MainForm.ListView4}
                 For Each key In lv.Items.Cast(Of ListViewItem).Select(Function(i) i.Name).ToList
-                    ' Left out: copying to the local datafile (another issue) and the chart form, whose Chart control
-                    ' Mono does not implement (Chart.BeginInit throws NotImplementedException).
-                    If key = "ImportUserSettings" Or key = "frmCustomGraph" Then Continue For
+                    ' Left out: copying to the local datafile (another issue), the chart form, whose Chart control
+                    ' Mono does not implement (Chart.BeginInit throws NotImplementedException), and the indicator
+                    ' registration, which opens no form (job 70, ReportTests).
+                    If key = "ImportUserSettings" Or key = "frmCustomGraph" Or key = "IndicatorDefinitions" Then Continue For
                     Dim before = shown.Count
                     OpenFromList(lv, key)
                     Threading.Thread.Sleep(300) ' lets Ui's watcher see the dialog closed: the wizards share one form
