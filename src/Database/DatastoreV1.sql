@@ -197,6 +197,13 @@ INSERT IGNORE INTO tblCDCIndicatorMapping (SNo, IndicatorID, Status, POS, POS_Co
    NULL, 'ANC', 'Result', 'PMTCT');
 INSERT IGNORE INTO tblIndicatorDefinition (IndicatorName, IndicatorID, POS, Program, ExportCell) VALUES ('ANC2a_U20', 1004, 41, 'PMTCT', 'C5'),
   ('ANC2a_G20', 1005, 41, 'PMTCT', 'C6');
+-- Covid-19 form (POS 75 IPD, 76 OPD; no registration routine covers it): the Covid-19 report's cells on the Covid_ARPA sheet,
+-- oxygen and isolation (Y/N), admissions and deaths to date (the report sums the new ones).
+INSERT IGNORE INTO tblIndicatorDefinition (IndicatorName, IndicatorID, IndicatorDesc, POS, Program, ExportCell) VALUES
+  ('Covid19_Oxygen_IPD', 21901, 'IPD oxygen', 75, 'Covid19', 'G'), ('Covid19_Isolation_IPD', 21902, 'IPD isolation', 75, 'Covid19', 'H'),
+  ('Covid19_Admissions_IPD', 21907, 'IPD admissions to date', 75, 'Covid19', 'I'), ('Covid19_Deaths_IPD', 21908, 'IPD deaths to date', 75, 'Covid19', 'J'),
+  ('Covid19_Oxygen_OPD', 21901, 'OPD oxygen', 76, 'Covid19', 'K'), ('Covid19_Isolation_OPD', 21902, 'OPD isolation', 76, 'Covid19', 'L'),
+  ('Covid19_Admissions_OPD', 21907, 'OPD admissions to date', 76, 'Covid19', 'M'), ('Covid19_Deaths_OPD', 21908, 'OPD deaths to date', 76, 'Covid19', 'N');
 -- The sites' names in the CDC template, and the projects frmDATIMImportFile offers (the CTC2, offline and narrative tests keep Organisation).
 UPDATE tblFacilities SET Region_CDC = Region, District_CDC = District, Facility_CDC = CONCAT(Facility, ' (CDC)'), Organ = 'USAID PnP', OrganID = 2
   WHERE URSID IN (1001, 1002);

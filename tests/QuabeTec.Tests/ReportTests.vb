@@ -15,9 +15,7 @@ Public Class ReportData
         "(9013, 'Region Twelve', 'District Twelve', 'Facility Thirteen', '12', '1201', 'Ward Twelve', 'OU9013', 'R12 CDC', 'D12 CDC', 'F13 CDC', 'USAID PnP', 99, 1, 1, 1, 1)",
         "INSERT INTO tblFacilities_Wards VALUES ('OU9012', 'Ward Twelve')",
         "INSERT INTO tblIndicatorDefinition (IndicatorName, IndicatorID, IndicatorDesc, POS, Program, ExportCell, IndGroup) VALUES ('J12_CTC_A', 91201, 'J12 tested', 31, 'CTC', 'C5', 'J12_TX'), " &
-        "('J12_CTC_B', 91202, 'J12 eligible', 31, 'CTC', 'C6', 'J12_TX'), ('J12_MON', 91211, 'J12 monthly', 108, 'Monthly', 'J', 'J12_MON'), " &
-        "('J12_COV_OXYGEN_IPD', 21901, 'IPD oxygen', 75, 'Covid19', 'G', NULL), ('J12_COV_ISOLATION_IPD', 21902, 'IPD isolation', 75, 'Covid19', 'H', NULL), ('J12_COV_ADMITTED_IPD', 21907, 'IPD admissions to date', 75, 'Covid19', 'I', NULL), " &
-        "('J12_COV_OXYGEN_OPD', 21901, 'OPD oxygen', 76, 'Covid19', 'J', NULL), ('J12_COV_ISOLATION_OPD', 21902, 'OPD isolation', 76, 'Covid19', 'K', NULL), ('J12_COV_ADMITTED_OPD', 21907, 'OPD admissions to date', 76, 'Covid19', 'L', NULL)",
+        "('J12_CTC_B', 91202, 'J12 eligible', 31, 'CTC', 'C6', 'J12_TX'), ('J12_MON', 91211, 'J12 monthly', 108, 'Monthly', 'J', 'J12_MON')",
         "INSERT INTO tblHTC_POS (URS_ID, POS1, POS2) VALUES (9012, 75, 75)",
         "INSERT INTO AllDataValue VALUES (9012, 2431, 31, 91201, 30), (9012, 2431, 31, 91202, 40), (9012, 2432, 31, 91201, 5), (9012, 2432, 31, 91202, 7), " &
         "(9013, 2431, 31, 91201, 100), (9013, 2432, 31, 91201, 1), (9012, 2411, 108, 91211, 12)",
@@ -316,9 +314,9 @@ Public Class ReportTests
                                    Pick(w, w.ListPeriod, "240305", "240306")
                                    w.cmdOk.PerformClick()
                                End Sub)
-        ' D-F facility and day, G-I IPD oxygen, isolation and admissions to date, J-L the same for OPD
+        ' D-F facility and day, G-I IPD oxygen, isolation and admissions to date (the seed's cells), K-M the same for OPD
         Dim s = Shown("Report*.xls", t0).GetSheet("Covid_ARPA")
-        Dim row = Function(r As Integer) String.Join("|", "DFGHIJKL".Select(Function(c) Cell(s, c & r)))
+        Dim row = Function(r As Integer) String.Join("|", "DFGHIKLM".Select(Function(c) Cell(s, c & r)))
         Assert.Equal("Facility Twelve|06/03/2024|Y|Y|7|Y|N|7", row(4))
         Assert.Equal("Facility Twelve|05/03/2024|Y|N|4|N|Y|2", row(5))
     End Sub
