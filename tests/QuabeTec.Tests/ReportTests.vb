@@ -11,8 +11,8 @@ Public Class ReportData
     Private Shared ReadOnly Rows As String() = {
         "INSERT INTO tblRegion VALUES ('12', 'Region Twelve')", "INSERT INTO tblDistrict VALUES ('1201', '12', 'District Twelve')",
         "INSERT INTO tblFacilities (URSID, Region, District, Facility, RegionCode, DistrictCode, WardName, orgUnit, Region_CDC, District_CDC, Facility_CDC, Organ, OrganID, Priority, CareANDTreatment, PMTCT, Lab) VALUES " &
-        "(9012, 'Region Twelve', 'District Twelve', 'Facility Twelve', '12', '1201', 'Ward Twelve', 'OU9012', 'R12 CDC', 'D12 CDC', 'F12 CDC', 'USAID PnP', 99, 1, 1, 1, 1), " &
-        "(9013, 'Region Twelve', 'District Twelve', 'Facility Thirteen', '12', '1201', 'Ward Twelve', 'OU9013', 'R12 CDC', 'D12 CDC', 'F13 CDC', 'USAID PnP', 99, 1, 1, 1, 1)",
+        "(9012, 'Region Twelve', 'District Twelve', 'Facility Twelve', '12', '1201', 'Ward Twelve', 'OU9012', 'R12 CDC', 'D12 CDC', 'F12 CDC', 'USAID PnP', 2, 1, 1, 1, 1), " &
+        "(9013, 'Region Twelve', 'District Twelve', 'Facility Thirteen', '12', '1201', 'Ward Twelve', 'OU9013', 'R12 CDC', 'D12 CDC', 'F13 CDC', 'USAID PnP', 2, 1, 1, 1, 1)",
         "INSERT INTO tblFacilities_Wards VALUES ('OU9012', 'Ward Twelve')",
         "INSERT INTO tblIndicatorDefinition (IndicatorName, IndicatorID, IndicatorDesc, POS, Program, ExportCell, IndGroup) VALUES ('J12_CTC_A', 91201, 'J12 tested', 31, 'CTC', 'C5', 'J12_TX'), " &
         "('J12_CTC_B', 91202, 'J12 eligible', 31, 'CTC', 'C6', 'J12_TX'), ('J12_MON', 91211, 'J12 monthly', 108, 'Monthly', 'J', 'J12_MON')",
@@ -326,7 +326,7 @@ Public Class ReportTests
     <Fact>
     Public Sub ProjectNarrativeInTheDataReviewSlide()
         Dim f = CType(OpenReport("DATIM Narrative"), frmComments)
-        Assert.Equal("Organisation|1", f.ComboProject.Text & "|" & f.txtFacilityID.Text)
+        Assert.Equal("USAID PnP|2", f.ComboProject.Text & "|" & f.txtFacilityID.Text)
         Ui.Run(Sub()
                    Choose(f, "ComboProject", "USAID PnP", "ComboYear", "2024", "ComboQuater", "Apr-Jun", "ComboProgram", "J12 Review", "ComboIndicator", "J12 suppression")
                    f.txtComments.Text = "J12 project narrative"
