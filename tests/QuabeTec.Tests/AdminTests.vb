@@ -23,6 +23,16 @@ Public Class AdminTests
     End Sub
 
     ' Types the text into the box key by key (WM_CHAR), as the keyboard does, and returns what the box then holds.
+    ' Walks the wizard through Region Two, District Two A, Facility Three, programme 25, POS 175 and Jan-Mar 2025, then OK.
+    Private Shared Sub PickFacilityThree(w As frmImportExport)
+        Check(w.ListRegion, "02") : w.cmdNext.PerformClick()
+        Check(w.ListDistricts, "0201") : w.cmdNext.PerformClick()
+        Check(w.ListFacility, "2001") : w.cmdNext.PerformClick()
+        Check(w.ListProgram, "25") : w.cmdNext.PerformClick()
+        Check(w.ListPOS, "175") : w.cmdNext.PerformClick()
+        Check(w.ListPeriod, "2531") : w.cmdOk.PerformClick()
+    End Sub
+
     Private Shared Function Typed(box As TextBox, text As String) As String
         box.Text = ""
         Dim wndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
@@ -80,13 +90,7 @@ Public Class AdminTests
                             a.cmdRegion.PerformClick()
                             a.cmdSave.PerformClick()
                         ElseIf TypeOf f Is frmImportExport Then
-                            Dim w = CType(f, frmImportExport)
-                            Check(w.ListRegion, "02") : w.cmdNext.PerformClick()
-                            Check(w.ListDistricts, "0201") : w.cmdNext.PerformClick()
-                            Check(w.ListFacility, "2001") : w.cmdNext.PerformClick()
-                            Check(w.ListProgram, "25") : w.cmdNext.PerformClick()
-                            Check(w.ListPOS, "175") : w.cmdNext.PerformClick()
-                            Check(w.ListPeriod, "2531") : w.cmdOk.PerformClick()
+                            PickFacilityThree(CType(f, frmImportExport))
                         End If
                         Return True
                     End Function
@@ -156,12 +160,7 @@ Public Class AdminTests
         Ui.Answer = Function(f)
                         Dim w = TryCast(f, frmImportExport)
                         If w Is Nothing Then Return False
-                        Check(w.ListRegion, "02") : w.cmdNext.PerformClick()
-                        Check(w.ListDistricts, "0201") : w.cmdNext.PerformClick()
-                        Check(w.ListFacility, "2001") : w.cmdNext.PerformClick()
-                        Check(w.ListProgram, "25") : w.cmdNext.PerformClick()
-                        Check(w.ListPOS, "175") : w.cmdNext.PerformClick()
-                        Check(w.ListPeriod, "2531") : w.cmdOk.PerformClick()
+                        PickFacilityThree(w)
                         w.Close()
                         Return True
                     End Function

@@ -245,6 +245,18 @@ Public Class Ctc2Tests
         Wipe()
     End Sub
 
+    ' Checks the CTC2 files in frmCTC2DB and runs a custom query counting each file's female patients.
+    Shared Sub CountFemalePatients(f As frmCTC2DB, paths As String())
+        For Each p In paths
+            Dim item = f.ListFiles.Items.Add("")
+            item.SubItems.Add(p)
+            item.Checked = True
+        Next
+        f.ComboIndicator.Text = "CustomQuery"
+        f.CustomQuery.Text = "SELECT Count(*) AS Patients FROM tblPatients WHERE Sex='Female'"
+        f.cmdRun.PerformClick()
+    End Sub
+
     ' Runs act on frmCTC2DB, opened from ParentForm's list as a modal dialog, then closes it. The form
     ' adds ",51922" to the login's server name, so the session's server is given as a bare host here.
     Shared Sub OnCtc2Db(act As Action(Of frmCTC2DB))
@@ -293,14 +305,7 @@ Public Class Ctc2Tests
         Dim rows As New List(Of String)
         Ui.Messages.Clear()
         OnCtc2Db(Sub(f)
-                     For Each p In paths
-                         Dim item = f.ListFiles.Items.Add("")
-                         item.SubItems.Add(p)
-                         item.Checked = True
-                     Next
-                     f.ComboIndicator.Text = "CustomQuery"
-                     f.CustomQuery.Text = "SELECT Count(*) AS Patients FROM tblPatients WHERE Sex='Female'"
-                     f.cmdRun.PerformClick()
+                     CountFemalePatients(f, paths)
                      rows = f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & " " & i.SubItems(3).Text & " " & i.SubItems(i.SubItems.Count - 1).Text).ToList()
                  End Sub)
         Assert.Equal("02011401 CTC2 Test Facility 2|02010001 Facility Three 2", String.Join("|", rows))

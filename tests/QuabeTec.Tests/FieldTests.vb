@@ -34,6 +34,18 @@ Public Class FieldTests
         cb.SelectedIndex = cb.FindStringExact(text)
     End Sub
 
+    ' Patient tracking for Facility Three (Region Two, District Two A) and a month of 2025.
+    Private Shared Function OpenTracking(month As String) As frmTracking
+        Open("Tracking")
+        Dim f = QuabeTec.My.MyProject.Forms.frmTracking
+        Choose(f.ComboRegion, "Region Two")
+        Choose(f.ComboDistrict, "District Two A")
+        Choose(f.ComboFacility, "Facility Three")
+        Choose(f.ComboYear, "2025")
+        Choose(f.ComboQuater, month)
+        Return f
+    End Function
+
     <Fact>
     Public Sub TracingListsTheDefaulterAndSavesAndDeletesTheOutcome()
         Session.LogIn()
@@ -44,13 +56,7 @@ Public Class FieldTests
         Sql("CTC2DataAnalysis", "INSERT INTO tblAppointments (FormNumber, PatientID, DateOfAppointment) VALUES ('02010001', @p0, '2025-03-10')", Patient)
         Try
             Ui.Run(Sub()
-                       Open("Tracking")
-                       Dim f = QuabeTec.My.MyProject.Forms.frmTracking
-                       Choose(f.ComboRegion, "Region Two")
-                       Choose(f.ComboDistrict, "District Two A")
-                       Choose(f.ComboFacility, "Facility Three")
-                       Choose(f.ComboYear, "2025")
-                       Choose(f.ComboQuater, "Mar")
+                       Dim f = OpenTracking("Mar")
                        Assert.Equal(1, f.ListView1.Items.Count)
                        f.ListView1.Items(0).Selected = True
                        Click(f.ListView1)
@@ -86,13 +92,7 @@ Public Class FieldTests
         Sql("CTC2DataAnalysis", "INSERT INTO tblTracing (FacilityID, ReportYear, ReportMonth, PatientID, TracingDate, TracingOutcomeID, CauseOfDeath, ReasonDefaultingID) VALUES ('02010001', '2025', 'Apr', @p0, '2025-04-20', 3, 'Unknown Cause', 2)", traced)
         Try
             Ui.Run(Sub()
-                       Open("Tracking")
-                       Dim f = QuabeTec.My.MyProject.Forms.frmTracking
-                       Choose(f.ComboRegion, "Region Two")
-                       Choose(f.ComboDistrict, "District Two A")
-                       Choose(f.ComboFacility, "Facility Three")
-                       Choose(f.ComboYear, "2025")
-                       Choose(f.ComboQuater, "Apr")
+                       Dim f = OpenTracking("Apr")
                        Dim shown = Function(i As Integer)
                                        f.ListView1.Items(i).Selected = True
                                        Click(f.ListView1)

@@ -351,14 +351,7 @@ Public Class ReportTests
         Dim rows As New List(Of String), t0 = Now
         Try
             Ctc2Tests.OnCtc2Db(Sub(f)
-                                   For Each p In paths
-                                       Dim item = f.ListFiles.Items.Add("")
-                                       item.SubItems.Add(p)
-                                       item.Checked = True
-                                   Next
-                                   f.ComboIndicator.Text = "CustomQuery"
-                                   f.CustomQuery.Text = "SELECT Count(*) AS Patients FROM tblPatients WHERE Sex='Female'"
-                                   f.cmdRun.PerformClick()
+                                   Ctc2Tests.CountFemalePatients(f, paths)
                                    For Each i As ListViewItem In f.ListView1.Items
                                        rows.Add(String.Join("|", From c As ColumnHeader In f.ListView1.Columns Where c.Width <> 0 Select i.SubItems(c.Index).Text))
                                    Next
@@ -406,19 +399,24 @@ Public Class ReportTests
         Assert.Contains("F12 CDC|Apr-Jun  2024|-2", rows)
     End Sub
 
-    <Fact>
-    Public Sub DatimImportFileListsFinalImportAndRefreshesDatimExport()
+    ' The DATIM import file of USAID PnP for a quarter of 2024: its rows as data element|period|org unit|option combo|value.
+    Private Function DatimImportRows(quarter As String) As List(Of String)
         Dim t0 = Now
         Start("frmDATIMImportFile", Sub(f)
                                         Dim d = CType(f, frmDATIMImportFile)
                                         d.ComboProjectName.Text = "USAID PnP"
                                         d.ComboUse.Text = "DATIM Import"
                                         d.comboYear.Text = "2024"
-                                        d.ComboQuarter.Text = "Jan-Mar"
+                                        d.ComboQuarter.Text = quarter
                                         d.cmdOk.PerformClick()
                                     End Sub)
         Dim s = Shown("Book*.xlsx", t0).GetSheetAt(0)
-        Dim rows = Enumerable.Range(2, s.LastRowNum).Select(Function(r) String.Join("|", {"A", "B", "C", "D", "F"}.Select(Function(c) Cell(s, c & r)))).ToList()
+        Return Enumerable.Range(2, s.LastRowNum).Select(Function(r) String.Join("|", {"A", "B", "C", "D", "F"}.Select(Function(c) Cell(s, c & r)))).ToList()
+    End Function
+
+    <Fact>
+    Public Sub DatimImportFileListsFinalImportAndRefreshesDatimExport()
+        Dim rows = DatimImportRows("Jan-Mar")
         Assert.Contains("DE9130|2024Q1|OU9012|COC9130|70", rows)
         Assert.Contains("DE9131|2024Q1|OU9012|COC9131|-10", rows)
         Assert.Contains("DE9130|2024Q1|OU9013|COC9130|100", rows)
@@ -434,28 +432,13 @@ Public Class ReportTests
         Dim before = String.Join(",", ReportData.Query("SELECT IndicatorName FROM tblIndicatorDefinition").Rows.Cast(Of DataRow).Select(Function(r) "'" & CStr(r(0)) & "'").Concat({"''"}))
         Try
             Ui.Messages.Clear()
-            Ui.Run(Sub()
-                       Dim lv = CType(Session.Main, ParentForm).ListView1
-                       lv.SelectedItems.Clear()
-                       lv.Items("IndicatorDefinitions").Selected = True
-                       GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lv, {EventArgs.Empty})
-                   End Sub)
+            Ui.Run(Sub() Ctc2Tests.OpenItem("IndicatorDefinitions"))
             Assert.Equal(14, Ui.Messages.Where(Function(m) m = "Variable Definition successfully generated").Count())
             For Each v In {"1001, 'M25to49_NewART', 4", "1001, 'F25to49_NewART', 6", "1001, 'M25to49_NewCare', 20", "1002, 'M25to49_NewART', 3"}
                 Dim p = v.Split(","c)
                 ReportData.Exec("INSERT INTO AllDataValue SELECT " & p(0) & ", 2433, 40, IndicatorID, " & p(2) & " FROM tblIndicatorDefinition WHERE IndicatorName = " & p(1))
             Next
-            Dim t0 = Now
-            Start("frmDATIMImportFile", Sub(f)
-                                            Dim d = CType(f, frmDATIMImportFile)
-                                            d.ComboProjectName.Text = "USAID PnP"
-                                            d.ComboUse.Text = "DATIM Import"
-                                            d.comboYear.Text = "2024"
-                                            d.ComboQuarter.Text = "Jul-Sep"
-                                            d.cmdOk.PerformClick()
-                                        End Sub)
-            Dim s = Shown("Book*.xlsx", t0).GetSheetAt(0)
-            Dim rows = Enumerable.Range(2, s.LastRowNum).Select(Function(r) String.Join("|", {"A", "B", "C", "D", "F"}.Select(Function(c) Cell(s, c & r)))).ToList()
+            Dim rows = DatimImportRows("Jul-Sep")
             Assert.Contains("TXNEW2549de|2024Q3|OU1001|TXNEW2549co|10", rows)
             Assert.Contains("TXNEW2549de|2024Q3|OU1002|TXNEW2549co|3", rows)
         Finally
