@@ -79,8 +79,8 @@ Partial Public Class frmCTC2DB
         Next
     End Sub
     ''' <summary>
-    ''' Lists only the top folder, because Dir does not descend into subfolders. Each row's text is
-    ''' the full path.
+    ''' Lists only the top folder, because Dir does not descend into subfolders. Each row's text and
+    ''' its second column (where Run and OK read it) are the full path.
     ''' </summary>
     Public Function ListFilesInFolder(ByVal FolderPath As String, ByVal Extension As String, ByVal lvList As ListView)
         ' Search and add filenames into a listview control
@@ -103,7 +103,7 @@ Partial Public Class frmCTC2DB
             Next
             ' If original files no increment
             If Dups = 0 Then
-                lvList.Items.Add(FolderPath & "\" & FileName)
+                lvList.Items.Add(FolderPath & "\" & FileName).SubItems.Add(FolderPath & "\" & FileName)
             End If
             FileName = Dir()
         End While

@@ -28,6 +28,7 @@ for f in "$root"/src/Database/*.sql; do
   case $n in DatastoreV1|CTC2DataAnalysis) load mdf_$n "$f";; esac # the user instance's DataStore.mdf, CTC2DataAnalysis.mdf
 done
 mkdir -p /tmp/quabetec-ntlm && [ -f /tmp/quabetec-ntlm/users ] || echo "WORKGROUP:$(id -un):standin" > /tmp/quabetec-ntlm/users
+[ -f "$here/bin/Debug/SqlServer.exe" ] || dotnet build "$here/SqlServer.vbproj" -nologo -v q >/dev/null
 up() { (exec 3<>/dev/tcp/127.0.0.1/51922) 2>/dev/null; }
 if ! up; then
   nohup mono "$here/bin/Debug/SqlServer.exe" >"${TMPDIR:-/tmp}/sqlserver-standin.log" 2>&1 &

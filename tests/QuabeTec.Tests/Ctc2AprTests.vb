@@ -3,50 +3,12 @@ Imports MySql.Data.MySqlClient
 
 ' SAPR/APR from a CTC2 database (job 26), KVP/PrEP from TAS (jobs 22, 24): part of Ctc2Tests, reusing its helpers.
 Partial Public Class Ctc2Tests
-    Const EndD = "#"" & EndDate & ""#", StartD = "#"" & StartDate & ""#"
-    Const Band = "IIf(Age<1,'LT1',IIf(Age<5,'1to4',IIf(Age>={0},'{0}Plus',(Int(Age/5)*5) & 'to' & (Int(Age/5)*5+4))))"
-
-    ' The plainest stored queries frmAPR reads (the library ships none). TX_CURR: on ART, last visit within 90 days of
-    ' EndDate, no status (death, transfer...) by then; the others build on it by {QueryID}.
-    Shared ReadOnly AprQueries As New Dictionary(Of String, String) From {
-        {"TX_CURR", "SELECT PatientID, Sex, Age, SexID & " & Band.Replace("{0}", "65") & " AS AgeGroup_65Plus, SexID & " & Band.Replace("{0}", "50") & " AS AgeGroup_50Plus, LastVisitDate, SexID " &
-            "FROM (SELECT A.PatientID, P.Sex, IIf(P.Sex='Male','M','F') AS SexID, DateDiff('yyyy',P.DateOfBirth," & EndD & ")+Int(Format(" & EndD & ",'mmdd')<Format(P.DateOfBirth,'mmdd')) AS Age, A.LastVisitDate " &
-            "FROM tblPatients AS P INNER JOIN (SELECT PatientID, Max(VisitDate) AS LastVisitDate FROM tblVisits WHERE VisitDate<=" & EndD & " AND ARVStatusCode Not In (1,5) GROUP BY PatientID) AS A ON P.PatientID=A.PatientID " &
-            "WHERE A.LastVisitDate>DateAdd('d',-90," & EndD & ") AND A.PatientID Not In (SELECT PatientID FROM tblStatus WHERE StatusDate<=" & EndD & ")) AS T"},
-        {"DateFirstART", "SELECT F.PatientID, IIf(O.DateStartARTAtAnotherClinic<F.FirstVisit,O.DateStartARTAtAnotherClinic,F.FirstVisit) AS DateStartART, IIf(O.DateStartARTAtAnotherClinic<F.FirstVisit,'Yes','No') AS TI, F.FirstVisit AS FirstARVAtThisFacility " &
-            "FROM (SELECT PatientID, Min(VisitDate) AS FirstVisit FROM tblVisits WHERE VisitDate<=" & EndD & " AND ARVStatusCode Not In (1,5) GROUP BY PatientID) AS F LEFT JOIN tblStartARTanotherClinic AS O ON F.PatientID=O.PatientID"},
-        {"Status_EndMonth", "SELECT S.PatientID, S.Status FROM tblStatus AS S INNER JOIN (SELECT PatientID, Max(StatusDate) AS LastDate FROM tblStatus WHERE StatusDate<=" & EndD & " GROUP BY PatientID) AS L ON S.PatientID=L.PatientID AND S.StatusDate=L.LastDate"},
-        {"CD4Test_Final", "SELECT PatientID, ResultNumeric AS HVLResults, IIf(ResultNumeric<200,'_CD4L200','_CD4G200') AS AgeCat FROM tblTests WHERE TestTypeID='CD4' AND TestDate>=" & StartD & " AND TestDate<=" & EndD},
-        {"IIT", "SELECT PatientID, M AS TX_Interuption_Months, IIf(M<3,'TX_RTT_LT3',IIf(M<6,'TX_RTT_LT3to5','TX_RTT_6Plus')) AS IndicatorName FROM (SELECT L.PatientID, DateDiff('m',Max(V.VisitDate),L.LastVisit) AS M " &
-            "FROM (SELECT PatientID, Max(VisitDate) AS LastVisit FROM tblVisits WHERE VisitDate<=" & EndD & " GROUP BY PatientID) AS L INNER JOIN tblVisits AS V ON L.PatientID=V.PatientID WHERE V.VisitDate<L.LastVisit GROUP BY L.PatientID, L.LastVisit) AS G"},
-        {"TX_CURR_MMD_Aggregate", "SELECT AgeGroup, Count(PatientID) AS Total FROM (SELECT PatientID, 'TX_CURR_' & AgeGroup_65Plus AS AgeGroup FROM ({TX_CURR}) AS C " &
-            "UNION ALL SELECT C.PatientID, IIf(V.NumDaysDispensed>=180,'MMD6_',IIf(V.NumDaysDispensed>=90,'MMD35_','MMD3_')) & C.AgeGroup_50Plus FROM ({TX_CURR}) AS C INNER JOIN tblVisits AS V ON C.PatientID=V.PatientID AND C.LastVisitDate=V.VisitDate " &
-            "UNION ALL SELECT C.PatientID, 'TX_NEW_' & C.AgeGroup_65Plus FROM ({TX_CURR}) AS C INNER JOIN ({DateFirstART}) AS F ON C.PatientID=F.PatientID WHERE F.DateStartART>=" & StartD & " AND F.TI='No') AS U GROUP BY AgeGroup"},
-        {"BP_Aggregate", "SELECT AgeGroup, Count(PatientID) AS Total FROM (SELECT PatientID, 'Den_TX_HIV_HTN_' & AgeGroup_65Plus AS AgeGroup FROM ({TX_CURR}) AS C WHERE Age>=15) AS B GROUP BY AgeGroup"},
-        {"VL_Last", "SELECT C.PatientID, C.AgeGroup_50Plus, T.TestDate, T.ResultNumeric, V.NowPregnant FROM (({TX_CURR}) AS C INNER JOIN tblTests AS T ON C.PatientID=T.PatientID) INNER JOIN tblVisits AS V ON C.PatientID=V.PatientID AND C.LastVisitDate=V.VisitDate " &
-            "WHERE T.TestTypeID='HVL' AND T.TestDate>DateAdd('m',-12," & EndD & ") AND T.TestDate=(SELECT Max(TestDate) FROM tblTests WHERE PatientID=C.PatientID AND TestTypeID='HVL' AND TestDate<=" & EndD & ")"},
-        {"ViralLoadTestingTotal_Aggregate", "SELECT AgeGroup, Count(PatientID) AS Total FROM (SELECT PatientID, 'TVT' & AgeGroup_50Plus AS AgeGroup FROM ({VL_Last}) AS B " &
-            "UNION ALL SELECT PatientID, 'TVS' & AgeGroup_50Plus FROM ({VL_Last}) AS B WHERE ResultNumeric<1000) AS U GROUP BY AgeGroup"},
-        {"ViralLoadTestingTotal_Pregnant_Aggregate", "SELECT 'TVTFPreg' AS AgeGroup, Count(PatientID) AS Total FROM ({VL_Last}) AS B WHERE NowPregnant='Yes'"},
-        {"ViralLoadTestingTotal_BFeed_Aggregate", "SELECT 'TVTFBFeed' AS AgeGroup, Count(PatientID) AS Total FROM ({VL_Last}) AS B WHERE NowPregnant='Breastfeeding'"},
-        {"TX_CURR_TPT_Aggregate", "SELECT AgeGroup1, Count(PatientID) AS Total FROM (" &
-            "SELECT PatientID, 'CumIPTStart_' & AgeGroup_50Plus AS AgeGroup1 FROM ({TX_CURR}) AS C WHERE PatientID In (SELECT PatientID FROM tblVisits WHERE TBRXIPTID In ('START IPT','START INH','START 3HP') AND VisitDate<=" & EndD & ") " &
-            "UNION ALL SELECT PatientID, 'IPTStart_' & AgeGroup_50Plus FROM ({TX_CURR}) AS C WHERE PatientID In (SELECT PatientID FROM tblVisits WHERE TBRXIPTID In ('START IPT','START INH','START 3HP') AND VisitDate>=" & StartD & " AND VisitDate<=" & EndD & ") " &
-            "UNION ALL SELECT PatientID, 'CumIPTComplete_' & AgeGroup_50Plus FROM ({TX_CURR}) AS C WHERE PatientID In (SELECT PatientID FROM tblVisits WHERE TBRXIPTID='CPLT IPT' AND VisitDate<=" & EndD & ")) AS U GROUP BY AgeGroup1"},
-        {"ViralLoad_Aggregate", "SELECT AgeGroup2, Count(PatientID) AS Total FROM (" &
-            "SELECT C.PatientID, 'HVL_Eligible_' & C.AgeGroup_50Plus AS AgeGroup2 FROM ({TX_CURR}) AS C INNER JOIN ({DateFirstART}) AS F ON C.PatientID=F.PatientID WHERE F.DateStartART<=DateAdd('m',-6," & EndD & ") " &
-            "UNION ALL SELECT PatientID, 'HVL_Test_' & AgeGroup_50Plus FROM ({VL_Last}) AS B WHERE TestDate>=" & StartD & " " &
-            "UNION ALL SELECT PatientID, 'HVL_Suppressed_' & AgeGroup_50Plus FROM ({VL_Last}) AS B WHERE TestDate>=" & StartD & " AND ResultNumeric<1000) AS U GROUP BY AgeGroup2"}}
-
     ' Job 26 on MakeCtc2's file plus: P1 visit 2024-09-20 (IPT started 2024-05-10, completed 2025-02-10, screened
     ' negative), VL 40 on 2025-02-10; P2 screened TB suspect and started TB treatment; P5 Female 1984, on ART
     ' 2024-12-15, died 2025-02-01. At 31/Mar/2025 TX_CURR is P1 (M30to34, back after a 5-month gap) and P2 (F5to9, new).
     <Fact>
     Public Sub AprFromCtc2Database()
         Session.LogIn()
-        For Each q In AprQueries
-            StoreQuery(q.Key, q.Value)
-        Next
         Dim path = MakeCtc2(Hfr)
         Dim cn As New ADODB.Connection
         cn.Open("Data Source=" & path)
@@ -71,9 +33,6 @@ Partial Public Class Ctc2Tests
         Ui.Answer = PickFile(path)
         Ui.Run(Sub() f.cmdCTC2.PerformClick())
         Ui.Answer = Nothing
-        For Each q In AprQueries.Keys
-            DropQuery(q)
-        Next
         Dim vals As New List(Of String), ids As New Dictionary(Of String, Integer)
         Ui.Run(Sub()
                    For Each t In AllControls(f.tabcontrol_SAPR_APR).OfType(Of TextBox)().Where(Function(x) Val(x.Text) <> 0 AndAlso Not x.Name.Contains("Total"))

@@ -127,26 +127,6 @@ Public Class Ctc2Tests
         End Using
     End Sub
 
-    ' Stores a query in the program's query library (tblQueryRef) and reloads the library.
-    Shared Sub StoreQuery(id As String, text As String)
-        Exec("DELETE FROM tblQueryRef WHERE QueryID = @u", id)
-        Exec("INSERT INTO tblQueryRef (QueryID, Category, ID, Description, QueryText) VALUES (@u, 'CTC2', 1, @p1, @p2)", id, id, text)
-        Ui.Run(Sub() ModVariables.LoadQuery())
-    End Sub
-
-    Shared Sub DropQuery(id As String)
-        Exec("DELETE FROM tblQueryRef WHERE QueryID = @u", id)
-        Ui.Run(Sub() ModVariables.LoadQuery())
-    End Sub
-
-    ' Plain stored queries in the form the program expects (placeholders " & EndDate & " etc.).
-    Const HtsQuery = "SELECT AgeGroup, Count(PatientID) AS Total FROM (SELECT PatientID, IIf(Result='Positive','POS2_','TST2_') & IIf(Sex='Male','M','F') & " &
-        "IIf(Age<20,'15TO19',IIf(Age<25,'20TO24','25TO29')) AS AgeGroup FROM tblExportHTC WHERE TestDate>=#"" & StartDate & ""# AND TestDate<=#"" & EndDate & ""# " &
-        "AND POS='"" & POS & ""') AS A GROUP BY AgeGroup"
-    ' frmKP looks for the placeholders with a backslash before each quote.
-    Const SelfQuery = "SELECT AgeGroup, Count(PatientID) AS Total FROM (SELECT PatientID, 'HTS_SELF_Self_ResultReturned_Un_Assisted_' & IIf(Sex='Male','M','F') & " &
-        "IIf(Age<25,'20to24','25to29') AS AgeGroup FROM tblExportHTC WHERE TestDate>=#\"" & StartDate & \""# AND TestDate<=#\"" & EndDate & \""# AND POS='\"" & POS & \""') AS A GROUP BY AgeGroup"
-
     ' Job 11 on MakeCtc2's file plus patients on ART, 50 and over: P5, P6, P7 and P8 since March 2024, who in
     ' Jan-Mar 2025 stop ART, are transferred out, die, or are not seen; P9 and P10 since 2016, not seen at the
     ' end of 2017, back in care in Feb 2025. Section 3 at 31/Mar/2025: stopped P5, transferred P6, died P4 and
@@ -198,7 +178,6 @@ Public Class Ctc2Tests
     <Fact>
     Public Sub HtsReportFromCtc2Database()
         Session.LogIn()
-        StoreQuery("HTS_Testing_Report", HtsQuery)
         Dim path = MakeCtc2(Hfr)
         Dim f As frmHTC = Nothing
         Ui.Messages.Clear()
@@ -210,7 +189,6 @@ Public Class Ctc2Tests
         Ui.Answer = PickFile(path)
         Ui.Run(Sub() f.CTC2DB.PerformClick())
         Ui.Answer = Nothing
-        DropQuery("HTS_Testing_Report")
         ' H1 and H2 at POS 20 in Jan; H3 (Feb) and H4 (POS 175) left out. The save goes through SaveData
         ' (batched update); the values are read from the form's panel it saved.
         Dim vals As New List(Of String)
@@ -223,7 +201,6 @@ Public Class Ctc2Tests
     <Fact>
     Public Sub HtsSelfFromCtc2Database()
         Session.LogIn()
-        StoreQuery("HTS_SELF_Test_Report", SelfQuery)
         Dim path = MakeCtc2(Hfr)
         Dim f As frmKP = Nothing
         Ui.Messages.Clear()
@@ -238,7 +215,6 @@ Public Class Ctc2Tests
         Ui.Answer = PickFile(path)
         Ui.Run(Sub() f.cmdCTC2.PerformClick())
         Ui.Answer = Nothing
-        DropQuery("HTS_SELF_Test_Report")
         Dim vals As New List(Of String)
         Ui.Run(Sub() vals = AllControls(f.TableLayoutPanel_HTS_SELF).OfType(Of TextBox)().Where(Function(t) Val(t.Text) <> 0 AndAlso Not t.Name.Contains("Total")).Select(Function(t) t.Name & "=" & t.Text).ToList())
         Assert.Equal("HTS_SELF_Self_ResultReturned_Un_Assisted_M20to24=1", String.Join("|", vals))
@@ -296,20 +272,47 @@ Public Class Ctc2Tests
         Assert.Equal(0, Count("tblPatients") + Count("tblVisits"))
     End Sub
 
-    ' Custom SQL over two checked CTC2 files: one result row per file, named by its facility; each
-    ' file gets tblSetupAgeGroup from the server's age groups first.
+    ' Job 60: "Add Files" lists a folder's two CTC2 files once however often it is pressed; the analysis offers the
+    ' library's categories and runs TX_CURR and NET_LOSS (TX_ML) over both files for Jan-Mar 2025, a row per patient
+    ' under the file's facility. In the first file P5 (Female 1984, seen 2024-12-15) died on 2025-02-01: in TX_CURR at
+    ' 31/Dec/2024, lost by 31/Mar/2025. Each file gets tblSetupAgeGroup from the server's age groups first.
     <Fact>
     Public Sub AnalysisOverCtc2Databases()
         Session.LogIn()
-        Dim paths = {MakeCtc2(Hfr), MakeCtc2("02010001")}
-        Dim rows As New List(Of String)
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "ctc2_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Dim paths = {IO.Path.Combine(folder, "a.mdb"), IO.Path.Combine(folder, "b.mdb")}
+        IO.File.Move(MakeCtc2(Hfr), paths(0))
+        IO.File.Move(MakeCtc2("02010001"), paths(1))
+        Dim cn As New ADODB.Connection, rs As New ADODB.Recordset
+        cn.Open("Data Source=" & paths(0))
+        For Each s In {"INSERT INTO tblPatients (PatientID, DateOfBirth, Sex) VALUES ('P5', '1984-03-01 00:00:00', 'Female')",
+                       "INSERT INTO tblVisits (PatientID, VisitDate, ARVStatusCode) VALUES ('P5', '2024-12-15 00:00:00', 2)",
+                       "INSERT INTO tblStatus VALUES ('P5', '2025-02-01 00:00:00', 'Died')"}
+            cn.Execute(s)
+        Next
+        cn.Close()
+        Dim categories As New List(Of String), listed = 0, rows As New List(Of String)
         Ui.Messages.Clear()
         OnCtc2Db(Sub(f)
-                     CountFemalePatients(f, paths)
-                     rows = f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & " " & i.SubItems(3).Text & " " & i.SubItems(i.SubItems.Count - 1).Text).ToList()
+                     f.txtFolderPath.Text = folder
+                     f.StartDate1.Value = #1/1/2025#
+                     f.EndDate2.Value = #3/31/2025#
+                     categories = f.ComboboxCategory.Items.Cast(Of Object)().Select(Function(c) c.ToString()).OrderBy(Function(c) c).ToList()
+                     ' Run unticks each file; Add Files ticks them again. Columns: 7 AgeGroup_65Plus (TX_CURR), 13 AgeGroup (NET_LOSS).
+                     For Each q In {("TX_CURR", "TX_CURR", 10), ("TX_ML", "NET_LOSS", 13)}
+                         f.cmdAddFiles.PerformClick()
+                         f.ComboboxCategory.SelectedItem = q.Item1
+                         f.ComboIndicator.SelectedIndex = f.ComboIndicator.FindStringExact(q.Item2)
+                         f.cmdRun.PerformClick()
+                         rows.Add(q.Item2 & ": " & String.Join("|", f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & " " & i.SubItems(7).Text & " " & i.SubItems(q.Item3).Text).OrderBy(Function(r) r)))
+                     Next
+                     listed = f.ListFiles.Items.Count
                  End Sub)
-        Assert.Equal("02011401 CTC2 Test Facility 2|02010001 Facility Three 2", String.Join("|", rows))
-        Dim cn As New ADODB.Connection, rs As New ADODB.Recordset
+        Assert.Equal("HTS|Pivot|TX_CURR|TX_ML|TX_RTT|VL", String.Join("|", categories))
+        Assert.Equal(2, listed)
+        Assert.Equal({"TX_CURR: 02010001 P1 M30to34|02010001 P2 F5to9|02011401 P1 M30to34|02011401 P2 F5to9", "NET_LOSS: 02011401 P5 TX_ML_Death_F40to44"}, rows)
+        Assert.Equal({"4", "4", "1", "1"}, Ui.Messages)
         cn.Open("Data Source=" & paths(0))
         rs.Open("SELECT AgeGroup FROM tblSetupAgeGroup WHERE FineAgeID = 12", cn)
         Assert.Equal("50+", CStr(rs.Fields("AgeGroup").Value))
