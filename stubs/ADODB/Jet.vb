@@ -9,7 +9,7 @@ Namespace ADODB
         Private ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
         Private ReadOnly DateForms As String() = {"yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd", "yyyy-MM-dd HH:mm:ss.FFFFFFF", "d/MMM/yyyy", "M/d/yyyy", "d-MMM-yyyy"}
 
-        ' #dd/MMM/yyyy# -> 'yyyy-MM-dd HH:mm:ss', & -> ||, 1Name/AS 1 -> [1Name]/AS [1], "x" -> 'x' (case-blind like Jet), [a.b] -> [a].[b], True/False -> -1/0,
+        ' #dd/MMM/yyyy# -> 'yyyy-MM-dd HH:mm:ss', & -> || (then JetConcat), 1Name/AS 1 -> [1Name]/AS [1], "x" -> 'x' (case-blind like Jet), [a.b] -> [a].[b], True/False -> -1/0,
         ' IsNull(/Left(/Right( (SQLite keywords) -> JetIsNull(/JetLeft(/JetRight(, and Int(a<b) -> Int(-(a<b)) since a Jet comparison yields -1.
         Function ToSqlite(s As String) As String
             Dim o As New Text.StringBuilder, i = 0, negs As New Stack(Of Boolean), prev = ""
@@ -61,7 +61,99 @@ Namespace ADODB
                     o.Append(c) : i += 1
                 End If
             End While
-            Return FlattenIIf(ExpandAliases(o.ToString()))
+            Return FlattenIIf(JetConcats(ExpandAliases(o.ToString())))
+        End Function
+
+        ' SQLite's || gives Null when a part is Null; Jet's & takes a Null part as empty text (Null only when all parts are).
+        ' Each chain a || b || c becomes JetConcat(a, b, c); an operand takes its arithmetic along, which binds tighter than &.
+        Private Function JetConcats(s As String) As String
+            Do
+                Dim t = Regex.Matches(s, "'(?:[^']|'')*'|\[[^\]]*\]|\w+|\|\||\s+|.", RegexOptions.Singleline).Cast(Of Match)().Select(Function(m) m.Value).ToList()
+                Dim k = t.IndexOf("||"), en As Integer
+                If k < 0 Then Return s
+                Dim st = OperandStart(t, k), parts As New List(Of String) From {String.Concat(t.GetRange(st, k - st)).Trim()}
+                Do
+                    en = OperandEnd(t, k)
+                    parts.Add(JetConcats(String.Concat(t.GetRange(k + 1, en - k - 1))).Trim())
+                    k = Fwd(t, en)
+                Loop While k < t.Count AndAlso t(k) = "||"
+                s = String.Concat(t.GetRange(0, st)) & "JetConcat(" & String.Join(", ", parts) & ") COLLATE NOCASE" & String.Concat(t.Skip(en))
+            Loop
+        End Function
+
+        ' The first token of the operand left of the token at k.
+        Private Function OperandStart(t As List(Of String), k As Integer) As Integer
+            Dim i = Back(t, k - 1)
+            Do
+                If t(i).ToUpperInvariant() = "NOCASE" Then i = Back(t, Back(t, i - 1) - 1)
+                If t(i) = ")" Then
+                    i = Pair(t, i, -1)
+                    Dim f = Back(t, i - 1)
+                    If f >= 0 AndAlso IsName(t(f)) Then i = f
+                End If
+                While i >= 2 AndAlso t(i - 1) = "." AndAlso Regex.IsMatch(t(i - 2), "^[\w\[]")
+                    i -= 2
+                End While
+                Dim o = Back(t, i - 1)
+                If o < 0 OrElse Not IsArithmetic(t(o)) Then Return i
+                Dim p = Back(t, o - 1)
+                If p < 0 OrElse Not (IsName(t(p)) OrElse t(p) = ")" OrElse t(p).StartsWith("'")) Then Return If(t(o) = "-", o, i)
+                i = p
+            Loop
+        End Function
+
+        ' The token after the operand right of the token at k.
+        Private Function OperandEnd(t As List(Of String), k As Integer) As Integer
+            Dim i = Fwd(t, k + 1)
+            Do
+                If t(i) = "-" Then i = Fwd(t, i + 1)
+                If t(i) = "(" Then
+                    i = Pair(t, i, 1)
+                ElseIf IsName(t(i)) AndAlso Fwd(t, i + 1) < t.Count AndAlso t(Fwd(t, i + 1)) = "(" Then
+                    i = Pair(t, Fwd(t, i + 1), 1)
+                End If
+                While i + 2 < t.Count AndAlso t(i + 1) = "." AndAlso Regex.IsMatch(t(i + 2), "^[\w\[]")
+                    i += 2
+                End While
+                Dim c = Fwd(t, i + 1)
+                If c < t.Count AndAlso t(c).ToUpperInvariant() = "COLLATE" Then i = Fwd(t, c + 1) : c = Fwd(t, i + 1)
+                If c >= t.Count OrElse Not IsArithmetic(t(c)) Then Return i + 1
+                i = Fwd(t, c + 1)
+            Loop
+        End Function
+
+        ' A name, number or [name], not an SQL word.
+        Private Function IsName(x As String) As Boolean
+            Return Regex.IsMatch(x, "^[\w\[]") AndAlso Not {"SELECT", "WHERE", "AND", "OR", "NOT", "ON", "WHEN", "THEN", "ELSE", "IN", "BY", "AS", "IS", "LIKE", "BETWEEN", "HAVING", "DISTINCT"}.Contains(x.ToUpperInvariant())
+        End Function
+
+        Private Function IsArithmetic(x As String) As Boolean
+            Return (x.Length = 1 AndAlso "+-*/\^".Contains(x)) OrElse x.ToUpperInvariant() = "MOD"
+        End Function
+
+        ' The next non-space token from i on (t.Count if none), the last one at or before i (-1 if none).
+        Private Function Fwd(t As List(Of String), i As Integer) As Integer
+            While i < t.Count AndAlso t(i).Trim() = ""
+                i += 1
+            End While
+            Return i
+        End Function
+
+        Private Function Back(t As List(Of String), i As Integer) As Integer
+            While i >= 0 AndAlso t(i).Trim() = ""
+                i -= 1
+            End While
+            Return i
+        End Function
+
+        ' The parenthesis that pairs with the one at i, looking in direction d.
+        Private Function Pair(t As List(Of String), i As Integer, d As Integer) As Integer
+            Dim depth = 0
+            Do
+                If t(i) = "(" Then depth += d Else If t(i) = ")" Then depth -= d
+                If depth = 0 Then Return i
+                i += d
+            Loop
         End Function
 
         ' Jet lets a select item use the alias of an earlier item; SQLite does not, so the alias gives way to its expression.
@@ -195,6 +287,7 @@ Namespace ADODB
         Public Overrides Function Invoke(a As Object()) As Object
             Dim n = Me.GetType().Name.Substring(2)
             If n = "IsNull" Then Return If(IsDBNull(a(0)), -1L, 0L)
+            If n = "Concat" Then Return If(a.All(Function(x) IsDBNull(x)), DBNull.Value, String.Concat(a.Select(Function(x) If(IsDBNull(x), "", Convert.ToString(x, CultureInfo.InvariantCulture)))))
             If n = "Switch" Then
                 For i = 0 To a.Length - 2 Step 2
                     If IsTrue(a(i)) Then Return a(i + 1)
@@ -258,6 +351,7 @@ Namespace ADODB
     <SqliteFunction(Name:="Val", Arguments:=1, FuncType:=FunctionType.Scalar)> Friend Class FnVal : Inherits JetFunction : End Class
     <SqliteFunction(Name:="JetIsNull", Arguments:=1, FuncType:=FunctionType.Scalar)> Friend Class FnIsNull : Inherits JetFunction : End Class
     <SqliteFunction(Name:="Switch", Arguments:=-1, FuncType:=FunctionType.Scalar)> Friend Class FnSwitch : Inherits JetFunction : End Class
+    <SqliteFunction(Name:="JetConcat", Arguments:=-1, FuncType:=FunctionType.Scalar)> Friend Class FnConcat : Inherits JetFunction : End Class
 
     ' Jet's First(): the first value of each group.
     <SqliteFunction(Name:="First", Arguments:=1, FuncType:=FunctionType.Aggregate)>

@@ -5,7 +5,8 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Ctc2Tests
     ' Job 26 on MakeCtc2's file plus: P1 visit 2024-09-20 (IPT started 2024-05-10, completed 2025-02-10, screened
     ' negative), VL 40 on 2025-02-10; P2 screened TB suspect and started TB treatment; P5 Female 1984, on ART
-    ' 2024-12-15, died 2025-02-01. At 31/Mar/2025 TX_CURR is P1 (M30to34, back after a 5-month gap) and P2 (F5to9, new).
+    ' 2024-12-15, died 2025-02-01; P6 Female 1960, on ART 2019-01-01, back 2025-03-01 with 90 days dispensed, no CD4 test.
+    ' At 31/Mar/2025 TX_CURR is P1 (M30to34, back after a 5-month gap), P2 (F5to9, new) and P6 (F65Plus, MMD F50Plus).
     <Fact>
     Public Sub AprFromCtc2Database()
         Session.LogIn()
@@ -17,7 +18,8 @@ Partial Public Class Ctc2Tests
             "UPDATE tblVisits SET TBRXIPTID = 'START IPT' WHERE PatientID = 'P1' AND VisitDate = '2024-05-10 00:00:00'",
             "UPDATE tblVisits SET TBRXIPTID = 'CPLT IPT', TBScreeningIDSameDayScreening = 'SC -ve' WHERE PatientID = 'P1' AND VisitDate = '2025-02-10 00:00:00'",
             "UPDATE tblVisits SET TBScreeningIDSameDayScreening = 'TB Susp', TBRXID = 'START TB' WHERE PatientID = 'P2'",
-            "INSERT INTO tblPatients (PatientID, DateOfBirth, Sex) VALUES ('P5', '1984-03-01 00:00:00', 'Female')",
+            "INSERT INTO tblPatients (PatientID, DateOfBirth, Sex) VALUES ('P5', '1984-03-01 00:00:00', 'Female'), ('P6', '1960-01-01 00:00:00', 'Female')",
+            "INSERT INTO tblVisits (PatientID, VisitDate, ARVStatusCode, NumDaysDispensed) VALUES ('P6', '2019-01-01 00:00:00', 2, 30), ('P6', '2025-03-01 00:00:00', 2, 90)",
             "INSERT INTO tblStatus VALUES ('P5', '2025-02-01 00:00:00', 'Died')",
             "INSERT INTO tblTests VALUES ('P1', 'HVL', '2025-02-10 00:00:00', '2025-02-20 00:00:00', 40)"}
             cn.Execute(s)
@@ -41,12 +43,13 @@ Partial Public Class Ctc2Tests
                    Next
                End Sub)
         Assert.Equal("CumIPTComplete_M30to34=1|CumIPTStart_M30to34=1|Den_NewART_IPT_MGT15=1|Den_ScreenNeg_AlreadyART_M30to34=1|Den_ScreenPos_NewART_F5to9=1|" &
-            "Den_TX_HIV_HTN_M30to34=1|HVL_Eligible_M30to34=1|HVL_Suppressed_M30to34=1|HVL_Test_M30to34=1|MMD3_F5to9=1|MMD3_M30to34=1|Num_NewART_IPT_MGT15=1|" &
-            "Num_NewTB_NewART_F5to9=1|TVSM30to34=1|TVTM30to34=1|TX_CURR_F5to9=1|TX_CURR_M30to34=1|TX_ML_Death_F40to44=1|TX_NEW_F5to9=1|TX_RTT_LT3to5=1|" &
+            "Den_TX_HIV_HTN_F65Plus=1|Den_TX_HIV_HTN_M30to34=1|HVL_Eligible_F50Plus=1|HVL_Eligible_M30to34=1|HVL_Suppressed_M30to34=1|HVL_Test_M30to34=1|" &
+            "MMD3_F5to9=1|MMD3_M30to34=1|MMD35_F50Plus=1|Num_NewART_IPT_MGT15=1|Num_NewTB_NewART_F5to9=1|TVSM30to34=1|TVTM30to34=1|TX_CURR_F5to9=1|" &
+            "TX_CURR_F65Plus=1|TX_CURR_M30to34=1|TX_ML_Death_F40to44=1|TX_NEW_F5to9=1|TX_RTT_12Plus=1|TX_RTT_6Plus=1|TX_RTT_F65Plus=1|TX_RTT_LT3to5=1|" &
             "TX_RTT_M30to34_CD4NotElig=1|TX_RTT_TXNEW_F5to9=1", String.Join("|", vals.OrderBy(Function(v) v)))
         Assert.Contains("TX_HTN record added successfully", Ui.Messages)
         ' Saved under each tab's POS: TX_NEW/CURR, TX_ML and TX_RTT 31, Viral Load 56, TX_TB 91, TB_PREV 92, HVL/TPT 27, TX_HTN 30.
-        For Each c In {("TX_CURR_M30to34", 31), ("TX_ML_Death_F40to44", 31), ("TX_RTT_LT3to5", 31), ("TVTM30to34", 56), ("Den_ScreenPos_NewART_F5to9", 91),
+        For Each c In {("TX_CURR_M30to34", 31), ("MMD35_F50Plus", 31), ("TX_ML_Death_F40to44", 31), ("TX_RTT_LT3to5", 31), ("TX_RTT_F65Plus", 31), ("TVTM30to34", 56), ("Den_ScreenPos_NewART_F5to9", 91),
                        ("Num_NewART_IPT_MGT15", 92), ("HVL_Test_M30to34", 27), ("CumIPTStart_M30to34", 27), ("Den_TX_HIV_HTN_M30to34", 30)}
             Assert.Equal(1, Saved(c.Item2)(ids(c.Item1)))
         Next

@@ -12,8 +12,8 @@ Public Class Ctc2Tests
     ' P2 Female 2016-05-01, enrolled 2025-01-20 on ART, TB screened
     ' P3 Female 1995-01-01, enrolled 2025-02-01 pregnant, not on ART (ARVStatusCode 1)
     ' P4 Male 1980-01-01, enrolled 2023-01-05 on ART, died 2024-12-01
-    ' HTS tests (tblCT): H1 Male 22 positive and H2 Female 27 at POS 20 in Jan 2025, H3 in Feb, H4 at POS 175;
-    ' S1 Male 21 self-test at POS 222 (HTS_SELF) in Jan.
+    ' HTS tests (tblCT): H1 Male 22 positive, H2 Female 27, H5 Male 3 positive and H6 Female 55 positive at POS 20 in Jan 2025,
+    ' H3 in Feb, H4 at POS 175; self-tests at POS 222 (HTS_SELF) in Jan: S1 Male 21, S2 Female 17 positive, S3 Male 55.
     Shared Function MakeCtc2(hfr As String) As String
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "ctc2_" & Guid.NewGuid().ToString("N") & ".mdb")
         IO.File.WriteAllBytes(path, {})
@@ -42,7 +42,9 @@ Public Class Ctc2Tests
             "INSERT INTO tblOtherMedication VALUES ('P1', '2025-02-10 00:00:00', 'Cotrimoxazole')",
             "INSERT INTO tblCT VALUES ('H1', '2025-01-10 00:00:00', 'Male', 22, '20', 'Positive'), ('H2', '2025-01-15 00:00:00', 'Female', 27, '20', 'Negative'), " &
                 "('H3', '2025-02-03 00:00:00', 'Female', 26, '20', 'Negative'), ('H4', '2025-01-12 00:00:00', 'Male', 23, '175', 'Negative'), " &
-                "('S1', '2025-01-11 00:00:00', 'Male', 21, '222', 'Negative')"}
+                "('H5', '2025-01-20 00:00:00', 'Male', 3, '20', 'Positive'), ('H6', '2025-01-21 00:00:00', 'Female', 55, '20', 'Positive'), " &
+                "('S1', '2025-01-11 00:00:00', 'Male', 21, '222', 'Negative'), ('S2', '2025-01-12 00:00:00', 'Female', 17, '222', 'Positive'), " &
+                "('S3', '2025-01-13 00:00:00', 'Male', 55, '222', 'Negative')"}
             cn.Execute(s)
         Next
         cn.Close()
@@ -189,11 +191,11 @@ Public Class Ctc2Tests
         Ui.Answer = PickFile(path)
         Ui.Run(Sub() f.CTC2DB.PerformClick())
         Ui.Answer = Nothing
-        ' H1 and H2 at POS 20 in Jan; H3 (Feb) and H4 (POS 175) left out. The save goes through SaveData
-        ' (batched update); the values are read from the form's panel it saved.
+        ' H1, H2, H5 and H6 at POS 20 in Jan, each tested (TST2_) and the positives also in POS2_; H3 (Feb) and H4 (POS 175)
+        ' left out. The save goes through SaveData (batched update); the values are read from the form's panel it saved.
         Dim vals As New List(Of String)
         Ui.Run(Sub() vals = AllControls(f.TableLayoutPanel25).OfType(Of TextBox)().Where(Function(t) Val(t.Text) <> 0).Select(Function(t) t.Name & "=" & t.Text).ToList())
-        Assert.Equal("POS2_M20TO24=1|TST2_F25TO29=1", String.Join("|", vals.Where(Function(v) Not v.Contains("TOTAL")).OrderBy(Function(v) v)))
+        Assert.Equal("POS2_F50PLUS=1|POS2_M1TO4=1|POS2_M20TO24=1|TST2_F25TO29=1|TST2_F50PLUS=1|TST2_M1TO4=1|TST2_M20TO24=1", String.Join("|", vals.Where(Function(v) Not v.Contains("TOTAL")).OrderBy(Function(v) v)))
         Assert.Contains("HTS index testing record added successfully", Ui.Messages)
         Wipe()
     End Sub
@@ -217,7 +219,8 @@ Public Class Ctc2Tests
         Ui.Answer = Nothing
         Dim vals As New List(Of String)
         Ui.Run(Sub() vals = AllControls(f.TableLayoutPanel_HTS_SELF).OfType(Of TextBox)().Where(Function(t) Val(t.Text) <> 0 AndAlso Not t.Name.Contains("Total")).Select(Function(t) t.Name & "=" & t.Text).ToList())
-        Assert.Equal("HTS_SELF_Self_ResultReturned_Un_Assisted_M20to24=1", String.Join("|", vals))
+        Assert.Equal("HTS_SELF_Self_HIVPositive_Un_Assisted_F15to19=1|HTS_SELF_Self_ResultReturned_Un_Assisted_F15to19=1|" &
+            "HTS_SELF_Self_ResultReturned_Un_Assisted_M20to24=1|HTS_SELF_Self_ResultReturned_Un_Assisted_M50Plus=1", String.Join("|", vals.OrderBy(Function(v) v)))
         Wipe()
     End Sub
 
