@@ -16,7 +16,7 @@ Partial Module ModCalculation
                 SumBoxes(frmPMTCT, "LD5Total" & Age, Names("LD5", {"a", "b", "c", "d", "e", "f", "g", "h"}, Age))
                 SumBoxes(frmPMTCT, "LD6Total" & Age, Names("LD6", {"a", "b", "c", "d", "e", "f", "g", "h"}, Age))
             End If
-            FormBox(frmPMTCT, "LD2Total2" & Age).Text = If(Val(FormBox(frmPMTCT, "LD1" & Age).Text) = 0, "", Format(Val(FormBox(frmPMTCT, "LD2a" & Age).Text) / Val(FormBox(frmPMTCT, "LD1" & Age).Text) * 100, "0.0"))
+            ShareBox(frmPMTCT, "LD2Total2" & Age, BoxSum(frmPMTCT, "LD2a" & Age), BoxSum(frmPMTCT, "LD1" & Age))
         Next
         For Each Total In GetType(frmPMTCT).GetProperties(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(p) p.Name.EndsWith("_Total") AndAlso Not p.Name.StartsWith("LD2Total2"))
             Dim Row As String = Total.Name.Substring(0, Total.Name.Length - 6)
@@ -25,7 +25,7 @@ Partial Module ModCalculation
     End Sub
 
     ''' <summary>
-    ''' frmCTC (its Timer1): 1.3 = 1.1 + 1.2 and 2.3 = 2.1 + 2.2 per box; per cross-sectional row
+    ''' frmCTC (its Timer1): 1.3 = 1.1 + 1.2, 2.3 = 2.1 + 2.2 and 2.8 = 2.4 + 2.5 per box; per cross-sectional row
     ''' males, females and both; 3.1 to 3.4 together; each SAPR/APR care row; cohort W+A+B.
     ''' </summary>
     Public Sub SumCTC()
@@ -34,6 +34,7 @@ Partial Module ModCalculation
         For Each Box In Males.Concat(Females).Concat({"PregN", "BFeedN"})
             SumBoxes(frmCTC, Box & "_13", Box & "_11", Box & "_12")
             SumBoxes(frmCTC, Box & "_23", Box & "_21", Box & "_22")
+            SumBoxes(frmCTC, Box & "_28", Box & "_24", Box & "_25")
         Next
         For Each Row In {"11", "12", "13", "14", "15", "16", "111", "17", "18", "19", "110", "21", "22", "23", "210", "211", "24", "25", "28"}
             SumBoxes(frmCTC, "TotalMN_" & Row, Names("", Males, "_" & Row))
@@ -112,15 +113,161 @@ Partial Module ModCalculation
     End Sub
 
     ''' <summary>
+    ''' frmAPR (its Timer1), every tab: each age band's total = F + M, each sex's total over the
+    ''' bands, each row's total = both sexes; where a 50+ row (GT50, 50Plus) stands beside 50-54 to
+    ''' 65+, the sex totals take the finer rows only, so no patient counts twice. Viral Load adds
+    ''' routine and targeted (RTV) and gives each % suppressed as suppressed / tested x 100.
+    ''' </summary>
+    Public Sub SumAPR()
+        Dim To49() As String = {"LT1", "1to4", "5to9", "10to14", "15to19", "20to24", "25to29", "30to34", "35to39", "40to44", "45to49"}
+        Dim Bands() As String = To49.Concat({"50to54", "55to59", "60to64", "65Plus"}).ToArray()
+        Dim To50Plus() As String = To49.Concat({"50Plus"}).ToArray()
+        ' TX_NEW/CURR
+        For Each Row In {"TX_CURR", "TX_NEW"}
+            For Each Age In Bands.Concat({"GT50"})
+                SumBoxes(frmAPR, Row & "_Total" & Age, Row & "_F" & Age, Row & "_M" & Age)
+            Next
+        Next
+        SumBoxes(frmAPR, "TX_CURR_TotalF", Names("TX_CURR_F", Bands))
+        SumBoxes(frmAPR, "TX_CURR_TotalM", Names("TX_CURR_M", Bands))
+        SumBoxes(frmAPR, "TX_CURR_Total", "TX_CURR_TotalF", "TX_CURR_TotalM")
+        SumBoxes(frmAPR, "TX_NEW_FTotal", Names("TX_NEW_F", Bands))
+        SumBoxes(frmAPR, "TX_NEW_MTotal", Names("TX_NEW_M", Bands))
+        SumBoxes(frmAPR, "TX_NEW_Total", "TX_NEW_FTotal", "TX_NEW_MTotal")
+        SumBoxes(frmAPR, "PMTCT_ART_ATotal", Names("PMTCT_ART_A", Bands))
+        SumBoxes(frmAPR, "PMTCT_ART_NTotal", Names("PMTCT_ART_N", Bands))
+        For Each Sex In {"F", "M"}
+            For Each Row In {"MMD3_", "MMD35_", "MMD6_"}
+                SumBoxes(frmAPR, Row & Sex & "Total", Names(Row & Sex, To50Plus))
+            Next
+            For Each CD4 In {"_CD4G200", "_CD4L200"}
+                SumBoxes(frmAPR, "TX_NEW_" & Sex & "Total" & CD4, Names("TX_NEW_" & Sex, Bands, CD4))
+            Next
+        Next
+        ' TX_RTT
+        For Each Row In {"TX_RTT_TOReturn_", "TX_RTT_TXNEW_", "TX_RTT_TIART_", "TX_RTT_"}
+            For Each Age In Bands.Concat({"50Plus"})
+                SumBoxes(frmAPR, Row & "Total" & Age, Row & "F" & Age, Row & "M" & Age)
+            Next
+            Dim SexTotals() As String = If(Row = "TX_RTT_", {"FTotal", "MTotal"}, {"TotalF", "TotalM"})
+            SumBoxes(frmAPR, Row & SexTotals(0), Names(Row & "F", Bands))
+            SumBoxes(frmAPR, Row & SexTotals(1), Names(Row & "M", Bands))
+            SumBoxes(frmAPR, Row & "Total", Row & SexTotals(0), Row & SexTotals(1))
+        Next
+        For Each Sex In {"F", "M"}
+            For Each CD4 In {"_CD4L200", "_CD4G200", "_CD4NotElig"}
+                SumBoxes(frmAPR, "TX_RTT_" & Sex & "Total" & CD4, Names("TX_RTT_" & Sex, Bands, CD4))
+            Next
+        Next
+        ' TX_ML (TO has one 60+ band for 60-64 and 65+)
+        For Each Row In {"Stopped", "TO", "LTFL3", "LTFG3", "Death", "LTFG6"}
+            For Each Age In Bands.Concat({"50Plus"}).Where(Function(a) Row <> "TO" OrElse a <> "65Plus")
+                SumBoxes(frmAPR, "TX_ML_" & Row & "_Total" & Age, "TX_ML_" & Row & "_F" & Age, "TX_ML_" & Row & "_M" & Age)
+            Next
+            SumBoxes(frmAPR, "TX_ML_" & Row & "_TotalF", Names("TX_ML_" & Row & "_F", Bands))
+            SumBoxes(frmAPR, "TX_ML_" & Row & "_TotalM", Names("TX_ML_" & Row & "_M", Bands))
+            SumBoxes(frmAPR, "TX_ML_" & Row & "_Total", "TX_ML_" & Row & "_TotalF", "TX_ML_" & Row & "_TotalM")
+        Next
+        SumBoxes(frmAPR, "TX_ML_TO_Total60Plus", "TX_ML_TO_F60to64", "TX_ML_TO_M60to64", "TX_ML_TO_F65Plus", "TX_ML_TO_M65Plus")
+        For Each Row In {"DeathUnknownC", "DeathNonNatural", "DeathOtherNatur", "DeathOtherHIVD", "DeathCancer", "DeathOtherPara", "DeathTB"}
+            SumBoxes(frmAPR, "TX_ML_" & Row & "_TotalF", Names("TX_ML_" & Row & "_F", Bands))
+            SumBoxes(frmAPR, "TX_ML_" & Row & "_TotalM", Names("TX_ML_" & Row & "_M", Bands))
+        Next
+        ' Viral Load: routine (R) and targeted (T), tested (VT) and suppressed (VS)
+        For Each Row In {"RVT", "TVT", "RVS", "TVS"}
+            For Each Age In Bands.Concat({"50Plus"})
+                SumBoxes(frmAPR, Row & Age, Row & "F" & Age, Row & "M" & Age)
+            Next
+            SumBoxes(frmAPR, If(Row = "RVS", "RVSBfeed", Row & "BFeed"), Row & "FBFeed")
+            SumBoxes(frmAPR, Row & "Preg", Row & "FPreg")
+            SumBoxes(frmAPR, Row & "FTotal", Names(Row & "F", Bands))
+            SumBoxes(frmAPR, Row & "MTotal", Names(Row & "M", Bands))
+            SumBoxes(frmAPR, Row & "Total", Row & "FTotal", Row & "MTotal")
+        Next
+        For Each Age In Bands.Concat({"50Plus", "BFeed", "Preg"})
+            SumBoxes(frmAPR, "RTVT" & Age & "_Total", "TVT" & Age, "RVT" & Age)
+            SumBoxes(frmAPR, "RTVS" & Age & "_Total", "TVS" & Age, If(Age = "BFeed", "RVSBfeed", "RVS" & Age))
+            ShareBox(frmAPR, "Suppressed" & Age, BoxSum(frmAPR, "RTVS" & Age & "_Total"), BoxSum(frmAPR, "RTVT" & Age & "_Total"))
+        Next
+        SumBoxes(frmAPR, "RTVTTotal", "TVTTotal", "RVTTotal")
+        SumBoxes(frmAPR, "RTVSTotal", "TVSTotal", "RVSTotal")
+        ' The % suppressed row: under each tested and suppressed column, its group's suppressed / tested
+        For Each Group In {"RTV", "RV", "TV", "RVF", "RVM", "TVF", "TVM"}
+            Dim Tested As String = Group.Insert(Group.IndexOf("V") + 1, "T"), Suppressed As String = Group.Insert(Group.IndexOf("V") + 1, "S")
+            For Each Column In {Tested, Suppressed}
+                ShareBox(frmAPR, Column & "Sup", BoxSum(frmAPR, Suppressed & "Total"), BoxSum(frmAPR, Tested & "Total"))
+            Next
+        Next
+        For Each Share In {"PerSuppressedTotal", "PerSuppressedTotalSup"}
+            ShareBox(frmAPR, Share, BoxSum(frmAPR, "RTVSTotal"), BoxSum(frmAPR, "RTVTTotal"))
+        Next
+        For Each Share In {"RVTSup_KP", "RVSSup_KP"}
+            ShareBox(frmAPR, Share, BoxSum(frmAPR, "RVS_FSW", "RVS_MSM", "RVS_PWID"), BoxSum(frmAPR, "RVT_FSW", "RVT_MSM", "RVT_PWID"))
+        Next
+        ' Retention: the bands that have female and male boxes, then each column over its bands
+        Dim BySex() As String = {"5to9", "30to34", "35to39", "40to44", "45to49", "50Plus"}
+        For Each Age In BySex
+            SumBoxes(frmAPR, "TVT" & Age & "_Ret", "TVTF" & Age & "_Ret", "TVTM" & Age & "_Ret")
+        Next
+        SumBoxes(frmAPR, "TVTBFeed_Ret", "TVTFBFeed_Ret")
+        SumBoxes(frmAPR, "TVTPreg_Ret", "TVTFPreg_Ret")
+        SumBoxes(frmAPR, "TVTFTotal_Ret", Names("TVTF", BySex, "_Ret"))
+        SumBoxes(frmAPR, "TVTMTotal_Ret", Names("TVTM", BySex, "_Ret"))
+        SumBoxes(frmAPR, "TVTTotal_Ret", Names("TVT", To50Plus.Skip(1).ToArray(), "_Ret"))
+        SumBoxes(frmAPR, "RVTTotal_Ret", Names("RVT", To50Plus.Skip(1).ToArray(), "_Ret"))
+        SumBoxes(frmAPR, "RVSTotal_Ret", Names("RVS", To50Plus.Where(Function(a) a <> "1to4").ToArray(), "_Ret"))
+        ' TX_TB; the TB positives are smear and GeneXpert
+        For Each Row In {"Den_ScreenNeg_NewART_", "Num_NewTB_AlreadyART_", "Den_ScreenPos_NewART_", "Den_ScreenNeg_AlreadyART_", "Den_ScreenPos_AlreadyART_", "Num_NewTB_NewART_"}
+            SumBoxes(frmAPR, Row & "FTotal", Names(Row & "F", Bands))
+            SumBoxes(frmAPR, Row & "MTotal", Names(Row & "M", Bands))
+        Next
+        SumBoxes(frmAPR, "Den_TotalTB_Positive", "Den_Smear_Positive", "Den_GExpert_Positive")
+        ' TB_PREV: per sex, those new on ART and those already on ART, IPT and other TPT, <15 and 15+
+        For Each Part In {"Den_", "Num_"}
+            For Each Sex In {"F", "M"}
+                Dim Ages() As String = {Sex & "LT15", Sex & "GT15"}
+                SumBoxes(frmAPR, Part & "PNewART_" & Sex & "Total", Names(Part & "NewART_IPT_", Ages).Concat(Names(Part & "NewART_TPT_", Ages)).ToArray())
+                SumBoxes(frmAPR, Part & "PAlreadyART_" & Sex & "total", Names(Part & "AlreadyART_IPT_", Ages).Concat(Names(Part & "AlreadyART_TPT_", Ages)).ToArray())
+            Next
+        Next
+        ' Analysis: HVL and TPT
+        For Each Row In {"HVL_Suppressed_", "HVL_Test_", "HVL_Eligible_", "IPTStart_", "CumIPTComplete_", "CumIPTStart_"}
+            For Each Age In To50Plus
+                SumBoxes(frmAPR, Row & Age, Row & "F" & Age, Row & "M" & Age)
+            Next
+            SumBoxes(frmAPR, Row & "FTotal", Names(Row & "F", To50Plus))
+            SumBoxes(frmAPR, Row & "MTotal", Names(Row & "M", To50Plus))
+            SumBoxes(frmAPR, Row & "Total", Row & "FTotal", Row & "MTotal")
+        Next
+        ' HTN
+        For Each Row In {"Den_TX_HIV_HTN_", "Num_TX_HIV_HTN_"}
+            SumBoxes(frmAPR, Row & "FTotal", Names(Row & "F", Bands))
+            SumBoxes(frmAPR, Row & "MTotal", Names(Row & "M", Bands))
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Writes into the form's box named Total the sum of its boxes named in Parts; Val counts a
     ''' blank box as 0. The boxes are the form's Friend WithEvents fields, looked up by name.
     ''' </summary>
     Private Sub SumBoxes(ByVal frm As Form, ByVal Total As String, ByVal ParamArray Parts() As String)
+        FormBox(frm, Total).Text = BoxSum(frm, Parts)
+    End Sub
+
+    Private Function BoxSum(ByVal frm As Form, ByVal ParamArray Parts() As String) As Double
         Dim Sum As Double = 0
         For Each Part In Parts
             Sum = Sum + Val(FormBox(frm, Part).Text)
         Next
-        FormBox(frm, Total).Text = Sum
+        Return Sum
+    End Function
+
+    ''' <summary>
+    ''' Writes Part / Whole x 100 with one decimal into the box named Share, or leaves it blank
+    ''' when Whole is 0.
+    ''' </summary>
+    Private Sub ShareBox(ByVal frm As Form, ByVal Share As String, ByVal Part As Double, ByVal Whole As Double)
+        FormBox(frm, Share).Text = If(Whole = 0, "", Format(Part / Whole * 100, "0.0"))
     End Sub
 
     Private Function Names(ByVal Head As String, ByVal Middles() As String, Optional ByVal Tail As String = "") As String()

@@ -67,4 +67,8 @@ cmdPrintPage1(TableLayoutPanel_TX_NEW_CURR, -10, -10, TableLayoutPanel_TX_NEW_CU
     Private Sub Den_mWRD_Screen_TextChanged(sender As Object, e As EventArgs) Handles Den_mWRD_Screen.TextChanged
 
     End Sub
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        ' The totals follow the entry boxes on every tick, as on frmLab.
+        SumAPR()
+    End Sub
 End Class

@@ -238,6 +238,7 @@ Partial Class frmAPR
         Me.cmdSQL.Size = New System.Drawing.Size(110, 28)
         Me.cmdSQL.Text = "SQL"
         Me.OpenFileDialog1.Filter = "CTC2 database (*.mdb)|*.mdb|All files (*.*)|*.*"
+        Me.Timer1.Enabled = True
         Me.tabcontrol_SAPR_APR.Dock = System.Windows.Forms.DockStyle.Fill
         Me.tabcontrol_SAPR_APR.Name = "tabcontrol_SAPR_APR"
         Me.ViralLoad.Name = "ViralLoad"

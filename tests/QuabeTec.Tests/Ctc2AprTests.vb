@@ -37,22 +37,26 @@ Partial Public Class Ctc2Tests
         Ui.Answer = Nothing
         Dim vals As New List(Of String), ids As New Dictionary(Of String, Integer)
         Ui.Run(Sub()
-                   For Each t In AllControls(f.tabcontrol_SAPR_APR).OfType(Of TextBox)().Where(Function(x) Val(x.Text) <> 0 AndAlso Not x.Name.Contains("Total"))
-                       vals.Add(t.Name & "=" & t.Text)
+                   For Each t In AllControls(f.tabcontrol_SAPR_APR).OfType(Of TextBox)().Where(Function(x) Val(x.Text) <> 0)
+                       If Not t.Name.Contains("Total") Then vals.Add(t.Name & "=" & t.Text)
                        ids(t.Name) = t.TabIndex
                    Next
                End Sub)
-        Assert.Equal("CumIPTComplete_M30to34=1|CumIPTStart_M30to34=1|Den_NewART_IPT_MGT15=1|Den_ScreenNeg_AlreadyART_M30to34=1|Den_ScreenPos_NewART_F5to9=1|" &
-            "Den_TX_HIV_HTN_F65Plus=1|Den_TX_HIV_HTN_M30to34=1|HVL_Eligible_F50Plus=1|HVL_Eligible_M30to34=1|HVL_Suppressed_M30to34=1|HVL_Test_M30to34=1|" &
-            "MMD3_F5to9=1|MMD3_M30to34=1|MMD35_F50Plus=1|Num_NewART_IPT_MGT15=1|Num_NewTB_NewART_F5to9=1|TVSM30to34=1|TVTM30to34=1|TX_CURR_F5to9=1|" &
-            "TX_CURR_F65Plus=1|TX_CURR_M30to34=1|TX_ML_Death_F40to44=1|TX_NEW_F5to9=1|TX_RTT_12Plus=1|TX_RTT_6Plus=1|TX_RTT_F65Plus=1|TX_RTT_LT3to5=1|" &
-            "TX_RTT_M30to34_CD4NotElig=1|TX_RTT_TXNEW_F5to9=1", String.Join("|", vals.OrderBy(Function(v) v)))
+        ' The imported boxes, and beside them what the form's timer adds up from them (per age, % suppressed).
+        Assert.Equal("CumIPTComplete_30to34=1|CumIPTComplete_M30to34=1|CumIPTStart_30to34=1|CumIPTStart_M30to34=1|Den_NewART_IPT_MGT15=1|Den_ScreenNeg_AlreadyART_M30to34=1|" &
+            "Den_ScreenPos_NewART_F5to9=1|Den_TX_HIV_HTN_F65Plus=1|Den_TX_HIV_HTN_M30to34=1|HVL_Eligible_30to34=1|HVL_Eligible_50Plus=1|HVL_Eligible_F50Plus=1|" &
+            "HVL_Eligible_M30to34=1|HVL_Suppressed_30to34=1|HVL_Suppressed_M30to34=1|HVL_Test_30to34=1|HVL_Test_M30to34=1|MMD3_F5to9=1|MMD3_M30to34=1|MMD35_F50Plus=1|" &
+            "Num_NewART_IPT_MGT15=1|Num_NewTB_NewART_F5to9=1|RTVSSup=100.0|RTVTSup=100.0|Suppressed30to34=100.0|TVS30to34=1|TVSM30to34=1|TVSMSup=100.0|TVSSup=100.0|" &
+            "TVT30to34=1|TVTM30to34=1|TVTMSup=100.0|TVTSup=100.0|TX_CURR_F5to9=1|TX_CURR_F65Plus=1|TX_CURR_M30to34=1|TX_ML_Death_F40to44=1|TX_NEW_F5to9=1|" &
+            "TX_RTT_12Plus=1|TX_RTT_6Plus=1|TX_RTT_F65Plus=1|TX_RTT_LT3to5=1|TX_RTT_M30to34_CD4NotElig=1|TX_RTT_TXNEW_F5to9=1", String.Join("|", vals.OrderBy(Function(v) v)))
         Assert.Contains("TX_HTN record added successfully", Ui.Messages)
         ' Saved under each tab's POS: TX_NEW/CURR, TX_ML and TX_RTT 31, Viral Load 56, TX_TB 91, TB_PREV 92, HVL/TPT 27, TX_HTN 30.
         For Each c In {("TX_CURR_M30to34", 31), ("MMD35_F50Plus", 31), ("TX_ML_Death_F40to44", 31), ("TX_RTT_LT3to5", 31), ("TX_RTT_F65Plus", 31), ("TVTM30to34", 56), ("Den_ScreenPos_NewART_F5to9", 91),
                        ("Num_NewART_IPT_MGT15", 92), ("HVL_Test_M30to34", 27), ("CumIPTStart_M30to34", 27), ("Den_TX_HIV_HTN_M30to34", 30)}
             Assert.Equal(1, Saved(c.Item2)(ids(c.Item1)))
         Next
+        ' TX_CURR_Total counts the three patients current on ART, and is saved so.
+        Assert.Equal(3, Saved(31)(ids("TX_CURR_Total")))
         ' CreateAndUpdateAgeGroup wrote the server's age groups into the file.
         Dim rs As New ADODB.Recordset
         cn.Open("Data Source=" & path)

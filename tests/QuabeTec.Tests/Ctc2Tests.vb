@@ -159,14 +159,17 @@ Public Class Ctc2Tests
         Ui.Answer = PickFile(path)
         Ui.Run(Sub() f.cmdCTC2.PerformClick())
         Ui.Answer = Nothing
+        ' the form's timer adds up the rows
+        Threading.Thread.Sleep(600)
         Dim vals As New Dictionary(Of String, String)
         Ui.Run(Sub()
-                   For Each c In {"M25to49N_11", "F5to9N_12", "F25to49N_12", "PregN_12", "M25to49N_14", "F5to9N_14", "F25to49N_14", "PregN_14", "M25to49N_15", "StopN_31", "TON_32", "DeathN_33", "LTFN_34"}
+                   For Each c In {"M25to49N_11", "F5to9N_12", "F25to49N_12", "PregN_12", "M25to49N_14", "F5to9N_14", "F25to49N_14", "PregN_14", "M25to49N_15", "StopN_31", "TON_32", "DeathN_33", "LTFN_34", "TotalN_24", "TotalN_28"}
                        vals(c) = f.Controls.Find(c, True)(0).Text
                    Next
                End Sub)
         Assert.Equal("", String.Join("|", Ui.Messages))
-        Assert.Equal("2|1|1|1|1|1|1|1|1|1|1|2|1", String.Join("|", vals.Values))
+        ' Row 2.8 (on ART at the end of the quarter) is the form's sum of 2.4 and 2.5.
+        Assert.Equal("2|1|1|1|1|1|1|1|1|1|1|2|1|4|4", String.Join("|", vals.Values))
         ' Saved: the cross-section (POS 31) and P4 in the 24-month cohort of those aged 15+ (POS 34), base and died.
         Dim ids As Integer() = Nothing
         Ui.Run(Sub() ids = TabIds(f, "M25to49N_11", "OriginCohortBase", "DiedFollowup"))

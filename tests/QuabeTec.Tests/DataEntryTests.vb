@@ -113,7 +113,7 @@ Public Class DataEntryTests
     <Fact>
     Public Sub CTCQuarterlyReport()
         Dim f = Opened("CTC", "NewCrossSectional", "Jan-Mar")
-        Report(f, 31, 2431, {"MLT1N_11=4", "FLT1N_11=5", "FLT1N_12=2"}, {"TotalN_11=9", "FLT1N_13=7", "TotalFN_13=7"})
+        Report(f, 31, 2431, {"MLT1N_11=4", "FLT1N_11=5", "FLT1N_12=2", "MLT1N_24=3", "MLT1N_25=1"}, {"TotalN_11=9", "FLT1N_13=7", "TotalFN_13=7", "MLT1N_28=4"})
     End Sub
 
     ' Job 6: a report form paints in its tab within seconds of opening, and again when its tab is chosen

@@ -202,7 +202,7 @@ Public Class ProgrammeTests
     <Fact>
     Public Sub AprTxTbTab()
         SaveReadDelete("SAPR_APR", 91, "2024", "Apr-Sep", 2442, New Dictionary(Of String, String) From {{"Den_ScreenNeg_NewART_MLT1", "8"}, {"Den_ScreenNeg_NewART_FLT1", "9"}},
-                       Sub(f) Tab(f, "tabcontrol_SAPR_APR", "TX_TB"))
+                       Sub(f) Tab(f, "tabcontrol_SAPR_APR", "TX_TB"), Tuple.Create("Den_ScreenNeg_NewART_FTotal", "9"))
     End Sub
 
     <Fact>
