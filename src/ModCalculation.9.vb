@@ -274,8 +274,16 @@ Partial Module ModCalculation
         Return Array.ConvertAll(Middles, Function(Middle) Head & Middle & Tail)
     End Function
 
+    ''' <summary>
+    ''' Each form type's fields by name, looked up once: the timers ask for hundreds of boxes a tick.
+    ''' </summary>
+    Private ReadOnly FormFields As New Dictionary(Of Type, Dictionary(Of String, PropertyInfo))
+
     Private Function FormBox(ByVal frm As Form, ByVal Name As String) As TextBox
-        Return frm.GetType().GetProperty(Name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm, Nothing)
+        If Not FormFields.ContainsKey(frm.GetType()) Then
+            FormFields(frm.GetType()) = frm.GetType().GetProperties(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GroupBy(Function(p) p.Name).ToDictionary(Function(g) g.Key, Function(g) g.First())
+        End If
+        Return FormFields(frm.GetType())(Name).GetValue(frm, Nothing)
     End Function
 
 End Module
