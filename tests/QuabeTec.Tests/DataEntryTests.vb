@@ -118,22 +118,41 @@ Public Class DataEntryTests
 
     ' Job 6: a report form paints in its tab within seconds of opening, and again when its tab is chosen
     ' among CTC, HTS, KP and SAPR/APR: a control on it raises Paint (the form's own background is not enough).
+    ' PMTCT, PE, PSG, PEP and Lab keep every box in reach: none lies past its table's width, and no table
+    ' or panel runs past a parent that doesn't scroll, up to the form.
     <Fact>
     Public Sub ReportTabsPaintWhenChosen()
         Session.LogIn()
         Ui.Run(Sub() Main().TabControl1.TabPages.Clear())
-        For Each key In {"CTC", "HTC", "KP", "SAPR_APR", "CTC", "HTC"}
+        For Each key In {"CTC", "HTC", "KP", "SAPR_APR", "CTC", "HTC", "PMTCT_NEW", "PE", "PSG", "PEP", "LAB"}
             Dim painted As New Threading.ManualResetEventSlim()
             Dim mark As PaintEventHandler = Sub(s, e) painted.Set()
+            Dim f As Form = Nothing
             Dim shown As List(Of Control) = Nothing
             Ui.Run(Sub()
-                       Dim f = Open(key, "")
+                       f = Open(key, "")
                        shown = Ctc2Tests.AllControls(f)
                        shown.ForEach(Sub(c) AddHandler c.Paint, mark)
                    End Sub)
             Dim ok = painted.Wait(5000)
             Ui.Run(Sub() shown.ForEach(Sub(c) RemoveHandler c.Paint, mark))
             Assert.True(ok, key & " not painted within 5 s")
+            If {"CTC", "HTC", "KP", "SAPR_APR"}.Contains(key) Then Continue For
+            Ui.Run(Sub()
+                       For Each t In shown.OfType(Of TableLayoutPanel)()
+                           For Each b In t.Controls.OfType(Of TextBox)()
+                               Assert.True(b.Right <= t.ClientSize.Width, key & ": " & b.Name & " ends at " & b.Right & " in " & t.Name & " of " & t.ClientSize.Width & " px")
+                           Next
+                           Dim c As Control = t
+                           Do Until c Is f
+                               Dim p = c.Parent
+                               If Not (TypeOf p Is ScrollableControl AndAlso CType(p, ScrollableControl).AutoScroll) Then
+                                   Assert.True(c.Right <= p.ClientSize.Width AndAlso c.Bottom <= p.ClientSize.Height, key & ": " & c.Name & " ends at " & c.Right & "," & c.Bottom & " in " & p.Name & " of " & p.ClientSize.ToString())
+                               End If
+                               c = p
+                           Loop
+                       Next
+                   End Sub)
         Next
     End Sub
 
