@@ -82,10 +82,25 @@ Partial Module ModCalculation
     End Sub
 
     ''' <summary>
-    ''' Per tracing outcome row: MTotal and FTotal over the age bands, Total = both.
+    ''' TX_ML: per sex and age band, Death = the seven causes of death and Total Net loss = the twelve
+    ''' tracing outcomes; New PE and Old PE: each box of the Total row = the ten rows above it.
+    ''' Then per tracing outcome row: MTotal and FTotal over the age bands, Total = both.
     ''' </summary>
     Public Sub SumPE()
         Dim Ages() As String = {"LT1", "1to4", "5to9", "10to14", "15to19", "20to24", "25to29", "30to34", "35to39", "40to44", "45to49", "50Plus"}
+        Dim Causes() As String = {"TBDeath", "CancerDeath", "OtherInfectiousDeath", "OtherDiseasesDeath", "OtherNaturalDeath", "NonNaturalDeath", "UnknownCauseDeath"}
+        Dim Outcomes() As String = {"ConfirmTO", "NotConfirmTO", "SelfTO", "PromiseToCome", "RegularAttend", "ReturnBack", "OptOut", "NotHIVPos", "Death", "RegisteredAsNew", "NotTracked", "UnableToLocate"}
+        For Each Sex In {"F", "M"}
+            For Each Age In Ages
+                SumBoxes(frmPE, "Death_" & Sex & Age, Names("", Causes, "_" & Sex & Age))
+                SumBoxes(frmPE, "NetLoss_" & Sex & Age, Names("", Outcomes, "_" & Sex & Age))
+            Next
+        Next
+        For Each Prefix In {"PE", "vPE"}
+            For Column = 1 To 25
+                SumBoxes(frmPE, Prefix & (250 + Column), Enumerable.Range(0, 10).Select(Function(Row) Prefix & Format(Row * 25 + Column, "000")).ToArray())
+            Next
+        Next
         For Each Row In {"RegularAttend", "ReturnBack", "RegisteredAsNew", "PromiseToCome", "ConfirmTO", "NotConfirmTO", "SelfTO", "Death", "TBDeath", "CancerDeath",
                          "OtherInfectiousDeath", "OtherDiseasesDeath", "OtherNaturalDeath", "NonNaturalDeath", "UnknownCauseDeath", "NotHIVPos", "UnableToLocate", "OptOut", "NotTracked", "NetLoss"}
             SumBoxes(frmPE, Row & "_MTotal", Names(Row & "_M", Ages))

@@ -209,9 +209,9 @@ Public Class AdminTests
                    ModCalculation.SumPMTCT() : ModCalculation.SumHTC() : ModCalculation.SumPE() : ModCalculation.SumCCS()
                    ModCalculation.SumKP() : ModCalculation.sumCovid() : ModCalculation.SumMC()
                End Sub)
-        Dim boxes = {"frmHTC.ACC_M1TO4=2", "frmHTC.ACC_F1TO4=3", "frmPE.Death_M1to4=4", "frmCCS.FirstScreenNeg_15to19=5", "frmKP.PP_PREV_Known_M15to19=6",
+        Dim boxes = {"frmHTC.ACC_M1TO4=2", "frmHTC.ACC_F1TO4=3", "frmPE.TBDeath_M1to4=4", "frmPE.ConfirmTO_M1to4=1", "frmPE.PE002=2", "frmPE.PE027=3", "frmCCS.FirstScreenNeg_15to19=5", "frmKP.PP_PREV_Known_M15to19=6",
                      "frmPMTCT.ANC2a_U20=1", "frmPMTCT.ANC2b_U20=2", "frmPMTCT.ANC2b_G20=4", "frmMC.VMMC_Surgical_15to19=7"}
-        Dim totals = {"frmHTC.ACC_TOTAL1TO4=5", "frmHTC.ACC_TOTAL=5", "frmPE.Death_Total=4", "frmCCS.FirstScreenNeg_Total=5", "frmCCS.Total_CCS_Screen=5",
+        Dim totals = {"frmHTC.ACC_TOTAL1TO4=5", "frmHTC.ACC_TOTAL=5", "frmPE.Death_M1to4=4", "frmPE.Death_Total=4", "frmPE.NetLoss_M1to4=5", "frmPE.NetLoss_Total=5", "frmPE.PE252=5", "frmCCS.FirstScreenNeg_Total=5", "frmCCS.Total_CCS_Screen=5",
                       "frmKP.PP_PREV_Known_MTotal=6", "frmPMTCT.ANC2Total1_U20=3", "frmPMTCT.ANC2Total1_Total=7", "frmPMTCT.ANC2b_Total=6",
                       "frmMC.VMMC_Surgical_Total=7"}
         Dim box = Function(s As String) CType(Member(Member(Forms, s.Split("."c)(0)), s.Split("."c, "="c)(1)), TextBox)
