@@ -93,13 +93,18 @@ Module ModAllPrograms
         End If
     End Sub
     Private Sub WorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
-        completesyc = True
+        If e.Error Is Nothing Then
+            completesyc = True
+        Else
+            MsgBox(e.Error.Message)
+        End If
     End Sub
     Private Sub WorkerDoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
         Try
             DataAdapter_AllDataValue.Update(Dataset_AllDataValue, "AllDataValue")
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -180,7 +185,7 @@ Module ModAllPrograms
                 MsgBox(Err.Description)
             End Try
         Catch
-
+            MsgBox(Err.Description)
         End Try
 
         Return operation
@@ -505,7 +510,7 @@ Module ModAllPrograms
     Public Sub AggeregeteData(ByVal tablePanel As TableLayoutPanel)
         Dim table As DataTable = Dataset_AllDataValue.Tables("AllDataValue")
         MsgBox(table.Rows.Count)
-        Dim dataRows = table.Select("URSID IN (1,2,3, 165) AND ReportPeriod IN (2161,2162) AND POS IN (54,55)")
+        Dim dataRows = table.Select("URSID IN (" & Facilities & ") AND ReportPeriod IN (" & ReportingPeriod & ") AND POS IN (" & POSID & ")")
         Dim qDataRows = From tableValue In dataRows _
                Group tableValue By IndicatorID = tableValue.Field(Of String)("IndicatorID") _
                    Into g = Group _
@@ -595,7 +600,7 @@ Module ModAllPrograms
             frmImportExport.TotalRecord.Text = TotalRecordUploaded
             frmImportExport.TotalRecord.Refresh()
             frmImportExport.ProgressBar1.Value = TotalRecordUploaded
-            frmImportExport.Label4.Text = FormatPercent((TotalRecordUploaded / table.Rows.Count), 0)
+            frmImportExport.Label4.Text = FormatPercent((TotalRecordUploaded / table1.Rows.Count), 0)
             frmImportExport.ProgressBar1.Refresh()
             frmImportExport.Label4.Refresh()
 
@@ -674,7 +679,7 @@ Module ModAllPrograms
             Exit Sub
         End If
         Dataset_AllDataValue1.Clear()
-        Dim sSQL As String = "SELECT URSID, ReportPeriod, POS FROM AllDataValue where URSID IN (" & Facilities & ")" & " and ReportPeriod IN (" & ReportingPeriod & ")" & " and POS IN (" & POSID & ") GROUP BY URSID, ReportPeriod, POS"
+        Dim sSQL As String = "SELECT * FROM AllDataValue where URSID IN (" & Facilities & ")" & " and ReportPeriod IN (" & ReportingPeriod & ")" & " and POS IN (" & POSID & ")"
         Dim da As New SqlDataAdapter(sSQL, HSESDB)
         Dim da1 As New SqlDataAdapter(sSQL, HSESDB1)
         da1.FillSchema(Dataset_AllDataValue1, SchemaType.Source, "AllDataValue1")
@@ -871,7 +876,7 @@ Module ModAllPrograms
         Try
             Dim ds As New DataSet
             da.DeleteCommand = New SqlCommand(sSQL, HSESDB1)
-            da.DeleteCommand.BeginExecuteReader()
+            da.DeleteCommand.ExecuteNonQuery()
             Dim cb As New SqlCommandBuilder(da)
             Result = True
             da.Dispose()
