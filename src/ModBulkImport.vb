@@ -5,8 +5,6 @@ Module ModBulkImport
 
     Sub InsertBulkData_Download()
 
-        Delete()
-
 
         Dim LocalConnectionString As String = GetConnectionString()
 
@@ -23,9 +21,13 @@ Module ModBulkImport
 
             Using LocalConnection As New SqlConnection(LocalConnectionString)
                 LocalConnection.Open()
-                Using bulkCopy As New SqlBulkCopy(LocalConnection)
+                Dim LocalTrans As SqlTransaction = LocalConnection.BeginTransaction()
+                Dim DelComm As New SqlCommand("Delete FROM AllDataValue where URSID IN (" & Facilities & ") and ReportPeriod IN (" & ReportingPeriod & ") and POS IN (" & POSID & ");", LocalConnection, LocalTrans)
+                DelComm.ExecuteNonQuery()
+                Using bulkCopy As New SqlBulkCopy(LocalConnection, SqlBulkCopyOptions.Default, LocalTrans)
                     bulkCopy.DestinationTableName = "AllDataValue"
                     bulkCopy.WriteToServer(reader)
+                    LocalTrans.Commit()
 
 
                     Try
