@@ -31,12 +31,12 @@ Module ModComments
             Dim custCB As New SqlClient.SqlCommandBuilder(adapter)
             Dim tbl As DataTable = Dataset_Comment.Tables("tblComments")
             ' The key values must follow the key column order URSID, ReportPeriod, IndicatorID.
-            Dim rowNew As DataRow = tbl.Rows.Find(New Object() {Val(frmComments.ComboProject.SelectedValue), Val(frmComments.ComboYear.SelectedValue) & Val(frmComments.ComboQuater.SelectedValue), Val(frmComments.ComboIndicator.SelectedValue)})
+            Dim rowNew As DataRow = tbl.Rows.Find(New Object() {Val(frmComments.txtFacilityID.Text), Val(frmComments.ComboYear.SelectedValue) & Val(frmComments.ComboQuater.SelectedValue), Val(frmComments.ComboIndicator.SelectedValue)})
 
             If rowNew Is Nothing Then
                 rowNew = tbl.NewRow
 
-                rowNew("URSID") = Val(frmComments.ComboProject.SelectedValue)
+                rowNew("URSID") = Val(frmComments.txtFacilityID.Text)
                 rowNew("ReportPeriod") = Val(frmComments.ComboYear.SelectedValue) & Val(frmComments.ComboQuater.SelectedValue)
                 rowNew("IndicatorID") = Val(frmComments.ComboIndicator.SelectedValue)
                 rowNew("Comments") = frmComments.txtComments.Rtf
@@ -48,7 +48,7 @@ Module ModComments
                 ' BeginEdit and EndEdit apply the six assignments as one edit, so the row is
                 ' marked Modified once.
                 rowNew.BeginEdit()
-                rowNew("URSID") = Val(frmComments.ComboProject.SelectedValue)
+                rowNew("URSID") = Val(frmComments.txtFacilityID.Text)
                 rowNew("ReportPeriod") = Val(frmComments.ComboYear.SelectedValue) & Val(frmComments.ComboQuater.SelectedValue)
                 rowNew("IndicatorID") = Val(frmComments.ComboIndicator.SelectedValue)
                 rowNew("Comments") = frmComments.txtComments.Rtf
@@ -75,6 +75,7 @@ Module ModComments
         ' Cleared before the selection check so that stale text is not left when the selection is
         ' incomplete.
         frmComments.txtComments.Text = Nothing
+        frmComments.txtData.Text = Nothing
 
         If frmComments.txtFacilityID.Text <> Nothing And frmComments.ComboQuater.Text <> Nothing And frmComments.ComboYear.Text <> Nothing And frmComments.ComboIndicator.Text <> Nothing Then
             Dataset_Comment.Clear()
