@@ -142,7 +142,7 @@ Module ModDATIMxml
                 DatavaluesetNode.Attributes.Append(attr_dataset)
 
                 Dim attr_period As XmlAttribute = doc.CreateAttribute("period")
-                attr_period.Value = "2018Q4"
+                attr_period.Value = ModUser.StatusQuarter
                 DatavaluesetNode.Attributes.Append(attr_period)
 
                 Dim attr_attributeOptionCombo As XmlAttribute = doc.CreateAttribute("attributeOptionCombo")
@@ -301,13 +301,15 @@ Module ModDATIMxml
         stream.Write(bytedata, 0, bytedata.Length)
         stream.Close()
         MsgBox("xml document has been successfully uploaded to DATIM")
-        Dim response As System.Net.HttpWebResponse = request.GetResponse()
+        Using response As System.Net.HttpWebResponse = request.GetResponse()
         If response.StatusCode = Net.HttpStatusCode.OK Then
-            Dim sr As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
+            Using sr As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
             Dim result As String = sr.ReadToEnd()
             MsgBox("xml document has been successfully uploaded to DATIM Robin")
             Return result
+            End Using
         End If
+        End Using
 
         Return Nothing
     End Function
@@ -327,12 +329,14 @@ Module ModDATIMxml
         stream.Write(bytedata, 0, bytedata.Length)
         stream.Close()
         MsgBox("xml document has been successfully uploaded to DATIM")
-        Dim response As System.Net.HttpWebResponse = request.GetResponse()
+        Using response As System.Net.HttpWebResponse = request.GetResponse()
         If response.StatusCode = Net.HttpStatusCode.OK Then
-            Dim sr As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
+            Using sr As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
             Dim result As String = sr.ReadToEnd()
             Return result
+            End Using
         End If
+        End Using
 
         Return Nothing
     End Function
