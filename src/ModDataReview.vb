@@ -45,7 +45,7 @@ Module ModDataReview
                     IndicatorsIDrows = DataSet_DataReview.Tables("tblDataReviewIndicators").Select("IndicatorID IN (" + POSID + ")")
                     dtPivot.Clear()
                     For Each row As DataRow In IndicatorsIDrows
-                        If slidenumber <> 0 Then
+                        If DataSet_DataReview.Tables.Contains("tblDataReviewData") Then
                             DataSet_DataReview.Tables("tblDataReviewData").Clear()
                             DataSet_DataReview.Tables("tblDataReviewComments").Clear()
                             DataSet_DataReview.Tables.Remove("tblDataReviewData")
@@ -155,6 +155,9 @@ Module ModDataReview
             Pres.WritePassword = "1"
             Pres.SaveAs(FolderBrowserDialog1.SelectedPath + "\Data Review", PpSaveAsFileType.ppSaveAsDefault, MsoTriState.msoTrue)
             MsgBox("Data review ppt generated at " + FolderBrowserDialog1.SelectedPath)
+            Dim pptApp As Microsoft.Office.Interop.PowerPoint.Application = Pres.Application
+            Pres.Close()
+            If pptApp.Presentations.Count = 0 Then pptApp.Quit()
         End If
     End Sub
     Private Sub AddSlideBlankPage(ByVal Pres As Presentation, ByVal SlideNumber As Integer, ByVal ProgramArea As String)
@@ -335,6 +338,9 @@ Module ModDataReview
             Pres.WritePassword = "1"
             Pres.SaveAs(FolderBrowserDialog1.SelectedPath + "\Colorcodes", PpSaveAsFileType.ppSaveAsDefault, MsoTriState.msoTrue)
             MsgBox("Color code ppt generated at " + FolderBrowserDialog1.SelectedPath)
+            Dim pptApp As Microsoft.Office.Interop.PowerPoint.Application = Pres.Application
+            Pres.Close()
+            If pptApp.Presentations.Count = 0 Then pptApp.Quit()
         End If
     End Sub
 End Module

@@ -36,13 +36,20 @@ Namespace Microsoft.Office.Interop.PowerPoint
 
     <ProgId("PowerPoint.Application")>
     Public Class Application
-        Public ReadOnly Property Presentations As New Presentations
+        Public ReadOnly Property Presentations As New Presentations(Me)
+        Public Sub Quit()
+            Presentations.List.Clear()
+        End Sub
     End Class
 
     Public Class Presentations
         Inherits Items(Of Presentation)
+        Private ReadOnly App As Application
+        Friend Sub New(app As Application)
+            Me.App = app
+        End Sub
         Public Function Add(Optional WithWindow As MsoTriState = MsoTriState.msoTrue) As Presentation
-            List.Add(New Presentation)
+            List.Add(New Presentation With {.Application = App})
             Return List.Last()
         End Function
     End Class
@@ -53,6 +60,7 @@ Namespace Microsoft.Office.Interop.PowerPoint
     End Class
 
     Public Class Presentation
+        Public Property Application As Application
         Public Property WritePassword As String = ""
         Public ReadOnly Property Slides As New Slides
         Public ReadOnly Property PageSetup As New PageSetup
@@ -86,6 +94,9 @@ Namespace Microsoft.Office.Interop.PowerPoint
                     Next
                 Next
             End Using
+        End Sub
+        Public Sub Close()
+            Application.Presentations.List.Remove(Me)
         End Sub
     End Class
 
