@@ -17,6 +17,7 @@ Module ModExcellExport
         Dim ie As Integer
         Dim SQL_90 As String
         Dim ExpFace As Integer
+        Dim ExpCount As Integer
         Dim WorkBookExcel As Object
         Dim WorkBookSheet As Object
         Dim xlWorkBook As Workbook
@@ -33,17 +34,17 @@ Module ModExcellExport
             folderPath = FolderBrowserDialog1.SelectedPath
 
             ' ExpFace is the sheet row of the last facility written. It is raised before each
-            ' write, so the first facility goes to row 22, and ExpFace - 21 is the number of
-            ' facilities written so far.
+            ' write, so the first facility of each workbook goes to row 22. ExpCount is the
+            ' number of facilities written so far.
             ExpFace = 21
             frmImportExport.ProgressBar1.Maximum = frmImportExport.ListFacility.CheckedItems.Count
             For Each ItmFacility In frmImportExport.ListFacility.Items
                 If ItmFacility.Checked = True Then
-                    ' A new workbook is opened before the first checked facility and whenever the
-                    ' row counter sits on a multiple of 522. The same test after a write saves the
-                    ' workbook. So a save at row 522 is followed by an open for the next facility,
-                    ' and because ExpFace is not reset, that facility is written to row 523.
-                    If (ExpFace Mod 522 = 0) Or ExpFace = 21 Then
+                    ' A new workbook is opened when none is open: before the first checked facility
+                    ' and after each save. A save at row 522 is followed by an open for the next
+                    ' facility, and ExpFace restarts at 21, so that facility is written to row 22.
+                    If xlWorkBook Is Nothing Then
+                        ExpFace = 21
                         FilePath = My.Application.Info.DirectoryPath & "\" & "TZ_21919_FP_Tanzania.xlsx"
                         ' Each workbook opened here gets its own Excel application object.
                         WorkBookExcel = CreateObject("Excel.Application")
@@ -64,6 +65,7 @@ Module ModExcellExport
                     For Each rowitem In ModConnection.Dataset_Facilities.Tables("tblFacilities").Select("URSID = " & ItmFacility.Text)
                         If Not IsDBNull(rowitem("Facility_CDC")) Then
                             ExpFace = ExpFace + 1
+                            ExpCount = ExpCount + 1
                             CoordinataCDCReg = "C" & ExpFace
                             CoordinataCDCDist = "D" & ExpFace
                             CoordinataCDCValue = "E" & ExpFace
@@ -142,16 +144,16 @@ Module ModExcellExport
                                     Next
                                 End If
                             Next
-                            frmImportExport.ProgressBar1.Value = ExpFace - 21
+                            frmImportExport.ProgressBar1.Value = ExpCount
                             frmImportExport.ProgressBar1.Refresh()
-                            frmImportExport.TotalRecord.Text = ExpFace - 21
+                            frmImportExport.TotalRecord.Text = ExpCount
                             frmImportExport.TotalRecord.Refresh()
                             ' With 0 decimals, 3 of 12 facilities shows as "25%".
-                            frmImportExport.Label4.Text = FormatPercent((ExpFace - 21) / frmImportExport.ListFacility.CheckedItems.Count, 0)
+                            frmImportExport.Label4.Text = FormatPercent((ExpCount) / frmImportExport.ListFacility.CheckedItems.Count, 0)
                             frmImportExport.Label4.Refresh()
-                            ' The last workbook is saved only when the count of rows written
-                            ' equals the number of checked facilities.
-                            If (ExpFace Mod 522 = 0) Or (ExpFace - 21) = frmImportExport.ListFacility.CheckedItems.Count Then
+                            ' A workbook is saved here when row 522 is filled or every checked
+                            ' facility is written; a workbook still open after the loop is saved there.
+                            If (ExpFace Mod 522 = 0) Or ExpCount = frmImportExport.ListFacility.CheckedItems.Count Then
                                 WorkBookExcel.Visible = True
                                 ie = ie + 1
                                 ' ie counts from 1 and is followed by a literal "1", so the files
@@ -166,6 +168,17 @@ Module ModExcellExport
                     Next
                 End If
             Next
+            If xlWorkBook IsNot Nothing Then
+                If ExpFace > 21 Then
+                    WorkBookExcel.Visible = True
+                    ie = ie + 1
+                    xlWorkBook.SaveAs(folderPath & "\TZ_21919_FP_VELTETEC_2015_SAPR_" & ie & "1.xlsx")
+                Else
+                    xlWorkBook.Close(False)
+                    WorkBookExcel.Quit()
+                End If
+                xlWorkBook = Nothing
+            End If
             MsgBox("Export process completed successfully", MsgBoxStyle.Information, "Export Done")
         Else
             MsgBox("Export process cancelled", MsgBoxStyle.Information)
@@ -196,6 +209,7 @@ Module ModExcellExport
 
         FilePath = My.Application.Info.DirectoryPath & "\" & "Report.xls"
         WorkBookExcel = CreateObject("Excel.Application")
+        Try
         xlWorkBook = WorkBookExcel.Workbooks.Add(FilePath)
         ListSheetName = New ArrayList()
         xlWorkBook.DoNotPromptForConvert = True
@@ -241,7 +255,7 @@ Module ModExcellExport
                 xlWorkBook.Sheets(werowssss + 1).Tab.Colorindex = 6
                 sheetRegion = ItmRegion.Text
                 Dim CodeRegion As String = ItmRegion.SubItems(1).Text
-                frmImportExport.ProgressBar1.Value = werowssss
+                frmImportExport.ProgressBar1.Value = Math.Min(werowssss, frmImportExport.ProgressBar1.Maximum)
                 frmImportExport.ProgressBar1.Refresh()
                 frmImportExport.Label4.Text = FormatPercent((werowssss) / rowcount, 0)
                 frmImportExport.Label4.Refresh()
@@ -268,7 +282,7 @@ Module ModExcellExport
                             xlWorkBook.Sheets(rowssss).Copy(After:=xlWorkBook.Worksheets(werowssss))
                             xlWorkBook.Sheets(werowssss + 1).name = CodeDistrict
                             xlWorkBook.Sheets(werowssss + 1).Tab.Colorindex = 3
-                            frmImportExport.ProgressBar1.Value = werowssss
+                            frmImportExport.ProgressBar1.Value = Math.Min(werowssss, frmImportExport.ProgressBar1.Maximum)
                             frmImportExport.ProgressBar1.Refresh()
                             frmImportExport.Label4.Text = FormatPercent((werowssss) / rowcount, 0)
                             frmImportExport.Label4.Refresh()
@@ -423,9 +437,9 @@ Module ModExcellExport
                     frmImportExport.TotalRecord.Text = Rowssss2
                     frmImportExport.TotalRecord.Refresh()
                     sheetName = RowFacility2("Facility")
-                    ' A Facility value with no sheet of that name in the active workbook raises an
-                    ' error.
-                    WorkBookSheet = WorkBookExcel.Worksheets(sheetName)
+                    ' A Facility value whose first 31 characters name no sheet in the active
+                    ' workbook raises an error.
+                    WorkBookSheet = WorkBookExcel.Worksheets(Mid(sheetName, 1, 31))
                     SubRowCoord = (RowFacility2("ExcellColumnName"))
                     ' Here ExcellColumnName is a full cell address, not a column letter as in
                     ' CDCReport.
@@ -461,7 +475,7 @@ Module ModExcellExport
                 frmImportExport.TotalRecord.Text = RowssssOther
                 frmImportExport.TotalRecord.Refresh()
                 sheetName = RowFacilityother("Facility")
-                WorkBookSheet = WorkBookExcel.Worksheets(sheetName)
+                WorkBookSheet = WorkBookExcel.Worksheets(Mid(sheetName, 1, 31))
                 SubRowCoord = (RowFacilityother("ExcellColumnName"))
                 WorkBookSheet.range(SubRowCoord).value = RowFacilityother("TotalValue")
                 frmImportExport.ProgressBar1.Value = RowssssOther
@@ -476,6 +490,11 @@ Module ModExcellExport
 
         MsgBox("Export process completed successfully", MsgBoxStyle.Information, "Export Done")
 
+        Catch
+            WorkBookExcel.DisplayAlerts = False
+            WorkBookExcel.Quit()
+            Throw
+        End Try
 
     End Sub
     ''' <summary>

@@ -150,7 +150,7 @@ Namespace Microsoft.Office.Interop.Excel
             End Using
             Name = Path.GetFileName(FullName)
         End Sub
-        Public Sub Close()
+        Public Sub Close(Optional SaveChanges As Object = Nothing)
             Application.Books.Remove(Me)
             If Application.ActiveWorkbook Is Me Then Application.ActiveWorkbook = Application.Books.LastOrDefault()
         End Sub
