@@ -310,6 +310,7 @@ Module ModGraph
             Dim LastIndex As Integer = 0
 
             DR = Cmd.ExecuteReader
+            Try
             rNum = objTable.Rows.Count()
 
             For Each objRow As DataRow In objTable.Rows
@@ -322,7 +323,11 @@ Module ModGraph
             Do While (DR.Read())
                 x = x + 1
                 If DataRow.Item("SNo") > 99 Then
-                    SampleChart.Series(ChartSeriesName).Points.AddXY(DR("FacName").ToString, DR("TotalValue_Num") / DR("TotalValue_Den") * 100)
+                    If IsDBNull(DR("TotalValue_Num")) OrElse IsDBNull(DR("TotalValue_Den")) Then
+                        SampleChart.Series(ChartSeriesName).Points(SampleChart.Series(ChartSeriesName).Points.AddXY(DR("FacName").ToString, 0)).IsEmpty = True
+                    Else
+                        SampleChart.Series(ChartSeriesName).Points.AddXY(DR("FacName").ToString, DR("TotalValue_Num") / DR("TotalValue_Den") * 100)
+                    End If
                 Else
                     SampleChart.Series(ChartSeriesName).Points.AddXY(DR("FacName").ToString, DR("TotalValue_Num").ToString)
                 End If
@@ -399,7 +404,9 @@ Nexto:
             SampleChart.ChartAreas(0).AxisX.IsLabelAutoFit = True
             SampleChart.ChartAreas(0).AxisX.Interval = 1
             SampleChart.ChartAreas(0).AxisX.LabelAutoFitStyle = LabelAutoFitStyles.IncreaseFont Or LabelAutoFitStyles.DecreaseFont Or LabelAutoFitStyles.WordWrap
+            Finally
             DR.Close()
+            End Try
             Cmd.Dispose()
         Next
         GraphCopy(SampleChart)
