@@ -32,6 +32,7 @@ Module ModPrint
     Public Sub cmdPrintPage(ByVal Panel1 As Panel, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal h As Integer)
 
         'rectangle of the part of the page that is to be cut and drawn in pd_printPage event
+        If img IsNot Nothing Then img.Dispose()
         img = New Bitmap(Panel1.Width, Panel1.Height)
         Panel1.DrawToBitmap(img, New Rectangle(Point.Empty, img.Size))
         ' This must be set before Print, because the PrintPage handler reads it.
@@ -44,6 +45,7 @@ Module ModPrint
     Public Sub cmdPrintPage1(ByVal Panel1 As TableLayoutPanel, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal h As Integer)
 
         'rectangle of the part of the page that is to be cut and drawn in pd_printPage event
+        If img IsNot Nothing Then img.Dispose()
         img = New Bitmap(Panel1.Width, Panel1.Height)
         Panel1.DrawToBitmap(img, New Rectangle(Point.Empty, img.Size))
         pageRectangle = New Rectangle(x, y, w, h)
