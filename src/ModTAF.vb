@@ -4,7 +4,7 @@ Module ModTAF
     Dim Dataset_TAF As New DataSet
     Public PrintTAFoption As String
     Public Sub GetTAFID()
-        Dim TAFAskSql As String = "SELECT count(TAFID)  AS TAFCount from tblTAF"
+        Dim TAFAskSql As String = "SELECT ISNULL(MAX(CAST(SUBSTRING(TAFID, 5, 10) AS INT)), 0) AS TAFCount from tblTAF WHERE TAFID LIKE 'TAF-%'"
         Dim TAFAdapter = New SqlDataAdapter(TAFAskSql, HSESDB)
         TAFAdapter.Fill(Dataset_TAF, "TAFID")
         Dim TAFCMD = New SqlCommandBuilder(TAFAdapter)
@@ -66,13 +66,19 @@ Module ModTAF
                 DRTAF.Item("Other2Amount") = Val(frmTAF.Other2Amount.Text)
                 DRTAF.Item("ISName") = frmTAF.ISName.SelectedValue
                 DRTAF.Item("ISSign") = frmTAF.ISSign.Text
-                DRTAF.Item("ISDate") = frmTAF.ISDate.Text
+                If frmTAF.ISDate.Checked = True Then
+                    DRTAF.Item("ISDate") = frmTAF.ISDate.Text
+                End If
                 DRTAF.Item("DPName") = frmTAF.DPName.SelectedValue
                 DRTAF.Item("DPSign") = frmTAF.DPSign.Text
-                DRTAF.Item("DPDate") = frmTAF.DPDate.Text
+                If frmTAF.DPDate.Checked = True Then
+                    DRTAF.Item("DPDate") = frmTAF.DPDate.Text
+                End If
                 DRTAF.Item("EDName") = frmTAF.EDName.SelectedValue
                 DRTAF.Item("EDSign") = frmTAF.EDSign.Text
-                DRTAF.Item("EDDate") = frmTAF.EDDate.Text
+                If frmTAF.EDDate.Checked = True Then
+                    DRTAF.Item("EDDate") = frmTAF.EDDate.Text
+                End If
                 DRTAF.Item("SitesToVisit") = Facilities
                 DTTAF.Rows.Add(DRTAF)
 
