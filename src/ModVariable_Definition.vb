@@ -818,15 +818,15 @@ Module ModVariable_Definition
         Dim dta As SqlDataAdapter, cb As SqlCommandBuilder
         L_Strquery = "SELECT * FROM tblIndicatorDefinition1 WHERE POS=25"
         dta = New SqlDataAdapter(L_Strquery, HSESDB)
-        dta.FillSchema(Dataset_Facilities, SchemaType.Source, "tblIndicatorDefinition")
-        dta.Fill(Dataset_Facilities, "tblIndicatorDefinition")
+        dta.FillSchema(Dataset_Facilities, SchemaType.Source, "tblIndicatorDefinition1")
+        dta.Fill(Dataset_Facilities, "tblIndicatorDefinition1")
         cb = New SqlCommandBuilder(dta)
         cb.ConflictOption = ConflictOption.OverwriteChanges
 
-        Dim datatable = Dataset_Facilities.Tables("tblIndicatorDefinition")
+        Dim datatable = Dataset_Facilities.Tables("tblIndicatorDefinition1")
 
-        With Dataset_Facilities.Tables("tblIndicatorDefinition")
-            .PrimaryKey = New DataColumn() {Dataset_Facilities.Tables("tblIndicatorDefinition").Columns("IndicatorName")}
+        With Dataset_Facilities.Tables("tblIndicatorDefinition1")
+            .PrimaryKey = New DataColumn() {Dataset_Facilities.Tables("tblIndicatorDefinition1").Columns("IndicatorName")}
         End With
     End Sub
 
@@ -1044,6 +1044,7 @@ Module ModVariable_Definition
                 End If
 
                 IndicatorDesc = Nothing
+                CellRowTextB = Nothing
                 CellRowTextC = Nothing
             End If
 
