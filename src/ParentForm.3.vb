@@ -461,7 +461,7 @@ Partial Public Class ParentForm
                                 MsgBox("The facility you have selected  is disabled for any adding/editing/deleting  for the selected period", vbInformation, "Access denied")
                                 Exit Sub
                             End If
-                            DeleteData(frmAPR.TableLayoutPanel_SC_ARVDISP, 93, frmAPR.txtFacilityID, frmAPR.ComboQuater, frmAPR.ComboYear, "TX_ML")
+                            DeleteData(frmAPR.TableLayoutPanel_SC_ARVDISP, 93, frmAPR.txtFacilityID, frmAPR.ComboQuater, frmAPR.ComboYear, "SC_ARVDISP")
                         Else
                             MsgBox("You are not allowed to Delete SC_ARVDISP report for this facility, Contact your regional M&E officer for approval", vbCritical, "ACCESS DENIED")
                         End If
@@ -474,7 +474,7 @@ Partial Public Class ParentForm
                                 Exit Sub
                             End If
 
-                            DeleteData(frmAPR.tableLayoutPanel_SC_CURR, 94, frmAPR.txtFacilityID, frmAPR.ComboQuater, frmAPR.ComboYear, "TX_ML")
+                            DeleteData(frmAPR.tableLayoutPanel_SC_CURR, 94, frmAPR.txtFacilityID, frmAPR.ComboQuater, frmAPR.ComboYear, "SC_CURR")
                         Else
                             MsgBox("You are not allowed to Delete SC_CURR report for this facility, Contact your regional M&E officer for approval", vbCritical, "ACCESS DENIED")
                         End If
