@@ -97,8 +97,10 @@ Partial Public Class ParentForm
         ' to exist already. A failure stops the remaining reads, and datasets loaded earlier keep
         ' their data.
         Try
-            DataSetTables.ReadXmlSchema("DataSetSchema.xml")
-            DataSetTables.ReadXml("DataSetData.xml", XmlReadMode.DiffGram)
+            If IO.File.Exists("DataSetSchema.xml") AndAlso IO.File.Exists("DataSetData.xml") Then
+                DataSetTables.ReadXmlSchema("DataSetSchema.xml")
+                DataSetTables.ReadXml("DataSetData.xml", XmlReadMode.DiffGram)
+            End If
 
             DataSetTables.ReadXmlSchema("DataSetSchema_Tables.xml")
             DataSetTables.ReadXml("DataSetData_Tables.xml", XmlReadMode.DiffGram)
@@ -131,6 +133,9 @@ Partial Public Class ParentForm
 
     End Sub
     Private Sub BackgroundWorkerAll_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerAll.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox("Failed to synchronise data" & vbNewLine & e.Error.Message)
+        End If
     End Sub
 
     ''' <summary>
@@ -255,6 +260,8 @@ Partial Public Class ParentForm
             MsgBox("This option is only available if connected to the Central Server", MsgBoxStyle.Critical, "Service denied for local datafile")
             Exit Sub
         End If
+        ' The wizard Aggregate left open (modeless) is closed first: ShowDialog refuses a visible form.
+        If frmImportExport.Visible Then frmImportExport.Close()
         ' ClickOption is a shared value naming the requested operation. It is set before the
         ' dialog is shown so it is in place when the dialog opens.
         ClickOption = "Upload"
@@ -272,6 +279,7 @@ Partial Public Class ParentForm
             MsgBox("This option is only available if connected to the Central Server", MsgBoxStyle.Critical, "Service denied for local datafile")
             Exit Sub
         End If
+        If frmImportExport.Visible Then frmImportExport.Close()
         ClickOption = "Download"
         frmImportExport.cmdOk.ImageList = ImageList1
         frmImportExport.cmdOk.ImageIndex = 16
@@ -287,6 +295,7 @@ Partial Public Class ParentForm
     ''' DB".
     ''' </summary>
     Private Sub cmdCompleteness_Click(sender As Object, e As EventArgs) Handles cmdCompleteness.Click
+        If frmImportExport.Visible Then frmImportExport.Close()
         ClickOption = "Completeness"
         frmImportExport.cmdOk.ImageList = ImageList1
         frmImportExport.cmdOk.ImageIndex = 19
@@ -304,6 +313,7 @@ Partial Public Class ParentForm
         If WorkOffline.Checked = True Then
             Dim i As Integer = MsgBox("Do you want to load data from the server", MsgBoxStyle.YesNo, "load data")
             If i = MsgBoxResult.Yes Then
+                If frmImportExport.Visible Then frmImportExport.Close()
                 ClickOption = "Load Data"
                 frmImportExport.cmdOk.ImageList = ImageList1
                 frmImportExport.cmdOk.ImageIndex = 16
