@@ -71,8 +71,9 @@ Partial Public Class ParentForm
         DataSetTables.Clear()
 
         HSESDB.Close()
-        Application.Exit()
-        frmSQLSever.ShowDialog()
+        If frmSQLSever.ShowDialog() = DialogResult.Cancel Then
+            Application.Exit()
+        End If
 
     End Sub
 
