@@ -142,7 +142,7 @@ Public Class RotatedLabel_Ixnenex
             rf.Width = rec.Width
             rf.Height = rec.Height
         Else
-            If _ImageAlign = LabelImageAlign.Top Or _ImageAlign = LabelImageAlign.Right Then
+            If _ImageAlign = LabelImageAlign.Top Or _ImageAlign = LabelImageAlign.Bottom Then
                 rf.X = 0
                 rf.Y = 0
                 rf.Width = rec.Width
