@@ -162,6 +162,7 @@ Partial Public Class frmAPR
             'Confirm that have selected the correct database corresponding to the facility for which you entering data
             If CurrFacilityname <> Facilityid Then
                 MsgBox("The CTC2 database you are using is not for the selected facility" & vbNewLine & " Please Select the correct database for this facility", MsgBoxStyle.Information, "Wrong database")
+                Conn.Close()
                 Exit Sub
             End If
             'Confirm that have selected the correct database corresponding to the facility for which you entering data
@@ -264,8 +265,8 @@ Partial Public Class frmAPR
                     Next
                     rs.MoveNext()
                 Loop
+                rs.Close()
             End If
-            rs.Close()
 
             Dim sVLPregnant As String = "ViralLoadTestingTotal_Pregnant_Aggregate"
             Loopcounter = 0
@@ -475,6 +476,7 @@ Partial Public Class frmAPR
                     End While
                     rs.MoveNext()
                 Loop
+                rs.Close()
             End If
             MsgBox("TX_TB Done")
 
@@ -581,6 +583,7 @@ Partial Public Class frmAPR
                     End While
                     rs.MoveNext()
                 Loop
+                rs.Close()
             End If
             MsgBox("TB_PREV Done")
 
@@ -613,6 +616,7 @@ Partial Public Class frmAPR
                     End While
                     rs.MoveNext()
                 Loop
+                rs.Close()
             End If
             MsgBox("TX_ML Done")
 
@@ -767,6 +771,7 @@ Partial Public Class frmAPR
                     End While
                     rs.MoveNext()
                 Loop
+                rs.Close()
 
             End If
 
@@ -802,6 +807,7 @@ Partial Public Class frmAPR
                     End While
                     rs.MoveNext()
                 Loop
+                rs.Close()
 
             End If
 
@@ -832,6 +838,7 @@ Partial Public Class frmAPR
                     End While
                     rs.MoveNext()
                 Loop
+                rs.Close()
                 MsgBox("HTN Done")
             End If
 
@@ -846,6 +853,7 @@ Partial Public Class frmAPR
             SaveData(TableLayoutPanel_HVL, 27, txtFacilityID, ComboQuater, ComboYear, "HVL Analysis")
             SaveData(TableLayoutPanel_TPT, 27, txtFacilityID, ComboQuater, ComboYear, "TPT Analysis")
             SaveData(TableLayoutPanel_TX_HTN, POS_TX_HTN, txtFacilityID, ComboQuater, ComboYear, "TX_HTN")
+            Conn.Close()
 
         End If
 
