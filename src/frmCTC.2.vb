@@ -131,7 +131,7 @@ Partial Public Class frmCTC
         ' size.
         e.HasMorePages = False
         memoryGraphics.Dispose()
-        bmp = Nothing
+        bmp.Dispose()
     End Sub
 
 
@@ -159,10 +159,8 @@ Partial Public Class frmCTC
 
     Private Sub cmdCTC2_Click(sender As Object, e As EventArgs) Handles cmdCTC2.Click
 
-        ' The date string built at 217 is in day, abbreviated month, year order, and this short
-        ' date format is written to the current user's profile to match it; the setting stays
-        ' after the form closes.
-        Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MMM/yyyy")
+        ' The date string built at 217 is in day, abbreviated month, year order, and it is read
+        ' with the process's current culture.
         Dim valueDebutT, valueFinT, valueFollowup As Integer
 
         ' Facility, quarter and year must all be non-empty. The quarter and year build the
