@@ -149,6 +149,7 @@ Partial Public Class frmCTC
             If ConnectRS1(cnn, rds5, Sql22, True) Then
                 If rds5.RecordCount > 0 Then str = CStr(rds5!RegionCode1 & rds5!DistrictCode1 & rds5!FacilityCode1 & rds5!HealthCentreCode1)
 
+                rds5.Close()
                 rds5 = Nothing
             End If
             If ConnectRS1(cnn, rds1, Sql1, True) Then
@@ -182,6 +183,7 @@ Partial Public Class frmCTC
                     End With
                     rds1.MoveNext()
                 End While
+                rds1.Close()
 
             End If
 
@@ -189,11 +191,15 @@ Partial Public Class frmCTC
             ' remaining cohorts and the viral load section are skipped.
             If TabControl2.Enabled = False Then
                 MsgBox("This report is only reported during SAPR (Jan-Mar) and APR(Jul-Sep)", vbCritical, "Wrong entry")
+                If cnn.State = 1 Then cnn.Close()
                 Exit Sub
             End If
             ' A True result from Checks ends the routine, so later cohorts and the viral load
             ' figures are not saved. Earlier cohorts stay saved.
-            If Checks(ModAllPrograms.Program_Retention, Me.TableLayoutPanel15) Then Exit Sub
+            If Checks(ModAllPrograms.Program_Retention, Me.TableLayoutPanel15) Then
+                If cnn.State = 1 Then cnn.Close()
+                Exit Sub
+            End If
             ' Every cohort reuses the same grid, so each one is saved here before the next pass
             ' clears and refills it.
             SaveData(Me.TableLayoutPanel15, ModAllPrograms.POS_Retention, txtFacilityID, Me.ComboQuater, Me.ComboYear, "Retention")
@@ -260,11 +266,13 @@ Partial Public Class frmCTC
                 End With
                 rds1.MoveNext()
             End While
+            rds1.Close()
 
         End If
         ' The viral load grid is already filled here, but it is not saved when this check fails.
         If TabControl2.Enabled = False Then
             MsgBox("This report Is only reported during SAPR (Jan-Mar) And APR(Jul-Sep)", vbCritical, "Wrong entry")
+            If cnn.State = 1 Then cnn.Close()
             Exit Sub
         End If
 
