@@ -190,16 +190,15 @@ Partial Public Class frmCTC
                     FACILITYcode1 = FacilityIDRs.Fields("RegionCode1").Value & FacilityIDRs.Fields("DistrictCode1").Value _
                            & FacilityIDRs.Fields("FacilityCode1").Value & FacilityIDRs.Fields("HealthCentreCode1").Value
                 End If
+                FacilityIDRs.Close()
                 FacilityIDRs = Nothing
             End If
             If ConnectRS1(MyConnect, Rs1, SQLstring, True) Then
-                ' With no rows, ClearControls is not reached and the panel keeps its earlier
-                ' values. The ratio and save steps below still run on whatever the panel holds.
+                ' This runs once, before any row is written, so a query with no rows leaves the
+                ' panel cleared and the loop's values are never wiped.
+                ClearControls(TableLayoutPanel4)
                 If Rs1.RecordCount > 0 Then
                     Rs1.MoveFirst()
-                    ' This runs once, after rows are known to exist and before the first one is
-                    ' written, so the loop's values are never wiped.
-                    ClearControls(TableLayoutPanel4)
                     While Rs1.EOF = False
                         Dim ReportingPeriod As Integer = ComboYear.SelectedValue & ComboQuater.SelectedValue
                         Dim ControlTag As String
@@ -226,8 +225,10 @@ Partial Public Class frmCTC
                     End While
 
                 End If
+                Rs1.Close()
 
             End If
+            MyConnect.Close()
             ' The ratio is built as text, not divided, so an empty denominator cannot raise an
             ' error. Val turns a blank or non-numeric box into 0. Example: NumberCD4Base_350
             ' holding 12 and NumberCD4Base holding 40 give "12/40"; two blank boxes give "0/0".
