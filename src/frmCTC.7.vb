@@ -59,6 +59,9 @@ Partial Public Class frmCTC
         End If
 
         '------clear memory
+        If oSrcRs IsNot Nothing AndAlso oSrcRs.State = ADODB.ObjectStateEnum.adStateOpen Then oSrcRs.Close()
+        If VSrcRs IsNot Nothing AndAlso VSrcRs.State = ADODB.ObjectStateEnum.adStateOpen Then VSrcRs.Close()
+        If oSrcCnn.State = ADODB.ObjectStateEnum.adStateOpen Then oSrcCnn.Close()
         oSrcRs = Nothing
         VSrcRs = Nothing
         SrcSQL = "" : ViewData = ""

@@ -60,6 +60,8 @@ Namespace ADODB
         Private Cn As Connection, Table As String
         Private ReadOnly _fields As New Fields(Me)
 
+        Public ReadOnly Property State As Integer = ObjectStateEnum.adStateClosed
+
         Public Sub Open(Source As String, ActiveConnection As Connection, Optional CursorType As CursorTypeEnum = CursorTypeEnum.adOpenStatic, Optional LockType As LockTypeEnum = LockTypeEnum.adLockReadOnly)
             Cn = ActiveConnection
             Table = Text.RegularExpressions.Regex.Match(Source, "^\s*SELECT\s.*?\sFROM\s+\[?(\w+)", Text.RegularExpressions.RegexOptions.IgnoreCase Or Text.RegularExpressions.RegexOptions.Singleline).Groups(1).Value
@@ -76,6 +78,7 @@ Namespace ADODB
                 End While
             End Using
             Pos = 0
+            _State = ObjectStateEnum.adStateOpen
         End Sub
 
         Public ReadOnly Property Fields As Fields
@@ -136,6 +139,7 @@ Namespace ADODB
         Public Sub Close()
             Rows.Clear()
             Names.Clear()
+            _State = ObjectStateEnum.adStateClosed
         End Sub
     End Class
 
