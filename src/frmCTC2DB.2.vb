@@ -29,6 +29,7 @@ Partial Public Class frmCTC2DB
         ' GetFiles throws if the folder box is empty or names a folder that does not exist.
         Dim files() As String = Directory.GetFiles(txtFolderPath.Text, "*.mdb", SearchOption.AllDirectories)
         FacilitId = " "
+        CTCID = Nothing
         Dim Options(0) As String
         Options(0) = ""
         Dim rs As ADODB.Recordset
@@ -51,6 +52,7 @@ Partial Public Class frmCTC2DB
                 Exit Sub
             End If
 
+            Try
             If ConnectRS(Conn, rs, sqlx, True) = True Then
                 ' FacilitId takes the previous file's code before CTCID is overwritten, so the
                 ' check below compares each file only against earlier files. With codes A, B, A,
@@ -71,6 +73,10 @@ Partial Public Class frmCTC2DB
 
 
             End If
+            Finally
+                If rs IsNot Nothing AndAlso rs.State = ADODB.ObjectStateEnum.adStateOpen Then rs.Close()
+                If Conn.State = ADODB.ObjectStateEnum.adStateOpen Then Conn.Close()
+            End Try
 
         Next
 
