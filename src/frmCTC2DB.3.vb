@@ -73,6 +73,10 @@ Partial Public Class frmCTC2DB
                             rs.Fields("VisitDate").Value = recSource.Fields("Visitdate").Value
                             rs.Fields("ARVStatusCode").Value = recSource.Fields("ARVStatusCode").Value
                             rs.Fields("WhoStage").Value = recSource.Fields("WhoStage").Value
+                            rs.Fields("NutritionalStatusID").Value = recSource.Fields("NutritionalStatusID").Value
+                            rs.Fields("NutritionalSupplementID").Value = recSource.Fields("NutritionalSupplementID").Value
+                            rs.Fields("TBRXIPTID").Value = recSource.Fields("TBRXIPTID").Value
+                            rs.Fields("NowPregnant").Value = recSource.Fields("NowPregnant").Value
                             rs.Fields("ARVAdherenceCode").Value = recSource.Fields("ARVAdherenceCode").Value
                             ' Each row is saved as it goes, so an error partway through a file
                             ' leaves the rows before it in the central table.
