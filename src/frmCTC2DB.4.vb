@@ -115,6 +115,8 @@ Partial Public Class frmCTC2DB
             'adding code 16 feb 2022
             Delete1(SQLtablename)
         End If
+        If rs IsNot Nothing AndAlso rs.State = ADODB.ObjectStateEnum.adStateOpen Then rs.Close()
+        If CN.State = ADODB.ObjectStateEnum.adStateOpen Then CN.Close()
 
         If ModAccessConnection.NewOldPWD = "New" Then
             sourceConnstring = GetSorceConnectionString()
