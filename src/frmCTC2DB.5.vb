@@ -134,6 +134,7 @@ Partial Public Class frmCTC2DB
                     If rs.RecordCount > 0 Then
                         HFRcode = rs.Fields("HFRCode").Value
                     End If
+                    If rs.State = ADODB.ObjectStateEnum.adStateOpen Then rs.Close()
                     rs = Nothing
                 End If
 
@@ -147,7 +148,10 @@ Partial Public Class frmCTC2DB
                     If PatientStartRecordset.RecordCount > 0 Then
                         PatientStartRecordset.MoveFirst()
                     End If
+                    If PatientStartRecordset.State = ADODB.ObjectStateEnum.adStateOpen Then PatientStartRecordset.Close()
+                    PatientStartRecordset = Nothing
                 End If
+                If conDB.State = ADODB.ObjectStateEnum.adStateOpen Then conDB.Close()
             End If
         Next
     End Sub
