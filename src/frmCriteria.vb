@@ -145,6 +145,7 @@ Public Class frmCriteria
         End If
 
         ' Sort.
+        ListRegion.ListViewItemSorter = New ListViewComparer(e.Column, sort_order)
         ListRegion.Sort()
     End Sub
 
@@ -177,6 +178,7 @@ Public Class frmCriteria
         End If
 
         ' Sort.
+        ListDistricts.ListViewItemSorter = New ListViewComparer(e.Column, sort_order)
         ListDistricts.Sort()
     End Sub
 
@@ -209,6 +211,7 @@ Public Class frmCriteria
         End If
 
         ' Sort.
+        ListFacility.ListViewItemSorter = New ListViewComparer(e.Column, sort_order)
         ListFacility.Sort()
     End Sub
 
@@ -241,8 +244,33 @@ Public Class frmCriteria
         End If
 
         ' Sort.
+        ListPOS.ListViewItemSorter = New ListViewComparer(e.Column, sort_order)
         ListPOS.Sort()
     End Sub
+
+    Private Class ListViewComparer
+        Implements System.Collections.IComparer
+
+        Private ReadOnly m_Column As Integer
+        Private ReadOnly m_Order As System.Windows.Forms.SortOrder
+
+        Public Sub New(ByVal column As Integer, ByVal order As System.Windows.Forms.SortOrder)
+            m_Column = column
+            m_Order = order
+        End Sub
+
+        Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
+            Dim itemX As ListViewItem = CType(x, ListViewItem)
+            Dim itemY As ListViewItem = CType(y, ListViewItem)
+            Dim textX As String = If(m_Column < itemX.SubItems.Count, itemX.SubItems(m_Column).Text, "")
+            Dim textY As String = If(m_Column < itemY.SubItems.Count, itemY.SubItems(m_Column).Text, "")
+            Dim result As Integer = String.Compare(textX, textY)
+            If m_Order = System.Windows.Forms.SortOrder.Descending Then
+                result = -result
+            End If
+            Return result
+        End Function
+    End Class
 
 
 #End Region
