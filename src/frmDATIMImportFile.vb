@@ -72,6 +72,8 @@ Public Class frmDATIMImportFile
 
         If NumRows > 1048576 Then
             MsgBox("Maximum row reached and excel cannot handle", MsgBoxStyle.Information, "Information")
+            xlApp.DisplayAlerts = False
+            xlApp.Quit()
             Exit Sub
         End If
         ProgressBar1.Maximum = dt.Rows.Count
@@ -106,6 +108,9 @@ Public Class frmDATIMImportFile
             MsgBox("DATIM Import file created successfully", MsgBoxStyle.Information, "DATIM Import")
 
             xlApp.Visible = True
+        Else
+            xlApp.DisplayAlerts = False
+            xlApp.Quit()
         End If
 
         ' Reuses the select as the merge source. Export rows missing from that result are deleted,
