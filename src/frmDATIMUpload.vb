@@ -84,7 +84,7 @@ Public Class frmDATIMUpload
     Private Function Invoke1(Method As String, Uri As String, Body As String) As String
 
 
-        Dim client As New HttpClient
+        Using client As New HttpClient
         client.BaseAddress = New System.Uri(Uri)
 
         Dim sec As Integer = 90
@@ -140,7 +140,9 @@ Public Class frmDATIMUpload
         Dim Resultstring As String = response.Content.ReadAsStringAsync().Result
 
         Me.RichTextBox1.Text = response.ToString
+        response.Dispose()
         Return Resultstring
+        End Using
 
     End Function
 
