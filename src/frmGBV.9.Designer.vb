@@ -16,7 +16,7 @@ Partial Class frmGBV
         Me.GBV_SV_RAPE_PEP_INELIGIBLE_F15to19.Margin = New System.Windows.Forms.Padding(4)
         Me.GBV_SV_RAPE_PEP_INELIGIBLE_F15to19.Name = "GBV_SV_RAPE_PEP_INELIGIBLE_F15to19"
         Me.GBV_SV_RAPE_PEP_INELIGIBLE_F15to19.Size = New System.Drawing.Size(49, 22)
-        Me.GBV_SV_RAPE_PEP_INELIGIBLE_F15to19.TabIndex = 3
+        Me.GBV_SV_RAPE_PEP_INELIGIBLE_F15to19.TabIndex = 333
         '
         'GBV_SV_RAPE_PEP_INELIGIBLE_F20to24
         '
@@ -25,7 +25,7 @@ Partial Class frmGBV
         Me.GBV_SV_RAPE_PEP_INELIGIBLE_F20to24.Margin = New System.Windows.Forms.Padding(4)
         Me.GBV_SV_RAPE_PEP_INELIGIBLE_F20to24.Name = "GBV_SV_RAPE_PEP_INELIGIBLE_F20to24"
         Me.GBV_SV_RAPE_PEP_INELIGIBLE_F20to24.Size = New System.Drawing.Size(49, 22)
-        Me.GBV_SV_RAPE_PEP_INELIGIBLE_F20to24.TabIndex = 34
+        Me.GBV_SV_RAPE_PEP_INELIGIBLE_F20to24.TabIndex = 334
         '
         'GBV_SV_RAPE_PEP_INELIGIBLE_F25to29
         '
