@@ -128,6 +128,7 @@ Partial Public Class frmHTC
             If rs1.RecordCount > 0 Then
                 facid = rs1.Fields("FacilityID").Value
             End If
+            rs1.Close()
             rs1 = Nothing
         End If
         ' The extract stops unless the database's configured facility code equals Facilityid, so
@@ -135,6 +136,7 @@ Partial Public Class frmHTC
         ' facid stays empty and the check fails.
         If facid <> Facilityid Then
             MsgBox("The CTC2 database you are using is not for the selected facility" + vbCrLf + " Please Select the correct database for this facility", vbInformation, "Wrong database")
+            oConn.Close()
             Exit Sub
         End If
         ' ComboQuater holds month abbreviations. Any other text stops the extract before any query
@@ -178,6 +180,7 @@ Partial Public Class frmHTC
                 EndDate = "31/Dec/" & Val(ComboYear.Text) & ""
             Case Else
                 MsgBox("You have not yet selected the reporting period", vbExclamation, "Missing period")
+                oConn.Close()
                 Exit Sub
         End Select
 
@@ -208,6 +211,7 @@ Partial Public Class frmHTC
             ' The stored query names tblExportHTC; when reading a CTC2 database the same query
             ' runs against tblCT instead.
             strSQL1 = strSQL1.Replace("tblExportHTC", "tblCT")
+            If rs IsNot Nothing AndAlso rs.State = ObjectStateEnum.adStateOpen Then rs.Close()
             If ConnectRS1(oConn, rs, strSQL1, True) Then
                 If rs.RecordCount > 0 Then rs.MoveFirst()
                 ' Clearing first leaves age groups missing from the result blank, instead of
@@ -261,6 +265,8 @@ Partial Public Class frmHTC
             ' Each service point is saved under the report name from its own tblHTC_POS row.
             SaveData(TableLayoutPanel25, ComboPOS.SelectedValue, txtFacilityID, ComboQuater, ComboYear, Row("Report").ToString)
         Next
+        If rs IsNot Nothing AndAlso rs.State = ObjectStateEnum.adStateOpen Then rs.Close()
+        oConn.Close()
     End Sub
 
     Private Sub CTC2DB_Click(sender As Object, e As EventArgs) Handles CTC2DB.Click
