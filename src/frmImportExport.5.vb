@@ -282,6 +282,22 @@ Partial Public Class frmImportExport
             CheckProgram.Visible = False
             CheckFacility.Visible = True
             Label1.Text = "Select Facility"
+            If cmdLive.CheckState = CheckState.Unchecked And ClickOption = "NewPivotTable" Then
+                If comboGtrend.Text = "THPS" Or comboGtrend.Text = "Region" Or comboGtrend.Text = "VELTETEC" Then
+                    ListFacility.Visible = False
+                    CheckFacility.Visible = False
+                    ListRegion.Visible = True
+                    CheckRegion.Visible = True
+                    cmdPrevious.Enabled = False
+                    Label1.Text = "Select Region"
+                ElseIf comboGtrend.Text = "District" Then
+                    ListFacility.Visible = False
+                    CheckFacility.Visible = False
+                    ListDistricts.Visible = True
+                    CheckDistrict.Visible = True
+                    Label1.Text = "Select District"
+                End If
+            End If
 
         ElseIf ListPOS.Visible = True Then
             ListPeriod.Visible = False
@@ -310,12 +326,11 @@ Partial Public Class frmImportExport
             CheckDistrict.Visible = False
             CheckFacility.Visible = False
 
-            ' Only codes 25, 26, 28 and 29 return to the point-of-service list, and the first such
-            ' checked item ends the click. Any other checked code, or one of the other codes that
-            ' Next sends to POS, returns to the report list.
+            ' The codes that Next sends to the point-of-service list return to it, and the first such
+            ' checked item ends the click. Any other checked code returns to the report list.
             For Each progItem As Object In ListProgram.Items
                 If progItem.Checked = True Then
-                    If progItem.text = 25 Or progItem.text = 26 Or progItem.text = 28 Or progItem.text = 29 Then
+                    If progItem.text = 25 Or progItem.text = 26 Or progItem.text = 28 Or progItem.text = 29 Or progItem.text = 77 Or progItem.text = 201 Or progItem.text = 206 Or progItem.text = 207 Or progItem.text = 208 Or progItem.text = 209 Then
                         Call fillPOS()
                         ListPOS.Visible = True
                         CheckPOS.Visible = True
