@@ -145,7 +145,9 @@ Partial Public Class frmImportExport
             Case "CDCReport"
                 CDCReport(FolderBrowserDialog1)
             Case "EditPeriod"
-                Dataset_Facilities.Tables("tblFacilities").Clear()
+                If Dataset_Facilities.Tables.Contains("tblHTC_POS") Then
+                    Dataset_Facilities.Tables("tblHTC_POS").Clear()
+                End If
 
 
                 Dim strSQL = "Select * FROM tblHTC_POS WHERE URS_ID IN (" & FilterFacilities & ") and POS1 IN (" & FilterPOS & ")"
