@@ -402,6 +402,7 @@ HTS_SELF_Self_HIVPositive_Assisted_F45to49.KeyPress, HTS_SELF_Self_HIVPositive_A
                 DbFacilityID = sr1.Fields("FacilityID").Value
 
             End If
+            sr1.Close()
             sr1 = Nothing
 
         End If
@@ -409,6 +410,7 @@ HTS_SELF_Self_HIVPositive_Assisted_F45to49.KeyPress, HTS_SELF_Self_HIVPositive_A
         ' difference stops the import before the period is read or anything is cleared or saved.
         If DbFacilityID <> Facilityid Then
             MsgBox("The CTC2 database you are using is not for the selected facility" & vbCrLf & " Please Select the correct database for this facility", MsgBoxStyle.Information, "Wrong database")
+            cnnDB.Close()
             Exit Sub
 
         End If
@@ -455,6 +457,7 @@ HTS_SELF_Self_HIVPositive_Assisted_F45to49.KeyPress, HTS_SELF_Self_HIVPositive_A
 
             Case Else
                 MsgBox("You have not yet selected the reporting period", MsgBoxStyle.Exclamation, "Missing period")
+                cnnDB.Close()
                 Exit Sub
         End Select
         ' The text becomes a Date through VB's culture-dependent conversion, so the month
@@ -491,9 +494,8 @@ HTS_SELF_Self_HIVPositive_Assisted_F45to49.KeyPress, HTS_SELF_Self_HIVPositive_A
             ' "_", not just those in column prefixes, and every "tblExportHTC" becomes "tblCT".
             str1 = str1.Replace("TST_", "_")
             str1 = str1.Replace("TST2_", "_")
-            ' When the query cannot be opened, the panel is not cleared. The checks and save below
-            ' then run on whatever the panel already holds, including anything the category change
-            ' loaded.
+            ' When the query cannot be opened, this category is skipped without the checks or the
+            ' save below.
             If ConnectRS1(cnnDB, rst, str1, True) Then
                 ' MoveFirst is called only when rows exist; with none, the loop below does not
                 ' run.
@@ -531,6 +533,9 @@ HTS_SELF_Self_HIVPositive_Assisted_F45to49.KeyPress, HTS_SELF_Self_HIVPositive_A
 
                     rst.MoveNext()
                 End While
+                rst.Close()
+            Else
+                Continue For
             End If
             ' A True from Checks1 ends the whole import. This category is not saved and the
             ' remaining ones are not read. Categories saved in earlier passes stay saved.
@@ -539,6 +544,7 @@ HTS_SELF_Self_HIVPositive_Assisted_F45to49.KeyPress, HTS_SELF_Self_HIVPositive_A
             ' form.
             SaveData(TableLayoutPanel_HTS_SELF, ComboHTS_SELF_PopCategory.SelectedValue, txtFacilityID, ComboQuater, ComboYear, r("Report").ToString)
         Next
+        cnnDB.Close()
     End Sub
 
 End Class
