@@ -155,6 +155,7 @@ Partial Public Class frmKP
 
             Case Else
                 MsgBox("You have not yet selected the reporting period", MsgBoxStyle.Exclamation + MsgBoxStyle.ApplicationModal, "Missing period")
+                sSQL_KVPExport = Nothing
                 Exit Sub
         End Select
 
@@ -207,6 +208,7 @@ Select * from view_kvp_prev where date_attend>='" & strPreEndDate & "' and date_
     Private Sub ExportKVP()
         ' This must run first, because it builds the SQL strings read below.
         KVPQuery()
+        If String.IsNullOrEmpty(sSQL_KVPExport) Then Exit Sub
         Dim ssql As String
 
 
@@ -244,9 +246,10 @@ Select * from view_kvp_prev where date_attend>='" & strPreEndDate & "' and date_
         DaCommand.Connection = HSESDB_mysql
         DaCommand.CommandText = sSQL_KVP
 
-        Dim MyData As MySqlDataReader
+        Dim MyData As MySqlDataReader = Nothing
 
 
+        Try
         MyData = DaCommand.ExecuteReader
 
 
@@ -280,10 +283,14 @@ Select * from view_kvp_prev where date_attend>='" & strPreEndDate & "' and date_
             Loop
         Loop
 
+        MyData.Close()
         SaveData(TableLayoutPanel_KVP, 211, Me.txtFacilityID, Me.ComboQuater, Me.ComboYear, "KVP")
 
 
-        DaCommand.Connection.Close()
+        Finally
+            If MyData IsNot Nothing Then MyData.Close()
+            DaCommand.Connection.Close()
+        End Try
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles cmdExport.Click
         ' Both the period and the year must be chosen before any export.
