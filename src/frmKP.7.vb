@@ -143,11 +143,11 @@ Partial Public Class frmKP
 
                 EndDate = Format(DateAdd("d", -1, DateAdd("M", 6, tempdate)), "yyyy-MM-dd")
 
-            ' Returns before any query string is built, so the shared query fields keep whatever
-            ' values they had before.
+            ' Returns before any query string is built, and clears sSQL_PrEP so callers can tell
+            ' that no query was made.
             Case Else
                 MsgBox("You have not yet selected the reporting period", MsgBoxStyle.Exclamation, "Missing period")
-
+                sSQL_PrEP = ""
                 Exit Sub
 
 
@@ -223,6 +223,7 @@ Select * from prep_ct_with_prep_new where ((date_attend>='" & StartDate & "' and
             POSID1.Text = writerows("POS1")
             Loopcounter = 0
             PrEPQuery()
+            If sSQL_PrEP = "" Then Exit Sub
             frmCTC2DB.CustomQuery.Text = sSQL_PrEP
             frmCTC2DB.CustomQuery.Refresh()
             Dim objcommand2 As New MySql.Data.MySqlClient.MySqlCommand
