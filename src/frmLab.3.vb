@@ -130,10 +130,11 @@ Partial Public Class frmLab
         newWorkSheet = newExcelDoc.Sheets("sheet1")
         ' Reads the file Button3 writes into the current directory, so Button3 has to run first or
         ' this call fails.
-        Dim reader As System.Xml.XmlReader = System.Xml.XmlReader.Create("AllDataValue.xml", New System.Xml.XmlReaderSettings())
+        Using reader As System.Xml.XmlReader = System.Xml.XmlReader.Create("AllDataValue.xml", New System.Xml.XmlReaderSettings())
 
-        'reading data to be Excel
-        myDataSet.ReadXml(reader)
+            'reading data to be Excel
+            myDataSet.ReadXml(reader)
+        End Using
 
         Dim r, c As Integer
         ' Only the first table is exported, with no header row. Excel cells start at 1, hence r +
