@@ -128,6 +128,8 @@ Partial Public Class frmPE
         ' Tabs are matched by their Name strings, so renaming either tab page in the designer
         ' sends it to the quarterly branch. Any tab other than these two gets the quarterly list.
         If TabControl1.SelectedTab.Name = "NewPE" Or TabControl1.SelectedTab.Name = "OldPE" Then
+            ' Moving between the two monthly tabs keeps the monthly list and its current choice.
+            If PreviousSelectedTab <> "NewPE" And PreviousSelectedTab <> "OldPE" Then
             ' The text showing at this point is stored as the quarterly choice before the list is
             ' refilled. It is read first because refilling the items may change what the box
             ' shows.
@@ -138,6 +140,7 @@ Partial Public Class frmPE
             ' On the first switch ComboMonthValue is still Nothing, so no earlier monthly choice
             ' exists to put back.
             ComboQuater.Text = ComboMonthValue
+            End If
         Else
             ' Mirror of the monthly branch. The text showing now is stored as the monthly choice
             ' before the quarterly items replace it.
@@ -147,6 +150,7 @@ Partial Public Class frmPE
             ' been visited yet, ComboQuarterValue is still Nothing.
             ComboQuater.Text = ComboQuarterValue
         End If
+        PreviousSelectedTab = TabControl1.SelectedTab.Name
     End Sub
 
 End Class
