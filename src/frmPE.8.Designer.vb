@@ -121,7 +121,7 @@ Partial Public Class frmPE
         Label226.Name = "Label226"
         Label226.Size = New System.Drawing.Size(64, 40)
         Label226.TabIndex = 6261
-        Label226.Text = "25-49 years"
+        Label226.Text = "25-29 years"
         Label226.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'CancerDeath_F10to14
