@@ -124,6 +124,8 @@ Public Class frmSQLSever
         While dr.Read
             If dr("Status") <> "Enabled" Then
                 MsgBox("User Account is Disabled, Please contact your region M & E officer/Manager for approval", MsgBoxStyle.Critical, "User Disabled")
+                dr.Close()
+                HSESDB.Close()
                 Exit Sub
             End If
             Rcount = Rcount + 1
