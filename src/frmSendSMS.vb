@@ -106,7 +106,8 @@ Public Class frmSendSMS
             ' during a long send.
             Label6.Refresh()
 
-            ' A null PrimaryPhone cannot convert to String and stops the whole loop.
+            ' A row with no PrimaryPhone is skipped so the rest of the loop still runs.
+            If myrow.IsNull("PrimaryPhone") Then Continue For
             txtMobNo.Text = myrow.Item("PrimaryPhone")
             txtMobNo.Refresh()
 
