@@ -88,22 +88,28 @@ Public Class frmSiteSencus
         ' facility first and point of service second; with another order Find matches nothing, and
         ' every click then adds a new row.
         rsPOS = pos.Rows.Find(New Object() {Val(txtFacilityID.Text), Val(ComboPOS.SelectedValue)})
+        Dim msgPOS As String
         If rsPOS Is Nothing Then
             rsPOS = pos.NewRow()
             rsPOS("URS_ID") = ComboFacility.SelectedValue
             rsPOS("POS1") = ComboPOS.SelectedValue
             rsPOS("POS2") = ComboProgram.SelectedValue
             pos.Rows.Add(rsPOS)
-            MsgBox("POS successfully added")
+            msgPOS = "POS successfully added"
         Else
             rsPOS.BeginEdit()
             rsPOS("URS_ID") = ComboFacility.SelectedValue
             rsPOS("POS1") = ComboPOS.SelectedValue
             rsPOS("POS2") = ComboProgram.SelectedValue
             rsPOS.EndEdit()
-            MsgBox("POS successfully edited")
+            msgPOS = "POS successfully edited"
         End If
-        da_pos.Update(dataset_POS, "tblHTC_POS")
+        Try
+            da_pos.Update(dataset_POS, "tblHTC_POS")
+            MsgBox(msgPOS)
+        Catch ex As Exception
+            MsgBox("POS could not be saved: " & ex.Message)
+        End Try
 
     End Sub
 
