@@ -114,7 +114,7 @@ Public Class frmTarget
         ' Lists SQL Server instances by network broadcast, which can take several seconds.
         Dim sqlSources As DataTable = System.Data.Sql.SqlDataSourceEnumerator.Instance.GetDataSources()
         For Each row As DataRow In sqlSources.Rows
-            CmbServer.Items.Add(row("ServerName") & "\\" & row("InstanceName"))
+            CmbServer.Items.Add(row("ServerName") & "\" & row("InstanceName"))
         Next
     End Sub
 End Class
