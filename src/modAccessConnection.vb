@@ -85,14 +85,18 @@ ErrorHandler:
 
 ErrorHandler:
         ' Any error above lands here. The connection is closed in case it was left open, then the
-        ' old password is tried. An error in this second open is not handled here and goes to the
-        ' caller.
+        ' old password is tried. If this second open also fails, False is returned.
+        On Error GoTo -1
+        On Error GoTo OldPwdFailed
         If vDB.State = 1 Then vDB.Close()
         vDB.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & PathFileName & ";Persist Security Info=False;Jet OLEDB:Database Password= DB_PASSWORD_OLD")
 
         m_bConnect2Database = True
         NewOldPWD = "Old"
         Return m_bConnect2Database
+
+OldPwdFailed:
+        Return False
 
     End Function
 
@@ -143,8 +147,6 @@ ErrorHandler:
     ''' </summary>
     Public Function ConnectRS_CTC2DB(ByRef vDB As Connection, ByRef vRS As Recordset,
                               ByRef sSQL As String, Optional ByRef ShowMSG As Boolean = True) As Boolean
-
-        MsgBox(1)
 
         vRS = Nothing
         vRS = New Recordset
