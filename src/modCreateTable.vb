@@ -30,19 +30,23 @@ Module ModCreateTable
         End Try
 
 
-        cn.Execute(createTableQuery)
+        Try
+            cn.Execute(createTableQuery)
 
-        If ConnectRS(cn, rs, sSQL, True) Then
-            For Each dr As DataRow In dt1.Rows
-                rs.AddNew()
-                ' Skips the last column: with 5 columns, indexes 0 to 3 are copied.
-                For t = 0 To dt1.Columns.Count - 2
-                    rs.Fields(dt1.Columns(t).ColumnName).Value = dr(dt1.Columns(t).ColumnName)
+            If ConnectRS(cn, rs, sSQL, True) Then
+                For Each dr As DataRow In dt1.Rows
+                    rs.AddNew()
+                    ' Skips the last column: with 5 columns, indexes 0 to 3 are copied.
+                    For t = 0 To dt1.Columns.Count - 2
+                        rs.Fields(dt1.Columns(t).ColumnName).Value = dr(dt1.Columns(t).ColumnName)
+                    Next
+                    rs.Update()
                 Next
-                rs.Update()
-            Next
-        End If
-        cn.Close()
+            End If
+        Finally
+            If rs.State <> ADODB.ObjectStateEnum.adStateClosed Then rs.Close()
+            If cn.State <> ADODB.ObjectStateEnum.adStateClosed Then cn.Close()
+        End Try
 
 
     End Sub
