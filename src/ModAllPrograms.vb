@@ -745,7 +745,7 @@ Module ModAllPrograms
             frmImportExport.TotalRecord.Text = TotalRecordUploaded
             frmImportExport.TotalRecord.Refresh()
             frmImportExport.ProgressBar1.Value = TotalRecordUploaded
-            frmImportExport.Label4.Text = FormatPercent((TotalRecordUploaded / table.Rows.Count), 0)
+            frmImportExport.Label4.Text = FormatPercent((TotalRecordUploaded / table1.Rows.Count), 0)
             frmImportExport.ProgressBar1.Refresh()
             frmImportExport.Label4.Refresh()
             da.Update(Dataset_AllDataValue1, "AllDataValue")
