@@ -52,6 +52,8 @@ Module ModPivot
         frmImportExport.ProgressBar1.Maximum = cmn
         If cmn > 1048576 Then
             MsgBox("Maximum row reached and excel cannot handle", MsgBoxStyle.Information, "Information")
+            oXL.DisplayAlerts = False
+            oXL.Quit()
             Return
         End If
         If dt.Rows.Count > 0 Then
@@ -114,6 +116,9 @@ Module ModPivot
             oWB.Sheets(2).Delete()
             MsgBox("Pivot table created successfully", MsgBoxStyle.Information, "Pivot table")
             oXL.Visible = True
+        Else
+            oXL.DisplayAlerts = False
+            oXL.Quit()
         End If
     End Sub
 
@@ -162,6 +167,8 @@ Module ModPivot
         frmImportExport.ProgressBar1.Maximum = cmn
         If cmn > 1048576 Then
             MsgBox("Maximum row reached and excel cannot handle", MsgBoxStyle.Information, "Information")
+            oXL.DisplayAlerts = False
+            oXL.Quit()
             Return
         End If
         If dt.Rows.Count > 0 Then
@@ -214,6 +221,9 @@ Module ModPivot
             oWB.Sheets(2).Delete()
             MsgBox("Pivot table created successfully", MsgBoxStyle.Information, "Pivot table")
             oXL.Visible = True
+        Else
+            oXL.DisplayAlerts = False
+            oXL.Quit()
         End If
     End Sub
     Public Sub CreatNewPivot()
@@ -240,6 +250,8 @@ Module ModPivot
         frmImportExport.ProgressBar1.Maximum = cmn
         If cmn > 1048576 Then
             MsgBox("Maximum row reached and excel cannot handle", MsgBoxStyle.Information, "Information")
+            oXL.DisplayAlerts = False
+            oXL.Quit()
             Return
         End If
         If dt.Rows.Count > 0 Then
@@ -291,6 +303,9 @@ Module ModPivot
             oWB.Sheets(2).Delete()
             MsgBox("Pivot table created successfully", MsgBoxStyle.Information, "Indicator Pivot table")
             oXL.Visible = True
+        Else
+            oXL.DisplayAlerts = False
+            oXL.Quit()
         End If
     End Sub
 
