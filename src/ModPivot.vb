@@ -319,6 +319,7 @@ Module ModPivot
         Dim oSheet As Excel.Worksheet
         oXL = CreateObject("Excel.Application") 'open excel
 
+        Try
         oWB = oXL.Workbooks.Add(FileN)
         oSheet = oWB.Worksheets("Monthly")
         Dim sheetArray As New ArrayList
@@ -425,6 +426,11 @@ Module ModPivot
 
         MsgBox("Monthly report successfully exported", MsgBoxStyle.Information, "Monthly report")
         oXL.Visible = True
+        Catch
+            oXL.DisplayAlerts = False
+            oXL.Quit()
+            Throw
+        End Try
     End Sub
     Public Sub CovidReport()
         Dim ContractData As New DataSet()
@@ -436,6 +442,7 @@ Module ModPivot
         Dim oSheet As Excel.Worksheet
         oXL = CreateObject("Excel.Application") 'open excel
 
+        Try
         oWB = oXL.Workbooks.Add(FileN)
         oSheet = oWB.Worksheets("Covid_ARPA")
         Dim sheetArray As New ArrayList
@@ -545,6 +552,11 @@ where ReportPeriod IN (" + ReportingPeriod + ") and URSID IN (" + Facilities + "
 
         MsgBox("Covid 19 report successfully exported", MsgBoxStyle.Information, "Covid report")
         oXL.Visible = True
+        Catch
+            oXL.DisplayAlerts = False
+            oXL.Quit()
+            Throw
+        End Try
     End Sub
     Function TableExists(ByVal connection As OleDbConnection, ByVal tableName As String) As Boolean
         Dim exists As Boolean = False
