@@ -479,6 +479,8 @@ Nexto:
             Next
             objP.SaveAs(FolderBrowserDialog1.SelectedPath & "\Master Slides")
             MsgBox("Master Slides ppt generated at " & FolderBrowserDialog1.SelectedPath)
+            objP.Close()
+            If ppt.Presentations.Count = 0 Then ppt.Quit()
         End If
     End Sub
 End Module
