@@ -42,6 +42,7 @@ Partial Public Class ParentForm
             TabControl1.Visible = True
             cmdClose.Show()
         ElseIf Wizards.Contains(key) Then
+            If frmImportExport.Visible Then frmImportExport.Close()
             ClickOption = key
             frmImportExport.cmdOk.Text = lv.SelectedItems(0).Text
             frmImportExport.checkBulkDownload.Visible = False

@@ -2,6 +2,7 @@ Imports System.Data.SqlClient
 Public Class frmAddUser
 
     Private Sub cmdRegion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRegion.Click
+        If frmImportExport.Visible Then frmImportExport.Close()
         ClickOption = "User"
         frmImportExport.cmdOk.Text = "OK"
         frmImportExport.ShowDialog()
