@@ -287,8 +287,8 @@ Partial Public Class frmAPR
                     Next
                     rs.MoveNext()
                 Loop
+                rs.Close()
             End If
-            rs.Close()
 
             Dim sVLBFeed As String = "ViralLoadTestingTotal_BFeed_Aggregate"
             Loopcounter = 0
@@ -307,8 +307,8 @@ Partial Public Class frmAPR
                     Next
                     rs.MoveNext()
                 Loop
+                rs.Close()
             End If
-            rs.Close()
             MsgBox("HVL Done")
 
             '************************TX_TB**********************************************
@@ -644,8 +644,8 @@ Partial Public Class frmAPR
                     End While
                     rs.MoveNext()
                 Loop
+                rs.Close()
             End If
-            rs.Close()
             sSQL = sSQLRTT
             ' This query and the next fill the same panel as the query above with no clearing in
             ' between. A later row whose label matches an already filled textbox overwrites it.
@@ -670,8 +670,8 @@ Partial Public Class frmAPR
                     End While
                     rs.MoveNext()
                 Loop
+                rs.Close()
             End If
-            rs.Close()
 
             sSQL = sSQLRTT
             ' With GROUP BY on a constant, having no matching patients gives no row at all. The
@@ -699,8 +699,8 @@ Partial Public Class frmAPR
                     End While
                     rs.MoveNext()
                 Loop
+                rs.Close()
             End If
-            rs.Close()
 
             MsgBox("TX_RTT Done")
 
