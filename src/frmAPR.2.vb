@@ -9,8 +9,7 @@ Partial Public Class frmAPR
 
 
     Private Sub cmdCTC2_Click(sender As System.Object, e As System.EventArgs) Handles cmdCTC2.Click
-        ' This check comes before the registry change and any other prompt, so a frozen state
-        ' leaves everything untouched.
+        ' This check comes before any other prompt, so a frozen state leaves everything untouched.
         If DataEntryFrozen() = True Then
             MsgBox("Data entry is currently frozen", MsgBoxStyle.Information, "delay")
             Exit Sub
@@ -20,9 +19,6 @@ Partial Public Class frmAPR
         Dim sSQL As String
 
 
-        ' This writes the short date format for the whole Windows user account, not only for this
-        ' program, and the setting stays after the program closes.
-        Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MMM/yyyy")
         'Code to check that you have selected the reporting facility and reporting period and year
         If txtFacilityID.Text <> Nothing And ComboQuater.Text <> Nothing And ComboYear.Text <> Nothing Then
             If EditPeriodPOS(txtFacilityID, ComboQuater, ComboYear, POS_Quarterly) = False Then
