@@ -363,6 +363,7 @@ Partial Public Class frmCTC
             If rsFac.RecordCount > 0 Then
                 Dim CurrFac As String = rsFac.Fields("RegionCode1").Value & rsFac.Fields("DistrictCode1").Value & rsFac.Fields("FacilityCode1").Value & rsFac.Fields("HealthCentreCode1").Value
             End If
+            rsFac.Close()
             rsFac = Nothing
         End If
 
@@ -385,12 +386,15 @@ Partial Public Class frmCTC
                 Next
                 rst1.MoveNext()
             Loop
+            rst1.Close()
         End If
+        db.Close()
         If Checks(Program_CTC, TableLayoutPanel13) = True Then Exit Sub
         SaveDataComputerized(TableLayoutPanel13, POS_Quarterly, txtFacilityID, ComboQuater, ComboYear, "Care and Treatment")
         Exit Sub
 Err:
         MsgBox(Err.Description)
+        If db IsNot Nothing AndAlso db.State = ADODB.ObjectStateEnum.adStateOpen Then db.Close()
     End Sub
 
 #End Region
