@@ -237,6 +237,8 @@ Partial Public Class frmHTC
                     Loop
                     rs.MoveNext()
                 Loop
+            Else
+                Continue For
             End If
             If Val(POSID1.Text) = 20000 Then
                 ClearControls(TableLayoutPanel2)
