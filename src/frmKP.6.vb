@@ -225,6 +225,7 @@ Select * from view_kvp_prev where date_attend>='" & strPreEndDate & "' and date_
     End Sub
     Private Sub ExportPrEP()
         PrEPQuery()
+        If sSQL_PrEP = "" Then Exit Sub
         Dim ssql As String
 
         ssql = sSQL_PrEPExport
@@ -250,6 +251,7 @@ Select * from view_kvp_prev where date_attend>='" & strPreEndDate & "' and date_
 
 
         Try
+        If String.IsNullOrEmpty(sSQL_KVPExport) Then Exit Sub
         MyData = DaCommand.ExecuteReader
 
 
