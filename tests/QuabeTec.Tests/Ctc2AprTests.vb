@@ -129,6 +129,30 @@ Partial Public Class Ctc2Tests
         Wipe()
     End Sub
 
+    ' Jobs 22, 24: a period the KVP and PrEP queries have no dates for (Oct-Mar) is refused with a message; "TAS DB"
+    ' saves nothing under it (not the counts of the period extracted before) and "Export KVP" shows no line list.
+    <Fact>
+    Public Sub KvpAndPrEPOfAPeriodWithoutDates()
+        Session.LogIn()
+        TasRows(True)
+        For Each t In {"KVP", "PrEP"}
+            Dim f = OpenKpTab(t)
+            Ui.Run(Sub() f.cmdCTC2.PerformClick())
+            Ui.Messages.Clear()
+            Ui.Run(Sub()
+                       ChooseFacility(f, 41)
+                       f.cmdCTC2.PerformClick()
+                       If t = "KVP" Then f.cmdExport.PerformClick()
+                   End Sub)
+            Assert.Equal(If(t = "KVP", 2, 1), Ui.Messages.Count)
+            Assert.All(Ui.Messages, Sub(m) Assert.Equal("You have not yet selected the reporting period", m))
+        Next
+        TasRows(False)
+        Assert.Empty(Saved(211, 2541))
+        Assert.Empty(Saved(221, 2541))
+        Wipe()
+    End Sub
+
     ' Job 24: "Export KVP" shows the period's KVP line list in a new Excel workbook (the stand-in saves it as BookN.xlsx).
     <Fact>
     Public Sub KvpLineListToExcel()

@@ -180,6 +180,35 @@ Public Class Ctc2Tests
         Wipe()
     End Sub
 
+    ' Job 11 again on a file without P4: the 24-month cohort of those aged 15+ (POS 34) has no patients, so its
+    ' boxes are saved empty, not with the base and died counts of the earlier import.
+    <Fact>
+    Public Sub CtcCohortWithoutPatientsOnReimport()
+        Session.LogIn()
+        Dim first = MakeCtc2(Hfr), second = MakeCtc2(Hfr)
+        Dim cn As New ADODB.Connection
+        cn.Open("Data Source=" & second)
+        cn.Execute("DELETE FROM tblVisits WHERE PatientID = 'P4'")
+        cn.Close()
+        Dim f As frmCTC = Nothing
+        Ui.Run(Sub()
+                   OpenItem("CTC")
+                   f = QuabeTec.My.MyProject.Forms.frmCTC
+                   ChooseFacility(f, 31)
+               End Sub)
+        Dim ids As Integer() = Nothing
+        Ui.Run(Sub() ids = TabIds(f, "OriginCohortBase", "DiedFollowup"))
+        Ui.Answer = PickFile(first)
+        Ui.Run(Sub() f.cmdCTC2.PerformClick())
+        Assert.Equal(1, Saved(34)(ids(0)))
+        Ui.Answer = PickFile(second)
+        Ui.Run(Sub() f.cmdCTC2.PerformClick())
+        Ui.Answer = Nothing
+        Assert.Equal(0, Saved(34)(ids(0)))
+        Assert.Equal(0, Saved(34)(ids(1)))
+        Wipe()
+    End Sub
+
     <Fact>
     Public Sub HtsReportFromCtc2Database()
         Session.LogIn()

@@ -193,6 +193,14 @@ Public Class DataEntryTests
         Report(f, 44, 2431, {"SexualVio_FU10=2", "SexualVio_F10to14=3", "PhysicalVio_M10to14=4"}, {"SexualVio_FTotal=5", "Numerator=9"})
     End Sub
 
+    ' Each box of the GBV Quarter tab keeps its own AllDataValue row (IndicatorID = TabIndex): the PEP-ineligible
+    ' F15to19 and F20to24 boxes are not folded into the total cases M15to19 and received-care F20to24 boxes.
+    <Fact>
+    Public Sub GBVQuarterReport()
+        Dim f = Opened("GBV", "Quarter", "Jan-Mar")
+        Report(f, 44, 2431, {"GBV_TOTAL_CASES_M15to19=2", "GBV_SV_RAPE_PEP_INELIGIBLE_F15to19=5", "GBV_TOTAL_CASES_RECEIVED_CARE_F20to24=3", "GBV_SV_RAPE_PEP_INELIGIBLE_F20to24=4"}, {})
+    End Sub
+
     <Fact>
     Public Sub LabViralLoadReport()
         Dim f = Opened("LAB", "ViralLoad", "Mar")

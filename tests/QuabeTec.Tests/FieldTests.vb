@@ -173,6 +173,8 @@ Public Class FieldTests
         Try
             Assert.StartsWith("TAF-", id)
             Assert.Equal("1|Dodoma|120000|2001|9102", Sql("DatastoreV1", "SELECT CONCAT(StaffID, '|', DestinationCity, '|', PerDiemAmount, '|', SitesToVisit, '|', DPName) FROM tblTAF WHERE TAFID = @p0 AND TravellPurpose = @p1", id, Purpose))
+            ' not approved yet: no IS, DP or ED date
+            Assert.Equal(0L, CLng(Sql("DatastoreV1", "SELECT COUNT(*) FROM tblTAF WHERE TAFID = @p0 AND (ISDate IS NOT NULL OR DPDate IS NOT NULL OR EDDate IS NOT NULL)", id)))
         Finally
             RemoveTaf(id)
         End Try

@@ -175,6 +175,31 @@ Public Class OfflineTests
         Assert.Null(Value(True, 2533, 6253))
     End Sub
 
+    ' Bulk download while the central server cannot be reached: the local rows of the selection stay.
+    <Fact>
+    Public Sub BulkDownloadKeepsTheLocalDataWhenTheServerCannotBeReached()
+        Put(True, 2533, 6253, 1)
+        Dim keep = QuabeTec.ModConnection.Server
+        Try
+            QuabeTec.ModConnection.Server = "127.0.0.1,1"
+            Ui.Answer = Function(f)
+                            Dim w = TryCast(f, frmImportExport)
+                            If w Is Nothing Then Return False
+                            Try
+                                Choose(w, {"2533"}, True)
+                            Catch ex As SqlException
+                            Finally
+                                w.Close()
+                            End Try
+                            Return True
+                        End Function
+            Ui.Run(Sub() Main.cmdDownload.PerformClick())
+        Finally
+            QuabeTec.ModConnection.Server = keep
+        End Try
+        Assert.Equal(1.0, CDbl(Value(True, 2533, 6253)))
+    End Sub
+
     <Fact>
     Public Sub SettingsEntryCopiesReferenceTablesAndUserToTheLocalDatafile()
         Exec(True, $"DELETE FROM tblFacilities WHERE URSID = {Fac}")
@@ -267,5 +292,15 @@ Public Class OfflineTests
         Assert.Equal(2, lines.Count)
         Assert.Contains(lines, Function(l) l.EndsWith("CTC quarterly|Jan-Mar 2025|1"))
         Assert.Contains(lines, Function(l) l.EndsWith("CTC quarterly|Apr-Jun 2025|0"))
+    End Sub
+
+    ' Completeness while the Aggregate wizard is still open: the wizard is closed and Completeness runs.
+    <Fact>
+    Public Sub CompletenessOpensWhileTheAggregateWizardIsOpen()
+        Put(False, 2531, 6252, 4)
+        Ui.Run(Sub() Main.cmdAgreagate.PerformClick())
+        Dim t0 = Now
+        Click(Main.cmdCompleteness, "2531")
+        Assert.Contains(Shown(t0), Function(l) l.EndsWith("CTC quarterly|Jan-Mar 2025|1"))
     End Sub
 End Class

@@ -179,6 +179,26 @@ Public Class ReportTests
         Assert.Matches("\| Facility Twelve \| 30/40 +75 ?% \| 5/7 +71 ?% \| J12 stock-out", text)
     End Sub
 
+    ' A second data review of the session shows only the facilities now chosen, not the rows of the one before.
+    <Fact>
+    Public Sub DataReviewRunAgainShowsOnlyTheFacilitiesNowChosen()
+        For Each fac In {"9012", "9013"}
+            Dim site = fac
+            Start("DataTable", Sub(f)
+                                   Dim w = CType(f, frmImportExport)
+                                   Place(w, site)
+                                   Pick(w, w.ListProgram, "Facility")
+                                   Pick(w, w.ListPOS, "91290")
+                                   Pick(w, w.ListPeriod, "2431", "2432")
+                                   w.cmdOk.PerformClick()
+                               End Sub)
+        Next
+        Dim text = File.ReadAllText(Path.Combine(Dir, "Data Review.txt"))
+        Assert.Contains("| Facility Thirteen", text)
+        Assert.DoesNotContain("Facility Twelve", text)
+        Assert.DoesNotContain("J12 stock-out", text)
+    End Sub
+
     <Fact>
     Public Sub IndicatorPivotSumsTheFacilitiesPerPeriod()
         Dim t0 = Now
@@ -380,6 +400,35 @@ Public Class ReportTests
         Dim s = Open(Path.Combine(Dir, "TZ_21919_FP_VELTETEC_2015_SAPR_11.xlsx")).GetSheet("Indicator Data Entry")
         Assert.Equal("F12 CDC", Cell(s, "E22"))
         Assert.Equal("70", Cell(s, "F22"))
+    End Sub
+
+    ' A checked site without a CDC code gets no row; the workbook of the sites that have one is still saved.
+    <Fact>
+    Public Sub CdcSiteReportIsSavedWhenACheckedSiteHasNoCdcCode()
+        ReportData.Exec("UPDATE tblFacilities SET Facility_CDC = NULL WHERE URSID = 9013")
+        Try
+            Ui.Run(Sub()
+                       ModUser.UserSettings()
+                       ModVariables.LoadCriteriadataset()
+                   End Sub)
+            Start("CDCReport", Sub(f)
+                                   Dim w = CType(f, frmImportExport)
+                                   Place(w, "9012", "9013")
+                                   Pick(w, w.ListProgram, "Quarterly")
+                                   Pick(w, w.ListPOS, "9130")
+                                   Pick(w, w.ListPeriod, "2431")
+                                   w.cmdOk.PerformClick()
+                               End Sub)
+            Dim s = Open(Path.Combine(Dir, "TZ_21919_FP_VELTETEC_2015_SAPR_11.xlsx")).GetSheet("Indicator Data Entry")
+            Assert.Equal("F12 CDC", Cell(s, "E22"))
+            Assert.Equal("", Cell(s, "E23"))
+        Finally
+            ReportData.Exec("UPDATE tblFacilities SET Facility_CDC = 'F13 CDC' WHERE URSID = 9013")
+            Ui.Run(Sub()
+                       ModUser.UserSettings()
+                       ModVariables.LoadCriteriadataset()
+                   End Sub)
+        End Try
     End Sub
 
     <Fact>
