@@ -151,7 +151,7 @@ Module ModVariables
     End Sub
 
     ''' <summary>
-    ''' Settings entry "Register indicator definitions" (job 70): ModVariable_Definition's routines write each
+    ''' Settings entry "Register indicator definitions": ModVariable_Definition's routines write each
     ''' form's boxes to tblIndicatorDefinition (the CTC cross-sectional grid to tblIndicatorDefinition1).
     ''' </summary>
     Public Sub RegisterIndicatorDefinitions()

@@ -1,8 +1,8 @@
 Imports QuabeTec
 Imports QuabeTec.Tests.SessionTests
 
-' Jobs 66-70 (user accounts, region/district pickers, site census, reporting-period locks, indicator
-' definitions), ParentForm's Timer1 totals, and the rules the jobs rest on: rights (UserAllowedTo),
+' User accounts, region/district pickers, site census, reporting-period locks, indicator
+' definitions, ParentForm's Timer1 totals, and the rules the jobs rest on: rights (UserAllowedTo),
 ' frozen data entry (tblDataEntryStatus), stored queries naming stored queries (tblQueryRef).
 Public Class AdminTests
     Private Shared ReadOnly Property Forms As QuabeTec.My.MyProject.MyForms
@@ -43,7 +43,7 @@ Public Class AdminTests
     End Function
 
     <Fact>
-    Public Sub Job66_AddAndEditAUserAccount()
+    Public Sub AddAndEditAUserAccount()
         DropUser("j7new")
         Dim listed As Boolean
         Ui.Answer = Function(f)
@@ -77,7 +77,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job67_AUserAddedInCapitalsLogsInToTheRegionChosen()
+    Public Sub AUserAddedInCapitalsLogsInToTheRegionChosen()
         DropUser("fielduser")
         Dim users, staff As String()
         Ui.Answer = Function(f)
@@ -125,7 +125,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job68_SiteCensusAddsAServicePointToAFacility()
+    Public Sub SiteCensusAddsAServicePointToAFacility()
         Sql("DELETE FROM tblHTC_POS WHERE URS_ID = 2001 AND POS1 = 176")
         Dim listedBefore As Integer
         Ui.Answer = Function(f)
@@ -154,7 +154,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job69_EditPeriodOpensAPeriodForAFacilityAndServicePoint()
+    Public Sub EditPeriodOpensAPeriodForAFacilityAndServicePoint()
         Sql("DELETE FROM tblHTC_POS WHERE URS_ID = 2001 AND POS1 = 175")
         Sql("INSERT INTO tblHTC_POS (URS_ID, POS1, POS2, EditPeriod) VALUES (2001, 175, 25, '2532')")
         Ui.Answer = Function(f)
@@ -178,7 +178,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job70_VariableDefinitionRegistersTheFormsBoxes()
+    Public Sub VariableDefinitionRegistersTheFormsBoxes()
         Dim pos = ModAllPrograms.POS_PEP
         Dim before = CInt(Sql("SELECT COUNT(*) FROM tblIndicatorDefinition WHERE POS = @p0", pos))
         Dim names = CStr(Sql("SELECT COALESCE(GROUP_CONCAT(IndicatorName), '') FROM tblIndicatorDefinition WHERE POS = @p0", pos)).Split(","c)

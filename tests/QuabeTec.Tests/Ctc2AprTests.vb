@@ -1,9 +1,9 @@
 Imports QuabeTec
 Imports MySql.Data.MySqlClient
 
-' SAPR/APR from a CTC2 database (job 26), KVP/PrEP from TAS (jobs 22, 24): part of Ctc2Tests, reusing its helpers.
+' SAPR/APR from a CTC2 database, KVP/PrEP from TAS: part of Ctc2Tests, reusing its helpers.
 Partial Public Class Ctc2Tests
-    ' Job 26 on MakeCtc2's file plus: P1 visit 2024-09-20 (IPT started 2024-05-10, completed 2025-02-10, screened
+    ' SAPR/APR on MakeCtc2's file plus: P1 visit 2024-09-20 (IPT started 2024-05-10, completed 2025-02-10, screened
     ' negative), VL 40 on 2025-02-10; P2 screened TB suspect and started TB treatment; P5 Female 1984, on ART
     ' 2024-12-15, died 2025-02-01; P6 Female 1960, on ART 2019-01-01, back 2025-03-01 with 90 days dispensed, no CD4 test.
     ' At 31/Mar/2025 TX_CURR is P1 (M30to34, back after a 5-month gap), P2 (F5to9, new) and P6 (F65Plus, MMD F50Plus).
@@ -108,7 +108,7 @@ Partial Public Class Ctc2Tests
         Return String.Join("|", vals)
     End Function
 
-    ' Job 22: "TAS DB" on the KVP and PrEP tabs counts first-time clients per indicator and saves them (POS 211, 221).
+    ' "TAS DB" on the KVP and PrEP tabs counts first-time clients per indicator and saves them (POS 211, 221).
     <Fact>
     Public Sub KvpAndPrEPFromTas()
         Session.LogIn()
@@ -129,7 +129,7 @@ Partial Public Class Ctc2Tests
         Wipe()
     End Sub
 
-    ' Jobs 22, 24: a period the KVP and PrEP queries have no dates for (Oct-Mar) is refused with a message; "TAS DB"
+    ' A period the KVP and PrEP queries have no dates for (Oct-Mar) is refused with a message; "TAS DB"
     ' saves nothing under it (not the counts of the period extracted before) and "Export KVP" shows no line list.
     <Fact>
     Public Sub KvpAndPrEPOfAPeriodWithoutDates()
@@ -153,7 +153,7 @@ Partial Public Class Ctc2Tests
         Wipe()
     End Sub
 
-    ' Job 24: "Export KVP" shows the period's KVP line list in a new Excel workbook (the stand-in saves it as BookN.xlsx).
+    ' "Export KVP" shows the period's KVP line list in a new Excel workbook (the stand-in saves it as BookN.xlsx).
     <Fact>
     Public Sub KvpLineListToExcel()
         Session.LogIn()

@@ -129,7 +129,7 @@ Public Class Ctc2Tests
         End Using
     End Sub
 
-    ' Job 11 on MakeCtc2's file plus patients on ART, 50 and over: P5, P6, P7 and P8 since March 2024, who in
+    ' The CTC report on MakeCtc2's file plus patients on ART, 50 and over: P5, P6, P7 and P8 since March 2024, who in
     ' Jan-Mar 2025 stop ART, are transferred out, die, or are not seen; P9 and P10 since 2016, not seen at the
     ' end of 2017, back in care in Feb 2025. Section 3 at 31/Mar/2025: stopped P5, transferred P6, died P4 and
     ' P7, lost P8.
@@ -180,7 +180,7 @@ Public Class Ctc2Tests
         Wipe()
     End Sub
 
-    ' Job 11 again on a file without P4: the 24-month cohort of those aged 15+ (POS 34) has no patients, so its
+    ' The CTC report again on a file without P4: the 24-month cohort of those aged 15+ (POS 34) has no patients, so its
     ' boxes are saved empty, not with the base and died counts of the earlier import.
     <Fact>
     Public Sub CtcCohortWithoutPatientsOnReimport()
@@ -307,7 +307,7 @@ Public Class Ctc2Tests
         Assert.Equal(0, Count("tblPatients") + Count("tblVisits"))
     End Sub
 
-    ' Job 60: "Add Files" lists a folder's two CTC2 files once however often it is pressed; the analysis offers the
+    ' "Add Files" lists a folder's two CTC2 files once however often it is pressed; the analysis offers the
     ' library's categories and runs TX_CURR and NET_LOSS (TX_ML) over both files for Jan-Mar 2025, a row per patient
     ' under the file's facility. In the first file P5 (Female 1984, seen 2024-12-15) died on 2025-02-01: in TX_CURR at
     ' 31/Dec/2024, lost by 31/Mar/2025. Each file gets tblSetupAgeGroup from the server's age groups first.
@@ -354,7 +354,7 @@ Public Class Ctc2Tests
         cn.Close()
     End Sub
 
-    ' Import (job 64), first step: the folder search lists each file under its HFR code and flags a
+    ' Import, first step: the folder search lists each file under its HFR code and flags a
     ' second file of the same facility. cmdOK's copy reads the files through OleDb, which Mono does
     ' not implement (its finalizer throws too and ends the process), so it is not started here (README).
     <Fact>

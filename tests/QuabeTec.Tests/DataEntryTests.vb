@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports QuabeTec
 
-' Programme data entry (jobs 8-10, 12, 13, 15-19): each report is opened from ParentForm's Reports
+' Programme data entry: each report is opened from ParentForm's Reports
 ' list, filled for Facility Three (URSID 2001) in 2024, saved with ParentForm's Save, read back by
 ' choosing the period again and removed with ParentForm's Delete.
 Public Class DataEntryTests
@@ -116,7 +116,7 @@ Public Class DataEntryTests
         Report(f, 31, 2431, {"MLT1N_11=4", "FLT1N_11=5", "FLT1N_12=2", "MLT1N_24=3", "MLT1N_25=1"}, {"TotalN_11=9", "FLT1N_13=7", "TotalFN_13=7", "MLT1N_28=4"})
     End Sub
 
-    ' Job 6: a report form paints in its tab within seconds of opening, and again when its tab is chosen
+    ' A report form paints in its tab within seconds of opening, and again when its tab is chosen
     ' among CTC, HTS, KP and SAPR/APR: a control on it raises Paint (the form's own background is not enough).
     ' PMTCT, PE, PSG, PEP and Lab keep every box in reach: none lies past its table's width, and no table
     ' or panel runs past a parent that doesn't scroll, up to the form.

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Xml.Linq
 Imports QuabeTec
 
-' Jobs 5, 61, 63 against stubs/Datim (DATIM API and update server on 127.0.0.1:8085, started by .ci/run).
+' DATIM upload, import and the update check against stubs/Datim (DATIM API and update server on 127.0.0.1:8085, started by .ci/run).
 Public Class DatimTests
     Private Shared ReadOnly StandIn As String = "http://127.0.0.1:8085/"
     ' Where the program writes DATIM_Upload.xml and sasa.xml: its own folder (Ui points My.Application.Info there).

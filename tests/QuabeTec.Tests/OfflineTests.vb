@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Reflection
 Imports QuabeTec
 
-' Jobs 42-49: work offline and sync, upload/download the local datafile, settings to the local datafile,
+' Work offline and sync, upload/download the local datafile, settings to the local datafile,
 ' AllDataValue as XML, aggregate, completeness. Facility 1911 (seeded, only the 2025 quarters open) and
 ' report 31 (CTC quarterly) are this area's own; rows are removed from both catalogs after each test.
 Public Class OfflineTests
@@ -219,7 +219,7 @@ Public Class OfflineTests
     End Function
 
     <Fact>
-    Public Sub Job1_LocalDbLoginAfterTheUserCopiedSettingsToTheLocalDatafile()
+    Public Sub LocalDbLoginAfterTheUserCopiedSettingsToTheLocalDatafile()
         SessionTests.MakeUser("j20local", "j20pass1", "Enabled", 1)
         Try
             SessionTests.LogInAs(Session.Server, "j20local", "j20pass1")
@@ -235,7 +235,7 @@ Public Class OfflineTests
     End Sub
 
     <Fact>
-    Public Sub Job44_UserUploadsTheUserInstanceDatafileToTheServer()
+    Public Sub UserUploadsTheUserInstanceDatafileToTheServer()
         SessionTests.MakeUser("j20up", "j20pass1", "Enabled", 1)
         Mdf($"INSERT INTO AllDataValue (URSID, ReportPeriod, POS, IndicatorID, Value) VALUES ({Fac}, 2531, 31, 6252, 6)")
         Try

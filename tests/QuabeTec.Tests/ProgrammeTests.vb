@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports QuabeTec
 
-' Jobs 20, 21, 25, 27-35: programme reports opened from ParentForm.ListView4, saved and deleted
+' Programme reports opened from ParentForm.ListView4, saved and deleted
 ' through ParentForm's Save and Delete buttons, checked in AllDataValue through the stand-in.
 Public Class ProgrammeTests
     Private Shared ReadOnly Property Main As ParentForm

@@ -474,7 +474,7 @@ Public Class ReportTests
                      export.Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & r(1) & "|" & CDbl(r(2))))
     End Sub
 
-    ' Job 70 from the Settings list, then the DATIM import file of the seeded mapping for the CTC Care tab (TX_NEW 25-49) of
+    ' Indicator registration from the Settings list, then the DATIM import file of the seeded mapping for the CTC Care tab (TX_NEW 25-49) of
     ' Facility One and Two (USAID PnP), 2024 Jul-Sep, values stored under the IDs the registration gave the boxes.
     <Fact>
     Public Sub RegisteredDefinitionsFeedTheDatimImportFile()

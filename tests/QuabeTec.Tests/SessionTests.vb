@@ -1,7 +1,7 @@
 Imports QuabeTec
 
-' Jobs 1-4, 6, 7 (log in to each server choice, log out / switch user, change password, re-connect,
-' open and close the list views' forms) and the login rules: wrong password, disabled account, a
+' Log in to each server choice, log out / switch user, change password, re-connect, open and close
+' the list views' forms, and the login rules: wrong password, disabled account, a
 ' password under 6 characters.
 Public Class SessionTests
     Friend Shared ReadOnly Property MainForm As ParentForm
@@ -67,7 +67,7 @@ Public Class SessionTests
     End Sub
 
     <Fact>
-    Public Sub Job1_LoginReachesEachServerChoice()
+    Public Sub LoginReachesEachServerChoice()
         For Each s In {"PublicServerIP", "LocalServerIP", "DataAnalysisServer"}
             QuabeTec.My.MySettings.Default(s) = "127.0.0.1,51922"
         Next
@@ -109,7 +109,7 @@ Public Class SessionTests
     End Sub
 
     <Fact>
-    Public Sub Job2_LogoutOpensTheLoginFormForAnotherUser()
+    Public Sub LogoutOpensTheLoginFormForAnotherUser()
         MakeUser("j7user", "j7pass1", "Enabled", 3)
         Dim logouts = CInt(Sql("SELECT COUNT(*) FROM tblLogRecordUser WHERE UserName = 'admin' AND Operation = 'Logout'"))
         Try
@@ -128,7 +128,7 @@ Public Class SessionTests
     End Sub
 
     <Fact>
-    Public Sub Job3_ShortPasswordBlocksSaveDeleteLogoutUntilChanged()
+    Public Sub ShortPasswordBlocksSaveDeleteLogoutUntilChanged()
         MakeUser("j7short", "abc12", "Enabled")
         Try
             LogInAs(Session.Server, "j7short", "abc12")
@@ -172,7 +172,7 @@ Public Class SessionTests
     End Sub
 
     <Fact>
-    Public Sub Job4_ReconnectOpensTheChosenServer()
+    Public Sub ReconnectOpensTheChosenServer()
         QuabeTec.My.MySettings.Default("ReconnectRemoteServer") = "127.0.0.1"
         QuabeTec.My.MySettings.Default("ReconnectLocalServer") = "127.0.0.1"
         Try
@@ -200,7 +200,7 @@ Public Class SessionTests
     End Sub
 
     <Fact>
-    Public Sub Job6_EachListEntryOpensItsForm()
+    Public Sub EachListEntryOpensItsForm()
         Dim shown As New List(Of String)
         Ui.Answer = Function(f)
                         shown.Add(f.GetType().Name)
@@ -210,9 +210,9 @@ Public Class SessionTests
         Try
             For Each lv In {MainForm.ListView1, MainForm.ListView2, MainForm.ListView3, MainForm.ListView4}
                 For Each key In lv.Items.Cast(Of ListViewItem).Select(Function(i) i.Name).ToList
-                    ' Left out: copying to the local datafile (another issue), the chart form, whose Chart control
+                    ' Left out: copying to the local datafile (OfflineTests), the chart form, whose Chart control
                     ' Mono does not implement (Chart.BeginInit throws NotImplementedException), and the indicator
-                    ' registration, which opens no form (job 70, ReportTests).
+                    ' registration, which opens no form (ReportTests).
                     If key = "ImportUserSettings" Or key = "frmCustomGraph" Or key = "IndicatorDefinitions" Then Continue For
                     Dim before = shown.Count
                     OpenFromList(lv, key)
@@ -233,7 +233,7 @@ Public Class SessionTests
     End Sub
 
     <Fact>
-    Public Sub Job7_CloseTabsAndCollapseTheMenu()
+    Public Sub CloseTabsAndCollapseTheMenu()
         OpenFromList(MainForm.ListView4, "PE")
         OpenFromList(MainForm.ListView4, "PSG")
         Try
