@@ -172,8 +172,6 @@ Public Class AdminTests
         Finally
             Ui.Answer = Nothing
             Sql("DELETE FROM tblHTC_POS WHERE URS_ID = 2001 AND POS1 = 175")
-            ' EditPeriod empties the in-memory facility list (frmImportExport.8.vb:146); the next login refills it.
-            Ui.Run(Sub() ModVariables.LoadTable(ModConnection.Dataset_Facilities, "tblFacilities", "SELECT * FROM tblFacilities", "URSID"))
         End Try
     End Sub
 

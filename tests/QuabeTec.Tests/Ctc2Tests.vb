@@ -367,9 +367,6 @@ Public Class Ctc2Tests
         Next
         Dim listed As New List(Of String)
         OnCtc2Db(Sub(f)
-                     ' The search starts its seen-list with the CTCID the form kept from an earlier run; a
-                     ' freshly opened form has none.
-                     f.CTCID = Nothing
                      f.cmdClear.PerformClick()
                      f.txtFolderPath.Text = folder
                      f.Button1.PerformClick()
