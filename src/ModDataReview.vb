@@ -23,6 +23,7 @@ Module ModDataReview
         dtPivot.Clear()
         DeleteTablecolumns()
         slidenumber = 0
+        DataReview_programTemp = ""
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             dtPivot.Columns.Add("URSID", GetType(Integer))
             dtPivot.Columns.Add("Facility", GetType(String))
