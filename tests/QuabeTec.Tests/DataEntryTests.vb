@@ -195,10 +195,11 @@ Public Class DataEntryTests
 
     ' Each box of the GBV Quarter tab keeps its own AllDataValue row (IndicatorID = TabIndex): the PEP-ineligible
     ' F15to19 and F20to24 boxes are not folded into the total cases M15to19 and received-care F20to24 boxes.
+    ' Apr-Jun: the Annual tab's boxes share IndicatorIDs (POS 44) and show what this quarter loads.
     <Fact>
     Public Sub GBVQuarterReport()
-        Dim f = Opened("GBV", "Quarter", "Jan-Mar")
-        Report(f, 44, 2431, {"GBV_TOTAL_CASES_M15to19=2", "GBV_SV_RAPE_PEP_INELIGIBLE_F15to19=5", "GBV_TOTAL_CASES_RECEIVED_CARE_F20to24=3", "GBV_SV_RAPE_PEP_INELIGIBLE_F20to24=4"}, {})
+        Dim f = Opened("GBV", "Quarter", "Apr-Jun")
+        Report(f, 44, 2432, {"GBV_TOTAL_CASES_M15to19=2", "GBV_SV_RAPE_PEP_INELIGIBLE_F15to19=5", "GBV_TOTAL_CASES_RECEIVED_CARE_F20to24=3", "GBV_SV_RAPE_PEP_INELIGIBLE_F20to24=4"}, {}, "Jan-Mar")
     End Sub
 
     <Fact>
