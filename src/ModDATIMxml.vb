@@ -317,7 +317,7 @@ Module ModDATIMxml
         Dim Getfile As String = My.Settings.DatimUrl
 
         Dim xmlfile As String = System.IO.File.ReadAllText(My.Application.Info.DirectoryPath & "\" & "DATIM_Upload.xml")
-        Dim accountcredentails As String = Convert.ToBase64String(System.Text.Encoding.GetEncoding("ISO-8859-1").GetBytes("datimuser2" & ":" & "YOUR_PASSWORD")) 'username and password
+        Dim accountcredentails As String = Convert.ToBase64String(System.Text.Encoding.GetEncoding("ISO-8859-1").GetBytes(My.Settings.DatimUser2 & ":" & My.Settings.DatimPassword2)) 'username and password
         Dim request As System.Net.HttpWebRequest = System.Net.WebRequest.Create(Getfile)
         request.Headers.Add("Authorization", "Basic " & accountcredentails)
         Dim bytedata As Byte() = System.Text.Encoding.ASCII.GetBytes(xmlfile)

@@ -36,8 +36,8 @@ Public Class frmSQLSever
             ConnectedTo = "Central Database Server"
             Server = "Localhost\SQLEXPRESS,51922"
             ConnectedTo = "My PC"
-            connString = "Data Source=" & Server & ";Initial Catalog=DatastoreV1; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='sa';password = '<SA_PASSWORD>'"
-            connString1 = "Data Source=" & Server & ";Initial Catalog=CTC2DataAnalysis; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='sa';password = '<SA_PASSWORD>'"
+            connString = "Data Source=" & Server & ";Initial Catalog=DatastoreV1; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='sa';password = '" & My.Settings.SaPassword & "'"
+            connString1 = "Data Source=" & Server & ";Initial Catalog=CTC2DataAnalysis; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='sa';password = '" & My.Settings.SaPassword & "'"
 
         Else
             ServerName = "Central Server"
@@ -71,14 +71,14 @@ Public Class frmSQLSever
             connStringChangePassword = "Data Source=" & Server & ",51922;Initial Catalog=Datastore; Integrated Security=false; uid =" & txtUserName.Text & ";password = " & txtPassword.Text & ""
             connString = "Data Source=" & Server & ",51922;Initial Catalog=Datastore; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid =" & txtUserName.Text & ";password = " & txtPassword.Text & ""
 
-            connString = "Data Source=" & Server & ",51922;Initial Catalog=DatastoreV1; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='sa';password = '<SA_PASSWORD_CENTRAL>'"
-            connString = "Data Source=" & Server & ";Initial Catalog=DatastoreV1; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='DataEntry';password = '<DATAENTRY_PASSWORD>'"
-            connString1 = "Data Source=" & Server & ";Initial Catalog=CTC2DataAnalysis; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='sa';password = '<SA_PASSWORD>'"
+            connString = "Data Source=" & Server & ",51922;Initial Catalog=DatastoreV1; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='sa';password = '" & My.Settings.SaPasswordCentral & "'"
+            connString = "Data Source=" & Server & ";Initial Catalog=DatastoreV1; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='DataEntry';password = '" & My.Settings.DataEntryPassword & "'"
+            connString1 = "Data Source=" & Server & ";Initial Catalog=CTC2DataAnalysis; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='sa';password = '" & My.Settings.SaPassword & "'"
 
             'Connection for MYSQL
-            connString_mysql = "Data Source=" & Server_mysql & ";Initial Catalog=veltetec_lab; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='scm';password = '<MYSQL_PASSWORD>'"
+            connString_mysql = "Data Source=" & Server_mysql & ";Initial Catalog=veltetec_lab; Integrated Security=false; Encrypt=yes;TrustServerCertificate=true; uid ='scm';password = '" & My.Settings.MysqlPassword & "'"
 
-            connString_mysql = "Server=" & Server_mysql & ";Database=tas;Uid=scm;Pwd=<MYSQL_PASSWORD>;SslMode=Preferred"
+            connString_mysql = "Server=" & Server_mysql & ";Database=tas;Uid=scm;Pwd=" & My.Settings.MysqlPassword & ";SslMode=Preferred"
 
         End If
         If HSESDB.State = ConnectionState.Open Then HSESDB.Close()

@@ -14,7 +14,7 @@ CREATE OR REPLACE VIEW prep_new_and_other AS SELECT tas_patient_id, uic, usrid, 
 CREATE OR REPLACE VIEW prep_ct_with_prep_new AS SELECT tas_patient_id, uic, usrid, sex, date_attend, hfr_code, Status, kvp_category, IndicatorName, end_pills_date
   FROM tas_attendance WHERE Source = 'prep_ct_with_prep_new';
 
--- The login form connects as scm with the password it names (Uid=scm;Pwd=<MYSQL_PASSWORD>, frmSQLSever.cmdConnect_Click).
+-- The login form connects as scm with the password of its MysqlPassword setting (frmSQLSever.cmdConnect_Click).
 CREATE USER IF NOT EXISTS 'scm'@'localhost' IDENTIFIED BY '<MYSQL_PASSWORD>';
 CREATE USER IF NOT EXISTS 'scm'@'127.0.0.1' IDENTIFIED BY '<MYSQL_PASSWORD>';
 GRANT SELECT ON tas.* TO 'scm'@'localhost';

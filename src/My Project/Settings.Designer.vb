@@ -124,6 +124,60 @@ Namespace My
                 Return CType(Me("ReconnectLocalServer"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("<SA_PASSWORD>")>  _
+        Public ReadOnly Property SaPassword() As String
+            Get
+                Return CType(Me("SaPassword"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("<SA_PASSWORD_CENTRAL>")>  _
+        Public ReadOnly Property SaPasswordCentral() As String
+            Get
+                Return CType(Me("SaPasswordCentral"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("<DATAENTRY_PASSWORD>")>  _
+        Public ReadOnly Property DataEntryPassword() As String
+            Get
+                Return CType(Me("DataEntryPassword"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("<MYSQL_PASSWORD>")>  _
+        Public ReadOnly Property MysqlPassword() As String
+            Get
+                Return CType(Me("MysqlPassword"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("datimuser2")>  _
+        Public ReadOnly Property DatimUser2() As String
+            Get
+                Return CType(Me("DatimUser2"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YOUR_PASSWORD")>  _
+        Public ReadOnly Property DatimPassword2() As String
+            Get
+                Return CType(Me("DatimPassword2"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
