@@ -132,7 +132,7 @@ Partial Public Class frmCTC2DB
                         Query = Me.CustomQuery.Text
                     ElseIf Me.ComboIndicator.Text = "TX_TB" Then
 
-                        Query = TX_TB(EndDate2.Text)
+                        Query = TX_TB(Edate2)
                     ElseIf Me.ComboboxCategory.Text = "TX_ML" AndAlso Me.ComboIndicator.Text = "NET_LOSS" Then
                         Dim ReportingDateMLChecker As Date = Edate2
                         ' Sdate3 is the day before the window of Monthnumber months that ends on
@@ -470,6 +470,8 @@ Err_Handler:
     Private Sub ArrayByRange(rangeName As String)
 
         Dim objExcel As New Excel.Application
+        ' A new instance holds no workbook and so no selection until one is added.
+        objExcel.Workbooks.Add()
         Dim objRange As Excel.Range = objExcel.Selection
 
         Dim rngHeaders As Excel.Range = Nothing

@@ -15,6 +15,11 @@ Partial Public Class frmCTC2DB
     Private Function TX_TB_POS(ByVal EndDate As String) As String
         Dim SQL As String = ""
         Dim StartART As String
+        ' Each patient's ART start date from the query library; a start within the six months up to
+        ' the month end (the window of the TB screening below) is new on ART, an earlier one already.
+        Loopcounter = 0
+        StartART = QueryIndicator_Parameter("DateFirstART").Replace("""" & " & EndDate & " & """", EndDate)
+        StartART = "SELECT D.PatientID, D.DateStartART, IIf(D.DateStartART>=DateSerial(Year(DateAdd('m',-5,#" & EndDate & "#)),Month(DateAdd('m',-5,#" & EndDate & "#)),1),'New','Already') AS New_Already_ART FROM (" & StartART & ") AS D"
         ' A patient counts as current when the last visit plus the larger of dispensed days or
         ' days to appointment (30 when both are 0 or above 210), plus 30 days of grace, reaches
         ' the month end. Example: last visit 1 March with 60 days dispensed gives 30 April, so the

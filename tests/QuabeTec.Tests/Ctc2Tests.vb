@@ -354,6 +354,40 @@ Public Class Ctc2Tests
         cn.Close()
     End Sub
 
+    ' The pickers' dates reach the Jet queries of "Check Databases" and of the TX_TB analysis, two months
+    ' back from 31/Mar/2025: P2 (on ART since 2025-01-20) screened GeneXpert positive on 2025-03-05 is in
+    ' March's TX_TB only, February's ends on its own month end.
+    <Fact>
+    Public Sub Ctc2DatabasesCheckedAndTxTbPerMonth()
+        Session.LogIn()
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "ctc2_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Dim path = IO.Path.Combine(folder, "a.mdb")
+        IO.File.Move(MakeCtc2(Hfr), path)
+        Dim cn As New ADODB.Connection
+        cn.Open("Data Source=" & path)
+        cn.Execute("INSERT INTO tblVisits (PatientID, VisitDate, ARVStatusCode, TBScreeningID) VALUES ('P2', '2025-03-05 00:00:00', 2, 'GX+ve')")
+        cn.Close()
+        Dim checks As String() = Nothing, rows As String = Nothing
+        Ui.Messages.Clear()
+        OnCtc2Db(Sub(f)
+                     f.txtFolderPath.Text = folder
+                     f.StartDate1.Value = #1/1/2025#
+                     f.EndDate2.Value = #3/31/2025#
+                     f.cmdAddFiles.PerformClick()
+                     f.Button2.PerformClick()
+                     checks = Ui.Messages.ToArray()
+                     f.cmdAddFiles.PerformClick()
+                     f.ComboIndicator.Text = "TX_TB"
+                     f.Combo_Interval.Text = "Monthly"
+                     f.Combo_Frequency.Text = "2"
+                     f.cmdRun.PerformClick()
+                     rows = String.Join("|", f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & " " & i.SubItems(7).Text))
+                 End Sub)
+        Assert.Equal({"1", "2", "3"}, checks)
+        Assert.Equal("02011401 P2", rows)
+    End Sub
+
     ' Import, first step: the folder search lists each file under its HFR code and flags a
     ' second file of the same facility. cmdOK's copy reads the files through OleDb, which Mono does
     ' not implement (its finalizer throws too and ends the process), so it is not started here (README).
