@@ -29,9 +29,10 @@ Partial Public Class frmImportExport
                 DatimPOSIDs = DatimPOSIDs & "," & rowView.Text
             End If
         Next
+        DATIM_POSID = -1
         For Each rowView In ListProgram.Items
             If rowView.Checked = True Then
-                DATIM_POSID = rowView.Text
+                DATIM_POSID = DATIM_POSID & "," & rowView.Text
             End If
         Next
 
@@ -58,6 +59,12 @@ Partial Public Class frmImportExport
         '---
         '---
         Dim ImportTable As DataTable = ds.Tables("tblCompleteness")
+        If ImportTable Is Nothing Then
+            ' No DATIM mapping row for the checked programs, so no query ran.
+            ExcXLS.Quit()
+            MsgBox("There is no DATIM indicator for the selected program")
+            Exit Sub
+        End If
         ProgressBar1.Maximum = ImportTable.Rows.Count
         ProgressBar1.Value = 0
         '---

@@ -254,6 +254,26 @@ Public Class ReportTests
         Assert.NotNull(wb.GetSheet("Ward Twelve"))
     End Sub
 
+    ' The Excel report's DATIM button lists the mapped indicators of every checked programme (J12_NET of 31 with
+    ' ANC of 41), each row the facility's positive less negative boxes: 30 - 40. With none mapped it says so.
+    <Fact>
+    Public Sub DatimButtonListsTheIndicatorsOfEveryCheckedProgramme()
+        Dim t0 = Now
+        Start("ExcellReport", Sub(f)
+                                  Dim w = CType(f, frmImportExport)
+                                  Place(w, "9012")
+                                  Pick(w, w.ListProgram, "31", "41")
+                                  Pick(w, w.ListPeriod, "2431")
+                                  w.cmdRunDATIM.PerformClick()
+                              End Sub)
+        Dim s = Shown("Book*.xlsx", t0).GetSheet("Completness")
+        Dim rows = Enumerable.Range(1, s.LastRowNum).Select(Function(r) Cell(s, "J" & (r + 1)) & " " & Cell(s, "O" & (r + 1))).ToArray()
+        Assert.Contains("J12_NET -10", rows)
+        Ui.Messages.Clear()
+        Start("ExcellReport", Sub(f) CType(f, frmImportExport).cmdRunDATIM.PerformClick())
+        Assert.Contains("There is no DATIM indicator for the selected program", Ui.Messages)
+    End Sub
+
     <Fact>
     Public Sub MonthlyReportWritesAFacilityRow()
         Dim t0 = Now
