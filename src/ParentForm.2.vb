@@ -103,7 +103,7 @@ Partial Public Class ParentForm
                             End If
                             If frmCTC.TabControl2.SelectedTab.Name = "Retention" Then
                                 If Checks(Program_Retention, frmCTC.TableLayoutPanel15) = True Then Exit Sub
-
+                                SaveData(frmCTC.TableLayoutPanel15, frmCTC.ComboARTMaturity.SelectedValue, frmCTC.txtFacilityID, frmCTC.ComboQuater, frmCTC.ComboYear, "Retention")
                             End If
                             If frmCTC.TabControl2.SelectedTab.Name = "Care" Then
                                 If Checks(Program_Care, frmCTC.TableLayoutPanel14) = True Then Exit Sub

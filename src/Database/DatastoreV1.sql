@@ -137,6 +137,8 @@ INSERT IGNORE INTO tblPeriodCohort VALUES (6, '6 Months'), (12, '12 Months'), (2
 INSERT IGNORE INTO tblPeriodCohort VALUES (32, '6 Months 15+'), (33, '12 Months 15+'), (34, '24 Months 15+'), (35, '36 Months 15+'), (36, '48 Months 15+'),
   (37, '60 Months 15+'), (38, '72 Months 15+'), (81, '6 Months <15'), (82, '12 Months <15'), (83, '24 Months <15'), (84, '36 Months <15'),
   (85, '48 Months <15'), (86, '60 Months <15'), (87, '72 Months <15');
+-- The ART maturities of the SAPR/APR Retention tabs (FollowupID over 100: the POS their values are saved under, tblPOS_Definition's Retention rows).
+INSERT IGNORE INTO tblPeriodCohort VALUES (103, '3 Months on ART'), (106, '6 Months on ART'), (112, '12 Months on ART');
 
 INSERT IGNORE INTO tblPOS_Definition VALUES
   (25, 'HTS', 'HTS', 1, '20,175,176,177,178', NULL, 1, 'HTS'), (28, 'HTS_SELF', 'HTS self testing', 2, '222', NULL, 1, 'HTS_SELF'),

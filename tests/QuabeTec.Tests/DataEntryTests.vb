@@ -116,6 +116,17 @@ Public Class DataEntryTests
         Report(f, 31, 2431, {"MLT1N_11=4", "FLT1N_11=5", "FLT1N_12=2", "MLT1N_24=3", "MLT1N_25=1"}, {"TotalN_11=9", "FLT1N_13=7", "TotalFN_13=7", "MLT1N_28=4"})
     End Sub
 
+    ' The SAPR/APR Retention tab saves under the ART maturity chosen (its FollowupID), as its Delete removes.
+    <Fact>
+    Public Sub CTCRetentionReport()
+        Dim f = Opened("CTC", "SAPR", "Jan-Mar")
+        Ui.Run(Sub()
+                   CType(Box(f, "TabControl2"), TabControl).SelectedTab = CType(Box(f, "TabControl2"), TabControl).TabPages("Retention")
+                   Choose(f, "ComboARTMaturity=12 Months on ART")
+               End Sub)
+        Report(f, 112, 2431, {"Den_M15to19=6", "Num_M15to19=5"}, {})
+    End Sub
+
     ' A report form paints in its tab within seconds of opening, and again when its tab is chosen
     ' among CTC, HTS, KP and SAPR/APR: a control on it raises Paint (the form's own background is not enough).
     ' PMTCT, PE, PSG, PEP and Lab keep every box in reach: none lies past its table's width, and no table
